@@ -1,0 +1,89 @@
+Imports System.Windows.Forms.DataVisualization.Charting
+
+
+
+Partial Class FormAT50SAW_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonF1 As System.Windows.Forms.Button
+    Friend WithEvents Label1B As System.Windows.Forms.Label
+    Friend WithEvents Label1A As System.Windows.Forms.Label
+    Friend WithEvents LabelATT1 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents LabelAUXatt As System.Windows.Forms.Label
+    Friend WithEvents ButtonAUX As System.Windows.Forms.Button
+    Friend WithEvents LabelAUX As System.Windows.Forms.Label
+    Friend WithEvents LabelB3ATT As System.Windows.Forms.Label
+    Friend WithEvents LabelB3A As System.Windows.Forms.Label
+    Friend WithEvents ButtonB3 As System.Windows.Forms.Button
+    Friend WithEvents LabelB1ATT As System.Windows.Forms.Label
+    Friend WithEvents LabelB1A As System.Windows.Forms.Label
+    Friend WithEvents ButtonB1 As System.Windows.Forms.Button
+    Friend WithEvents LabelSATatt As System.Windows.Forms.Label
+    Friend WithEvents ButtonSAT As System.Windows.Forms.Button
+    Friend WithEvents LabelSATb As System.Windows.Forms.Label
+    Friend WithEvents LabelSATa As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxU1 As System.Windows.Forms.GroupBox
+    Friend WithEvents DomainUpDownU1 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents GroupBoxU2 As System.Windows.Forms.GroupBox
+    Friend WithEvents DomainUpDownU2 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents GroupBoxU3 As System.Windows.Forms.GroupBox
+    Friend WithEvents DomainUpDownU3 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents Label0 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxU4 As System.Windows.Forms.GroupBox
+    Friend WithEvents DomainUpDownU4 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents LabelATT6 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH6 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF6 As System.Windows.Forms.Button
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents LabelATT9 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH9 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF9 As System.Windows.Forms.Button
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents LabelATT3 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH3 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF3 As System.Windows.Forms.Button
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents LabelATT5 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH5 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF5 As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents LabelATT8 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH8 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF8 As System.Windows.Forms.Button
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents LabelATT2 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH2 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF2 As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents LabelATT0 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH0 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF0 As System.Windows.Forms.Button
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents LabelATT4 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH4 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF4 As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents LabelATT7 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH7 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class FormDM204_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonName1 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxBW As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonBW As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxENC2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxName2 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonName2 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxLCN2 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonLCN2 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonAudioBR2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMode2 As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxAudioBR2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMode2 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonFrameRate2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonAspect2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonSource2 As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxSource2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFrameRate2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxAspect2 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBoxENC3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxName3 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonName3 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxLCN3 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonLCN3 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonAudioBR3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMode3 As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxAudioBR3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMode3 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonFrameRate3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonAspect3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonSource3 As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxSource3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFrameRate3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxAspect3 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBoxENC4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxName4 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonName4 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxLCN4 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonLCN4 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonAudioBR4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMode4 As System.Windows.Forms.Button
+End Class

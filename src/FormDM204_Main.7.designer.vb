@@ -1,0 +1,65 @@
+Partial Class FormDM204_Main
+  Inherits System.Windows.Forms.Form
+
+  Friend WithEvents ComboBoxAudioBR4 As System.Windows.Forms.ComboBox
+  Friend WithEvents ComboBoxMode4 As System.Windows.Forms.ComboBox
+  Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+  Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+  Friend WithEvents ButtonFrameRate4 As System.Windows.Forms.Button
+  Friend WithEvents ButtonAspect4 As System.Windows.Forms.Button
+  Friend WithEvents ButtonSource4 As System.Windows.Forms.Button
+  Friend WithEvents ComboBoxSource4 As System.Windows.Forms.ComboBox
+  Friend WithEvents ComboBoxFrameRate4 As System.Windows.Forms.ComboBox
+  Friend WithEvents ComboBoxAspect4 As System.Windows.Forms.ComboBox
+  Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+  Friend WithEvents TextBoxNTSC As System.Windows.Forms.TextBox
+  Friend WithEvents TextBoxSID4 As System.Windows.Forms.TextBox
+  Friend WithEvents ButtonSID4 As System.Windows.Forms.Button
+  Friend WithEvents TextBoxSID3 As System.Windows.Forms.TextBox
+  Friend WithEvents ButtonSID3 As System.Windows.Forms.Button
+  Friend WithEvents TextBoxSID2 As System.Windows.Forms.TextBox
+  Friend WithEvents ButtonSID2 As System.Windows.Forms.Button
+  Friend WithEvents TextBoxSID1 As System.Windows.Forms.TextBox
+  Friend WithEvents ButtonSID1 As System.Windows.Forms.Button
+  Friend WithEvents ButtonCountry As System.Windows.Forms.Button
+  Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+  Friend WithEvents ButtonREADadv As System.Windows.Forms.Button
+  Friend WithEvents ButtonWRITEadv As System.Windows.Forms.Button
+  Friend WithEvents TextBoxADV As System.Windows.Forms.TextBox
+  Friend WithEvents TextBoxNSR As System.Windows.Forms.TextBox
+  Friend WithEvents TextBoxGP As System.Windows.Forms.TextBox
+  Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+  Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+  Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+  Friend WithEvents TimerTimeout As System.Windows.Forms.Timer
+  Friend WithEvents GroupBoxCOLL As System.Windows.Forms.GroupBox
+  Friend WithEvents TextBoxFreq As System.Windows.Forms.TextBox
+  Friend WithEvents ButtonV1 As System.Windows.Forms.Button
+  Friend WithEvents ButtonV2 As System.Windows.Forms.Button
+  Friend WithEvents ButtonV3 As System.Windows.Forms.Button
+  Friend WithEvents ButtonV4 As System.Windows.Forms.Button
+  Friend WithEvents Label2M As System.Windows.Forms.Label
+  Friend WithEvents Label1M As System.Windows.Forms.Label
+  Friend WithEvents Label3M As System.Windows.Forms.Label
+  Friend WithEvents Label4M As System.Windows.Forms.Label
+  Friend WithEvents ButtonPDSD As System.Windows.Forms.Button
+  Friend WithEvents TextBoxPDSD As System.Windows.Forms.TextBox
+  Friend WithEvents RadioButtonFIN As System.Windows.Forms.RadioButton
+  Friend WithEvents TextBoxNordig As System.Windows.Forms.TextBox
+  Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+  Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+  Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+  Friend WithEvents GroupBoxAUTO As System.Windows.Forms.GroupBox
+
+  Friend WithEvents ButtonCambiaFileColl As System.Windows.Forms.Button
+  Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+  Friend WithEvents TextBoxFileColl As System.Windows.Forms.TextBox
+  Friend WithEvents ButtonETLOK As System.Windows.Forms.Button
+  Friend WithEvents TextBoxIP As System.Windows.Forms.TextBox
+  Friend WithEvents ButtonIndietro As System.Windows.Forms.Button
+  Friend WithEvents ButtonStartColl As System.Windows.Forms.Button
+  Friend WithEvents ButtonAvanti As System.Windows.Forms.Button
+  Friend WithEvents GroupBoxMODE As System.Windows.Forms.GroupBox
+  Friend WithEvents RadioButtonSpectMODE As System.Windows.Forms.RadioButton
+  Friend WithEvents TextBoxStep As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class FormIFIF_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonQuad4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonWB4 As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonIN1 As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxPOL3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonIN4 As System.Windows.Forms.Button
+    Friend WithEvents RadioButtonQuatro3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonQuad3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonWB3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonQuatro4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonQuatro2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComboBoxPOL4 As System.Windows.Forms.ComboBox
+    Friend WithEvents RadioButtonQuad2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonWB2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonIN2 As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxIN4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxIN3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonIN3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonS2M As System.Windows.Forms.Button
+    Friend WithEvents TextBoxINFO As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonS2P As System.Windows.Forms.Button
+    Friend WithEvents ButtonExit As System.Windows.Forms.Button
+    Friend WithEvents ButtonBack As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxSlope2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer3 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShapeS2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents PictureBoxCONN As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonS18 As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxComandi As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonInfo As System.Windows.Forms.Button
+    Friend WithEvents ButtonUpdate As System.Windows.Forms.Button
+    Friend WithEvents ButtonPrint As System.Windows.Forms.Button
+    Friend WithEvents ButtonPsw As System.Windows.Forms.Button
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoad As System.Windows.Forms.Button
+    Friend WithEvents ButtonWrite As System.Windows.Forms.Button
+    Friend WithEvents ButtonRead As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxPOL2 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxSlope1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonS1M As System.Windows.Forms.Button
+    Friend WithEvents ButtonS1P As System.Windows.Forms.Button
+    Friend WithEvents LineShapeS1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewDCSS As System.Windows.Forms.DataGridView
+    Friend WithEvents ButtonS32 As System.Windows.Forms.Button
+    Friend WithEvents ButtonS31 As System.Windows.Forms.Button
+End Class

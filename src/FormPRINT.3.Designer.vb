@@ -1,0 +1,4 @@
+Partial Class FormPrint
+    Inherits System.Windows.Forms.Form
+
+End Class
