@@ -2,33 +2,6 @@ Imports Newtonsoft.Json
 
 Module Module_JSON_DSP
 
-    ''' <summary>
-    ''' Serializes with the given settings. Nothing as data gives an empty string. With
-    ''' isEmptyToNull, an object that serializes to "{}" becomes the literal "null". If
-    ''' serialization throws, a message box is shown and the function returns Nothing.
-    ''' </summary>
-    Public Function FromClass(Of T)(ByVal data As T, Optional isEmptyToNull As Boolean = False, Optional jsonSettings As JsonSerializerSettings = Nothing) As String
-        Try
-            Dim ret As String = String.Empty
-            If EqualityComparer(Of T).Default.Equals(data, Nothing) = False Then ret = JsonConvert.SerializeObject(data, jsonSettings)
-            Return If(isEmptyToNull, If(ret = "{}", "null", ret), ret)
-        Catch ex As Exception
-            MsgBox("ERRORE in JSON.FromClass Function" & vbCrLf & vbCrLf & ex.ToString)
-        End Try
-    End Function
-
-    Public Function ToClass(Of T)(ByVal data As String, Optional jsonSettings As JsonSerializerSettings = Nothing) As T
-        Try
-            Dim ret As Object = Nothing
-            ' Null or empty input skips deserialization and returns the default of T. A parse
-            ' failure shows a message box and also yields the default of T.
-            If String.IsNullOrEmpty(data) = False Then ret = If(jsonSettings Is Nothing, JsonConvert.DeserializeObject(Of T)(data), JsonConvert.DeserializeObject(Of T)(data, jsonSettings))
-            Return ret
-        Catch ex As Exception
-            MsgBox("ERRORE in JSON.ToClass Function" & vbCrLf & vbCrLf & ex.ToString)
-        End Try
-    End Function
-
     Public Class Graphic
         Public Property header As String
         Public Property page As Integer
