@@ -11,7 +11,7 @@
 '       End Function
 '   End Class
 ' - The class needs a public constructor without arguments; SimulatedHid finds it by reflection over this
-'   assembly and uses the first family whose Serves(pid) is True for the plugged device's product ID.
+'   assembly (then over the other loaded ones, so a test can bring its own) and uses the first family whose Serves(pid) is True for the plugged device's product ID.
 ' - frame is the 65-byte out report the program wrote (frame(0) = report ID 0, frame(1) = command byte).
 '   frame is Nothing right after the device is plugged: return what the device announces by itself
 '   (usually nothing, an empty list).

@@ -84,11 +84,21 @@ Public NotInheritable Class SimulatedHid
     End Sub
 
     Private Shared Function FindFamily(productId As Integer) As ISimulatedFamily
-        For Each t In GetType(SimulatedHid).Assembly.GetTypes()
-            If GetType(ISimulatedFamily).IsAssignableFrom(t) AndAlso t.IsClass AndAlso Not t.IsAbstract Then
-                Dim f = CType(Activator.CreateInstance(t), ISimulatedFamily)
-                If f.Serves(productId) Then Return f
-            End If
+        ' This assembly first, then the others loaded (a test may bring its own family).
+        Dim own = GetType(SimulatedHid).Assembly
+        For Each asm In {own}.Concat(AppDomain.CurrentDomain.GetAssemblies().Where(Function(a) a IsNot own))
+            Dim types As Type()
+            Try
+                types = asm.GetTypes()
+            Catch ex As Exception
+                Continue For
+            End Try
+            For Each t In types
+                If GetType(ISimulatedFamily).IsAssignableFrom(t) AndAlso t.IsClass AndAlso Not t.IsAbstract Then
+                    Dim f = CType(Activator.CreateInstance(t), ISimulatedFamily)
+                    If f.Serves(productId) Then Return f
+                End If
+            Next
         Next
         Return Nothing
     End Function
