@@ -31,7 +31,7 @@ Namespace Global.LEM_Controls
             LabelF.TextAlign = ContentAlignment.MiddleCenter
             LabelF.Font = fontCella
             LabelCH.Dock = DockStyle.Top
-            LabelCH.Height = 50
+            LabelCH.Height = 66
             LabelCH.BorderStyle = BorderStyle.FixedSingle
             LabelCH.TextAlign = ContentAlignment.MiddleCenter
             LabelCH.Font = fontCella
