@@ -1194,7 +1194,7 @@ Partial Class FormProdottiV5
         'PictureBoxLogo
         '
         Me.PictureBoxLogo.BackColor = System.Drawing.Color.Transparent
-        Me.PictureBoxLogo.Image = My.Resources.Resources.Logo_RENNEREX_new
+        Me.PictureBoxLogo.Image = My.Resources.Resources.Logo_LEM_new
         Me.PictureBoxLogo.Location = New System.Drawing.Point(431, 489)
         Me.PictureBoxLogo.Name = "PictureBoxLogo"
         Me.PictureBoxLogo.Size = New System.Drawing.Size(295, 38)
