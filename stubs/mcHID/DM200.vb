@@ -106,7 +106,7 @@ Public Class DM200Family
                 If sp < 0 Then
                     values = {Value(memory, cmd, If(cmd = "tsid", "100", "8572"))}
                 Else
-                    ok = Store(memory, cmd, args(0))
+                    ok = args(0).Trim() <> "" AndAlso Store(memory, cmd, args(0))
                 End If
             Case "nitparms"
                 If sp < 0 Then

@@ -1,0 +1,284 @@
+Imports System.Windows.Forms
+Imports DORLANIX
+Imports mcHID
+
+''' <summary>FormDM200_Main's jobs, clicked as a user does, on the simulated DM200 (PID FB05).</summary>
+<Collection("USB")>
+Public Class DM200Tests
+    Implements IDisposable
+
+    Private Shared ReadOnly Property F As DORLANIX.My.MyProject.MyForms
+        Get
+            Return DORLANIX.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private ReadOnly memFile As String = IO.Path.GetTempFileName()
+    Private ReadOnly mem As DeviceMemory
+    Private ReadOnly w As FormDM200_Main
+    Private typed As String ' what the user types in the next password / serial prompt
+    Private ReadOnly boxes As New List(Of String) ' message boxes seen (and closed)
+    Private WithEvents user As New Timer With {.Interval = 50}
+
+    Public Sub New()
+        IO.File.Delete(memFile)
+        DORLANIX.My.MySettings.Default.PRODOTTO = "DM200V01"
+        language = "ENG"
+        DEBUG = True
+        SimulatedHid.Plug(&H4D8, &HFB05, memFile)
+        mem = New DeviceMemory(memFile)
+        user.Start()
+        w = F.FormDM200_Main
+        w.Show()
+        Pump()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        user.Stop()
+        w.Dispose()
+        DisconnectFromHID()
+        SimulatedHid.Unplug()
+    End Sub
+
+    Private Shared Sub Pump()
+        For i = 1 To 30
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' The user: answers the prompts and closes message boxes while a job waits.
+    Private Sub User_Tick(sender As Object, e As EventArgs) Handles user.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                boxes.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & f.Text) : f.Close()
+            End If
+        Next
+        If typed Is Nothing Then Return
+        If F.FormDM200_Password.Visible Then
+            F.FormDM200_Password.MaskedTextBox1.Text = typed : typed = Nothing
+            PressEnter(F.FormDM200_Password.MaskedTextBox1)
+        ElseIf F.FormDM200_NSERIE.Visible Then
+            F.FormDM200_NSERIE.TextBoxNSERIE.Text = typed : typed = Nothing
+            PressEnter(F.FormDM200_NSERIE.TextBoxNSERIE)
+        End If
+    End Sub
+
+    Private Shared Sub PressEnter(c As Control)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ' A mouse click: Click then MouseClick, as the control raises them.
+    Private Shared Sub Click(c As Control)
+        Dim t = GetType(Control), fl = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        t.GetMethod("OnClick", fl).Invoke(c, {EventArgs.Empty})
+        t.GetMethod("OnMouseClick", fl).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)})
+        Pump()
+    End Sub
+
+    Private Function Device() As DeviceMemory
+        Return New DeviceMemory(memFile)
+    End Function
+
+    <Theory>
+    <InlineData("DM200V01", "CONNECTED")>
+    <InlineData("DM204", "DISCONNECTED")>
+    Public Sub ConnectOnlyForTheDM200Product(product As String, led As String)
+        w.Close() : Pump()
+        DORLANIX.My.MySettings.Default.PRODOTTO = product
+        F.FormDM200_Main.Show() : Pump()
+        Assert.Equal(led, F.FormDM200_Main.TextBoxLED.Text)
+        F.FormDM200_Main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ReadFillsTheMask()
+        mem.Image = mem.Image.Select(Function(b, i) If(i = 2, CByte(30), If(i = 5, CByte(23), b))).ToArray()
+        mem("configured") = "1" : mem("sname") = "TG1" : mem("fpga") = "2.3" : mem.Save()
+        Click(w.ButtonREAD)
+        Assert.Equal("E30", w.ComboBoxCHout.SelectedItem)
+        Assert.Equal("2/3", w.ComboBoxFEC.SelectedItem)
+        Assert.Equal("TG1", w.TextBoxName1.Text)
+        Assert.Equal("2.3", w.TextBoxFPGA.Text)
+    End Sub
+
+    <Fact>
+    Public Sub WriteSendsTheMask()
+        w.ComboBoxCHout.SelectedItem = "E40" : w.ComboBoxConst.SelectedItem = "16QAM" : w.TextBoxName1.Text = "TG2"
+        Click(w.ButtonWRITE)
+        Dim d = Device()
+        Assert.Equal({40, 16}, {d.Image(2), d.Image(3)}.Select(Function(b) CInt(b)))
+        Assert.Equal("16", d("const"))
+        Assert.Equal("TG2", d("sname"))
+        Assert.Equal("1", d("saved"))
+        Assert.Empty(boxes)
+    End Sub
+
+    <Fact>
+    Public Sub SetOnlyOneParameter()
+        w.ComboBoxFEC.SelectedItem = "3/4" : w.ComboBoxCHout.SelectedItem = "E50" : w.TextBoxName.Text = "NET9"
+        Click(w.ButtonFEC) : Click(w.ButtonCH) : Click(w.ButtonNameN)
+        Dim d = Device()
+        Assert.Equal({34, 50}, {d.Image(5), d.Image(2)}.Select(Function(b) CInt(b)))
+        Assert.Equal("34", d("fec"))
+        Assert.Equal("NET9", d("nitname"))
+        Assert.Equal(8, CInt(d.Image(4))) ' the rest as read
+    End Sub
+
+    <Fact>
+    Public Sub ChangePassword()
+        w.TextBoxPassword.Text = "123"
+        Click(w.ButtonPSW)
+        Assert.Equal(123, Device().Password)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndLoadBack()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dm200test.DM2")
+        w.ComboBoxCHout.SelectedItem = "E33" : w.TextBoxName1.Text = "SAVED"
+        SaveOrLoad(w.SaveFileDialog1, w.ButtonSAVE, file)
+        Assert.StartsWith("CONFIG DM200v1.0#", IO.File.ReadAllText(file))
+        Click(w.ButtonResetMask)
+        SaveOrLoad(w.OpenFileDialog1, w.ButtonLOAD, file)
+        Assert.Equal("E33", w.ComboBoxCHout.SelectedItem)
+        Assert.Equal("SAVED", w.TextBoxName1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LoadRefusesAnotherHeader()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dm204test.DM2")
+        IO.File.WriteAllText(file, "CONFIG DM204v1.0#" & vbCrLf & "IT#E33#")
+        SaveOrLoad(w.OpenFileDialog1, w.ButtonLOAD, file)
+        Assert.Equal("E21", w.ComboBoxCHout.SelectedItem)
+        Assert.Contains(boxes, Function(b) b.Contains("File not readable"))
+    End Sub
+
+    ' The user types the path in the file dialog and confirms it.
+    Private Sub SaveOrLoad(d As FileDialog, b As Control, file As String)
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x IsNot w)
+                                    If f Is Nothing Then Return
+                                    answer.Stop()
+                                    Dim all = f.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(c.Controls.Cast(Of Control)))
+                                    all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                    CType(all.OfType(Of Button).First(Function(x) x.Text.Contains("Save") Or x.Text.Contains("Open")), Button).PerformClick()
+                                End Sub
+        answer.Start()
+        Click(b)
+        answer.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ResetMask()
+        w.ComboBoxFEC.SelectedItem = "1/2" : w.TextBoxSID1.Text = "77"
+        Click(w.ButtonResetMask)
+        Assert.Equal("7/8", w.ComboBoxFEC.SelectedItem)
+        Assert.Equal("11", w.TextBoxSID1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PrintShowsTheReportAndComesBack()
+        w.TextBoxName1.Text = "PRN1"
+        Dim seen = ""
+        Dim back As New Timer With {.Interval = 300}
+        AddHandler back.Tick, Sub()
+                                  back.Stop()
+                                  seen = String.Join("|", F.FormDM200_Print.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).Select(Function(c) c.Text))
+                                  F.FormDM200_Print.ButtonBACK.PerformClick()
+                              End Sub
+        back.Start()
+        Click(w.ButtonPRINT)
+        Assert.Contains("PRN1", seen)
+        Assert.True(w.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub InfoAndConnectionScheme()
+        Dim back As New Timer With {.Interval = 300}
+        AddHandler back.Tick, Sub()
+                                  back.Stop()
+                                  F.FormINFO.ButtonBACK.PerformClick()
+                              End Sub
+        back.Start()
+        Click(w.ButtonINFO)
+        Assert.False(F.FormINFO.Visible)
+        Click(w.ButtonHelp)
+        Assert.True(F.FormDM200_ConnSch.Visible)
+        F.FormDM200_ConnSch.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ChannelPlanByCountry()
+        w.RadioButtonAU.Checked = True
+        Assert.Equal(63, w.ComboBoxCHout.Items.Count)
+        Assert.Equal("10", w.TextBoxONID.Text)
+        w.RadioButtonEN.Checked = True
+        Assert.Equal(57, w.ComboBoxCHout.Items.Count)
+        Assert.Equal("9018", w.TextBoxONID.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AdvancedNetworkWriteAndRead()
+        w.TextBoxONID.Text = "4321" : w.TextBoxName.Text = "ADVNET"
+        w.ButtonWADV.PerformClick() : Pump()
+        Assert.Equal("4321", Device()("onid"))
+        w.TextBoxONID.Text = "1" : w.TextBoxName.Text = ""
+        w.ButtonRADV.PerformClick() : Pump()
+        Assert.Equal("4321", w.TextBoxONID.Text)
+        Assert.Equal("ADVNET", w.TextBoxName.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DebugSerialNumberAndOffset()
+        w.TextBoxCorrez.Text = "5" : w.RadioButtonM.Checked = True
+        typed = "4242"
+        w.Button1.PerformClick() : Pump()
+        Dim d = Device()
+        Assert.Equal(4242, d.Serial)
+        Assert.Equal("-5", d("offset"))
+        Assert.Equal(CStr(Math.Abs(Math.Round(Math.Sin(4242) * 1000))), d("unlock"))
+    End Sub
+
+    <Fact>
+    Public Sub DebugTemperatureAndRawPassthrough()
+        mem("temperature") = "31" : mem.Save()
+        w.TimerTemp.Interval = 100
+        w.ButtonTemp.PerformClick()
+        Dim t0 = Now
+        While w.TextBoxTemp.Text <> "31" AndAlso (Now - t0).TotalSeconds < 5
+            Application.DoEvents()
+        End While
+        w.ButtonTemp.PerformClick()
+        Assert.Equal("31", w.TextBoxTemp.Text)
+        w.TextBoxSend.Text = "onid 77"
+        w.ButtonSend.PerformClick() : Pump()
+        Assert.Contains("Ok", F.FormRX.TextBoxRX.Text)
+        Assert.Equal("77", Device()("onid"))
+    End Sub
+
+    <Fact>
+    Public Sub BackAndExitLeaveTheDevice()
+        w.ButtonEXIT.PerformClick() : Pump()
+        Assert.True(w.IsDisposed)
+        Assert.False(DisconnectFromHID()) ' already left
+    End Sub
+
+    <Theory>
+    <InlineData("321", True)>
+    <InlineData("GLOBAL", True)>
+    <InlineData("999", False)>
+    Public Sub ReadAsksTheDevicePasswordOrTheGlobalOne(answer As String, opens As Boolean)
+        mem.Password = 321 : mem.Serial = 1234 : mem.Save()
+        typed = If(answer = "GLOBAL", CStr(Math.Abs(Math.Round(Math.Sin(1234) * 1000))), answer)
+        Click(w.ButtonREAD)
+        Assert.Equal(If(opens, "321", "000"), w.TextBoxPassword.Text)
+        Assert.Equal(Not opens, boxes.Any(Function(b) b.Contains("WRONG PASSWORD")))
+    End Sub
+
+    <Fact>
+    Public Sub ReplyWithoutOkIsAnError()
+        w.TextBoxTSID.Text = ""
+        Click(w.ButtonTSID)
+        Assert.Contains(boxes, Function(b) b.Contains("ERROR"))
+    End Sub
+End Class
