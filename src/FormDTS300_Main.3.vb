@@ -21,8 +21,6 @@ Partial Public Class FormDTS300_Main
     'filtraggio dispositivo
 
     'identificativi supportati
-    Private Const VendorID_RENNEREX As UInteger = &H4D8            'CLp=1240
-    Private Const ProductID_DTS300V01 As UInteger = &HFB08    'Cpr=64264
 
     'varie
 

@@ -28,9 +28,8 @@ Module ModuleCollaudo
         Try
             ' Creazione di una sessione ResourceManager
             Dim resourceManagerGuidType2 As Type = Type.GetTypeFromCLSID(New Guid("DB8CBF1C-D6D3-11D4-AA51-00A024EE30BD"))
-            ' The COM class is created from its CLSID and cast to ResourceManager, so no
-            ' registered ProgID is needed.
-            rm = CType(Activator.CreateInstance(resourceManagerGuidType2), Ivi.Visa.Interop.ResourceManager)
+            ' The resource manager is created directly: activation from the CLSID needs COM.
+            rm = New Ivi.Visa.Interop.ResourceManager
             'Crea la connessione di tipo Message
             msg = CType(rm.Open(Indirizzo, Ivi.Visa.Interop.AccessMode.NO_LOCK, 15000, ""), Ivi.Visa.Interop.IMessage)
             ' Every later WriteString goes through this session, so it must be attached before
@@ -203,6 +202,24 @@ Module ModuleCollaudo
                     End If
                     ConnessioneLAN.WriteString("FREQ:RF " & frequenza, True)
                 End If
+            Catch ex As Exception
+                MsgBox("ERRORE COMANDI ETL")
+            End Try
+        End If
+
+    End Sub
+    ' Procedura che porta l'ETL in modo analizzatore TV sul canale scelto
+    Public Sub ETL_TVANALYZER(LarghBanda As UInt16, Frequency As String)
+
+        If connessoETL Then
+            Try
+                ConnessioneLAN.WriteString("INST CATV", True)
+                If (LarghBanda < 8) Then
+                    ConnessioneLAN.WriteString("SENS:DTV:BAND:CHAN B7MHZ", True)
+                Else
+                    ConnessioneLAN.WriteString("SENS:DTV:BAND:CHAN B8MHZ", True)
+                End If
+                ConnessioneLAN.WriteString("FREQ:RF " & frequenza, True)
             Catch ex As Exception
                 MsgBox("ERRORE COMANDI ETL")
             End Try

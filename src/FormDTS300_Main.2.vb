@@ -1,4 +1,0 @@
-Partial Public Class FormDTS300_Main
-    Inherits System.Windows.Forms.Form
-
-End Class
