@@ -142,6 +142,17 @@ Public NotInheritable Class SimulatedHid
         Next
     End Sub
 
+    ''' <summary>Queues a report that the device sends later by itself (a slow link, a delayed prompt).</summary>
+    Public Shared Sub Post(report As Byte())
+        SyncLock guard
+            If Not plugged Then Return
+            Dim r(ReportSize - 1) As Byte
+            Array.Copy(report, r, Math.Min(report.Length, ReportSize))
+            reports.Enqueue(r)
+            If connected AndAlso readNotify Then RaiseEvent Notify(HidNotify.Read, DeviceHandle)
+        End SyncLock
+    End Sub
+
     Public Shared Function hidIsAvailable(vendorId As Integer, productId As Integer) As Boolean
         Return plugged AndAlso vendorId = vid AndAlso productId = pid
     End Function
