@@ -139,6 +139,9 @@ Partial Public Class FormDM200_Main
     End Sub
 
     Private Sub ButtonWADV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWADV.Click
+        ' IMPOSTA_VALORI_ADV steps the wait bar four times; alone it starts from an empty bar.
+        FormDM200_Wait.ProgressBarWait.Value = 0
+        FormDM200_Wait.ProgressBarWait.Maximum = 4
         IMPOSTA_VALORI_ADV()
     End Sub
 

@@ -14,7 +14,6 @@ Public Class DM200Tests
     End Property
 
     Private ReadOnly memFile As String = IO.Path.GetTempFileName()
-    Private ReadOnly mem As DeviceMemory
     Private ReadOnly w As FormDM200_Main
     Private typed As String ' what the user types in the next password / serial prompt
     Private ReadOnly boxes As New List(Of String) ' message boxes seen (and closed)
@@ -26,7 +25,6 @@ Public Class DM200Tests
         language = "ENG"
         DEBUG = True
         SimulatedHid.Plug(&H4D8, &HFB05, memFile)
-        mem = New DeviceMemory(memFile)
         user.Start()
         w = F.FormDM200_Main
         w.Show()
@@ -50,7 +48,9 @@ Public Class DM200Tests
     Private Sub User_Tick(sender As Object, e As EventArgs) Handles user.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
-                boxes.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & f.Text) : f.Close()
+                ' the message is drawn by the box itself: read it from its text fields
+                boxes.Add(String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))))
+                f.Close()
             End If
         Next
         If typed Is Nothing Then Return
@@ -75,6 +75,13 @@ Public Class DM200Tests
         Pump()
     End Sub
 
+    ' The device as the test wants it before the job: its memory set, then plugged again.
+    Private Sub Seed(setup As Action(Of DeviceMemory))
+        Dim m = New DeviceMemory(memFile)
+        setup(m) : m.Save()
+        SimulatedHid.Plug(&H4D8, &HFB05, memFile) : Pump()
+    End Sub
+
     Private Function Device() As DeviceMemory
         Return New DeviceMemory(memFile)
     End Function
@@ -92,8 +99,10 @@ Public Class DM200Tests
 
     <Fact>
     Public Sub ReadFillsTheMask()
-        mem.Image = mem.Image.Select(Function(b, i) If(i = 2, CByte(30), If(i = 5, CByte(23), b))).ToArray()
-        mem("configured") = "1" : mem("sname") = "TG1" : mem("fpga") = "2.3" : mem.Save()
+        Seed(Sub(m)
+                 m.Image = Enumerable.Range(0, 64).Select(Function(i) CByte(If(i = 2, 30, If(i = 5, 23, If(i = 7, 8, If(i = 10, 1, 0)))))).ToArray()
+                 m("configured") = "1" : m("sname") = "TG1" : m("fpga") = "2.3"
+             End Sub)
         Click(w.ButtonREAD)
         Assert.Equal("E30", w.ComboBoxCHout.SelectedItem)
         Assert.Equal("2/3", w.ComboBoxFEC.SelectedItem)
@@ -220,10 +229,10 @@ Public Class DM200Tests
     <Fact>
     Public Sub AdvancedNetworkWriteAndRead()
         w.TextBoxONID.Text = "4321" : w.TextBoxName.Text = "ADVNET"
-        w.ButtonWADV.PerformClick() : Pump()
+        Click(w.ButtonWADV) ' hidden: the routine beneath
         Assert.Equal("4321", Device()("onid"))
         w.TextBoxONID.Text = "1" : w.TextBoxName.Text = ""
-        w.ButtonRADV.PerformClick() : Pump()
+        Click(w.ButtonRADV)
         Assert.Equal("4321", w.TextBoxONID.Text)
         Assert.Equal("ADVNET", w.TextBoxName.Text)
     End Sub
@@ -241,17 +250,15 @@ Public Class DM200Tests
 
     <Fact>
     Public Sub DebugTemperatureAndRawPassthrough()
-        mem("temperature") = "31" : mem.Save()
-        w.TimerTemp.Interval = 100
+        Seed(Sub(m) m("temperature") = "31")
         w.ButtonTemp.PerformClick()
-        Dim t0 = Now
-        While w.TextBoxTemp.Text <> "31" AndAlso (Now - t0).TotalSeconds < 5
-            Application.DoEvents()
-        End While
+        Assert.True(w.TimerTemp.Enabled)
+        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w.TimerTemp, {EventArgs.Empty}) ' one tick of the 5 s poll
         w.ButtonTemp.PerformClick()
+        Assert.False(w.TimerTemp.Enabled)
         Assert.Equal("31", w.TextBoxTemp.Text)
         w.TextBoxSend.Text = "onid 77"
-        w.ButtonSend.PerformClick() : Pump()
+        Click(w.ButtonSend) ' hidden even in DEBUG: the routine beneath
         Assert.Contains("Ok", F.FormRX.TextBoxRX.Text)
         Assert.Equal("77", Device()("onid"))
     End Sub
@@ -268,10 +275,13 @@ Public Class DM200Tests
     <InlineData("GLOBAL", True)>
     <InlineData("999", False)>
     Public Sub ReadAsksTheDevicePasswordOrTheGlobalOne(answer As String, opens As Boolean)
-        mem.Password = 321 : mem.Serial = 1234 : mem.Save()
+        Seed(Sub(m)
+                 m.Password = 321 : m.Serial = 1234 : m("configured") = "1"
+                 m.Image = Enumerable.Range(0, 64).Select(Function(i) CByte(If(i = 2, 30, If(i = 7, 8, If(i = 10, 1, 0))))).ToArray()
+             End Sub)
         typed = If(answer = "GLOBAL", CStr(Math.Abs(Math.Round(Math.Sin(1234) * 1000))), answer)
         Click(w.ButtonREAD)
-        Assert.Equal(If(opens, "321", "000"), w.TextBoxPassword.Text)
+        Assert.Equal(If(opens, "E30", "E21"), w.ComboBoxCHout.SelectedItem)
         Assert.Equal(Not opens, boxes.Any(Function(b) b.Contains("WRONG PASSWORD")))
     End Sub
 
