@@ -14,7 +14,7 @@ Public Class DM200Tests
     End Property
 
     Private ReadOnly memFile As String = IO.Path.GetTempFileName()
-    Private ReadOnly w As FormDM200_Main
+    Private w As FormDM200_Main
     Private typed As String ' what the user types in the next password / serial prompt
     Private ReadOnly boxes As New List(Of String) ' message boxes seen (and closed)
     Private WithEvents user As New Timer With {.Interval = 50}
@@ -143,11 +143,12 @@ Public Class DM200Tests
     <Fact>
     Public Sub SaveAndLoadBack()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dm200test.DM2")
+        IO.File.Delete(file)
         w.ComboBoxCHout.SelectedItem = "E33" : w.TextBoxName1.Text = "SAVED"
-        SaveOrLoad(w.SaveFileDialog1, w.ButtonSAVE, file)
+        SaveOrLoad(w.ButtonSAVE, file)
         Assert.StartsWith("CONFIG DM200v1.0#", IO.File.ReadAllText(file))
         Click(w.ButtonResetMask)
-        SaveOrLoad(w.OpenFileDialog1, w.ButtonLOAD, file)
+        SaveOrLoad(w.ButtonLOAD, file)
         Assert.Equal("E33", w.ComboBoxCHout.SelectedItem)
         Assert.Equal("SAVED", w.TextBoxName1.Text)
     End Sub
@@ -156,20 +157,20 @@ Public Class DM200Tests
     Public Sub LoadRefusesAnotherHeader()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dm204test.DM2")
         IO.File.WriteAllText(file, "CONFIG DM204v1.0#" & vbCrLf & "IT#E33#")
-        SaveOrLoad(w.OpenFileDialog1, w.ButtonLOAD, file)
+        SaveOrLoad(w.ButtonLOAD, file)
         Assert.Equal("E21", w.ComboBoxCHout.SelectedItem)
         Assert.Contains(boxes, Function(b) b.Contains("File not readable"))
     End Sub
 
     ' The user types the path in the file dialog and confirms it.
-    Private Sub SaveOrLoad(d As FileDialog, b As Control, file As String)
+    Private Sub SaveOrLoad(b As Control, file As String)
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub()
                                     Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x IsNot w)
                                     If f Is Nothing Then Return
                                     answer.Stop()
                                     Dim all = f.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(c.Controls.Cast(Of Control)))
-                                    all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                    all.OfType(Of ComboBox).First(Function(c) c.Text = "*.DM2").Text = file ' the file name box
                                     CType(all.OfType(Of Button).First(Function(x) x.Text.Contains("Save") Or x.Text.Contains("Open")), Button).PerformClick()
                                 End Sub
         answer.Start()
@@ -265,6 +266,12 @@ Public Class DM200Tests
 
     <Fact>
     Public Sub BackAndExitLeaveTheDevice()
+        selectedPRODUCT = New Module_JSON_DSP.jPRODUCT With {.graphic = New Module_JSON_DSP.Graphic With {.page = 0}}
+        w.ButtonBACK.PerformClick() : Pump() ' the product list opens (its own load belongs to the start)
+        Assert.True(w.IsDisposed)
+        Assert.False(DisconnectFromHID())
+        F.FormProdottiV5.Dispose()
+        w = F.FormDM200_Main : w.Show() : Pump()
         w.ButtonEXIT.PerformClick() : Pump()
         Assert.True(w.IsDisposed)
         Assert.False(DisconnectFromHID()) ' already left
