@@ -73,7 +73,7 @@ Partial Public Class FormIFIF_PWMs
     End Sub
 
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
 
         If VarGlobali.DeviceConnesso Then
 

@@ -38,12 +38,13 @@ Friend Module dCSS
     Public Const COL_FreqOUT As Integer = 6
     Public Const COL_OutNr As Integer = 7
     Public Const COL_Enable As Integer = 8
-    Public N_SLOT, N_INPUT, N_OUTPUT As Integer
+    Public N_SLOT As Integer = 32, N_INPUT As Integer = 4, N_OUTPUT As Integer = 2
     Public reverse, Attesa, semaforoEsciDaCiclo, semaforoUpdateEN5520 As Boolean
     Public Config_String As String = ""
 
     ' Programmer
     Public device1out2out As String = ""
     Public stringaPSCD As String = ""
+    Public semaforoEsciDaCiclo4554, semaforoUpdateBCM4554 As Boolean
 
 End Module

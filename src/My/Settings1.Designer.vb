@@ -682,7 +682,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("192.168.1.255")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1:8087")>  _
         Public Property IP_FIELD() As String
             Get
                 Return CType(Me("IP_FIELD"),String)
