@@ -108,11 +108,11 @@ Public Class IFIFFamily
         Return replies
     End Function
 
-    ' A slot as {slot number, freq-in code, freq-out code, bw, io byte}; a new device has slot k on
+    ' A slot as {slot number - 1, freq-in code, freq-out code, bw, io byte}; a new device has slot k on
     ' user band k, IN1, OUT1, enabled, 36 MHz wide, spaced 40 MHz from 974 MHz out.
     Private Shared Function Slot(memory As DeviceMemory, id As Integer) As Integer()
         Dim v = memory("slot" & id.ToString("00"))
-        If v = "" Then Return {id, 1250 - 300 + 20 * id, 974 - 200 + 40 * (id - 1), 36, &H80}
+        If v = "" Then Return {id - 1, 1250 - 300 + 20 * id, 974 - 200 + 40 * (id - 1), 36, &H80}
         Return v.Split(" "c).Select(Function(x) CInt(x)).ToArray()
     End Function
 
