@@ -247,6 +247,13 @@ Partial Public Class FormPRG_Main
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
+    Private Sub ButtonMove_MouseDown(sender As Object, e As MouseEventArgs) Handles ButtonMove.MouseDown
+        If e.Button = MouseButtons.Left Then
+            mouseOffset = New Point(Me.Left - Control.MousePosition.X, Me.Top - Control.MousePosition.Y)
+            isMouseDown = True
+        End If
+    End Sub
+
     Private Sub ButtonMove_MouseUp(sender As Object, e As MouseEventArgs) Handles ButtonMove.MouseUp
         isMouseDown = False
     End Sub
@@ -278,7 +285,7 @@ Partial Public Class FormPRG_Main
             ' pumps window messages until AttendiRiposta_uC turns False; nothing in this method
             ' clears it, so the form waits here while still handling other events.
             AttendiRiposta_uC = True
-            Write2USB(&HFB21)
+            Write2USB(PID_USB_PSCD01)
             While AttendiRiposta_uC
                 Application.DoEvents()
             End While
@@ -314,7 +321,7 @@ Partial Public Class FormPRG_Main
 
 
             AttendiRiposta_uC = True
-            Write2USB(&HFB21)
+            Write2USB(PID_USB_PSCD01)
             While AttendiRiposta_uC
                 Application.DoEvents()
             End While
@@ -511,8 +518,8 @@ Partial Public Class FormPRG_Main
                     Next
 
                     AttendiRiposta_uC = True
-                    ' 64289 is &HFB21, the same value the other vendor commands pass to Write2USB.
-                    Write2USB(64289)
+                    ' PID_USB_PSCD01 is the device chosen with RadioButtonPSCD/JIG1/JIG2, as for the other vendor commands.
+                    Write2USB(PID_USB_PSCD01)
                     While AttendiRiposta_uC
                         Application.DoEvents()
                     End While
@@ -530,7 +537,7 @@ Partial Public Class FormPRG_Main
                             End If
                         Next
                         AttendiRiposta_uC = True
-                        Write2USB(64289)
+                        Write2USB(PID_USB_PSCD01)
                         While AttendiRiposta_uC
                             Application.DoEvents()
                         End While
@@ -549,7 +556,7 @@ Partial Public Class FormPRG_Main
                     Next
 
                     AttendiRiposta_uC = True
-                    Write2USB(64289)
+                    Write2USB(PID_USB_PSCD01)
                     While AttendiRiposta_uC
                         Application.DoEvents()
                     End While

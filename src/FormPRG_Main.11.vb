@@ -56,7 +56,7 @@ Partial Public Class FormPRG_Main
                         ' The flag is raised before the write so that clearing it during Write2USB
                         ' is not undone. The wait loop has no exit of its own. It keeps the
                         ' message loop running until something else clears the flag.
-                        Call Write2USB(&HFB21UI)
+                        Call Write2USB(PID_USB_PSCD01)
 
                         While AttendiRiposta_uC = True
                             '"(WAITING uC RESP)"
@@ -76,7 +76,7 @@ Partial Public Class FormPRG_Main
 
                             '# SEND WRITING VARIABILI
                             AttendiRiposta_uC = True
-                            Call Write2USB(&HFB21UI)
+                            Call Write2USB(PID_USB_PSCD01)
 
                             While AttendiRiposta_uC = True
                                 '"(WAITING uC RESP)"
@@ -109,7 +109,7 @@ Partial Public Class FormPRG_Main
 
                         '# SEND WRITING VARIABILI
                         AttendiRiposta_uC = True
-                        Call Write2USB(&HFB21UI)
+                        Call Write2USB(PID_USB_PSCD01)
 
                         While AttendiRiposta_uC = True
                             '"(WAITING uC RESP)"
@@ -256,7 +256,7 @@ Partial Public Class FormPRG_Main
         '# SEND WRITING VARIABILI
         AttendiRiposta_uC = True
         ' TimerTimeout runs only for the span of this wait.
-        Call Write2USB(&HFB21UI)
+        Call Write2USB(PID_USB_PSCD01)
 
         While AttendiRiposta_uC = True
             '"(WAITING uC RESP)"

@@ -27,7 +27,7 @@ Partial Public Class FormPRG_Main
     ''' Sizes the border frame, sets the USB product id, initialises the form and then tries the HID
     ''' connection, in that order.
     ''' </summary>
-    Private Sub FormPRG_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormPRG_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' loaded stays False while the form is built and the device is opened. If InizializzaForm
         ' throws, it is never set True.
         loaded = False

@@ -69,7 +69,7 @@ Partial Public Class FormPRG_Main
                                        TextBoxM1b, TextBoxM2b, TextBoxM3b, TextBoxM4b, TextBoxM5b, _
                                        ButtonSend, TextBoxDebug, CheckBoxM1, CheckBoxM2, CheckBoxM3, CheckBoxM4, _
                                        CheckBoxM5, TextBox4, ComboBoxXref, RichTextBoxError, _
-                                       ButtonCreateSeq, GroupBoxDSQ, ComboBoxOptPos, TextBox6}
+                                       ButtonCreateSeq, GroupBoxDSQ, ComboBoxOptPos, TextBox6, GroupBoxUSB}
                 ' Normal mode leaves these controls at their designer visibility.
                 For Each element In dynarrayDebug
                     element.visible = True

@@ -463,7 +463,7 @@ Partial Public Class FormPRG_Main
             ' wait.
             AttendiRiposta_uC = True
 
-            ModuleUSB.Write2USB(CStr(64289UI))
+            ModuleUSB.Write2USB(PID_USB_PSCD01)
 
             While AttendiRiposta_uC = True
                 Application.DoEvents()

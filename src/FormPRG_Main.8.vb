@@ -615,7 +615,7 @@ FORZATO:
             LEM_CONFIG_CURRENT_X_IO.Close()
 
             'scrittura d variabile m -> file txt
-            Dim percorso_completo As String = Path.GetFullPath(SaveFileDialog1.FileName)
+            Dim percorso_completo As String = Path.GetFullPath(fileWR)
             TextWR = New StreamWriter(percorso_completo)
             ' WriteLine adds a line break after the XML text.
             TextWR.WriteLine(a)

@@ -57,7 +57,7 @@ Partial Public Class FormPRG_Main
                 toWrite(2) = Lunghezza_Riga 'lunghezza comando da trasmettere
                 TimerTimeout.Start()
                 AttendiRiposta_uC = True
-                Write2USB(CStr(&HFB21UI)) 'scrivi il pacchetto per trasmissione TX_WR
+                Write2USB(PID_USB_PSCD01) 'scrivi il pacchetto per trasmissione TX_WR
                 ' AttendiRiposta_uC must be cleared by another handler. DoEvents lets that handler
                 ' run while this thread waits.
                 While AttendiRiposta_uC
