@@ -9,7 +9,7 @@ Partial Public Class FormDM204_Main
 
     Inherits System.Windows.Forms.Form
 
-    Private Sub FormDM204_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormDM204_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim DEBUG_DORLANIX As Boolean = False
         DEBUG_DORLANIX = True
         If DEBUG_DORLANIX Then

@@ -231,7 +231,7 @@ Partial Public Class FormDM204_Main
         GroupBoxWindows.Enabled = False
         GroupBoxComandi.Enabled = False
     End Sub
-    Private Sub FormDM204_Main_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub FormDM204_Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If DEBUG Then
             Try
                 ConnessioneLAN.IO.Close()

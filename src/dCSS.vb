@@ -46,4 +46,6 @@ Friend Module dCSS
     Public device1out2out As String = ""
     Public stringaPSCD As String = ""
 
+    ' FormUpdateSelect (BCM4554 loops)
+    Public semaforoEsciDaCiclo4554, semaforoUpdateBCM4554 As Boolean
 End Module

@@ -1264,6 +1264,13 @@ Namespace My.Resources
             End Get
         End Property
 
+        Public ReadOnly Property Logo_RENNEREX_new() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Logo_RENNEREX_new", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
