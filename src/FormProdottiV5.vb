@@ -79,6 +79,22 @@ Public Class FormProdottiV5
         ListaProdotti.Clear()
         Dim ptr As JVERSIONE = selectedVERSION
 
+        'carica ROWS
+        ' Filled before the tabs: adding the first tab can raise SelectedIndexChanged, whose
+        ' panel rebuild reads these captions.
+        ReDim ElencoRighe(ptr.jcategories.getRowsNbr - 1)
+        Dim i2 As UInt16
+
+        For i2 = 0 To ptr.jcategories.getRowsNbr - 1
+            ' A row without a translation is skipped and its entry stays Nothing.
+            Try
+                ElencoRighe(i2) = myElencoLingue.getWords(ptr.jcategories.rows(i2), myLingua)
+            Catch ex As Exception
+
+            End Try
+
+        Next
+
         'carica TABS
         ReDim ElencoTab(ptr.jcategories.getTabsNbr - 1)
 
@@ -103,20 +119,6 @@ Public Class FormProdottiV5
         ' 4 = 214.6, which rounds to 215 px wide and 30 px high.
         TabControlProdotti.ItemSize = New Point(Math.Round(TabControlProdotti.Size.Width / (ptr.jcategories.getTabsNbr) - 4, 0), 30)
 
-
-        'carica ROWS
-        ReDim ElencoRighe(ptr.jcategories.getRowsNbr - 1)
-        Dim i2 As UInt16
-
-        For i2 = 0 To ptr.jcategories.getRowsNbr - 1
-            ' A row without a translation is skipped and its entry stays Nothing.
-            Try
-                ElencoRighe(i2) = myElencoLingue.getWords(ptr.jcategories.rows(i2), myLingua)
-            Catch ex As Exception
-
-            End Try
-
-        Next
 
         ' Shows the first two row captions. If fewer exist, the exception stops the loop and the
         ' remaining caption keeps its previous text.
