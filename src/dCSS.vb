@@ -45,6 +45,7 @@ Friend Module dCSS
     ' Programmer
     Public device1out2out As String = ""
     Public stringaPSCD As String = ""
-    Public semaforoEsciDaCiclo4554, semaforoUpdateBCM4554 As Boolean
 
+    ' FormUpdateSelect (BCM4554 loops)
+    Public semaforoEsciDaCiclo4554, semaforoUpdateBCM4554 As Boolean
 End Module
