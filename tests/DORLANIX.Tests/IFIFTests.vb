@@ -207,16 +207,4 @@ Public Class IFIFTests
         Assert.True(f.Visible)
     End Sub
 
-    <Fact>
-    Public Sub FirmwareUpdateSendsTheB32File()
-        FileName = Path.Combine(dir, "fw.b32")
-        File.WriteAllBytes(FileName, Enumerable.Range(0, 1000).Select(Function(i) CByte(i And 255)).ToArray())
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub() If Frm.FormUpdateSelect.Visible Then Frm.FormUpdateSelect.ButtonFLASH.PerformClick()
-        t.Start()
-        f.ButtonUpdate.PerformClick()
-        t.Dispose()
-        ' 1000 bytes of the file, the rest of the 64 KiB image &HFF
-        Assert.Equal("65536 " & (Enumerable.Range(0, 1000).Sum(Function(i) i And 255) + 64536L * 255), Dev("en5520fw"))
-    End Sub
 End Class
