@@ -7,31 +7,6 @@ Partial Friend Class FormAT40_Main
 
     ' --------------------------------------
     Const VendorID_RENNEREX As UInteger = &H4D8 '1240
-    Const ProductID_AF40610V01 As UInteger = &HFAB5 'R64181
-    Const ProductID_AF40510V01 As UInteger = &HFABF 'R64191
-    Const ProductID_AF40510V02 As UInteger = &HFADD 'R64221
-    Const ProductID_FT410V01 As UInteger = &HFAC9   ' R64201
-    Const ProductID_FT310V01 As UInteger = &HFAD3 'R64211 RADIX FT310V01
-    Const ProductID_FT310V02 As UInteger = &HFAFB 'R64251 RADIX FT310V02
-    Const ProductID_FT207V01 As UInteger = &HFAF1 'R64241 RADIX FT207V01
-    Const ProductID_AF40410V01 As UInteger = &HFB0F 'R64271
-    ''' <summary>
-    ''' &amp;HFB19 = 64281.
-    ''' </summary>
-    Const ProductID_AF40406V01 As UInteger = &HFB19
-    ''' <summary>
-    ''' &amp;HFB23 = 64291.
-    ''' </summary>
-    Const ProductID_FT210V01 As UInteger = &HFB23
-    Const ProductID_FT206V01 As UInteger = &HFB2D ' R64301
-    Const ProductID_AF35510LV01 As UInteger = &HFB37  'R64311
-    Const ProductID_AS35510SAWV01 As UInteger = &HFB41  'R64321
-    Const ProductID_AF35510SAWV01 As UInteger = &HFB43  'R64323
-    Const ProductID_FT410SAWV01 As UInteger = &HFB45  'R64325
-    Const ProductID_AP406V01 As UInteger = &HFB47  'R64327
-    Const ProductID_ATV40SAW As UInteger = &HFB10 'R64272 SAW GENOA
-    Const ProductID_AT450SAW As UInteger = &HFB44  'R64324 SAW IZMIR
-    Const ProductID_ATV450SAW As UInteger = &HFB12  'R64274  SAW GENOA relè
 
 
     ' --------------------------------------

@@ -1,4 +1,0 @@
-Partial Class FormPrint
-    Inherits System.Windows.Forms.Form
-
-End Class
