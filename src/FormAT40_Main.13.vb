@@ -1,6 +1,18 @@
 Partial Friend Class FormAT40_Main
     Inherits System.Windows.Forms.Form
 
+    ' State of this window's read, password, auto-level and VALDANEX update handshakes
+    Friend SemaforoLEGGI, SemaforoPASSWORD, SemaforoChiediPSW, SemaforoPSWok, modifica_in_corso As Boolean
+    Friend semaforoValdanex, semaforoValdanexUpdate, semaforoValdanexWrite, SemaforoAP606SAW_da_aggiornare As Boolean
+    Friend PasswordDevice, PasswordGlobale As Integer
+    Friend VERSIONE_AT406SAW As Byte
+    Friend numeroIN2, numeroIN3, numeroIN4 As String
+    ' Auto-selection of the cells (AUTOLEV, AUTOSELEZIONE)
+    Friend AccettaAutoSelection, enableUHF1, enableUHF2, enableUHF3, enableUHF4, enableVHF1 As Boolean
+    Friend CelleDisponibili(9), CanaliOccupati(40) As Boolean
+    Friend nCelleOccupate(7) As Integer
+    Friend nStepA As Integer
+
     ''' <summary>
     ''' Flags in blinkCella every cell of CELLE whose channel range (StartCH to StopCH, or StartCH
     ''' alone when StopCH is the OFF value) shares a channel with another cell's, and runs

@@ -11,7 +11,7 @@ Partial Class FormAT40_Main
     Private Sub ComboBoxCONFIG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxCONFIG.SelectedIndexChanged
         'mostra configurazione grafica in base a comboboxconfig
 
-        CFG = ComboBoxCONFIG.SelectedIndex + 1
+        CONFIGU.CFG = ComboBoxCONFIG.SelectedIndex + 1
 
         ' Each row is one configuration (combo index) and each column is one channel, CH1 to CH10.
         ' A cell copies the BackColor of PanelU1 to PanelU4 at this moment, so those four panels
