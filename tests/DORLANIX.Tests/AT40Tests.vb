@@ -2,6 +2,9 @@ Imports System.Windows.Forms
 Imports DORLANIX
 Imports mcHID
 
+' Windows Forms under Mono crashes when two test threads drive forms at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>FormAT40_Main's jobs as a user runs them, with the simulated AT40-family device plugged.</summary>
 <Collection("USB")>
 Public Class AT40Tests
