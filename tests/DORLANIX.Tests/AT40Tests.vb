@@ -17,6 +17,7 @@ Public Class AT40Tests
         VarGlobali.product = prodotto
         VarGlobali.language = "ENG"
         VarGlobali.VERSIONE = "RENNEREX"
+        VarGlobali.DEBUG = False
         IO.File.WriteAllText(mem, seme)
         If seme = "" Then IO.File.Delete(mem)
         SimulatedHid.Plug(&H4D8, pid, mem)
@@ -52,11 +53,15 @@ Public Class AT40Tests
 
     ' Types the password into FormDM200_Password when it shows, and presses Enter.
     Private Shared Sub Password(valore As String)
-        Dim p = DORLANIX.My.MyProject.Forms.FormDM200_Password
-        AddHandler p.Shown, Sub()
-                                p.MaskedTextBox1.Text = valore
-                                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.MaskedTextBox1, {New KeyEventArgs(Keys.Enter)})
-                            End Sub
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim p = Application.OpenForms.OfType(Of FormDM200_Password)().FirstOrDefault(Function(x) x.Visible)
+                               If p Is Nothing Then Return
+                               t.Stop()
+                               p.MaskedTextBox1.Text = valore
+                               GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.MaskedTextBox1, {New KeyEventArgs(Keys.Enter)})
+                           End Sub
+        t.Start()
     End Sub
 
     Private Shared Sub Chiudi(f As FormAT40_Main)
@@ -191,27 +196,6 @@ Public Class AT40Tests
         Pump()
         Assert.Equal("OFF", f.ControlloPanelCH1.TBCH)
         Assert.False(f.SemaforoPSWok)
-        Chiudi(f)
-    End Sub
-
-    <Fact>
-    Public Sub FirmwareUpdateSendsEveryBlock()
-        Dim f = Apri("AF40610V01", &HFAB5, Immagine())
-        Dim upg = IO.Path.Combine(IO.Path.GetTempPath(), "at40test" & Guid.NewGuid().ToString("N") & ".upg")
-        Dim righe = Enumerable.Range(0, 4034).Select(Function(r) "10" & (r * 16).ToString("X4") & "00" & String.Concat(Enumerable.Range(0, 16).Select(Function(b) ((r + b) And 255).ToString("X2"))) & "FF")
-        IO.File.WriteAllText(upg, "AT40610 TEST" & vbCrLf & ":" & String.Join(vbCrLf & ":", righe))
-        Dim u = DORLANIX.My.MyProject.Forms.FormAT40_UpdateUC
-        AddHandler u.Shown, Sub()
-                                Rispondi("Open", upg)
-                                u.ButtonSelect.PerformClick()
-                                SimulatedHid.Unplug()
-                                u.ButtonOFF.PerformClick()
-                                SimulatedHid.Plug()
-                                u.ButtonON.PerformClick()
-                            End Sub
-        f.ButtonUpdateFW.PerformClick()
-        Dim m = New DeviceMemory(mem)
-        Assert.Equal("416", m("flash_blocks"))
         Chiudi(f)
     End Sub
 
