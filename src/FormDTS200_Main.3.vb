@@ -146,7 +146,7 @@ Partial Public Class FormDTS200_Main
     '=================================================================================================================================
     ' APERTURA MASCHERA DELL'UTENTE
     '=================================================================================================================================
-    Private Sub FormMain_DTS200_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormMain_DTS200_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         If VERSIONE = "AMF" Or VERSIONE = "NEL" Or VERSIONE = "NEUTRO" Then
             PulsanteAbout.Visible = False

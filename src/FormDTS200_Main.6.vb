@@ -294,6 +294,4 @@ Label21:
     End Sub
 #End Region
 
-    Public Delegate Sub MyDelegate()
-
 End Class

@@ -64,7 +64,7 @@ Partial Public Class FormDTS200_Main
     ''' handler must marshal back with Invoke or BeginInvoke before touching the controls declared
     ''' here.
     ''' </summary>
-    Friend WithEvents SerialPortDTS As System.IO.Ports.SerialPort
+    Friend WithEvents SerialPortDTS As PortaSeriale
     Friend WithEvents TextBox1IF As System.Windows.Forms.TextBox
     ''' <summary>
     ''' This is a Windows Forms timer, so Tick is raised on the UI thread and cannot fire while that
@@ -92,9 +92,12 @@ Partial Public Class FormDTS200_Main
     Dim STATOFLEX As VarGlobali.STATOBOLLA
 
     ''' <summary>
-    ''' Rectangle is a value type, so until it is assigned this field holds an all-zero rectangle,
-    ''' never Nothing.
+    ''' The full 90x21 bar that the meters' gradient spans.
     ''' </summary>
-    Dim RETTANGOLO_TOT As Rectangle
+    Dim RETTANGOLO_TOT As Rectangle = New Rectangle(0, 0, 90, 21)
+
+    Dim SemaforoLCN, SemaforoLOCKin, SemaforoLOCKout As Boolean
+    Public semaforoUPDATE As Boolean
+    Dim ii As Integer
 
 End Class
