@@ -328,6 +328,7 @@ Partial Class FormDTS200_Main
         '
         Me.ComboBoxFECIN.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxFECIN.Items.AddRange(New Object() {"1/2", "2/3", "3/4", "5/6", "7/8"})
+        Me.ComboBoxFECIN.SelectedIndex = 0
         Me.ComboBoxFECIN.Location = New System.Drawing.Point(6, 20)
         Me.ComboBoxFECIN.Name = "ComboBoxFECIN"
         Me.ComboBoxFECIN.Size = New System.Drawing.Size(138, 21)
@@ -364,6 +365,7 @@ Partial Class FormDTS200_Main
         '
         Me.ComboBox22KHZ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox22KHZ.Items.AddRange(New Object() {"OFF", "ON"})
+        Me.ComboBox22KHZ.SelectedIndex = 0
         Me.ComboBox22KHZ.Location = New System.Drawing.Point(6, 20)
         Me.ComboBox22KHZ.Name = "ComboBox22KHZ"
         Me.ComboBox22KHZ.Size = New System.Drawing.Size(138, 21)

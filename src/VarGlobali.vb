@@ -44,7 +44,7 @@ Public Module VarGlobali
     Public LOWPRI_SERV As String = ""
     Public nServ, SRimpostato, DTS300_Power, DTS300_Quality, EncoderRegolazioni As Integer
     Public efficienza_banda As Double
-    Public SERVIZI_FLEX(63), SERVIZI_TROVATI(63) As SERVIZIO
+    Public SERVIZI_FLEX(63), SERVIZI_TROVATI(100) As SERVIZIO
 
     ''' <summary>One service of a transport stream.</summary>
     Public Structure SERVIZIO

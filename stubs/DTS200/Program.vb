@@ -54,7 +54,11 @@ Module DTS200Sim
             If b(0) = 13 Then
                 Dim cmd = riga.ToString() : riga.Clear()
                 Console.WriteLine("< " & cmd)
-                Rispondi(cmd)
+                Try
+                    Rispondi(cmd)
+                Catch ex As Exception
+                    Scrivi(Prompt("error"))
+                End Try
             ElseIf b(0) <> 10 Then
                 riga.Append(ChrW(b(0)))
             End If
@@ -202,7 +206,8 @@ Module DTS200Sim
         Dim max = 6048 * bit * cr * (188 / 204) / (896 * (1 + 1 / CInt(Imp("guard"))))
         Dim usato = SlotSID.Count(Function(x) x >= 0) * 3.5
         Dim ok = If(usato <= max, "DATA OK", "DATA LOST")
-        Dim f = Function(v As Double) (v.ToString("0.000", CultureInfo.InvariantCulture) & " Mbit/s").PadLeft(14)
+        ' The window reads 14 characters that end at the "M" of "Mbit/s".
+        Dim f = Function(v As Double) (v.ToString("0.000", CultureInfo.InvariantCulture) & " M").PadLeft(14) & "bit/s"
         Dim righe As New List(Of String) From {"", If(Agganciato() Is Nothing, "NO CARRIER", "carrier locked"), "input: " & ok, "output: " & ok}
         For i = 4 To 15 : righe.Add(".") : Next
         righe.Add("Used bitrate: " & f(usato))

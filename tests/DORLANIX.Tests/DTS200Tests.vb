@@ -1,0 +1,288 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DORLANIX
+
+''' <summary>FormDTS200_Main's jobs as the program joins them, with the DTS200 stand-in on a pty (socat).</summary>
+<Collection("USB")>
+Public Class DTS200Tests
+    Implements IDisposable
+
+    Private Shared ReadOnly Property F As DORLANIX.My.MyProject.MyForms
+        Get
+            Return DORLANIX.My.MyProject.Forms
+        End Get
+    End Property
+    Const PORTA = "/dev/ttyUSBDTS200"
+    Const SIM = "/tmp/ttyDTS200SIM-test"
+    ReadOnly Stato As String = IO.Path.GetTempFileName()
+    ReadOnly Processi As New List(Of Process)
+    ReadOnly Messaggi As New List(Of String)
+    ReadOnly Passi As New Queue(Of Tuple(Of Func(Of Boolean), Action))
+    WithEvents Pilota As New Timer With {.Interval = 50}
+
+    Sub New()
+        IO.File.WriteAllText(Stato, "freq=1250" & vbLf)
+        VarGlobali.language = "ENG"
+        Pilota.Start()
+    End Sub
+
+    Sub Avvia(Optional stand_in As Boolean = True)
+        Processi.Add(Process.Start("socat", $"pty,raw,echo=0,link={PORTA} pty,raw,echo=0,link={SIM}"))
+        Attendi(Function() IO.File.Exists(PORTA) AndAlso IO.File.Exists(SIM))
+        Threading.Thread.Sleep(300)
+        If stand_in Then Processi.Add(Process.Start("mono", $"""{IO.Path.Combine(AppContext.BaseDirectory, "DTS200Sim.exe")}"" {SIM} {Stato}"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Pilota.Stop()
+        For Each w In Application.OpenForms.Cast(Of Form).ToList() : w.Close() : Next
+        F.FormDTS200_Main.SerialPortDTS.Close()
+        F.FormDTS200_Main.Dispose()
+        For Each p In Processi.Where(Function(x) Not x.HasExited) : p.Kill() : p.WaitForExit(3000) : Next
+    End Sub
+
+    ' Answers message boxes (Yes) and runs the next step once its window is there.
+    Private Sub Pilota_Tick(sender As Object, e As EventArgs) Handles Pilota.Tick
+        For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.GetType.Name = "MessageBoxForm").ToList()
+            Messaggi.Add(w.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w))
+            w.DialogResult = DialogResult.Yes
+        Next
+        ' The step runs after this tick, so a message box it opens is still answered.
+        If Passi.Count > 0 AndAlso Passi.Peek().Item1.Invoke() Then Application.OpenForms(0).BeginInvoke(Passi.Dequeue().Item2)
+    End Sub
+
+    Sub Quando(nome As String, azione As Action, Optional pronto As Func(Of Boolean) = Nothing)
+        Passi.Enqueue(Tuple.Create(Of Func(Of Boolean), Action)(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = nome AndAlso x.Visible) AndAlso (pronto Is Nothing OrElse pronto()), azione))
+    End Sub
+
+    ' Answers a file dialog with the given file.
+    Sub File(dlg As FileDialog, nome As String)
+        Dim campo = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg)
+        Passi.Enqueue(Tuple.Create(Of Func(Of Boolean), Action)(Function() CType(campo("form"), Form).Visible,
+            Sub()
+                CType(campo("fileNameComboBox"), ComboBox).Text = nome
+                CType(campo("openSaveButton"), Button).PerformClick()
+            End Sub))
+    End Sub
+
+    Shared Sub Attendi(cond As Func(Of Boolean))
+        Dim t = Date.Now.AddSeconds(10)
+        While Not cond() AndAlso Date.Now < t : Application.DoEvents() : Threading.Thread.Sleep(10) : End While
+        Assert.True(cond())
+    End Sub
+
+    Shared Sub Premi(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Shared Sub Digita(c As Control, testo As String)
+        For Each ch In testo
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ch)})
+        Next
+    End Sub
+
+    ' Opens the window: its Load waits on FormDTS200_COM, where the stand-in's port is chosen.
+    Function Connetti() As FormDTS200_Main
+        Avvia()
+        Quando("FormDTS200_COM", Sub()
+                                  F.FormDTS200_COM.ComboBoxCOM.SelectedItem = PORTA
+                                  F.FormDTS200_COM.ButtonOK.PerformClick()
+                              End Sub)
+        F.FormDTS200_Main.Show()
+        Return F.FormDTS200_Main
+    End Function
+
+    Function Scansiona() As FormDTS200_Main
+        Dim m = Connetti()
+        Quando("FormDTS200_FreqIN", Sub() Digita(F.FormDTS200_FreqIN.TextBoxFreq, "1250" & vbCr))
+        m.ButtonFreqIN.PerformClick()
+        Premi(m.PulsanteScan)
+        Return m
+    End Function
+
+    <Fact> Sub ConnectReadsTheFirmware()
+        Connetti()
+        Assert.True(VarGlobali.DTSconnected)
+        Assert.Equal("1.60", VarGlobali.SwBolla)
+    End Sub
+
+    <Fact> Sub ScanListsTheTransponderServices()
+        Dim m = Scansiona()
+        Assert.Equal({3, 1, 1, 1}, m.TreeViewInput.Nodes.Cast(Of TreeNode).Select(Function(n) n.Nodes.Count))
+        Assert.Contains("[PID=01003] [LCN=---] GAMMAHD", m.TreeViewInput.Nodes(1).Nodes(0).Text)
+    End Sub
+
+    <Fact> Sub InputParametersGoToTheTunerOnScan()
+        Dim m = Connetti()
+        Quando("FormDTS200_FreqIN", Sub() Digita(F.FormDTS200_FreqIN.TextBoxFreq, "1400" & vbCr))
+        m.ButtonFreqIN.PerformClick()
+        Quando("FormDTS200_SR", Sub() Digita(F.FormDTS200_SR.TextBoxSR, "22000" & vbCr))
+        m.ComboBoxSRIN.SelectedItem = "MAN"
+        m.ComboBoxPolIN.SelectedIndex = 1
+        Premi(m.PulsanteScan)
+        Assert.Equal(2, m.TreeViewInput.Nodes(0).Nodes.Count + m.TreeViewInput.Nodes(2).Nodes.Count)
+        Premi(m.PulsanteRefreshIN)
+        Assert.Equal("1400 MHz", m.TextBox1IF.Text)
+        Assert.Equal("22000", m.ComboBoxSRIN.SelectedItem)
+    End Sub
+
+    <Fact> Sub ReadInputAndOutputAndRefreshMeters()
+        Dim m = Connetti()
+        Premi(m.PulsanteReadIN)
+        Assert.Equal("1250 MHz", m.TextBox1IF.Text)
+        Assert.Equal("E45 - 666 MHz", m.TextBoxCHOUT.Text)
+        Assert.Equal(4, m.TreeViewInput.Nodes.Count)
+        Premi(m.PulsanteReadOUT)
+        Assert.Equal({"8K", "64QAM", "2/3", "1/4"}, {m.ComboBoxCarrierOUT.Text, m.ComboBoxConstOUT.Text, m.ComboBoxFECOUT.Text, m.ComboBoxTgOUT.Text})
+        Premi(m.PulsanteRefreshOUT)
+        Assert.StartsWith("0.000 M", m.TextBoxBitrateOUT.Text.Trim)
+    End Sub
+
+    <Fact> Sub EnableServiceWithLcnThenDisable()
+        Dim m = Scansiona()
+        Premi(m.PulsanteLCN)
+        Quando("FormDTS200_LCN", Sub() Digita(F.FormDTS200_LCN.TextBoxLCN, "7" & vbCr))
+        Dim nodo = m.TreeViewInput.Nodes(0).Nodes(0)
+        Premi(m.TreeViewInput) : m.TreeViewInput.SelectedNode = nodo
+        Assert.Equal("[PID=01001] [LCN=007] ALPHAONE", nodo.Text)
+        Assert.Equal(5, nodo.ImageIndex)
+        Premi(m.PulsanteRefreshOUT)
+        Assert.StartsWith("3.500", m.TextBoxBitrateOUT.Text.Trim)
+        Premi(m.PulsanteLCN)
+        Premi(m.TreeViewInput) : m.TreeViewInput.SelectedNode = nodo
+        Assert.Equal(4, nodo.ImageIndex)
+        m.LEGGI_SERVIZI_FLEX()
+        Assert.Equal("-----", VarGlobali.SERVIZI_FLEX(0).PID)
+    End Sub
+
+    <Fact> Sub OutputParametersAndWizardReachTheDevice()
+        Dim m = Connetti()
+        m.ComboBoxConstOUT.SelectedItem = "16QAM"
+        Premi(m.PulsanteReadOUT)
+        Assert.Equal("16QAM", m.ComboBoxConstOUT.Text)
+        Premi(m.PulsanteWizard)
+        Assert.True(m.GroupBoxEasy.Visible)
+        Premi(m.PulsanteReadOUT)
+        Assert.Equal({"64QAM", "7/8", "1/32"}, {m.ComboBoxConstOUT.Text, m.ComboBoxFECOUT.Text, m.ComboBoxTgOUT.Text})
+    End Sub
+
+    <Fact> Sub AdvancedNetworkWritesAndReadsBack()
+        Dim m = Connetti()
+        Quando("FormDTS200_Advanced", Sub()
+                                          F.FormDTS200_Advanced.TextBoxONID.Text = "777"
+                                          Premi(F.FormDTS200_Advanced.PulsanteOK)
+                                      End Sub, Function() F.FormDTS200_Advanced.TextBoxNID.Text <> "")
+        Premi(m.PulsanteAdvanced)
+        Dim onid = ""
+        Quando("FormDTS200_Advanced", Sub()
+                                          onid = F.FormDTS200_Advanced.TextBoxONID.Text
+                                          Premi(F.FormDTS200_Advanced.PulsanteBack)
+                                      End Sub, Function() F.FormDTS200_Advanced.TextBoxNID.Text <> "")
+        Premi(m.PulsanteAdvanced)
+        Assert.Equal("777", onid)
+    End Sub
+
+    <Fact> Sub ClearRemuxAndSaveOnDevice()
+        Dim m = Scansiona()
+        Premi(m.TreeViewInput) : m.TreeViewInput.SelectedNode = m.TreeViewInput.Nodes(0).Nodes(1)
+        Premi(m.PulsanteRemux)
+        Assert.StartsWith("3.500", m.TextBoxBitrateOUT.Text.Trim)
+        Premi(m.PulsanteSaveFLEX)
+        Assert.Contains("slot=0,1002,0", IO.File.ReadAllText(Stato))
+        Premi(m.PulsanteClear)
+        Assert.Equal(4, m.TreeViewInput.Nodes.Cast(Of TreeNode).Sum(Function(n) n.Nodes.Cast(Of TreeNode).Count(Function(s) s.ImageIndex = 4)) - 2)
+    End Sub
+
+    <Fact> Sub SaveDtsFileAndLoadItBackOntoTheDevice()
+        Dim m = Scansiona()
+        Premi(m.TreeViewInput) : m.TreeViewInput.SelectedNode = m.TreeViewInput.Nodes(2).Nodes(0)
+        Dim dts = IO.Path.GetTempFileName() & ".dts"
+        File(m.SaveFileDialog1, dts)
+        Premi(m.PulsanteSAVE)
+        Assert.StartsWith("TMCONFIG#" & vbCrLf & "#1250#VL#F46#27500#S1#", IO.File.ReadAllText(dts))
+        Premi(m.PulsanteClear)
+        File(m.OpenFileDialog1, dts)
+        Premi(m.PulsanteLOAD)
+        Assert.Equal(5, m.TreeViewInput.Nodes(2).Nodes(0).ImageIndex)
+    End Sub
+
+    <Fact> Sub LoadRefusesAFileWithoutTheHeader()
+        Dim m = Connetti()
+        Dim dts = IO.Path.GetTempFileName() & ".dts"
+        IO.File.WriteAllText(dts, "XXCONFIG#" & vbCrLf & "#1400#HL#F46#22000#S1#")
+        File(m.OpenFileDialog1, dts)
+        Premi(m.PulsanteLOAD)
+        Assert.Contains("NOT A VALID FILE", Messaggi)
+        Assert.Equal("", m.TextBox1IF.Text)
+    End Sub
+
+    <Fact> Sub ManualServiceListIsSavedToFile()
+        Dim m = Scansiona()
+        Dim dts = IO.Path.GetTempFileName() & ".dts"
+        Quando("FormDTS200_MANCFG", Sub()
+                                        With F.FormDTS200_MANCFG
+                                            .TextBoxSID.Text = "4321" : .TextBoxLCN.Text = "12"
+                                            Premi(.PulsanteADD) : Premi(.PulsanteSAVE)
+                                        End With
+                                    End Sub)
+        File(m.SaveFileDialog1, dts)
+        Premi(m.PulsanteMANCFG)
+        Assert.Contains("# 4321, 12#", IO.File.ReadAllText(dts))
+    End Sub
+
+    <Fact> Sub DipTablePrintAboutShowTheirWindows()
+        Dim m = Scansiona()
+        Premi(m.PulsanteTabCH)
+        Assert.Equal("E21", F.FormDTS200_Tabella.DataGridViewCH(0, 9).Value)
+        Dim ifPrint = ""
+        Quando("FormDTS200_Print", Sub()
+                                       ifPrint = F.FormDTS200_Print.TextBoxIF.Text
+                                       Premi(F.FormDTS200_Print.PulsanteClear)
+                                   End Sub)
+        Premi(m.PulsantePrint)
+        Assert.Equal("1250 MHz", ifPrint)
+        Quando("FormINFO", Sub() F.FormINFO.Close())
+        Premi(m.PulsanteAbout)
+        Assert.True(m.Visible)
+    End Sub
+
+    <Fact> Sub FirmwareUpdateSendsTheImage()
+        Dim m = Connetti()
+        Dim upg = IO.Path.GetTempFileName() & ".upg"
+        Dim dati = Enumerable.Range(0, 80).Select(Function(i) CByte(i)).ToArray()
+        IO.File.WriteAllText(upg, "DTS200 v2.4" & String.Concat(Enumerable.Range(0, 5).Select(Function(r) ":10000000" & String.Concat(dati.Skip(16 * r).Take(16).Select(Function(b) b.ToString("X2"))) & "00" & vbCrLf)))
+        Quando("FormDTS200_UpdateUC", Sub() F.FormDTS200_UpdateUC.ButtonSelect.PerformClick())
+        File(m.OpenFileDialog1, upg)
+        Quando("FormDTS200_UpdateUC", Sub() F.FormDTS200_UpdateUC.ButtonON.PerformClick(), Function() F.FormDTS200_UpdateUC.ButtonON.Visible)
+        Premi(m.PulsanteUpdateFW)
+        Assert.Equal(dati.Concat(Enumerable.Repeat(CByte(&HFF), 48)), IO.File.ReadAllBytes(Stato & ".fw"))
+    End Sub
+
+    <Fact> Sub BackClosesThePortAndExitClosesTheWindow()
+        Dim m = Connetti()
+        dCSS.selectedPRODUCT = New Module_JSON_DSP.jPRODUCT With {.graphic = New Module_JSON_DSP.Graphic}
+        Premi(m.PulsanteBack)
+        Assert.False(m.SerialPortDTS.IsOpen)
+        Assert.True(m.IsDisposed)
+        m = Connetti()
+        Premi(m.PulsanteExit)
+        Assert.True(m.IsDisposed)
+    End Sub
+
+    <Fact> Sub AReplyWithoutThePromptTimesOut()
+        Avvia(False)
+        Dim dev = New IO.FileStream(SIM, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite, 1)
+        Dim r = Text.Encoding.ASCII.GetBytes(vbCrLf & "FLEX sw 1.60" & vbLf)
+        Quando("FormDTS200_COM", Sub()
+                                  F.FormDTS200_COM.ComboBoxCOM.SelectedItem = PORTA
+                                  dev.Write(r, 0, r.Length) : dev.Flush()
+                                  F.FormDTS200_COM.ButtonOK.PerformClick()
+                              End Sub)
+        F.FormDTS200_Main.Show()
+        dev.Dispose()
+        Assert.True(VarGlobali.timeout)
+        Assert.False(VarGlobali.DTSconnected)
+        Assert.Contains("NO REPLY." & vbNewLine & "TRY TO CHANGE COM.", Messaggi)
+    End Sub
+
+End Class
