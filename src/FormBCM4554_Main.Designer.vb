@@ -18,29 +18,129 @@ Partial Class FormBCM4554_Main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.GroupBoxMain = New System.Windows.Forms.GroupBox()
+        Me.LabelHW = New System.Windows.Forms.Label()
+        Me.TextBoxHW = New System.Windows.Forms.TextBox()
+        Me.LabelFW = New System.Windows.Forms.Label()
+        Me.TextBoxFW = New System.Windows.Forms.TextBox()
+        Me.TextBoxCFG = New System.Windows.Forms.TextBox()
+        Me.ButtonREAD = New System.Windows.Forms.Button()
+        Me.ButtonWRITE = New System.Windows.Forms.Button()
+        Me.ButtonLOAD = New System.Windows.Forms.Button()
+        Me.ButtonXML = New System.Windows.Forms.Button()
+        Me.ButtonPRINT = New System.Windows.Forms.Button()
+        Me.ButtonBACK = New System.Windows.Forms.Button()
+        Me.ButtonEXIT = New System.Windows.Forms.Button()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.GroupBoxMain.SuspendLayout()
         Me.SuspendLayout()
         '
         'GroupBoxMain
         '
+        Me.GroupBoxMain.Controls.Add(Me.LabelHW)
+        Me.GroupBoxMain.Controls.Add(Me.TextBoxHW)
+        Me.GroupBoxMain.Controls.Add(Me.LabelFW)
+        Me.GroupBoxMain.Controls.Add(Me.TextBoxFW)
+        Me.GroupBoxMain.Controls.Add(Me.TextBoxCFG)
         Me.GroupBoxMain.Location = New System.Drawing.Point(12, 12)
         Me.GroupBoxMain.Name = "GroupBoxMain"
-        Me.GroupBoxMain.Size = New System.Drawing.Size(600, 400)
+        Me.GroupBoxMain.Size = New System.Drawing.Size(672, 190)
         Me.GroupBoxMain.TabIndex = 0
         Me.GroupBoxMain.TabStop = False
         Me.GroupBoxMain.Text = "BCM4554"
+        '
+        'LabelHW
+        '
+        Me.LabelHW.Location = New System.Drawing.Point(12, 24)
+        Me.LabelHW.Name = "LabelHW"
+        Me.LabelHW.Size = New System.Drawing.Size(40, 20)
+        Me.LabelHW.Text = "HW"
+        '
+        'TextBoxHW
+        '
+        Me.TextBoxHW.Location = New System.Drawing.Point(52, 22)
+        Me.TextBoxHW.Name = "TextBoxHW"
+        Me.TextBoxHW.ReadOnly = True
+        Me.TextBoxHW.Size = New System.Drawing.Size(60, 20)
+        '
+        'LabelFW
+        '
+        Me.LabelFW.Location = New System.Drawing.Point(130, 24)
+        Me.LabelFW.Name = "LabelFW"
+        Me.LabelFW.Size = New System.Drawing.Size(40, 20)
+        Me.LabelFW.Text = "FW"
+        '
+        'TextBoxFW
+        '
+        Me.TextBoxFW.Location = New System.Drawing.Point(170, 22)
+        Me.TextBoxFW.Name = "TextBoxFW"
+        Me.TextBoxFW.ReadOnly = True
+        Me.TextBoxFW.Size = New System.Drawing.Size(60, 20)
+        '
+        'TextBoxCFG
+        '
+        Me.TextBoxCFG.Font = New System.Drawing.Font("Courier New", 10.0!)
+        Me.TextBoxCFG.Location = New System.Drawing.Point(12, 52)
+        Me.TextBoxCFG.Multiline = True
+        Me.TextBoxCFG.Name = "TextBoxCFG"
+        Me.TextBoxCFG.ReadOnly = True
+        Me.TextBoxCFG.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBoxCFG.Size = New System.Drawing.Size(648, 126)
+        '
+        'Buttons: image above the caption
+        '
+        Dim x As Integer = 12
+        For Each b As System.Windows.Forms.Button In {Me.ButtonREAD, Me.ButtonWRITE, Me.ButtonLOAD, Me.ButtonXML, Me.ButtonPRINT, Me.ButtonBACK, Me.ButtonEXIT}
+            b.Location = New System.Drawing.Point(x, 214)
+            b.Size = New System.Drawing.Size(90, 112)
+            b.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+            b.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            b.FlatAppearance.BorderSize = 0
+            Me.Controls.Add(b)
+            x += 97
+        Next
+        Me.ButtonREAD.Name = "ButtonREAD"
+        Me.ButtonWRITE.Name = "ButtonWRITE"
+        Me.ButtonWRITE.Enabled = False
+        Me.ButtonLOAD.Name = "ButtonLOAD"
+        Me.ButtonXML.Name = "ButtonXML"
+        Me.ButtonXML.Enabled = False
+        Me.ButtonPRINT.Name = "ButtonPRINT"
+        Me.ButtonBACK.Name = "ButtonBACK"
+        Me.ButtonEXIT.Name = "ButtonEXIT"
         '
         'FormBCM4554_Main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(624, 424)
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(696, 338)
         Me.Controls.Add(Me.GroupBoxMain)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
         Me.Name = "FormBCM4554_Main"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "BCM4554"
+        Me.GroupBoxMain.ResumeLayout(False)
+        Me.GroupBoxMain.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
 
     Friend WithEvents GroupBoxMain As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelHW As System.Windows.Forms.Label
+    Friend WithEvents TextBoxHW As System.Windows.Forms.TextBox
+    Friend WithEvents LabelFW As System.Windows.Forms.Label
+    Friend WithEvents TextBoxFW As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxCFG As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonREAD As System.Windows.Forms.Button
+    Friend WithEvents ButtonWRITE As System.Windows.Forms.Button
+    Friend WithEvents ButtonLOAD As System.Windows.Forms.Button
+    Friend WithEvents ButtonXML As System.Windows.Forms.Button
+    Friend WithEvents ButtonPRINT As System.Windows.Forms.Button
+    Friend WithEvents ButtonBACK As System.Windows.Forms.Button
+    Friend WithEvents ButtonEXIT As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
 
 End Class

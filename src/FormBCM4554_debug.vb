@@ -34,13 +34,13 @@ Partial Public Class FormBCM4554_debug
     Friend WithEvents ButtonXML As System.Windows.Forms.Button
 
     'Dichiarare SEMPRE le variabili di classe dentro questo file separato
-    Dim rmSpectrum As Ivi.Visa.Interop.ResourceManager
+    Dim rmSpectrum As New Ivi.Visa.Interop.ResourceManager
     ''' <summary>
     ''' Each instrument keeps its own ResourceManager, session and FormattedIO488, so one can be
     ''' connected while another is not. FormattedIO488 can only exchange text once its IO is set to
     ''' an open IMessage session.
     ''' </summary>
-    Dim ConnessioneSpectrum As Ivi.Visa.Interop.FormattedIO488
+    Dim ConnessioneSpectrum As New Ivi.Visa.Interop.FormattedIO488
     Dim msgSpectrum As Ivi.Visa.Interop.IMessage
     ''' <summary>
     ''' Reply and identity strings start as Nothing. Calling a string method such as Trim or Split
@@ -68,8 +68,8 @@ Partial Public Class FormBCM4554_debug
     Dim idField As String
     Dim rispostaField As String
 
-    Dim rmNetwork As Ivi.Visa.Interop.ResourceManager
-    Dim ConnessioneNetwork As Ivi.Visa.Interop.FormattedIO488
+    Dim rmNetwork As New Ivi.Visa.Interop.ResourceManager
+    Dim ConnessioneNetwork As New Ivi.Visa.Interop.FormattedIO488
     Dim msgNetwork As Ivi.Visa.Interop.IMessage
     Dim idNetwork As String
     Dim rispostaNetwork As String
@@ -88,10 +88,10 @@ Partial Public Class FormBCM4554_debug
     ''' negative value or one above 65535 throws OverflowException instead of wrapping, because VB
     ''' checks integer overflow by default.
     ''' </summary>
-    Dim ElencoOffset() As UShort
+    Dim ElencoOffset() As UShort = {1, 32, 63, 94, 125, 156, 187, 218, 249}
 
     ' Struttura del buffer dati
-    Public buffer_DEFAULT() As UShort
+    Public buffer_DEFAULT() As UShort = Enumerable.Range(0, 280).Select(Function(i) CUShort(If(i = 0, &H79, 0))).ToArray()
     ''' <summary>
     ''' Arrays are reference types. Writing buffer2_INT = buffer1_INT would make both names point to
     ''' one array, and GUI edits would then overwrite the backup. Only a separate copy keeps the two
