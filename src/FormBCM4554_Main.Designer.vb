@@ -18,11 +18,6 @@ Partial Class FormBCM4554_Main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.GroupBoxMain = New System.Windows.Forms.GroupBox()
-        Me.LabelHW = New System.Windows.Forms.Label()
-        Me.TextBoxHW = New System.Windows.Forms.TextBox()
-        Me.LabelFW = New System.Windows.Forms.Label()
-        Me.TextBoxFW = New System.Windows.Forms.TextBox()
-        Me.TextBoxCFG = New System.Windows.Forms.TextBox()
         Me.ButtonREAD = New System.Windows.Forms.Button()
         Me.ButtonWRITE = New System.Windows.Forms.Button()
         Me.ButtonLOAD = New System.Windows.Forms.Button()
@@ -37,55 +32,12 @@ Partial Class FormBCM4554_Main
         '
         'GroupBoxMain
         '
-        Me.GroupBoxMain.Controls.Add(Me.LabelHW)
-        Me.GroupBoxMain.Controls.Add(Me.TextBoxHW)
-        Me.GroupBoxMain.Controls.Add(Me.LabelFW)
-        Me.GroupBoxMain.Controls.Add(Me.TextBoxFW)
-        Me.GroupBoxMain.Controls.Add(Me.TextBoxCFG)
         Me.GroupBoxMain.Location = New System.Drawing.Point(12, 12)
         Me.GroupBoxMain.Name = "GroupBoxMain"
         Me.GroupBoxMain.Size = New System.Drawing.Size(672, 190)
         Me.GroupBoxMain.TabIndex = 0
         Me.GroupBoxMain.TabStop = False
         Me.GroupBoxMain.Text = "BCM4554"
-        '
-        'LabelHW
-        '
-        Me.LabelHW.Location = New System.Drawing.Point(12, 24)
-        Me.LabelHW.Name = "LabelHW"
-        Me.LabelHW.Size = New System.Drawing.Size(40, 20)
-        Me.LabelHW.Text = "HW"
-        '
-        'TextBoxHW
-        '
-        Me.TextBoxHW.Location = New System.Drawing.Point(52, 22)
-        Me.TextBoxHW.Name = "TextBoxHW"
-        Me.TextBoxHW.ReadOnly = True
-        Me.TextBoxHW.Size = New System.Drawing.Size(60, 20)
-        '
-        'LabelFW
-        '
-        Me.LabelFW.Location = New System.Drawing.Point(130, 24)
-        Me.LabelFW.Name = "LabelFW"
-        Me.LabelFW.Size = New System.Drawing.Size(40, 20)
-        Me.LabelFW.Text = "FW"
-        '
-        'TextBoxFW
-        '
-        Me.TextBoxFW.Location = New System.Drawing.Point(170, 22)
-        Me.TextBoxFW.Name = "TextBoxFW"
-        Me.TextBoxFW.ReadOnly = True
-        Me.TextBoxFW.Size = New System.Drawing.Size(60, 20)
-        '
-        'TextBoxCFG
-        '
-        Me.TextBoxCFG.Font = New System.Drawing.Font("Courier New", 10.0!)
-        Me.TextBoxCFG.Location = New System.Drawing.Point(12, 52)
-        Me.TextBoxCFG.Multiline = True
-        Me.TextBoxCFG.Name = "TextBoxCFG"
-        Me.TextBoxCFG.ReadOnly = True
-        Me.TextBoxCFG.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBoxCFG.Size = New System.Drawing.Size(648, 126)
         '
         'Buttons: image above the caption
         '
@@ -122,17 +74,11 @@ Partial Class FormBCM4554_Main
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "BCM4554"
         Me.GroupBoxMain.ResumeLayout(False)
-        Me.GroupBoxMain.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
 
     Friend WithEvents GroupBoxMain As System.Windows.Forms.GroupBox
-    Friend WithEvents LabelHW As System.Windows.Forms.Label
-    Friend WithEvents TextBoxHW As System.Windows.Forms.TextBox
-    Friend WithEvents LabelFW As System.Windows.Forms.Label
-    Friend WithEvents TextBoxFW As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxCFG As System.Windows.Forms.TextBox
     Friend WithEvents ButtonREAD As System.Windows.Forms.Button
     Friend WithEvents ButtonWRITE As System.Windows.Forms.Button
     Friend WithEvents ButtonLOAD As System.Windows.Forms.Button

@@ -15,6 +15,9 @@ Public Class FormBCM4554_Main
     ' A flash read answers in n64 reports of 64 bytes: how many, how many came, read under way
     Public n64_BCM4554, cont_BCM4554 As UInt16
     Public SemaforoRD_BCM4554 As Boolean
+    ' What GroupBoxMain shows; it draws them itself, so a snapshot of it (FormBCM4554_Print) shows them
+    Friend TestoHWFW, TestoCFG As String
+    Private ReadOnly CarattereCFG As New Font("Courier New", 10)
 
     ' The configuration record lies at the start of its own 4 KB flash sector
     Const INDIRIZZO_CFG As UInt32 = &H7F000
@@ -151,12 +154,17 @@ Public Class FormBCM4554_Main
     ' Shows the configuration in GroupBoxMain, 16 bytes a line
     Private Sub MOSTRA_CONFIG()
         Dim b() As Byte = BCM_CONFIG.FromStruct2Bytes
-        TextBoxCFG.Text = ""
+        TestoCFG = ""
         For i = 0 To b.Length - 1 Step 16
-            TextBoxCFG.AppendText(i.ToString("X2") & ":  " & BitConverter.ToString(b, i, Math.Min(16, b.Length - i)).Replace("-", " ") & vbCrLf)
+            TestoCFG &= i.ToString("X2") & ":  " & BitConverter.ToString(b, i, Math.Min(16, b.Length - i)).Replace("-", " ") & vbCrLf
         Next
+        GroupBoxMain.Invalidate()
         ButtonWRITE.Enabled = True
         ButtonXML.Enabled = True
+    End Sub
+
+    Private Sub GroupBoxMain_Paint(sender As Object, e As PaintEventArgs) Handles GroupBoxMain.Paint
+        e.Graphics.DrawString(TestoHWFW & vbCrLf & vbCrLf & TestoCFG, CarattereCFG, Brushes.Black, 14, 26)
     End Sub
 
     Private Sub ButtonREAD_Click(sender As Object, e As EventArgs) Handles ButtonREAD.Click
@@ -165,8 +173,7 @@ Public Class FormBCM4554_Main
             Exit Sub
         End If
         Read_CFG_From_uC()
-        TextBoxHW.Text = BufferIn(2)
-        TextBoxFW.Text = BufferIn(3)
+        TestoHWFW = "HW " & BufferIn(2) & "    FW " & BufferIn(3)
         Read_CFG_From_BCM4554(BCM_CONFIG.GetLenght, True)
         MOSTRA_CONFIG()
     End Sub

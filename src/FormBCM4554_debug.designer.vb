@@ -2560,6 +2560,7 @@ Partial Class FormBCM4554_debug
         Me.CheckBoxCode.Name = "CheckBoxCode"
         Me.CheckBoxCode.Size = New System.Drawing.Size(100, 20)
         Me.CheckBoxCode.Text = "BARCODE"
+        Me.CheckBoxCode.Checked = True
         '
         'CheckBoxText
         '
@@ -2567,6 +2568,7 @@ Partial Class FormBCM4554_debug
         Me.CheckBoxText.Name = "CheckBoxText"
         Me.CheckBoxText.Size = New System.Drawing.Size(100, 20)
         Me.CheckBoxText.Text = "TESTO"
+        Me.CheckBoxText.Checked = True
         '
         'Label45
         '

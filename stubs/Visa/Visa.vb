@@ -3,9 +3,12 @@
 ' accepts a "TCPIP::host[::...]" resource whose host is the loopback address, otherwise it fails as
 ' VISA does when no instrument answers. The instrument records every command it is sent
 ' (Commands, and the file named by env var DORLANIX_VISA_LOG if set), answers "*IDN?" with its
-' identity, and answers any other "X?" with the value last set by "X value" (or "0").
+' identity (Identity: env var DORLANIX_VISA_IDN if set; Nothing: it does not answer), and answers any
+' other "X?" with the value last set by "X value" (or "0"), numbers in E notation as instruments
+' reply ("-45.2" as -4.520000000E+01, lists element by element). A read with no reply times out.
 Imports System.Collections.Generic
 Imports System.IO
+Imports System.Linq
 Imports System.Net
 
 Namespace Ivi.Visa.Interop
@@ -42,6 +45,7 @@ Namespace Ivi.Visa.Interop
     Public Class Instrument
         Implements IMessage
         Public Shared ReadOnly Commands As New List(Of String)
+        Public Shared Identity As String = If(Environment.GetEnvironmentVariable("DORLANIX_VISA_IDN"), "DORLANIX,VISA stand-in,000000,1.0")
         Private ReadOnly state As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         Private pending As String = ""
         Public ReadOnly Resource As String
@@ -64,11 +68,9 @@ Namespace Ivi.Visa.Interop
                 If part.EndsWith("?") Then
                     Dim header As String = part.TrimEnd("?"c)
                     If header = "*IDN" Then
-                        pending = "DORLANIX,VISA stand-in,000000,1.0" & vbLf
-                    ElseIf state.ContainsKey(header) Then
-                        pending = state(header) & vbLf
+                        pending = If(Identity Is Nothing, "", Identity & vbLf)
                     Else
-                        pending = "0" & vbLf
+                        pending = String.Join(",", If(state.ContainsKey(header), state(header), "0").Split(","c).Select(AddressOf ENotation)) & vbLf
                     End If
                 ElseIf part.Contains(" ") Then
                     Dim sp As Integer = part.IndexOf(" "c)
@@ -77,7 +79,14 @@ Namespace Ivi.Visa.Interop
             Next
         End Sub
 
+        Private Shared Function ENotation(v As String) As String
+            Dim d As Double
+            If Double.TryParse(v.Trim(), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) Then Return d.ToString("0.000000000E+00", Globalization.CultureInfo.InvariantCulture)
+            Return v
+        End Function
+
         Public Function ReadString(count As Integer) As String Implements IMessage.ReadString
+            If pending = "" Then Throw New IOException("VI_ERROR_TMO: no reply")
             Dim r As String = pending
             pending = ""
             Return r

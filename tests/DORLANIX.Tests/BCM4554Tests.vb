@@ -1,0 +1,191 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DORLANIX
+Imports mcHID
+Imports Ivi.Visa.Interop
+Imports S = DORLANIX.My.MySettings
+
+''' <summary>The BCM4554 window and its production test on the simulated BCM4554 board (PID FB30).</summary>
+<Collection("USB")>
+Public Class BCM4554Tests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "bcm" & Guid.NewGuid().ToString("N"))).FullName
+    Private ReadOnly mem As String = Path.Combine(dir, "board.mem")
+    Private ReadOnly culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+    Private WithEvents Answerer As New Timer With {.Interval = 100}
+    Private FileName As String, Seen As New List(Of String)
+    Private Const Cfg As String = "0102030405060708090A0B0C0D0E0F10"
+    Private Const Header As String = "DSP35S4G#0xFB30#64304#BCM4554#DSP35 [D3]#MARIO [M]#BANCO [1]#X#B1T1#" & vbCr & "N#COMANDO#TESTO#"
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT") ' the analyzers' parser reads it-IT numbers
+        SelezionaLingua("ENG")
+        dCSS.selectedPRODUCT = ToClass(Of Module_JSON_DSP.ElencoPRODOTTIjson)(DORLANIX.My.Resources.Prodotti_NORNEMEX).GetPRODUCTbyLabel("DSP35S4G")
+        For Each n As String In {"FILE_COLL_DSP", "FILE_COLL_PRINTER", "FILE_COLL_STORICO", "FILE_COLL_PWM", "COLL_IP_NETWORK", "COLL_IP_FIELD", "COLL_AUDIO_STEP", "COLL_AUDIO_STEPSTOP", "COLL_AUDIO_END"}
+            S.Default.Item(n) = ""
+        Next
+        S.Default.COLL_IP_SPECTRUM = "127.0.0.1" : S.Default.COLL_CB_STRUM = True : S.Default.COLL_CB_AVANTI = False : S.Default.COLL_CHECKPID = True
+        Instrument.Identity = "Keysight Technologies,Spectrum stand-in,0,1.0"
+        File.WriteAllText(mem, "flash_7F=" & Cfg & vbLf & "flash_7E=" & Cfg & Cfg & vbLf)
+        SimulatedHid.Plug(&H4D8, &HFB30, mem)
+        Answerer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("FormBCM4554")).ToList()
+            f.Close()
+        Next
+        DisconnectFromHID()
+        Answerer.Dispose()
+        DEBUG = False
+        Threading.Thread.CurrentThread.CurrentCulture = culture
+        Directory.Delete(dir, True)
+    End Sub
+
+    Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 3000)
+        Dim t = Environment.TickCount
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
+    End Sub
+
+    ' Closes message boxes (OK / Yes), fills file dialogs with FileName and confirms the print dialog, as a user would.
+    Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim kind = w.GetType().Name
+            If kind = "MessageBoxForm" Then
+                Seen.Add(CStr(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w)))
+                w.DialogResult = If(w.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, DialogResult.OK)
+            ElseIf kind = "DialogForm" AndAlso w.Text = "Print" Then
+                w.DialogResult = DialogResult.OK
+            ElseIf kind = "DialogForm" Then
+                Descendants(w).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                Descendants(w).OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+    Private Shared Sub Clic(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Pump(ms:=50)
+    End Sub
+
+    Private Function Dev(name As String) As String
+        Return File.ReadAllLines(mem).Where(Function(l) l.StartsWith(name & "=")).Select(Function(l) l.Substring(name.Length + 1)).FirstOrDefault()
+    End Function
+
+    Private Function Nuovo(nome As String, contenuto As String) As String
+        FileName = Path.Combine(dir, nome)
+        File.WriteAllText(FileName, contenuto)
+        Return FileName
+    End Function
+
+    Private Shared Function Hex(s As String) As Byte()
+        Return Enumerable.Range(0, s.Length \ 2).Select(Function(i) Convert.ToByte(s.Substring(2 * i, 2), 16)).ToArray()
+    End Function
+
+    Private Function Main(Optional debugPanel As Boolean = False) As FormBCM4554_Main
+        DEBUG = debugPanel
+        Dim f = DORLANIX.My.MyProject.Forms.FormBCM4554_Main
+        f.Show()
+        Pump(Function() DeviceConnesso, 1000)
+        Return f
+    End Function
+
+    Private Function Collaudo(Optional script As String = Nothing) As FormBCM4554_debug
+        If script IsNot Nothing Then S.Default.FILE_COLL_DSP = Nuovo("coll.txt", Header & vbCr & script)
+        Main(True)
+        Return DORLANIX.My.MyProject.Forms.FormBCM4554_debug
+    End Function
+
+    <Fact>
+    Public Sub OpenFromTheProductList()
+        DORLANIX.My.MyProject.Forms.FormSplash.Show()
+        language = "ENG"
+        Clic(DORLANIX.My.MyProject.Forms.FormSplash.PictureBoxENG)
+        Dim p = DORLANIX.My.MyProject.Forms.FormProdottiV5
+        p.TabControlProdotti.SelectTab(dCSS.selectedPRODUCT.graphic.page)
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.PictureBox_21, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Dim f = DORLANIX.My.MyProject.Forms.FormBCM4554_Main
+        Pump(Function() DeviceConnesso, 1000)
+        Assert.True(f.Visible)
+        Assert.Equal(&HFB30UI, f.local_PID_USB)
+        Assert.True(DeviceConnesso)
+    End Sub
+
+    <Fact>
+    Public Sub ReadShowsTheDeviceConfiguration()
+        Dim f = Main()
+        Clic(f.ButtonREAD)
+        Assert.Equal(Hex(Cfg.PadRight(128, "F"c)), f.BCM_CONFIG.Dati)
+        Assert.StartsWith("00:  01 02 03", f.TestoCFG)
+        Assert.Equal("HW 12    FW 10", f.TestoHWFW)
+    End Sub
+
+    <Fact>
+    Public Sub LoadedFilesPlainAndEncryptedAreWrittenToTheDevice()
+        Dim f = Main()
+        Dim dati = Enumerable.Range(100, 64).Select(Function(i) CByte(i)).ToArray()
+        File.WriteAllBytes(Nuovo("a.b45c", ""), Encryption.Encrypt_FromBin2Bin(dati, "ENCRYPTION_KEY_PLACEHOLDER"))
+        Clic(f.ButtonLOAD)
+        Assert.Equal(dati, f.BCM_CONFIG.Dati)
+        File.WriteAllBytes(Nuovo("b.b45", ""), dati.Reverse().ToArray())
+        Clic(f.ButtonLOAD)
+        Clic(f.ButtonWRITE)
+        Assert.Equal(BitConverter.ToString(dati.Reverse().ToArray()).Replace("-", ""), Dev("flash_7F"))
+    End Sub
+
+    <Fact>
+    Public Sub ExportXml()
+        Dim f = Main()
+        Clic(f.ButtonREAD)
+        FileName = Path.Combine(dir, "cfg.XML")
+        Clic(f.ButtonXML)
+        Assert.Contains("<Dati>" & Cfg, File.ReadAllText(FileName))
+    End Sub
+
+    <Fact>
+    Public Sub PrintTakesTheShownConfiguration()
+        Dim f = Main()
+        Clic(f.ButtonREAD)
+        Clic(f.ButtonPRINT)
+        Dim p = DORLANIX.My.MyProject.Forms.FormBCM4554_Print
+        Dim bm = CType(p.PictureBoxCFG.Image, Drawing.Bitmap)
+        Assert.True(Enumerable.Range(20, 60).Sum(Function(y) Enumerable.Range(14, 400).Count(Function(x) bm.GetPixel(x, y).R < 100)) > 500) ' the bytes drawn
+        p.ButtonPRINT2.ButtonX.PerformClick()
+        Pump(Function() Not p.Visible, 2000)
+        Assert.False(p.Visible)
+        If Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0 Then Assert.Equal({T_NOPRINT}, Seen)
+    End Sub
+
+    <Fact>
+    Public Sub ScriptedTestNextBackRepeatStop()
+        Dim d = Collaudo("1#PILOT#PILOTA SPENTO#0#0#" & vbCr & "2#PREATTEN#PREATTENUATORE#7#0#" & vbCr & "3#SPECTRUM#RIFERIMENTO#DISP:TRAC:Y:RLEV -45.2#NO#0#" & vbCr &
+                         "4#SPECTRUM#MISURA#DISP:TRAC:Y:RLEV?#RISP#0#" & vbCr & "5#SPECTRUMVAL#VALORE#0#")
+        Clic(d.ButtonAvanti)
+        Assert.Equal({"0", "AVANTI", "1/5"}, {Dev("pilot"), d.ButtonAvanti.Text, d.TextBoxStep.Text})
+        Clic(d.ButtonAvanti)
+        Assert.Equal("7", Dev("preatten"))
+        Clic(d.ButtonIndietro)
+        Assert.Equal("1/5", d.TextBoxStep.Text)
+        File.WriteAllText(mem, File.ReadAllText(mem).Replace("pilot=0", "pilot=1"))
+        SimulatedHid.Plug(&H4D8, &HFB30, mem)
+        Pump(ms:=300)
+        Clic(d.ButtonRiTX)
+        Assert.Equal("0", Dev("pilot"))
+        For i = 2 To 5
+            Clic(d.ButtonAvanti)
+        Next
+        Assert.Equal("-45,2", d.TextBoxVAL.Text)
+        Clic(d.ButtonStop)
+        Assert.Equal("START", d.ButtonAvanti.Text)
+        Assert.Empty(Seen)
+    End Sub
+End Class
