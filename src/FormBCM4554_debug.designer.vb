@@ -619,7 +619,7 @@ Partial Class FormBCM4554_debug
         '
         Me.TextBoxFoot.Location = New System.Drawing.Point(992, 28)
         Me.TextBoxFoot.Name = "TextBoxFoot"
-        Me.TextBoxFoot.Size = New System.Drawing.Size(220, 520)
+        Me.TextBoxFoot.Size = New System.Drawing.Size(200, 520)
         Me.TextBoxFoot.Text = ""
         Me.TextBoxFoot.Multiline = True
         Me.TextBoxFoot.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -629,7 +629,7 @@ Partial Class FormBCM4554_debug
         '
         Me.ButtonCLEAR.Location = New System.Drawing.Point(992, 556)
         Me.ButtonCLEAR.Name = "ButtonCLEAR"
-        Me.ButtonCLEAR.Size = New System.Drawing.Size(220, 28)
+        Me.ButtonCLEAR.Size = New System.Drawing.Size(200, 28)
         Me.ButtonCLEAR.Text = "CLEAR"
         '
         'Label1
@@ -2637,7 +2637,8 @@ Partial Class FormBCM4554_debug
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1220, 592)
+        Me.ClientSize = New System.Drawing.Size(1200, 592)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.TextBoxFoot)
         Me.Controls.Add(Me.ButtonCLEAR)

@@ -11,7 +11,7 @@ Imports S = DORLANIX.My.MySettings
 Public Class BCM4554Tests
     Implements IDisposable
 
-    Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "bcm" & Guid.NewGuid().ToString("N"))).FullName
+    Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "bcm" & DateTime.Now.Ticks)).FullName
     Private ReadOnly mem As String = Path.Combine(dir, "board.mem")
     Private ReadOnly culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private WithEvents Answerer As New Timer With {.Interval = 100}
@@ -40,6 +40,8 @@ Public Class BCM4554Tests
         DisconnectFromHID()
         Answerer.Dispose()
         DEBUG = False
+        Environment.SetEnvironmentVariable("DORLANIX_LABEL_DIR", Nothing)
+        Environment.SetEnvironmentVariable("DORLANIX_FLASHER_LOG", Nothing)
         Threading.Thread.CurrentThread.CurrentCulture = culture
         Directory.Delete(dir, True)
     End Sub
@@ -187,5 +189,127 @@ Public Class BCM4554Tests
         Clic(d.ButtonStop)
         Assert.Equal("START", d.ButtonAvanti.Text)
         Assert.Empty(Seen)
+    End Sub
+
+    <Fact>
+    Public Sub OptionAndFilePickersAndTheFlasher()
+        Dim d = Collaudo()
+        Environment.SetEnvironmentVariable("DORLANIX_FLASHER_LOG", Path.Combine(dir, "flash.log"))
+        FileName = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/Flasher/flasher.sh"))
+        Clic(d.ButtonFILEflash)
+        Assert.Equal(FileName, S.Default.BATCH_FLASHCAT)
+        Clic(d.ButtonFLASH)
+        Assert.Contains("programmed", File.ReadAllText(Path.Combine(dir, "flash.log")))
+        Nuovo("coll.txt", Header)
+        Clic(d.ButtonFileColl)
+        Assert.Equal(FileName, S.Default.FILE_COLL_DSP)
+        d.CheckBoxDebug.Checked = Not d.CheckBoxDebug.Checked
+        Assert.Equal({d.CheckBoxDebug.Checked, d.CheckBoxDebug.Checked}, {S.Default.COLL_CB_DEBUG, d.TextBoxFoot.Visible})
+    End Sub
+
+    <Fact>
+    Public Sub SetSerialAndGlobalPassword()
+        Dim d = Collaudo()
+        d.TextBoxserial.Text = "1"
+        Assert.Equal("841", d.TextBoxpswglobal.Text) ' |round(sin(1) * 1000)|
+        Clic(d.Buttonsetpswserial)
+        Assert.Equal({"1", "841"}, {Dev("serial"), Dev("globalpassword")})
+    End Sub
+
+    <Fact>
+    Public Sub SetUserPasswordOfAtMost999()
+        Dim d = Collaudo()
+        d.TextBoxpswuser.Text = "1234"
+        Assert.Equal("999", d.TextBoxpswuser.Text)
+        Clic(d.ButtonSetUserPsw)
+        Assert.Equal("999", Dev("password"))
+    End Sub
+
+    <Fact>
+    Public Sub ReadTemperatureLevelAdcConfigurationAndPwmTable()
+        Dim d = Collaudo()
+        Clic(d.ButtonTemp) : Clic(d.ButtonLevel) : Clic(d.ButtonADC)
+        Assert.Equal({"41 °C", "95 dBuV", "2,498V (775div)"}, {d.TextBoxT.Text, d.TextBoxLevel.Text, d.TextBoxMisura.Text})
+        Clic(d.ButtonReadCFG)
+        Assert.Equal({"00: 1 (0x01)", "63: 255 (0xFF)"}, {d.TextBoxFoot.Lines(0), d.TextBoxFoot.Lines(63)})
+        Clic(d.ButtonReadPWM)
+        Assert.Equal(Hex((Cfg & Cfg).PadRight(640, "F"c)), DORLANIX.My.MyProject.Forms.FormBCM4554_Main.bBuffer_BCM4554)
+    End Sub
+
+    <Fact>
+    Public Sub SetPwmPreattenuatorPilotAndThresholds()
+        Dim d = Collaudo()
+        d.NumericUpDownPWM.Value = 3 : d.TextBoxPWM.Text = "500"
+        Clic(d.ButtonPWM)
+        d.NumericUpDownAtten.Value = 6 : Clic(d.ButtonPreATT)
+        d.ComboBoxPilots.SelectedIndex = 0 : Clic(d.ButtonPilots)
+        d.TextBoxThresDClo.Text = "100" : d.TextBoxThresDChi.Text = "200" : d.TextBoxThresI12.Text = "300" : d.TextBoxThresI24.Text = "400"
+        Clic(d.Button2)
+        Assert.Equal({"500", "6", "0", "100,200,300,400"}, {Dev("pwm3"), Dev("preatten"), Dev("pilot"), Dev("thresholds")})
+    End Sub
+
+    <Fact>
+    Public Sub PrintTheBarcodeLabel()
+        Dim etichette = Directory.CreateDirectory(Path.Combine(dir, "labels")).FullName
+        Environment.SetEnvironmentVariable("DORLANIX_LABEL_DIR", etichette)
+        S.Default.FILE_COLL_PRINTER = Nuovo("printer.txt", "#MODELLI#DSP35 [D3]#" & vbCr & "#BANCO#BANCO [1]#" & vbCr & "#COLLAUDATORI#MARIO [M]#" & vbCr & "#PRINTERSETTINGS#127.0.0.1#0#0#1#1#" & vbCr &
+                                             "#BARCODESETTINGS#3#2#60#20#20#0#" & vbCr & "#BARCODETEXTSETTINGS#20#20#100#Arial#0#" & vbCr & "#NOBARCODEOFFSET#0#0#20#")
+        Dim d = Collaudo()
+        d.ComboBoxMODELLO.SelectedIndex = 0 : d.ComboBoxBANCO.SelectedIndex = 0 : d.ComboBoxCOLLAUDATORE.SelectedIndex = 0
+        d.TextBoxNserie.Text = "42"
+        d.CheckBoxBarcode.Checked = True
+        Clic(d.ButtonStampaBarcode)
+        Assert.Empty(Seen)
+        Assert.Single(Directory.GetFiles(etichette, "*.png"))
+    End Sub
+
+    <Fact>
+    Public Sub EncryptUpgAndB45Files()
+        Dim d = Collaudo()
+        Dim upg = Nuovo("fw.upg", ":HEADER:0011")
+        Clic(d.Button3)
+        Assert.Equal(":HEADER:0011", Encryption.Decrypt_FromString2String(File.ReadAllText(upg & "b"), "ENCRYPTION_KEY_PLACEHOLDER"))
+        Dim b45 = Nuovo("dsp.b45", "BINARY")
+        Clic(d.Button4)
+        Assert.Equal(Text.Encoding.ASCII.GetBytes("BINARY"), Encryption.Decrypt_FromBin2Bin(File.ReadAllBytes(b45 & "c"), "ENCRYPTION_KEY_PLACEHOLDER"))
+    End Sub
+
+    <Fact>
+    Public Sub BinaryToXml()
+        Dim d = Collaudo()
+        File.WriteAllBytes(Nuovo("cfg.bin", ""), Hex(Cfg))
+        Clic(d.ButtonXML)
+        Assert.Contains("<Dati>" & Cfg & "</Dati>", File.ReadAllText(Path.Combine(dir, "cfg.XML")))
+    End Sub
+
+    <Fact>
+    Public Sub SerialStepAndHistoryFileOnClose()
+        S.Default.FILE_COLL_STORICO = Nuovo("storico.txt", "")
+        Dim d = Collaudo("1#NSERIE#NUMERO DI SERIE#0#")
+        d.CheckBoxSetNserie.Checked = True : d.CheckBoxBarcode.Checked = False
+        d.TextBoxserial.Text = "25"
+        Clic(d.ButtonAvanti)
+        Assert.Equal({"25", "26", "12"}, {Dev("serial"), d.TextBoxserial.Text, d.TextBoxHW.Text})
+        d.Close()
+        Assert.EndsWith("#25", File.ReadAllText(S.Default.FILE_COLL_STORICO).Trim())
+    End Sub
+
+    <Fact>
+    Public Sub ScriptWithABadHeaderStopsTheTest()
+        S.Default.FILE_COLL_DSP = Nuovo("bad.txt", "DSP35S4G" & vbCr & "N#" & vbCr & "1#PILOT#PILOTA#0#0#")
+        Dim d = Collaudo()
+        Clic(d.ButtonAvanti)
+        Assert.Equal({"QUALCOSA NON HA FUNZIONATO"}, Seen)
+        Assert.Equal("START", d.ButtonAvanti.Text)
+        Assert.Null(Dev("pilot"))
+    End Sub
+
+    <Fact>
+    Public Sub InstrumentNotAnsweringIdnIsReportedAndTheTestGoesOn()
+        Instrument.Identity = Nothing
+        Dim d = Collaudo("1#PILOT#PILOTA SPENTO#0#0#")
+        Clic(d.ButtonAvanti)
+        Assert.Equal({"SPECTRUM NON TROVATO"}, Seen)
+        Assert.Equal({"AVANTI", "0"}, {d.ButtonAvanti.Text, Dev("pilot")})
     End Sub
 End Class
