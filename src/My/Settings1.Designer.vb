@@ -790,7 +790,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
         Public Property COLL_IP_SPECTRUM() As String
             Get
                 Return CType(Me("COLL_IP_SPECTRUM"),String)
@@ -802,7 +802,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
         Public Property COLL_IP_NETWORK() As String
             Get
                 Return CType(Me("COLL_IP_NETWORK"),String)
@@ -814,7 +814,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1:8087")>  _
         Public Property COLL_IP_FIELD() As String
             Get
                 Return CType(Me("COLL_IP_FIELD"),String)

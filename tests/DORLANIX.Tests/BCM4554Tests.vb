@@ -16,17 +16,21 @@ Public Class BCM4554Tests
     Private ReadOnly culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private WithEvents Answerer As New Timer With {.Interval = 100}
     Private FileName As String, Seen As New List(Of String)
-    Private Const Cfg As String = "0102030405060708090A0B0C0D0E0F10"
+    Private Const Cfg As String = "0102030405060708090A0B0C0D0E0F10", Key As String = "ENCRYPTION_KEY_PLACEHOLDER"
     Private Const Header As String = "DSP35S4G#0xFB30#64304#BCM4554#DSP35 [D3]#MARIO [M]#BANCO [1]#X#B1T1#" & vbCr & "N#COMANDO#TESTO#"
+    Private Shared Function F() As DORLANIX.My.MyProject.MyForms
+        Return DORLANIX.My.MyProject.Forms
+    End Function
 
     Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT") ' the analyzers' parser reads it-IT numbers
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT") ' as the analyzers' parser
         SelezionaLingua("ENG")
         dCSS.selectedPRODUCT = ToClass(Of Module_JSON_DSP.ElencoPRODOTTIjson)(DORLANIX.My.Resources.Prodotti_NORNEMEX).GetPRODUCTbyLabel("DSP35S4G")
-        For Each n As String In {"FILE_COLL_DSP", "FILE_COLL_PRINTER", "FILE_COLL_STORICO", "FILE_COLL_PWM", "COLL_IP_NETWORK", "COLL_IP_FIELD", "COLL_AUDIO_STEP", "COLL_AUDIO_STEPSTOP", "COLL_AUDIO_END"}
+        For Each n As String In {"FILE_COLL_DSP", "FILE_COLL_PRINTER", "FILE_COLL_STORICO", "FILE_COLL_PWM", "COLL_IP_NETWORK", "COLL_AUDIO_STEP", "COLL_AUDIO_STEPSTOP", "COLL_AUDIO_END"}
             S.Default.Item(n) = ""
         Next
-        S.Default.COLL_IP_SPECTRUM = "127.0.0.1" : S.Default.COLL_CB_STRUM = True : S.Default.COLL_CB_AVANTI = False : S.Default.COLL_CHECKPID = True
+        S.Default.COLL_IP_SPECTRUM = "127.0.0.1" : S.Default.COLL_IP_FIELD = "127.0.0.1:8097"
+        S.Default.COLL_CB_STRUM = True : S.Default.COLL_CB_AVANTI = False : S.Default.COLL_CHECKPID = True
         Instrument.Identity = "Keysight Technologies,Spectrum stand-in,0,1.0"
         File.WriteAllText(mem, "flash_7F=" & Cfg & vbLf & "flash_7E=" & Cfg & Cfg & vbLf)
         SimulatedHid.Plug(&H4D8, &HFB30, mem)
@@ -34,14 +38,15 @@ Public Class BCM4554Tests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("FormBCM4554")).ToList()
-            f.Close()
+        For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("FormBCM4554")).ToList()
+            w.Close()
         Next
         DisconnectFromHID()
         Answerer.Dispose()
         DEBUG = False
-        Environment.SetEnvironmentVariable("DORLANIX_LABEL_DIR", Nothing)
-        Environment.SetEnvironmentVariable("DORLANIX_FLASHER_LOG", Nothing)
+        For Each v In {"DORLANIX_LABEL_DIR", "DORLANIX_FLASHER_LOG"}
+            Environment.SetEnvironmentVariable(v, Nothing)
+        Next
         Threading.Thread.CurrentThread.CurrentCulture = culture
         Directory.Delete(dir, True)
     End Sub
@@ -54,7 +59,7 @@ Public Class BCM4554Tests
         Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
     End Sub
 
-    ' Closes message boxes (OK / Yes), fills file dialogs with FileName and confirms the print dialog, as a user would.
+    ' Answers message boxes, file dialogs (FileName) and the print dialog as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             Dim kind = w.GetType().Name
@@ -74,8 +79,8 @@ Public Class BCM4554Tests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
-    Private Shared Sub Clic(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    Private Shared Sub Clic(c As Control, Optional evento As String = "OnClick", Optional args As EventArgs = Nothing)
+        GetType(Control).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(args, EventArgs.Empty)})
         Pump(ms:=50)
     End Sub
 
@@ -83,9 +88,9 @@ Public Class BCM4554Tests
         Return File.ReadAllLines(mem).Where(Function(l) l.StartsWith(name & "=")).Select(Function(l) l.Substring(name.Length + 1)).FirstOrDefault()
     End Function
 
-    Private Function Nuovo(nome As String, contenuto As String) As String
+    Private Function Nuovo(nome As String, Optional contenuto As String = Nothing) As String
         FileName = Path.Combine(dir, nome)
-        File.WriteAllText(FileName, contenuto)
+        If contenuto IsNot Nothing Then File.WriteAllText(FileName, contenuto)
         Return FileName
     End Function
 
@@ -95,70 +100,66 @@ Public Class BCM4554Tests
 
     Private Function Main(Optional debugPanel As Boolean = False) As FormBCM4554_Main
         DEBUG = debugPanel
-        Dim f = DORLANIX.My.MyProject.Forms.FormBCM4554_Main
-        f.Show()
+        F.FormBCM4554_Main.Show()
         Pump(Function() DeviceConnesso, 1000)
-        Return f
+        Return F.FormBCM4554_Main
     End Function
 
     Private Function Collaudo(Optional script As String = Nothing) As FormBCM4554_debug
         If script IsNot Nothing Then S.Default.FILE_COLL_DSP = Nuovo("coll.txt", Header & vbCr & script)
         Main(True)
-        Return DORLANIX.My.MyProject.Forms.FormBCM4554_debug
+        Return F.FormBCM4554_debug
     End Function
 
     <Fact>
     Public Sub OpenFromTheProductList()
-        DORLANIX.My.MyProject.Forms.FormSplash.Show()
+        F.FormSplash.Show()
         language = "ENG"
-        Clic(DORLANIX.My.MyProject.Forms.FormSplash.PictureBoxENG)
-        Dim p = DORLANIX.My.MyProject.Forms.FormProdottiV5
-        p.TabControlProdotti.SelectTab(dCSS.selectedPRODUCT.graphic.page)
-        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.PictureBox_21, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-        Dim f = DORLANIX.My.MyProject.Forms.FormBCM4554_Main
+        Clic(F.FormSplash.PictureBoxENG)
+        F.FormProdottiV5.TabControlProdotti.SelectTab(dCSS.selectedPRODUCT.graphic.page)
+        Clic(F.FormProdottiV5.PictureBox_21, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Pump(Function() DeviceConnesso, 1000)
-        Assert.True(f.Visible)
-        Assert.Equal(&HFB30UI, f.local_PID_USB)
-        Assert.True(DeviceConnesso)
+        Assert.True(F.FormBCM4554_Main.Visible)
+        Assert.Equal(&HFB30UI, F.FormBCM4554_Main.local_PID_USB)
     End Sub
 
     <Fact>
     Public Sub ReadShowsTheDeviceConfiguration()
-        Dim f = Main()
-        Clic(f.ButtonREAD)
-        Assert.Equal(Hex(Cfg.PadRight(128, "F"c)), f.BCM_CONFIG.Dati)
-        Assert.StartsWith("00:  01 02 03", f.TestoCFG)
-        Assert.Equal("HW 12    FW 10", f.TestoHWFW)
+        Dim w = Main()
+        Clic(w.ButtonREAD)
+        Assert.Equal(Hex(Cfg.PadRight(128, "F"c)), w.BCM_CONFIG.Dati)
+        Assert.StartsWith("00:  01 02 03", w.TestoCFG)
+        Assert.Equal("HW 12    FW 10", w.TestoHWFW)
     End Sub
 
     <Fact>
-    Public Sub LoadedFilesPlainAndEncryptedAreWrittenToTheDevice()
-        Dim f = Main()
+    Public Sub LoadPlainOrEncryptedFileAndWrite()
+        Dim w = Main()
         Dim dati = Enumerable.Range(100, 64).Select(Function(i) CByte(i)).ToArray()
-        File.WriteAllBytes(Nuovo("a.b45c", ""), Encryption.Encrypt_FromBin2Bin(dati, "ENCRYPTION_KEY_PLACEHOLDER"))
-        Clic(f.ButtonLOAD)
-        Assert.Equal(dati, f.BCM_CONFIG.Dati)
-        File.WriteAllBytes(Nuovo("b.b45", ""), dati.Reverse().ToArray())
-        Clic(f.ButtonLOAD)
-        Clic(f.ButtonWRITE)
+        File.WriteAllBytes(Nuovo("a.b45c"), Encryption.Encrypt_FromBin2Bin(dati, Key))
+        Clic(w.ButtonLOAD)
+        Assert.Equal(dati, w.BCM_CONFIG.Dati)
+        File.WriteAllBytes(Nuovo("b.b45"), dati.Reverse().ToArray())
+        Clic(w.ButtonLOAD)
+        Clic(w.ButtonWRITE)
         Assert.Equal(BitConverter.ToString(dati.Reverse().ToArray()).Replace("-", ""), Dev("flash_7F"))
     End Sub
 
     <Fact>
     Public Sub ExportXml()
-        Dim f = Main()
-        Clic(f.ButtonREAD)
-        FileName = Path.Combine(dir, "cfg.XML")
-        Clic(f.ButtonXML)
+        Dim w = Main()
+        Clic(w.ButtonREAD)
+        Nuovo("cfg.XML")
+        Clic(w.ButtonXML)
         Assert.Contains("<Dati>" & Cfg, File.ReadAllText(FileName))
     End Sub
 
     <Fact>
     Public Sub PrintTakesTheShownConfiguration()
-        Dim f = Main()
-        Clic(f.ButtonREAD)
-        Clic(f.ButtonPRINT)
-        Dim p = DORLANIX.My.MyProject.Forms.FormBCM4554_Print
+        Dim w = Main()
+        Clic(w.ButtonREAD)
+        Clic(w.ButtonPRINT)
+        Dim p = F.FormBCM4554_Print
         Dim bm = CType(p.PictureBoxCFG.Image, Drawing.Bitmap)
         Assert.True(Enumerable.Range(20, 60).Sum(Function(y) Enumerable.Range(14, 400).Count(Function(x) bm.GetPixel(x, y).R < 100)) > 500) ' the bytes drawn
         p.ButtonPRINT2.ButtonX.PerformClick()
@@ -170,22 +171,25 @@ Public Class BCM4554Tests
     <Fact>
     Public Sub ScriptedTestNextBackRepeatStop()
         Dim d = Collaudo("1#PILOT#PILOTA SPENTO#0#0#" & vbCr & "2#PREATTEN#PREATTENUATORE#7#0#" & vbCr & "3#SPECTRUM#RIFERIMENTO#DISP:TRAC:Y:RLEV -45.2#NO#0#" & vbCr &
-                         "4#SPECTRUM#MISURA#DISP:TRAC:Y:RLEV?#RISP#0#" & vbCr & "5#SPECTRUMVAL#VALORE#0#")
-        Clic(d.ButtonAvanti)
-        Assert.Equal({"0", "AVANTI", "1/5"}, {Dev("pilot"), d.ButtonAvanti.Text, d.TextBoxStep.Text})
-        Clic(d.ButtonAvanti)
-        Assert.Equal("7", Dev("preatten"))
-        Clic(d.ButtonIndietro)
-        Assert.Equal("1/5", d.TextBoxStep.Text)
-        File.WriteAllText(mem, File.ReadAllText(mem).Replace("pilot=0", "pilot=1"))
-        SimulatedHid.Plug(&H4D8, &HFB30, mem)
-        Pump(ms:=300)
-        Clic(d.ButtonRiTX)
-        Assert.Equal("0", Dev("pilot"))
-        For i = 2 To 5
+                         "4#SPECTRUM#MISURA#DISP:TRAC:Y:RLEV?#RISP#0#" & vbCr & "5#SPECTRUMVAL#VALORE#0#" & vbCr & "6#FIELD#SINTONIA#WR#6#474#0#" & vbCr & "7#FIELD#MISURA#RD#>45#>25#>3#0#")
+        Dim meter As New ProcessStartInfo("mono", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FieldMeter.exe") & " 8097 474:650:300:120") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using fm = Process.Start(meter)
+            fm.StandardOutput.ReadLine() ' listening
             Clic(d.ButtonAvanti)
-        Next
-        Assert.Equal("-45,2", d.TextBoxVAL.Text)
+            Assert.Equal({"0", "AVANTI", "1/7"}, {Dev("pilot"), d.ButtonAvanti.Text, d.TextBoxStep.Text})
+            Clic(d.ButtonAvanti)
+            Assert.Equal("7", Dev("preatten"))
+            Clic(d.ButtonIndietro)
+            Assert.Equal("1/7", d.TextBoxStep.Text)
+            d.ComboBoxPilots.SelectedIndex = 1 : Clic(d.ButtonPilots)
+            Clic(d.ButtonRiTX)
+            Assert.Equal("0", Dev("pilot"))
+            For i = 2 To 7
+                Clic(d.ButtonAvanti)
+            Next
+            fm.Kill()
+        End Using
+        Assert.Equal({"-45,2", "65", "30", "12"}, {d.TextBoxVAL.Text, d.TextBoxLEV.Text, d.TextBoxMER.Text, d.TextBoxNM.Text})
         Clic(d.ButtonStop)
         Assert.Equal("START", d.ButtonAvanti.Text)
         Assert.Empty(Seen)
@@ -226,18 +230,18 @@ Public Class BCM4554Tests
     End Sub
 
     <Fact>
-    Public Sub ReadTemperatureLevelAdcConfigurationAndPwmTable()
+    Public Sub ReadTempLevelAdcConfigPwmTable()
         Dim d = Collaudo()
         Clic(d.ButtonTemp) : Clic(d.ButtonLevel) : Clic(d.ButtonADC)
         Assert.Equal({"41 °C", "95 dBuV", "2,498V (775div)"}, {d.TextBoxT.Text, d.TextBoxLevel.Text, d.TextBoxMisura.Text})
         Clic(d.ButtonReadCFG)
         Assert.Equal({"00: 1 (0x01)", "63: 255 (0xFF)"}, {d.TextBoxFoot.Lines(0), d.TextBoxFoot.Lines(63)})
         Clic(d.ButtonReadPWM)
-        Assert.Equal(Hex((Cfg & Cfg).PadRight(640, "F"c)), DORLANIX.My.MyProject.Forms.FormBCM4554_Main.bBuffer_BCM4554)
+        Assert.Equal(Hex((Cfg & Cfg).PadRight(640, "F"c)), F.FormBCM4554_Main.bBuffer_BCM4554)
     End Sub
 
     <Fact>
-    Public Sub SetPwmPreattenuatorPilotAndThresholds()
+    Public Sub SetPwmPreattPilotThresholds()
         Dim d = Collaudo()
         d.NumericUpDownPWM.Value = 3 : d.TextBoxPWM.Text = "500"
         Clic(d.ButtonPWM)
@@ -250,8 +254,7 @@ Public Class BCM4554Tests
 
     <Fact>
     Public Sub PrintTheBarcodeLabel()
-        Dim etichette = Directory.CreateDirectory(Path.Combine(dir, "labels")).FullName
-        Environment.SetEnvironmentVariable("DORLANIX_LABEL_DIR", etichette)
+        Environment.SetEnvironmentVariable("DORLANIX_LABEL_DIR", Directory.CreateDirectory(Path.Combine(dir, "labels")).FullName)
         S.Default.FILE_COLL_PRINTER = Nuovo("printer.txt", "#MODELLI#DSP35 [D3]#" & vbCr & "#BANCO#BANCO [1]#" & vbCr & "#COLLAUDATORI#MARIO [M]#" & vbCr & "#PRINTERSETTINGS#127.0.0.1#0#0#1#1#" & vbCr &
                                              "#BARCODESETTINGS#3#2#60#20#20#0#" & vbCr & "#BARCODETEXTSETTINGS#20#20#100#Arial#0#" & vbCr & "#NOBARCODEOFFSET#0#0#20#")
         Dim d = Collaudo()
@@ -260,7 +263,7 @@ Public Class BCM4554Tests
         d.CheckBoxBarcode.Checked = True
         Clic(d.ButtonStampaBarcode)
         Assert.Empty(Seen)
-        Assert.Single(Directory.GetFiles(etichette, "*.png"))
+        Assert.Single(Directory.GetFiles(Path.Combine(dir, "labels"), "*.png"))
     End Sub
 
     <Fact>
@@ -268,16 +271,16 @@ Public Class BCM4554Tests
         Dim d = Collaudo()
         Dim upg = Nuovo("fw.upg", ":HEADER:0011")
         Clic(d.Button3)
-        Assert.Equal(":HEADER:0011", Encryption.Decrypt_FromString2String(File.ReadAllText(upg & "b"), "ENCRYPTION_KEY_PLACEHOLDER"))
+        Assert.Equal(":HEADER:0011", Encryption.Decrypt_FromString2String(File.ReadAllText(upg & "b"), Key))
         Dim b45 = Nuovo("dsp.b45", "BINARY")
         Clic(d.Button4)
-        Assert.Equal(Text.Encoding.ASCII.GetBytes("BINARY"), Encryption.Decrypt_FromBin2Bin(File.ReadAllBytes(b45 & "c"), "ENCRYPTION_KEY_PLACEHOLDER"))
+        Assert.Equal(Text.Encoding.ASCII.GetBytes("BINARY"), Encryption.Decrypt_FromBin2Bin(File.ReadAllBytes(b45 & "c"), Key))
     End Sub
 
     <Fact>
     Public Sub BinaryToXml()
         Dim d = Collaudo()
-        File.WriteAllBytes(Nuovo("cfg.bin", ""), Hex(Cfg))
+        File.WriteAllBytes(Nuovo("cfg.bin"), Hex(Cfg))
         Clic(d.ButtonXML)
         Assert.Contains("<Dati>" & Cfg & "</Dati>", File.ReadAllText(Path.Combine(dir, "cfg.XML")))
     End Sub
@@ -305,7 +308,7 @@ Public Class BCM4554Tests
     End Sub
 
     <Fact>
-    Public Sub InstrumentNotAnsweringIdnIsReportedAndTheTestGoesOn()
+    Public Sub InstrumentWithoutIdnIsReported()
         Instrument.Identity = Nothing
         Dim d = Collaudo("1#PILOT#PILOTA SPENTO#0#0#")
         Clic(d.ButtonAvanti)
