@@ -23,7 +23,7 @@ Public Class FormBCM4554_Main
     Const INDIRIZZO_CFG As UInt32 = &H7F000
     ' Commands of the device's microcontroller (frame: [1]=&H40, [2]=command, [3..4]=payload length)
     Const CMD_LEGGI_UC As Byte = &H1        ' reply [2] HW, [3] FW
-    Const CMD_LEGGI_FLASH As Byte = &H4     ' address, length+4: replies of 64 bytes each
+    Const CMD_LEGGI_FLASH As Byte = &H4     ' [3] endpoint 6, address, length+4: replies of 64 bytes each
     Const CMD_SCRIVI_FLASH As Byte = &H5    ' address, length+4, then packets of 64 bytes
     Const CMD_CANCELLA_4KB As Byte = &HE    ' address
     Const CMD_AGC_INGRESSO As Byte = &H19
