@@ -20,6 +20,8 @@ Partial Public Class FormAT50_Main
         PulsanteWRITE.SFONDO = Immagini.IMG_WRITE
 
         TextBoxRELSW.Text = "v2.2"
+        ' The AT50 marks a filter off with 'G' (71), as the record and the file loader do
+        VOFF = 71
 
         ' The list is cleared before it is filled, so running Load again does not duplicate the
         ' configuration entries.

@@ -32,6 +32,9 @@ Partial Public Class FormAT50_Main
 
     Dim ToolTipY As New ToolTip
 
+    ' The 43-byte AT50 record: 'P'/'p' header, then the 42 configuration bytes
+    Dim Record(42) As Byte
+
     ''' <summary>
     ''' Field initializers such as ElencoCFG and ToolTipY have already run by this point. The
     ''' controls only exist after InitializeComponent, so code that touches them must come after
