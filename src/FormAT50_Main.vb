@@ -41,6 +41,9 @@ Partial Public Class FormAT50_Main
     ''' this call.
     ''' </summary>
     Public Sub New()
+        ' The designer's "COM1" selects itself in InitializeComponent: a loaded flag left True by an
+        ' earlier window would save it over the chosen port
+        loaded = False
         InitializeComponent()
     End Sub
 
