@@ -13,15 +13,15 @@ Public Class AT50Tests
     Implements IDisposable
 
     Const PORTA = "/dev/ttyUSBAT50T", SIM = "/tmp/ttyAT50TSIM"
-    ReadOnly Stato As String = Path.GetTempFileName(), Dir As String = Path.GetTempPath()
+    ReadOnly Stato As String = Path.GetTempFileName()
     ReadOnly Processi As New List(Of Process)
     Dim f As FormAT50_Main, FileName As String
     ReadOnly Seen As New List(Of String), Celle As New Queue(Of Integer())
     WithEvents Answerer As New Timer With {.Interval = 100}
 
     ' Configuration 3, 24V, supplies U1 U4 B1, F01 21-24 -3dB, F02 30 alone (att off), the rest off; U4/INT/B3/B1 0/5/2/10 dB
-    ReadOnly Dispositivo As Byte() = New Byte() {80, 3, 1, 1, 0, 0, 1, 0, 1, 21, 24, 30, 71}.Concat(Enumerable.Repeat(CByte(71), 16)).
-        Concat({CByte(3), CByte(31)}).Concat(New Byte(7) {}).Concat({CByte(0), CByte(5), CByte(2), CByte(10)}).ToArray()
+    ReadOnly Dispositivo As Byte() = New Integer() {80, 3, 1, 1, 0, 0, 1, 0, 1, 21, 24, 30}.Concat(Enumerable.Repeat(71, 17)).
+        Concat({3, 31, 0, 0, 0, 0, 0, 0, 0, 0, 0, 5, 2, 10}).Select(Function(x) CByte(x)).ToArray()
 
     Sub New()
         Processi.Add(Process.Start("socat", $"pty,raw,echo=0,link={PORTA} pty,raw,echo=0,link={SIM}"))
@@ -67,7 +67,7 @@ Public Class AT50Tests
     End Sub
 
     Shared Sub Evento(c As Control, metodo As String, e As EventArgs)
-        GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        c.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     Shared Sub Clic(c As Control)
@@ -78,7 +78,7 @@ Public Class AT50Tests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
-    ' Message boxes (OK), file dialogs, FormCHSEL (next start/stop steps of Celle), INFO, help and print.
+    ' Message boxes (OK), file dialogs, FormCHSEL (trackbar steps from Celle), INFO, help, print
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.InvokeRequired OrElse Not w.Visible Then Continue For
@@ -92,7 +92,7 @@ Public Class AT50Tests
                 Dim s = CType(w, FormCHSEL), c = Celle.Dequeue()
                 For Each t In {s.TrackBarStart, s.TrackBarStop}
                     t.Value = c(If(t Is s.TrackBarStart, 0, 1))
-                    GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
+                    Evento(t, "OnScroll", EventArgs.Empty)
                 Next
                 s.ButtonOK.PerformClick()
             ElseIf TypeOf w Is FormAT50_HELPcom Then
@@ -187,13 +187,14 @@ Public Class AT50Tests
         f.ControlloPanelCH1.TBCH = "21-24" : f.ControlloPanelCH1.GBAT = "-3dB"
         Clic(f.ControlloIN2.Controls.OfType(Of PictureBox).Single())
         f.DomainUpDownB3.SelectedItem = "-7dB"
-        FileName = Path.Combine(Dir, Guid.NewGuid().ToString("N") & ".AT50")
+        FileName = Path.ChangeExtension(Stato, ".AT50")
         Clic(f.PulsanteSAVE)
         Assert.Equal("AT50", File.ReadLines(FileName).First())
+        Dim schermo = Function() String.Join(" ", f.ComboBoxCONFIG.SelectedItem, f.ControlloPanelCH1.TBCH, f.ControlloPanelCH1.GBAT, f.ControlloIN2.SUPPLYON, f.DomainUpDownB3.SelectedItem)
         Clic(f.PulsanteResetMask)
-        Assert.Equal({"280U", "OFF", "0dB", "False", "0dB"}, {f.ComboBoxCONFIG.SelectedItem, f.ControlloPanelCH1.TBCH, f.ControlloPanelCH1.GBAT, f.ControlloIN2.SUPPLYON.ToString(), f.DomainUpDownB3.SelectedItem})
+        Assert.Equal("280U OFF 0dB False 0dB", schermo())
         Clic(f.PulsanteLOAD)
-        Assert.Equal({"253U", "21-24", "-3dB", "True", "-7dB"}, {f.ComboBoxCONFIG.SelectedItem, f.ControlloPanelCH1.TBCH, f.ControlloPanelCH1.GBAT, f.ControlloIN2.SUPPLYON.ToString(), f.DomainUpDownB3.SelectedItem})
+        Assert.Equal("253U 21-24 -3dB True -7dB", schermo())
         File.Delete(FileName)
     End Sub
 
@@ -201,7 +202,7 @@ Public Class AT50Tests
     Sub LoadChecksTheFileHeader()
         Apri()
         VERSIONE = "VALDANEX"
-        FileName = Path.Combine(Dir, Guid.NewGuid().ToString("N") & ".EAP")
+        FileName = Path.ChangeExtension(Stato, ".EAP")
         Dim righe = {"AT50", "0000", "262U", "0", "0", "0", "0", "OFF", "OFF", "OFF", "OFF", "OFF", "OFF", "12"}.Concat(Enumerable.Repeat("OFF", 30)).ToArray()
         righe(14) = "40" : righe(15) = "42" : righe(16) = "2"
         File.WriteAllText(FileName, String.Join(vbCrLf, righe))
