@@ -32,6 +32,9 @@ Namespace Global.LEM_Controls
 
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
             MyBase.OnClick(e)
+            ' Mono keeps the mouse grabbed by the pressed control until Click returns: let it go, so
+            ' a window the handler shows (and waits for) gets the clicks, as on Windows
+            Me.Capture = False
             If Me.Enabled Then RaiseEvent EventoPulsantePremuto(Me)
         End Sub
 
