@@ -3,10 +3,6 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports DORLANIX
 
-<CollectionDefinition("AT50", DisableParallelization:=True)>
-Public Class AT50Collection
-End Class
-
 ''' <summary>FormAT50_Main's jobs with the AT50 stand-in on a pty pair (socat), answered as a user would.</summary>
 <Collection("AT50")>
 Public Class AT50Tests
@@ -52,7 +48,10 @@ Public Class AT50Tests
         Answerer.Dispose()
         If f IsNot Nothing Then f.Dispose()
         For Each p In Processi
-            If Not p.HasExited Then p.Kill()
+            Try
+                p.Kill()
+            Catch ex As Exception ' already gone
+            End Try
             p.WaitForExit(3000)
         Next
         File.Delete(Stato)
@@ -239,7 +238,7 @@ Public Class AT50Tests
         Assert.True(f.Visible)
     End Sub
 
-    <Fact(Skip:="FormPrint's code lands with the AT40 window (branch at40)")>
+    <Fact>
     Sub PrintShowsTheScreen()
         Apri()
         f.ControlloPanelCH1.TBCH = "21-24"
