@@ -22,7 +22,7 @@ Friend Module dCSS
         Public Livello As Double
         Public Atten, AttenU, nCella, StartCH, StopCH As Integer
     End Structure
-    Public CELLE(9), copyCELLE(9) As CELLA
+    Public CELLE(10), copyCELLE(10) As CELLA
     Public MisureGrafico(255) As MISURA
     Public LivelliMassimi(7), LivelliMedi(7), Margine_chbassodx(7), Margine_dxsx(7) As Double
     Public testosplitA(), testosplitB(), testosplitC() As String
