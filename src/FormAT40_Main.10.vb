@@ -386,6 +386,8 @@ Partial Friend Class FormAT40_Main
                     While FormGrafico.Visible
                         Application.DoEvents()
                     End While
+                    ' MISURA_LIVELLO hid this window while the chart was shown.
+                    Me.Visible = True
 
                     'a questo punto di comune accordo si ripristinano le caselline 
                     configu = configucopy

@@ -165,6 +165,8 @@ Friend Module PrintFormCode
 
         '   Draw the Form into the Bitmap.
         frm.DrawToBitmap(bm_normal, New Rectangle(0, 0, wid, hgt))
+        ' Mono's DrawToBitmap paints the form alone, without the controls on it: they are drawn here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then DrawControls(frm, frm, bm_normal, frm.PointToScreen(Point.Empty) - New Size(frm.Left, frm.Top))
 
         '   See if we want the border.
         If include_borders Then
@@ -190,6 +192,18 @@ Friend Module PrintFormCode
             New RectangleF(x, y, client_wid, client_hgt), GraphicsUnit.Pixel)
         Return bm_no_borders
     End Function
+
+    ' Draws the visible controls of parent into bm, the bottom one first, each followed by its own controls.
+    Private Sub DrawControls(ByVal frm As Form, ByVal parent As Control, ByVal bm As Bitmap, ByVal client As Point)
+        For i As Integer = parent.Controls.Count - 1 To 0 Step -1
+            Dim c As Control = parent.Controls(i)
+            If c.Visible Then
+                Dim p As Point = frm.PointToClient(parent.PointToScreen(c.Location))
+                c.DrawToBitmap(bm, New Rectangle(p.X + client.X, p.Y + client.Y, c.Width, c.Height))
+                DrawControls(frm, c, bm, client)
+            End If
+        Next
+    End Sub
 
 
 End Module
