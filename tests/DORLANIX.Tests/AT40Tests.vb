@@ -250,11 +250,11 @@ Public Class AT40Tests
         AddHandler p.Shown, Sub()
                                 Pump()
                                 seen = p.TextBox1C.Text
-                                ' The page as PrintDocument1 draws it (printing to a printer needs CUPS: see README).
-                                Dim preview As New Drawing.Printing.PreviewPrintController
-                                p.PrintDocument1.PrintController = preview
-                                p.PrintDocument1.Print()
-                                page = CType(preview.GetPreviewPageInfo()(0).Image, Drawing.Bitmap)
+                                ' The page as PrintDocument1 draws it (the print dialog and the printer need CUPS: see README).
+                                page = New Drawing.Bitmap(1100, 850)
+                                Using g = Drawing.Graphics.FromImage(page)
+                                    GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.PrintDocument1, {New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 50, 1000, 750), New Drawing.Rectangle(0, 0, 1100, 850), New Drawing.Printing.PageSettings())})
+                                End Using
                                 p.ButtonBACK.PerformClick()
                             End Sub
         f.ButtonPRINT.PerformClick()

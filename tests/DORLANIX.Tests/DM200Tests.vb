@@ -14,6 +14,8 @@ Public Class DM200Tests
     End Property
 
     Private ReadOnly memFile As String = IO.Path.GetTempFileName()
+    ' The files the dialogs open: a folder of thousands of entries (the temporary one) can make Mono's file dialog fail.
+    Private ReadOnly dir As String = IO.Directory.CreateDirectory(memFile & ".files").FullName
     Private w As FormDM200_Main
     Private typed As String ' what the user types in the next password / serial prompt
     Private ReadOnly boxes As New List(Of String) ' message boxes seen (and closed)
@@ -27,6 +29,7 @@ Public Class DM200Tests
         SimulatedHid.Plug(&H4D8, &HFB05, memFile)
         user.Start()
         w = F.FormDM200_Main
+        w.OpenFileDialog1.InitialDirectory = dir : w.SaveFileDialog1.InitialDirectory = dir
         w.Show()
         Pump()
     End Sub
@@ -36,6 +39,7 @@ Public Class DM200Tests
         w.Dispose()
         DisconnectFromHID()
         SimulatedHid.Unplug()
+        IO.Directory.Delete(dir, True)
     End Sub
 
     Private Shared Sub Pump()
@@ -142,7 +146,7 @@ Public Class DM200Tests
 
     <Fact>
     Public Sub SaveAndLoadBack()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dm200test.DM2")
+        Dim file = IO.Path.Combine(dir, "dm200test.DM2")
         IO.File.Delete(file)
         w.ComboBoxCHout.SelectedItem = "E33" : w.TextBoxName1.Text = "SAVED"
         SaveOrLoad(w.ButtonSAVE, file)
@@ -155,7 +159,7 @@ Public Class DM200Tests
 
     <Fact>
     Public Sub LoadRefusesAnotherHeader()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dm204test.DM2")
+        Dim file = IO.Path.Combine(dir, "dm204test.DM2")
         IO.File.WriteAllText(file, "CONFIG DM204v1.0#" & vbCrLf & "IT#E33#")
         SaveOrLoad(w.ButtonLOAD, file)
         Assert.Equal("E21", w.ComboBoxCHout.SelectedItem)
@@ -170,12 +174,24 @@ Public Class DM200Tests
                                     If f Is Nothing Then Return
                                     answer.Stop()
                                     Dim all = f.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(c.Controls.Cast(Of Control)))
-                                    all.OfType(Of ComboBox).First(Function(c) c.Text = "*.DM2").Text = file ' the file name box
+                                    all.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file ' the file name box
                                     CType(all.OfType(Of Button).First(Function(x) x.Text.Contains("Save") Or x.Text.Contains("Open")), Button).PerformClick()
                                 End Sub
         answer.Start()
         Click(b)
         answer.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub FirmwareUpdateSendsEveryBlock()
+        Dim upg = IO.Path.Combine(dir, "dm200.upg") ' a file made for the DM200: header, then 4034 records of 16 bytes
+        IO.File.WriteAllText(upg, "DM200 TEST" & vbCrLf & String.Concat(Enumerable.Range(0, 4034).Select(Function(r) ":10" & (r * 16 And &HFFFF).ToString("X4") & "00" & String.Concat(Enumerable.Range(0, 16).Select(Function(b) (r + b And 255).ToString("X2"))) & "FF" & vbCrLf)))
+        F.FormAT40_Main.OpenFileDialog1.InitialDirectory = dir ' the update window's file dialog
+        AT40Tests.Aggiorna(F.FormAT40_UpdateUC) ' select it, unplug and plug the device again
+        SaveOrLoad(w.ButtonUpdateFW, upg)
+        Assert.Equal("512", Device()("flash_blocks"))
+        Assert.True(w.Enabled)
+        Assert.Empty(boxes)
     End Sub
 
     <Fact>
