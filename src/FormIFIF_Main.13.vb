@@ -13,7 +13,7 @@ Partial Public Class FormIFIF_Main
     ' Slot buttons: first button of the OUT1 row and of the OUT2 row in GroupBoxBarre, and the step
     ' between two buttons of a row.
     Public Origin1 As New Point(40, 30)
-    Public Origin2 As New Point(40, 110)
+    Public Origin2 As New Point(40, 100)
     Public passoC As Integer = 30
 
     ' Places of the two group boxes for ButtonSW: bars on top (normal) or main box on top (reverse).

@@ -15,7 +15,7 @@ Partial Class FormIFIF_Main
 
         ' ---- Form
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.ClientSize = New System.Drawing.Size(1049, 915)
+        Me.ClientSize = New System.Drawing.Size(1049, 965)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -136,7 +136,7 @@ Partial Class FormIFIF_Main
         Me.GroupBoxBarre = New System.Windows.Forms.GroupBox()
         Me.GroupBoxBarre.Name = "GroupBoxBarre"
         Me.GroupBoxBarre.Location = New System.Drawing.Point(6, 110)
-        Me.GroupBoxBarre.Size = New System.Drawing.Size(1035, 190)
+        Me.GroupBoxBarre.Size = New System.Drawing.Size(1035, 220)
         Me.GroupBoxBarre.Text = ""
         Me.Controls.Add(Me.GroupBoxBarre)
         Me.TextBox1 = New System.Windows.Forms.TextBox()
@@ -148,7 +148,7 @@ Partial Class FormIFIF_Main
         Me.GroupBoxBarre.Controls.Add(Me.TextBox1)
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Location = New System.Drawing.Point(4, 122)
+        Me.TextBox2.Location = New System.Drawing.Point(4, 112)
         Me.TextBox2.Size = New System.Drawing.Size(34, 20)
         Me.TextBox2.Text = "OUT2"
         Me.TextBox2.ReadOnly = True
@@ -421,7 +421,7 @@ Partial Class FormIFIF_Main
         Me.LineShape3.Name = "LineShape3"
         Me.RectangleShapeSelect = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleShapeSelect.Name = "RectangleShapeSelect"
-        Me.LineShape3.X1 = 40 : Me.LineShape3.Y1 = 80 : Me.LineShape3.X2 = 1000 : Me.LineShape3.Y2 = 80
+        Me.LineShape3.X1 = 40 : Me.LineShape3.Y1 = 82 : Me.LineShape3.X2 = 1000 : Me.LineShape3.Y2 = 82
         Me.LineShape1.X1 = 40 : Me.LineShape1.Y1 = 160 : Me.LineShape1.X2 = 1000 : Me.LineShape1.Y2 = 160
         Me.RectangleShapeSelect.Size = New System.Drawing.Size(34, 66)
         Me.RectangleShapeSelect.BorderColor = System.Drawing.Color.Red
@@ -433,8 +433,8 @@ Partial Class FormIFIF_Main
         ' ---- Main box: user-band table, inputs, outputs, extras
         Me.GroupBoxMain = New System.Windows.Forms.GroupBox()
         Me.GroupBoxMain.Name = "GroupBoxMain"
-        Me.GroupBoxMain.Location = New System.Drawing.Point(6, 305)
-        Me.GroupBoxMain.Size = New System.Drawing.Size(1035, 600)
+        Me.GroupBoxMain.Location = New System.Drawing.Point(6, 335)
+        Me.GroupBoxMain.Size = New System.Drawing.Size(1035, 625)
         Me.GroupBoxMain.Text = ""
         Me.Controls.Add(Me.GroupBoxMain)
         Me.DataGridViewDCSS = New System.Windows.Forms.DataGridView()
@@ -467,11 +467,11 @@ Partial Class FormIFIF_Main
         Me.DataGridViewDCSS.AllowUserToDeleteRows = False
         Me.DataGridViewDCSS.AllowUserToResizeRows = False
         Me.DataGridViewDCSS.RowHeadersVisible = False
-        Me.DataGridViewDCSS.RowTemplate.Height = 16
+        Me.DataGridViewDCSS.RowTemplate.Height = 18 ' Mono draws no text in a text cell lower than one line of its font (8 pt needs 18 px)
         Me.DataGridViewDCSS.BackgroundColor = System.Drawing.Color.White
         Me.DataGridViewDCSS.Name = "DataGridViewDCSS"
         Me.DataGridViewDCSS.Location = New System.Drawing.Point(6, 16)
-        Me.DataGridViewDCSS.Size = New System.Drawing.Size(705, 578)
+        Me.DataGridViewDCSS.Size = New System.Drawing.Size(705, 603)
         Me.GroupBoxMain.Controls.Add(Me.DataGridViewDCSS)
         CType(Me.DataGridViewDCSS, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBoxIN1 = New System.Windows.Forms.GroupBox()
@@ -800,7 +800,7 @@ Partial Class FormIFIF_Main
         Me.GroupBoxSlope2.Controls.Add(Me.ShapeContainer3)
         Me.GroupBoxExtra = New System.Windows.Forms.GroupBox()
         Me.GroupBoxExtra.Name = "GroupBoxExtra"
-        Me.GroupBoxExtra.Location = New System.Drawing.Point(720, 505)
+        Me.GroupBoxExtra.Location = New System.Drawing.Point(720, 529)
         Me.GroupBoxExtra.Size = New System.Drawing.Size(305, 90)
         Me.GroupBoxExtra.Text = ""
         Me.GroupBoxMain.Controls.Add(Me.GroupBoxExtra)
