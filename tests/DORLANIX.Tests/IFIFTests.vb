@@ -19,14 +19,18 @@ Public Class IFIFTests
     Public Sub New()
         File.Delete(mem)
         Directory.CreateDirectory(dir)
-        DORLANIX.My.MySettings.Default.PRODOTTO = "SAT32V01"
-        language = "ENG" : DEBUG = False : VERSIONE = "LEM"
-        myElencoProdotti = ToClass(Of ElencoPRODOTTIjson)(CStr(DORLANIX.My.Resources.ResourceManager.GetObject("Prodotti_NORNEMEX")))
-        selectedPRODUCT = myElencoProdotti.PRODUCTS.First(Function(p) p.graphic.form2open = "FormIFIF_Main")
+        DEBUG = False
         SimulatedHid.Plug(&H4D8, &HFB20, mem)
-        f = DORLANIX.My.MyProject.Forms.FormIFIF_Main
-        f.Show()
         Answerer.Start()
+        ' The start as a user goes: the English flag, the SATELLITE tab, the SAT32 icon.
+        Dim splash = Frm.FormSplash
+        splash.Show()
+        Invoke(splash, "PictureBoxENG_MouseEnter", EventArgs.Empty)
+        Invoke(splash, "PictureBox_Click", EventArgs.Empty)
+        Dim list = Frm.FormProdottiV5, sat32 = ListaProdotti.First(Function(p) p.Testo = "SAT32")
+        list.TabControlProdotti.SelectedIndex = sat32.categoria
+        Invoke(list, "PictureBox_11_MouseClick", Mouse(MouseButtons.Left), list.PictureBox_11) ' row 1, column 1
+        f = Frm.FormIFIF_Main
         Pump(Function() DeviceConnesso)
     End Sub
 
@@ -56,17 +60,24 @@ Public Class IFIFTests
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
-                Seen.Add(w.Controls.OfType(Of Control).Select(Function(c) c.Text).FirstOrDefault(Function(s) s <> ""))
-                w.DialogResult = If(w.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Reply), Reply, DialogResult.OK)
-            ElseIf w.GetType().Name = "FileDialogForm" Then
-                Descendants(w).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
-                Descendants(w).OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Contains("Save") OrElse b.Text.Contains("Open")).PerformClick()
+                ' Mono's box draws its message itself: read it from the box's text fields; press the Reply button (else the first)
+                Seen.Add(String.Join(" ", w.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(w))))
+                Dim bs = w.Controls.OfType(Of Button)()
+                If Not bs.Any(Function(b) b.Text = Reply.ToString()) Then w.Close() Else bs.First(Function(b) b.Text = Reply.ToString()).PerformClick()
+            ElseIf w.GetType().Name = "DialogForm" Then ' Mono's file dialog: the file name box, then Save/Open
+                Descendants(w).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                Descendants(w).OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
             ElseIf TypeOf w Is FormDM200_Password AndAlso w.Visible Then
                 Dim p = CType(w, FormDM200_Password)
                 p.MaskedTextBox1.Text = Psw
                 Raise(p.MaskedTextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             End If
         Next
+    End Sub
+
+    ' Calls a window's own handler as its event would.
+    Private Shared Sub Invoke(w As Form, handler As String, e As EventArgs, Optional sender As Object = Nothing)
+        w.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w, {sender, e})
     End Sub
 
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
@@ -205,6 +216,23 @@ Public Class IFIFTests
         t.Dispose()
         Assert.Equal(32, rows)
         Assert.True(f.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndLoadBackWithTheHeaderCheck()
+        FileName = Path.Combine(dir, "cfg.SCD")
+        f.DataGridViewDCSS.CurrentCell = f.DataGridViewDCSS(COL_FreqOUT, 0)
+        f.DataGridViewDCSS.CurrentCell.Value = 1000
+        f.ButtonSave.PerformClick()
+        Assert.StartsWith("IFIF_V0", File.ReadAllText(FileName))
+        f.ButtonRESET.PerformClick()
+        Assert.Equal(974000UI, f.ElencoSlots(0).FreqOUT)
+        f.ButtonLoad.PerformClick()
+        Assert.Equal(1000000UI, f.ElencoSlots(0).FreqOUT)
+        File.WriteAllText(FileName, File.ReadAllText(FileName).Replace("IFIF_V0", "AT40v1.0").Replace("1000000", "1100000"))
+        f.ButtonLoad.PerformClick()
+        Assert.Equal(1000000UI, f.ElencoSlots(0).FreqOUT) ' another header: refused
+        Assert.Equal({T_RESET & "?", T_FILE}, Seen.Select(Function(m) m.Trim()))
     End Sub
 
 End Class
