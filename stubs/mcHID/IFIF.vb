@@ -4,7 +4,8 @@
 ' Memory names: slotNN = "slot-number freq-in-code freq-out-code bw io-byte" (NN = 01..32),
 ' inN = input byte, outN = "slope-code level", thres = 37 hex bytes, global = global password,
 ' hardware, temperature (degrees C), adcN (counts), legacy, inputN (enable), en5520table (256 hex
-' bytes), en5520fw (bytes and sum of the last flash image), pending (data packets still awaited).
+' bytes), en5520fw (bytes and sum of the last flash image), pending (data packets still awaited),
+' loader (packets and byte sum the microcontroller loader got since "UPDT"; empty when not loading).
 
 Public Class IFIFFamily
     Implements ISimulatedFamily
@@ -15,9 +16,22 @@ Public Class IFIFFamily
 
     Public Function Answer(frame As Byte(), memory As DeviceMemory) As List(Of Byte()) Implements ISimulatedFamily.Answer
         Dim replies As New List(Of Byte())
-        If frame Is Nothing Then Return replies
+        If frame Is Nothing Then ' power-on: the loader waits for "UPDT" again
+            memory("loader") = ""
+            Return replies
+        End If
         Dim r = CType(frame.Clone(), Byte())
         replies.Add(r)
+
+        ' Microcontroller loader: "UPDT" starts it, then each 64-byte packet is counted and summed.
+        If memory("loader") <> "" Then
+            Dim l = memory("loader").Split(" "c)
+            memory("loader") = (CLng(l(0)) + 1) & " " & (CLng(l(1)) + frame.Skip(1).Take(64).Sum(Function(b) CLng(b)))
+            Return replies
+        ElseIf frame(1) = 85 AndAlso frame(2) = 80 AndAlso frame(3) = 68 AndAlso frame(4) = 84 Then
+            memory("loader") = "0 0"
+            Return replies
+        End If
 
         ' Data packets of a table or flash upload come raw (64 bytes from byte 1), after their start command.
         Dim pending = Val(memory("pending"))

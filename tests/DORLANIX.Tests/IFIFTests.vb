@@ -75,6 +75,16 @@ Public Class IFIFTests
         Next
     End Sub
 
+    ' The user does act once ready holds (on a timer of its own: Mono ticks no timer again while its tick runs).
+    Private Shared Sub Later(ready As Func(Of Boolean), act As Action)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               If Not ready() Then Return
+                               t.Dispose() : act()
+                           End Sub
+        t.Start()
+    End Sub
+
     ' Calls a window's own handler as its event would.
     Private Shared Sub Invoke(w As Form, handler As String, e As EventArgs, Optional sender As Object = Nothing)
         w.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w, {sender, e})
@@ -233,6 +243,42 @@ Public Class IFIFTests
         f.ButtonLoad.PerformClick()
         Assert.Equal(1000000UI, f.ElencoSlots(0).FreqOUT) ' another header: refused
         Assert.Equal({T_RESET & "?", T_FILE}, Seen.Select(Function(m) m.Trim()))
+    End Sub
+
+    <Fact>
+    Public Sub ExportTheSdCardFile()
+        FileName = Path.Combine(dir, "SAT32evo.SD")
+        f.ButtonSD.PerformClick()
+        Dim sd = File.ReadAllBytes(FileName)
+        Assert.Equal(261, sd.Length)
+        ' 4 inputs (QUATTRO), then slot 1: ID, slot, OUT 974 MHz (low, high), BW 36, IF 950 MHz, IN1/OUT1 off
+        Assert.Equal("10 10 10 10 00 00 CE 03 24 B6 03 00", String.Join(" ", sd.Take(12).Select(Function(b) b.ToString("X2"))))
+    End Sub
+
+    <Fact>
+    Public Sub FirmwareUpdateOfTheMicrocontroller()
+        FileName = Path.Combine(dir, "fw.upg")
+        File.WriteAllText(FileName, "SAT32V01" & vbCrLf & ":x" & String.Concat(Enumerable.Repeat(":10000000" & New String("A"c, 32) & "00", 4033)))
+        Dim u = Frm.FormUpdate
+        Later(Function() Frm.FormUpdateSelect.Visible, Sub() Frm.FormUpdateSelect.ButtonUC.PerformClick())
+        Later(Function() u.Visible, Sub()
+                                       u.Button1Selez.PerformClick()
+                                       SimulatedHid.Unplug() : u.Button2Poweroff.PerformClick()
+                                       SimulatedHid.Plug() : u.Button3Poweron.PerformClick()
+                                   End Sub)
+        f.ButtonUpdate.PerformClick()
+        Assert.Equal("1008 " & 1008 * 64 * &HAA, Dev("loader")) ' upgstep + 1 packets of the file's bytes
+        Assert.True(f.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub FirmwareUpdateOfTheEN5520FlashFromAB32File() ' about 130 s: the window's own pauses (1024 x 0.1 s, then 26 s)
+        FileName = Path.Combine(dir, "fw.b32")
+        File.WriteAllBytes(FileName, Enumerable.Range(0, 1000).Select(Function(i) CByte(i And 255)).ToArray())
+        Later(Function() Frm.FormUpdateSelect.Visible, Sub() Frm.FormUpdateSelect.ButtonFLASH.PerformClick())
+        f.ButtonUpdate.PerformClick()
+        ' the file's 1000 bytes, the rest of the 64 KiB image &HFF
+        Assert.Equal("65536 " & (Enumerable.Range(0, 1000).Sum(Function(i) i And 255) + 64536L * 255), Dev("en5520fw"))
     End Sub
 
 End Class
