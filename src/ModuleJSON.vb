@@ -409,10 +409,12 @@ Module ModuleJSON
                 Do
                     Try
                         ' Closing the writer flushes the body and ends the request stream, which
-                        ' completes the POST. No response is ever requested, so the instrument's
-                        ' reply is not checked. Reaching this point only means the body was
-                        ' written within the time limits.
+                        ' completes the POST. The instrument's reply is not checked, only closed
+                        ' so the connection is free for the next request (two connections per
+                        ' host: a third request waited for one and timed out). Reaching this
+                        ' point only means the body was written within the time limits.
                         streamWriter.Close()
+                        Try : httpRequest.GetResponse().Close() : Catch ex2 As Exception : End Try
                         httpRequest = Nothing
                         Exit Do
                     Catch ex As Exception

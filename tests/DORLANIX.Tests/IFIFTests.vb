@@ -210,21 +210,22 @@ Public Class IFIFTests
 
     <Fact>
     Public Sub PrintAndInfo()
-        Dim rows = 0
+        Dim rows = 0, info = False
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                If Frm.FormIFIF_Print.Visible Then
                                    rows = Frm.FormIFIF_Print.DataGridViewCopy.RowCount
                                    Frm.FormIFIF_Print.ButtonBack.PerformClick()
                                ElseIf Frm.FormINFO.Visible Then
-                                   Frm.FormINFO.Close()
+                                   info = True : Frm.FormINFO.Close()
                                End If
                            End Sub
         t.Start()
         f.ButtonPrint.PerformClick()
-        f.ButtonInfo.PerformClick()
+        Invoke(f, "ButtonInfo_Click", EventArgs.Empty) ' the button shows for VERSIONE LEM only
         t.Dispose()
         Assert.Equal(32, rows)
+        Assert.True(info)
         Assert.True(f.Visible)
     End Sub
 
@@ -279,6 +280,61 @@ Public Class IFIFTests
         f.ButtonUpdate.PerformClick()
         ' the file's 1000 bytes, the rest of the 64 KiB image &HFF
         Assert.Equal("65536 " & (Enumerable.Range(0, 1000).Sum(Function(i) i And 255) + 64536L * 255), Dev("en5520fw"))
+    End Sub
+
+    <Fact>
+    Public Sub BackShowsTheProductListOnItsTabAndExitLeaves()
+        f.ButtonBack.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.True(Frm.FormProdottiV5.Visible)
+        Assert.Equal(selectedPRODUCT.graphic.page, Frm.FormProdottiV5.TabControlProdotti.SelectedIndex)
+        Assert.False(DisconnectFromHID()) ' already left
+        Invoke(Frm.FormProdottiV5, "PictureBox_11_MouseClick", Mouse(MouseButtons.Left), Frm.FormProdottiV5.PictureBox_11)
+        Dim again = Frm.FormIFIF_Main
+        Pump(Function() DeviceConnesso)
+        Assert.Equal(32, again.DataGridViewDCSS.RowCount)
+        again.ButtonExit.PerformClick()
+        Assert.True(again.IsDisposed)
+        Assert.False(DisconnectFromHID())
+    End Sub
+
+    <Fact>
+    Public Sub TestPageRunsItsScriptWithTheFieldMeter()
+        Dim l = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0), port = 0
+        l.Start() : port = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
+        ' The field meter sees one signal: 11747 MHz, 65 dBuV, MER 30 dB, margin 12 dB.
+        Dim meter = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FieldMeter.exe") & """ " & port & " 11747:650:300:120") With {.UseShellExecute = False})
+        Try
+            Pump(Function()
+                     Try
+                         Using c As New Net.Sockets.TcpClient("127.0.0.1", port) : Return True : End Using
+                     Catch ex As Exception
+                         Return False
+                     End Try
+                 End Function, 10000)
+            FileName = Path.Combine(dir, "coll.txt")
+            File.WriteAllText(FileName, String.Join(vbCrLf, {"SAT32 TEST", "1#NSERIE#0#SERIAL#GO", "2#HDPROTAB#WR#TUNE#11747#VL#27500#100#GO",
+                "3#HDPROTAB#RD#MEASURE#100#40<LEV<80#8<MER<40#3<NM<20#STOP", "4#HDPROTAB#WR#NO SIGNAL#12000#VH#27500#100#GO", "5#HDPROTAB#RD#MEASURE#100#40<LEV<80#8<MER<40#3<NM<20#GO"}))
+            DORLANIX.My.MySettings.Default.Reset() ' the settings of a fresh install
+            Invoke(f, "ButtonPWM_Click", EventArgs.Empty) ' the button shows in DEBUG only
+            Dim p = Frm.FormIFIF_PWMs
+            p.TabControl1.SelectedTab = p.TabPage8 ' the meter's address
+            p.TextBoxIP_FIELD.Text = "127.0.0.1:" & port : p.Button11.PerformClick()
+            p.TabControl1.SelectedTab = p.TabPage1 ' the test
+            p.CheckBoxStrum.Checked = True : p.CheckBoxAvanti.Checked = True : p.CheckBoxNSERIE.Checked = True : p.CheckBoxAudio.Checked = False
+            p.TextBoxNS.Text = "1234"
+            p.ButtonFileColl.PerformClick()
+            p.ButtonStart.PerformClick() ' steps 1 to 3, then the script's STOP
+            Assert.Equal("1234", Dev("serial"))
+            Assert.Equal({"65", "30", "12"}, {p.TextBoxLEV.Text, p.TextBoxMER.Text, p.TextBoxNM.Text})
+            Assert.Equal(Drawing.Color.LightGreen, p.TextBoxLEV.BackColor)
+            p.ButtonAvanti.PerformClick() ' nothing at 12000 MHz: the level fails after its retries, to the end
+            Assert.Equal({"20", Drawing.Color.Red.Name}, {p.TextBoxLEV.Text, p.TextBoxLEV.BackColor.Name})
+            Assert.StartsWith("TEMPO COLLAUDO", p.TextBoxCommenti.Text)
+            Assert.Empty(Seen)
+        Finally
+            meter.Kill()
+        End Try
     End Sub
 
 End Class
