@@ -13,7 +13,7 @@ Public Class IFIFTests
     Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "ifif" & Guid.NewGuid().ToString("N"))
     Private ReadOnly f As FormIFIF_Main
     Private WithEvents Answerer As New Timer With {.Interval = 100}
-    ' Reply to message boxes, name for file dialogs, password typed at the prompt; texts of the boxes seen.
+    ' The user's answer to message boxes, file dialogs and the password prompt; the messages seen.
     Private Reply As DialogResult = DialogResult.Yes, FileName As String, Psw As String = "", Seen As New List(Of String)
 
     Public Sub New()
@@ -29,7 +29,7 @@ Public Class IFIFTests
         Invoke(splash, "PictureBox_Click", EventArgs.Empty)
         Dim list = Frm.FormProdottiV5, sat32 = ListaProdotti.First(Function(p) p.Testo = "SAT32")
         list.TabControlProdotti.SelectedIndex = sat32.categoria
-        Invoke(list, "PictureBox_11_MouseClick", Mouse(MouseButtons.Left), list.PictureBox_11) ' row 1, column 1
+        Invoke(list, "PictureBox_11_MouseClick", Left, list.PictureBox_11) ' row 1, column 1
         f = Frm.FormIFIF_Main
         Pump(Function() DeviceConnesso)
     End Sub
@@ -42,11 +42,9 @@ Public Class IFIFTests
         Directory.Delete(dir, True)
     End Sub
 
-    Private Shared ReadOnly Property Frm As DORLANIX.My.MyProject.MyForms
-        Get
-            Return DORLANIX.My.MyProject.Forms
-        End Get
-    End Property
+    Private Shared Function Frm() As DORLANIX.My.MyProject.MyForms
+        Return DORLANIX.My.MyProject.Forms
+    End Function
 
     Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 5000)
         Dim t = Environment.TickCount
@@ -60,7 +58,7 @@ Public Class IFIFTests
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
-                ' Mono's box draws its message itself: read it from the box's text fields; press the Reply button (else the first)
+                ' Mono's box draws its text itself: read its string fields; press the Reply button, else close
                 Seen.Add(String.Join(" ", w.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(w))))
                 Dim bs = w.Controls.OfType(Of Button)()
                 If Not bs.Any(Function(b) b.Text = Reply.ToString()) Then w.Close() Else bs.First(Function(b) b.Text = Reply.ToString()).PerformClick()
@@ -75,7 +73,7 @@ Public Class IFIFTests
         Next
     End Sub
 
-    ' The user does act once ready holds (on a timer of its own: Mono ticks no timer again while its tick runs).
+    ' The user does act once ready holds (a timer each: Mono ticks no timer again while its tick runs).
     Private Shared Sub Later(ready As Func(Of Boolean), act As Action)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
@@ -94,17 +92,15 @@ Public Class IFIFTests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
-    ' Raises a control's event as a click of the user would (OnMouseDown, OnMouseClick, OnKeyDown).
+    ' A control's event as the user raises it (OnMouseDown, OnMouseClick, OnKeyDown).
     Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
-    Private Shared Function Mouse(b As MouseButtons) As MouseEventArgs
-        Return New MouseEventArgs(b, 1, 5, 5, 0)
-    End Function
+    Private Shared ReadOnly Left As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0), Right As New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)
 
     Private Function Dev(name As String) As String
-        Return File.ReadAllLines(mem).Where(Function(l) l.StartsWith(name & "=")).Select(Function(l) l.Substring(name.Length + 1)).FirstOrDefault()
+        Return New DeviceMemory(mem).Item(name)
     End Function
 
     Private Function Row(i As Integer) As String
@@ -116,30 +112,20 @@ Public Class IFIFTests
         Assert.True(DeviceConnesso)
         Assert.Equal(32, f.DataGridViewDCSS.RowCount)
         Assert.Equal("01|01|IN1|10700|950|36|974|OUT1|False", Row(0))
-        If Environment.GetEnvironmentVariable("IFIF_SHOT") <> "" Then Process.Start("import", "-window root " & Environment.GetEnvironmentVariable("IFIF_SHOT")).WaitForExit()
     End Sub
 
-    <Fact>
-    Public Sub ReadAsksTheDevicePasswordAndShowsTheDevice()
+    <Theory>
+    <InlineData("123", "03|03|IN1|11060|1310|36|1054|OUT1|True")>
+    <InlineData("124", "03|03|IN3|11800|1200|36|1046|OUT1|False")> ' wrong: refused (T_WRONGPSW), the table stays
+    Public Sub ReadAsksTheDevicePassword(typed As String, row3 As String)
         File.AppendAllText(mem, "password=123" & vbLf)
         SimulatedHid.Plug(&H4D8, &HFB20, mem)
         Pump(Function() DeviceConnesso, 300)
-        Psw = "123"
+        Psw = typed
         f.ButtonRead.PerformClick()
-        Assert.Equal("03|03|IN1|11060|1310|36|1054|OUT1|True", Row(2))
-        Assert.Equal("[HW = v1.0] [FW = v1.0]", f.TextBoxHWSW.Text)
-        Assert.Empty(Seen)
-    End Sub
-
-    <Fact>
-    Public Sub PasswordGateRefusesAWrongPassword()
-        File.AppendAllText(mem, "password=123" & vbLf)
-        SimulatedHid.Plug(&H4D8, &HFB20, mem)
-        Pump(Function() DeviceConnesso, 300)
-        Psw = "124"
-        f.ButtonRead.PerformClick()
-        Assert.Single(Seen) ' T_WRONGPSW
-        Assert.Equal("03|03|IN3|11800|1200|36|1046|OUT1|False", Row(2))
+        Assert.Equal(row3, Row(2))
+        Assert.Equal(If(typed = "123", 0, 1), Seen.Count)
+        If typed = "123" Then Assert.Equal("[HW = v1.0] [FW = v1.0]", f.TextBoxHWSW.Text)
     End Sub
 
     <Fact>
@@ -147,11 +133,11 @@ Public Class IFIFTests
         f.CheckBoxLong.Checked = True
         f.ButtonWrite.PerformClick()
         Assert.Equal("2 900 846 36 2", Dev("slot03")) ' user band 3, IF 1200 MHz, OUT 1046 MHz, 36 MHz, IN3, OUT1, off
-        Assert.Equal("17", Dev("in2"))                  ' QUATTRO, VH
+        Assert.Equal("17", Dev("in2")) ' QUATTRO, VH
         f.CheckBoxLong.Checked = False
         f.CheckBoxON1.Checked = True
         f.ButtonWrite.PerformClick()
-        Assert.Equal("144", Dev("in0"))                 ' QUATTRO with supply
+        Assert.Equal("144", Dev("in0")) ' QUATTRO with supply
         Assert.Equal("1", Dev("boots"))
         Assert.StartsWith("00 01 03 CE 24 03 B6 00 01 02 03 F2", Dev("en5520table"))
     End Sub
@@ -159,15 +145,15 @@ Public Class IFIFTests
     <Fact>
     Public Sub SingleSlotInputAndOutputAreReadAndWritten()
         Dim s5 = f.GroupBoxBarre.Controls.OfType(Of Button).First(Function(b) b.Text = "05")
-        Raise(s5, "OnMouseDown", Mouse(MouseButtons.Left))
+        Raise(s5, "OnMouseDown", Left)
         Assert.Equal("4 750 918 36 0", Dev("slot05"))
-        Raise(s5, "OnMouseDown", Mouse(MouseButtons.Right))
+        Raise(s5, "OnMouseDown", Right)
         Assert.Equal("05|05|IN1|10800|1050|36|1118|OUT1|False", Row(4))
         f.RadioButtonWB2.Checked = True
-        Raise(f.ButtonIN2, "OnMouseDown", Mouse(MouseButtons.Left))
+        Raise(f.ButtonIN2, "OnMouseDown", Left)
         Assert.Equal("34", Dev("in1"))
         f.NumericUpDownLevel1.Value = 7
-        Raise(f.ButtonOUT1, "OnMouseDown", Mouse(MouseButtons.Left))
+        Raise(f.ButtonOUT1, "OnMouseDown", Left)
         Assert.Equal("128 7", Dev("out0"))
     End Sub
 
@@ -194,15 +180,13 @@ Public Class IFIFTests
         f.RadioButtonQuad2.Checked = True
         f.ComboBoxPOL2.SelectedItem = "HH"
         f.CheckBoxON2.Checked = True
-        Assert.Equal("UNIV", f.INPUTs(1).Tipo)
-        Assert.Equal("HH", f.INPUTs(1).Banda)
-        Assert.True(f.INPUTs(1).Telealim)
+        Assert.Equal("UNIV HH True", f.INPUTs(1).Tipo & " " & f.INPUTs(1).Banda & " " & f.INPUTs(1).Telealim)
     End Sub
 
     <Fact>
     Public Sub OutputLevelAndSlope()
         f.NumericUpDownLevel1.Value = 12
-        Raise(f.ButtonS1P, "OnMouseClick", Mouse(MouseButtons.Left))
+        Raise(f.ButtonS1P, "OnMouseClick", Left)
         Assert.Equal("12", f.OUTPUTs(0).Level)
         Assert.Equal("+2", f.OUTPUTs(0).Slope)
         Assert.Equal("SLOPE +2dB", f.GroupBoxSlope1.Text)
@@ -211,22 +195,18 @@ Public Class IFIFTests
     <Fact>
     Public Sub PrintAndInfo()
         Dim rows = 0, info = False
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               If Frm.FormIFIF_Print.Visible Then
-                                   rows = Frm.FormIFIF_Print.DataGridViewCopy.RowCount
-                                   Frm.FormIFIF_Print.ButtonBack.PerformClick()
-                               ElseIf Frm.FormINFO.Visible Then
-                                   info = True : Frm.FormINFO.Close()
-                               End If
-                           End Sub
-        t.Start()
+        Later(Function() Frm.FormIFIF_Print.Visible, Sub()
+                                                         rows = Frm.FormIFIF_Print.DataGridViewCopy.RowCount
+                                                         Frm.FormIFIF_Print.ButtonBack.PerformClick()
+                                                     End Sub)
         f.ButtonPrint.PerformClick()
+        Later(Function() Frm.FormINFO.Visible, Sub()
+                                                   info = True
+                                                   Frm.FormINFO.Close()
+                                               End Sub)
         Invoke(f, "ButtonInfo_Click", EventArgs.Empty) ' the button shows for VERSIONE LEM only
-        t.Dispose()
         Assert.Equal(32, rows)
-        Assert.True(info)
-        Assert.True(f.Visible)
+        Assert.True(info And f.Visible)
     End Sub
 
     <Fact>
@@ -275,11 +255,10 @@ Public Class IFIFTests
     <Fact>
     Public Sub FirmwareUpdateOfTheEN5520FlashFromAB32File() ' about 130 s: the window's own pauses (1024 x 0.1 s, then 26 s)
         FileName = Path.Combine(dir, "fw.b32")
-        File.WriteAllBytes(FileName, Enumerable.Range(0, 1000).Select(Function(i) CByte(i And 255)).ToArray())
+        File.WriteAllBytes(FileName, Enumerable.Repeat(CByte(7), 1000).ToArray())
         Later(Function() Frm.FormUpdateSelect.Visible, Sub() Frm.FormUpdateSelect.ButtonFLASH.PerformClick())
         f.ButtonUpdate.PerformClick()
-        ' the file's 1000 bytes, the rest of the 64 KiB image &HFF
-        Assert.Equal("65536 " & (Enumerable.Range(0, 1000).Sum(Function(i) i And 255) + 64536L * 255), Dev("en5520fw"))
+        Assert.Equal("65536 " & (7000 + 64536L * 255), Dev("en5520fw")) ' the file's 1000 bytes, the rest of the 64 KiB &HFF
     End Sub
 
     <Fact>
@@ -289,7 +268,7 @@ Public Class IFIFTests
         Assert.True(Frm.FormProdottiV5.Visible)
         Assert.Equal(selectedPRODUCT.graphic.page, Frm.FormProdottiV5.TabControlProdotti.SelectedIndex)
         Assert.False(DisconnectFromHID()) ' already left
-        Invoke(Frm.FormProdottiV5, "PictureBox_11_MouseClick", Mouse(MouseButtons.Left), Frm.FormProdottiV5.PictureBox_11)
+        Invoke(Frm.FormProdottiV5, "PictureBox_11_MouseClick", Left, Frm.FormProdottiV5.PictureBox_11)
         Dim again = Frm.FormIFIF_Main
         Pump(Function() DeviceConnesso)
         Assert.Equal(32, again.DataGridViewDCSS.RowCount)
@@ -300,18 +279,11 @@ Public Class IFIFTests
 
     <Fact>
     Public Sub TestPageRunsItsScriptWithTheFieldMeter()
-        Dim l = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0), port = 0
-        l.Start() : port = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
+        Dim port = 20000 + Process.GetCurrentProcess().Id Mod 20000
         ' The field meter sees one signal: 11747 MHz, 65 dBuV, MER 30 dB, margin 12 dB.
-        Dim meter = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FieldMeter.exe") & """ " & port & " 11747:650:300:120") With {.UseShellExecute = False})
+        Dim meter = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FieldMeter.exe") & """ " & port & " 11747:650:300:120") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Try
-            Pump(Function()
-                     Try
-                         Using c As New Net.Sockets.TcpClient("127.0.0.1", port) : Return True : End Using
-                     Catch ex As Exception
-                         Return False
-                     End Try
-                 End Function, 10000)
+            meter.StandardOutput.ReadLine() ' "listening"
             FileName = Path.Combine(dir, "coll.txt")
             File.WriteAllText(FileName, String.Join(vbCrLf, {"SAT32 TEST", "1#NSERIE#0#SERIAL#GO", "2#HDPROTAB#WR#TUNE#11747#VL#27500#100#GO",
                 "3#HDPROTAB#RD#MEASURE#100#40<LEV<80#8<MER<40#3<NM<20#STOP", "4#HDPROTAB#WR#NO SIGNAL#12000#VH#27500#100#GO", "5#HDPROTAB#RD#MEASURE#100#40<LEV<80#8<MER<40#3<NM<20#GO"}))
@@ -321,7 +293,7 @@ Public Class IFIFTests
             p.TabControl1.SelectedTab = p.TabPage8 ' the meter's address
             p.TextBoxIP_FIELD.Text = "127.0.0.1:" & port : p.Button11.PerformClick()
             p.TabControl1.SelectedTab = p.TabPage1 ' the test
-            p.CheckBoxStrum.Checked = True : p.CheckBoxAvanti.Checked = True : p.CheckBoxNSERIE.Checked = True : p.CheckBoxAudio.Checked = False
+            p.CheckBoxAudio.Checked = False ' meter, auto-advance and serial stay checked
             p.TextBoxNS.Text = "1234"
             p.ButtonFileColl.PerformClick()
             p.ButtonStart.PerformClick() ' steps 1 to 3, then the script's STOP
