@@ -62,7 +62,7 @@ Public Class IFIFTests
                 Seen.Add(String.Join(" ", w.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(w))))
                 Dim bs = w.Controls.OfType(Of Button)()
                 If Not bs.Any(Function(b) b.Text = Reply.ToString()) Then w.Close() Else bs.First(Function(b) b.Text = Reply.ToString()).PerformClick()
-            ElseIf w.GetType().Name = "DialogForm" Then ' Mono's file dialog: the file name box, then Save/Open
+            ElseIf w.GetType().Name = "DialogForm" Then ' Mono's file dialog: name, then Save/Open
                 Descendants(w).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
                 Descendants(w).OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
             ElseIf TypeOf w Is FormDM200_Password AndAlso w.Visible Then
@@ -73,13 +73,13 @@ Public Class IFIFTests
         Next
     End Sub
 
-    ' The user does act once ready holds (a timer each: Mono ticks no timer again while its tick runs).
+    ' The user does act once ready holds (own timer: Mono ticks no timer inside its own tick).
     Private Shared Sub Later(ready As Func(Of Boolean), act As Action)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
-                               If Not ready() Then Return
-                               t.Dispose() : act()
-                           End Sub
+            If Not ready() Then Return
+            t.Dispose() : act()
+        End Sub
         t.Start()
     End Sub
 
@@ -196,14 +196,14 @@ Public Class IFIFTests
     Public Sub PrintAndInfo()
         Dim rows = 0, info = False
         Later(Function() Frm.FormIFIF_Print.Visible, Sub()
-                                                         rows = Frm.FormIFIF_Print.DataGridViewCopy.RowCount
-                                                         Frm.FormIFIF_Print.ButtonBack.PerformClick()
-                                                     End Sub)
+            rows = Frm.FormIFIF_Print.DataGridViewCopy.RowCount
+            Frm.FormIFIF_Print.ButtonBack.PerformClick()
+        End Sub)
         f.ButtonPrint.PerformClick()
         Later(Function() Frm.FormINFO.Visible, Sub()
-                                                   info = True
-                                                   Frm.FormINFO.Close()
-                                               End Sub)
+            info = True
+            Frm.FormINFO.Close()
+        End Sub)
         Invoke(f, "ButtonInfo_Click", EventArgs.Empty) ' the button shows for VERSIONE LEM only
         Assert.Equal(32, rows)
         Assert.True(info And f.Visible)
@@ -243,12 +243,12 @@ Public Class IFIFTests
         Dim u = Frm.FormUpdate
         Later(Function() Frm.FormUpdateSelect.Visible, Sub() Frm.FormUpdateSelect.ButtonUC.PerformClick())
         Later(Function() u.Visible, Sub()
-                                       u.Button1Selez.PerformClick()
-                                       SimulatedHid.Unplug() : u.Button2Poweroff.PerformClick()
-                                       SimulatedHid.Plug() : u.Button3Poweron.PerformClick()
-                                   End Sub)
+            u.Button1Selez.PerformClick()
+            SimulatedHid.Unplug() : u.Button2Poweroff.PerformClick()
+            SimulatedHid.Plug() : u.Button3Poweron.PerformClick()
+        End Sub)
         f.ButtonUpdate.PerformClick()
-        Assert.Equal("1008 " & 1008 * 64 * &HAA, Dev("loader")) ' upgstep + 1 packets of the file's bytes
+        Assert.Equal("1008 " & 1008 * 64 * &HAA, Dev("loader")) ' upgstep + 1 packets
         Assert.True(f.Enabled)
     End Sub
 
