@@ -5,7 +5,7 @@
 ' inN = input byte, outN = "slope-code level", thres = 37 hex bytes, global = global password,
 ' hardware, temperature (degrees C), adcN (counts), legacy, inputN (enable), en5520table (256 hex
 ' bytes), en5520fw (bytes and sum of the last flash image), pending (data packets still awaited),
-' loader (packets and byte sum the microcontroller loader got since "UPDT"; empty when not loading).
+' loader (packets and byte sum the microcontroller loader got since "UPDT"), loading (1 while it loads).
 
 Public Class IFIFFamily
     Implements ISimulatedFamily
@@ -16,20 +16,22 @@ Public Class IFIFFamily
 
     Public Function Answer(frame As Byte(), memory As DeviceMemory) As List(Of Byte()) Implements ISimulatedFamily.Answer
         Dim replies As New List(Of Byte())
-        If frame Is Nothing Then ' power-on: the loader waits for "UPDT" again
-            memory("loader") = ""
+        If frame Is Nothing Then ' power-on: the firmware runs, the loader waits for "UPDT" again
+            memory("loading") = ""
             Return replies
         End If
         Dim r = CType(frame.Clone(), Byte())
         replies.Add(r)
 
-        ' Microcontroller loader: "UPDT" starts it, then each 64-byte packet is counted and summed.
-        If memory("loader") <> "" Then
+        ' Microcontroller loader: "UPDT" starts it, then each 64-byte packet is counted and summed; after
+        ' the whole image (1008 packets) the new firmware runs.
+        If memory("loading") = "1" Then
             Dim l = memory("loader").Split(" "c)
             memory("loader") = (CLng(l(0)) + 1) & " " & (CLng(l(1)) + frame.Skip(1).Take(64).Sum(Function(b) CLng(b)))
+            If CLng(l(0)) + 1 = 1008 Then memory("loading") = ""
             Return replies
         ElseIf frame(1) = 85 AndAlso frame(2) = 80 AndAlso frame(3) = 68 AndAlso frame(4) = 84 Then
-            memory("loader") = "0 0"
+            memory("loader") = "0 0" : memory("loading") = "1"
             Return replies
         End If
 
