@@ -32,15 +32,9 @@ Public Module FieldMeter
             ElseIf ctx.Request.Url.AbsolutePath = "/json/measure.json" Then
                 Dim m = signals.FirstOrDefault(Function(s) Math.Abs(s(0) - tunedMHz) <= 10)
                 If m Is Nothing Then m = {tunedMHz, 200, 0, 0}
-<<<<<<< HEAD
-                ' Level at field 5, noise margin at field 7, MER at field 9 (the places ModuleJSON reads), then one more.
-                answer = "{""freq"":" & CLng(tunedMHz * 1000) & ",""mode"":1,""span"":7,""ref"":30000,""lock"":" & If(m(2) > 0, 1, 0) & _
-                         ",""level"":" & CLng(m(1)) & ",""ber"":0,""margin"":" & CLng(m(3)) & ",""cn"":0,""mer"":" & CLng(m(2)) & ",""alarm"":0}"
-=======
                 ' Level at field 5, noise margin at field 7, MER at field 9 (the places ModuleJSON reads), the time after it.
                 answer = "{""freq"":" & CLng(tunedMHz * 1000) & ",""mode"":1,""span"":7,""ref"":30000,""lock"":" & If(m(2) > 0, 1, 0) & _
                          ",""level"":" & CLng(m(1)) & ",""ber"":0,""margin"":" & CLng(m(3)) & ",""cn"":0,""mer"":" & CLng(m(2)) & ",""time"":" & Environment.TickCount & "}"
->>>>>>> main
             Else
                 ctx.Response.StatusCode = 404
             End If
