@@ -169,9 +169,9 @@ Partial Public Class FormAT50SAW_Main
                         ComboBoxCONFIG.SelectedIndex = 0
                         ComboBox3G4G.SelectedItem = "21... 48 (5G)"
                         VOFF = 50
-                        ' LTE is set only here and is not reset at the top of this method, so
+                        ' AT50SAW.LTE is set only here and is not reset at the top of this method, so
                         ' other products keep whatever value it already had.
-                        LTE = 2
+                        AT50SAW.LTE = 2
                 End Select
                 '-----------------------------
             Case Else

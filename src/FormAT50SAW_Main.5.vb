@@ -192,7 +192,7 @@ Partial Public Class FormAT50SAW_Main
         Else
             ' The label holds the "-NdB" form written below; the decoration is trimmed off to get
             ' the number back.
-            CELLAattiva.Atten = ATT(i).text.ToString.Trim("-dB")
+            CELLAattiva.Atten = ATT(i).text.ToString.Trim("-"c, "d"c, "B"c)
         End If
 
         ' ModificaOK is cleared first, so only a confirmed edit in the selection form is applied.
@@ -246,7 +246,7 @@ Partial Public Class FormAT50SAW_Main
 
         ModificaOK = False
 
-        ATTSEL.VALUE = ATTV(ATTSEL.NSEL).text.ToString.Trim("-dB")
+        ATTSEL.VALUE = ATTV(ATTSEL.NSEL).text.ToString.Trim("-"c, "d"c, "B"c)
 
         FormAT50SAW_ATTSel.Show()
 
@@ -337,7 +337,7 @@ Partial Public Class FormAT50SAW_Main
             If ATT(n).text = "OFF" Then
                 AT50SAW.ATTENCH(n) = ATTOFF
             Else
-                AT50SAW.ATTENCH(n) = ATT(n).text.ToString.Trim("-dB")
+                AT50SAW.ATTENCH(n) = ATT(n).text.ToString.Trim("-"c, "d"c, "B"c)
             End If
         Next
 
@@ -347,12 +347,12 @@ Partial Public Class FormAT50SAW_Main
         For n = 0 To DOM.Length - 1
             ' ATTENUATORI 0-3 come from the up-down controls and 4-7 from B1, B3, Interstage and
             ' SAT. Index 8 is not set here.
-            AT50SAW.ATTENUATORI(n) = DOM(n).text.ToString.Trim("-dB")
+            AT50SAW.ATTENUATORI(n) = DOM(n).text.ToString.Trim("-"c, "d"c, "B"c)
 
         Next
 
         For n = 0 To ATTV.Length - 1
-            AT50SAW.ATTENUATORI(4 + n) = ATTV(n).text.ToString.Trim("-dB")
+            AT50SAW.ATTENUATORI(4 + n) = ATTV(n).text.ToString.Trim("-"c, "d"c, "B"c)
         Next
 
 
@@ -379,7 +379,7 @@ Partial Public Class FormAT50SAW_Main
             AT50SAW.SATtelealim = 0
         End If
 
-        AT50SAW.ATT20DB = LabelAUXatt.Text.ToString.Trim("-dB")
+        AT50SAW.ATT20DB = LabelAUXatt.Text.ToString.Trim("-"c, "d"c, "B"c)
 
 
         ' Convert.ToByte throws OverflowException for values outside 0-255.

@@ -59,11 +59,14 @@ Partial Public Class FormAT50SAW_Main
         labsTAS(5) = Labelxb3
 
 
+        ' The band's change handler must not read the old mask back over AT50SAW meanwhile
+        SemaforoGrafica = True
         Try
             ComboBox3G4G.SelectedIndex = AT50SAW.LTE
         Catch ex As Exception
             ComboBox3G4G.SelectedIndex = 0
         End Try
+        SemaforoGrafica = False
 
         ' TELE ALIMENTAZIONI  
         For n = 0 To 5
@@ -137,8 +140,8 @@ Partial Public Class FormAT50SAW_Main
 
         ' FIRMWARE / HARDWARE
         Try
-            TextBoxFW.Text = "FW v" & AT50SAW.FWREV.ToString(0) & "." & AT50SAW.FWREV.ToString(1)
-            TextBoxHW.Text = "HW v" & AT50SAW.HWREV.ToString(0) & "." & AT50SAW.HWREV.ToString(1)
+            TextBoxFW.Text = "FW v" & AT50SAW.FWREV.ToString()(0) & "." & AT50SAW.FWREV.ToString()(1)
+            TextBoxHW.Text = "HW v" & AT50SAW.HWREV.ToString()(0) & "." & AT50SAW.HWREV.ToString()(1)
         Catch ex As Exception
             TextBoxFW.Text = "?"
             TextBoxHW.Text = "?"

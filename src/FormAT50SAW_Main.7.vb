@@ -581,7 +581,7 @@ L0:
             End Try
 
 
-            LEGGI_GRAFICA()
+            If Not SemaforoGrafica Then LEGGI_GRAFICA()
         End If
     End Sub
 
