@@ -57,6 +57,8 @@ Partial Public Class FormAT50SAW_Main
         Controls.Add(BoxGrafico)
         OGr = Graphics.FromImage(BoxGrafico.Image)
 
+        ' Shown here and hidden again by AzzeraMaschera for every brand but LEM
+        ButtonINFO.Visible = True
         ' The arrays of AT50SAW must exist before the change handlers run (loaded)
         AzzeraCelle()
         loaded = True

@@ -49,7 +49,7 @@ Public Class AT50SAWFamily
                 Dim v = memory.Firmware.Split("."c)
                 r(56) = CByte(Num(memory, "hw", 21)) : r(57) = CByte(Val(v(0)) * 10 + Val(v(1)))
                 r(58) = CByte(memory.Serial And 255) : r(59) = CByte((memory.Serial >> 8) And 255)
-                r(60) = CByte(Num(memory, "dacch", 21))
+                r(60) = CByte(Num(memory, "dacch", 100))
                 Dim d = Num(memory, "divider", 400)
                 r(61) = CByte(d And 255) : r(62) = CByte(d >> 8)
             Case "W"c
