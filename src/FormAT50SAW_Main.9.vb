@@ -18,7 +18,8 @@ Partial Public Class FormAT50SAW_Main
     Private BoxGrafico As PictureBox
     Private OGr As Graphics
     Private anchorG, sizeG As Point
-    Private PassoPxCh, Divisore, puntCH, nF, nCH, contaAlti, passiAtt As Byte
+    Private PassoPxCh As Integer
+    Private Divisore, puntCH, nF, nCH, contaAlti, passiAtt As Byte
     Private LimiteRosso, Limitegiallo, LimiteVerde, LimiteSetpoint As UInt16
     Private MisureLVL(50) As UInt16
     ' Level under which a filter spanning 1..7 channels counts as levelled (AUTOLEVELING)

@@ -11,7 +11,7 @@ Public Class AT50SAWTests
     Implements IDisposable
 
     Private ReadOnly mem As String = Path.GetTempFileName()
-    Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "at50saw" & Guid.NewGuid().ToString("N"))).FullName
+    Private ReadOnly dir As String = Directory.CreateDirectory(mem & ".d").FullName
     Private f As FormAT50SAW_Main
     Private WithEvents Answerer As New Timer With {.Interval = 100}
     Private FileName, Psw, NewPsw As String
@@ -34,20 +34,19 @@ Public Class AT50SAWTests
         Directory.Delete(dir, True)
     End Sub
 
-    ' Seeds the device (F1 21-24 -5dB, F3 55, U1 -3dB, B1 -5dB, AUX -10dB, supply U1, layout 2, 24 V,
-    ' 112 dBuV), then the start: splash, English flag, the product's icon.
+    ' Seeds the device (F1 21-24 -5dB, F3 55, U1 -3dB, B1 -5dB, AUX -10dB, U1 on, layout 2, 24 V, 112
+    ' dBuV), then the start: splash, English flag, the product's icon.
     Private Sub Open(Optional prodotto As String = "AT50SAWV01", Optional password As Integer = 0, Optional debugPanel As Boolean = False, Optional marca As String = Nothing)
         Dim img(63) As Byte
         For i = 0 To 9 : img(18 + i) = 62 : img(28 + i) = 62 : img(38 + i) = 31 : Next
         img(2) = 1 : img(8) = 2 : img(9) = 1 : img(10) = 3 : img(14) = 5 : img(48) = 112 : img(55) = 10 : img(63) = 1
         img(18) = 21 : img(28) = 24 : img(38) = 5 : img(20) = 55 : img(30) = 55 : img(40) = 0
-        Dim m As New DeviceMemory(mem) With {.Image = img, .Password = password, .Serial = 12345, .Firmware = "2.3"}
-        m.Save()
-        Dim p = ToClass(Of ElencoPRODOTTIjson)(DORLANIX.My.Resources.Prodotti_NORNEMEX).PRODUCTS.First(Function(x) x.core.PRODOTTO = prodotto)
+        Call New DeviceMemory(mem) With {.Image = img, .Password = password, .Serial = 12345, .Firmware = "2.3"}.Save()
         DeviceConnesso = False : loaded = False ' as the program starts (and as BACK leaves it)
-        SimulatedHid.Plug(&H4D8, p.core.usb, mem)
         Dim splash = DORLANIX.My.MyProject.Forms.FormSplash
         splash.Show()
+        Dim p = myElencoProdotti.PRODUCTS.First(Function(x) x.core.PRODOTTO = prodotto)
+        SimulatedHid.Plug(&H4D8, p.core.usb, mem)
         Invoca(splash, "PictureBox_Click", splash.PictureBoxENG)
         DEBUG = debugPanel
         If marca IsNot Nothing Then VERSIONE = marca
@@ -74,8 +73,8 @@ Public Class AT50SAWTests
         Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
     End Sub
 
-    ' Answers message boxes (Yes, else OK; Mono's MessageBoxForm), file dialogs and the password prompt as a user would, and
-    ' runs the step set in Su for a window that shows (from the message loop, not inside this tick).
+    ' Answers Mono's message boxes (Yes, else OK) and file dialogs and the password prompt as a user
+    ' would; runs the step set in Su for a window that shows (from the message loop, not in this tick).
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
@@ -105,22 +104,25 @@ Public Class AT50SAWTests
     End Function
 
     Private Function Dev(name As String) As String
-        Dim m As New DeviceMemory(mem)
-        Return m(name)
+        Return New DeviceMemory(mem).Item(name)
     End Function
 
     Private Function Img(i As Integer) As Integer
         Return Convert.ToInt32(Dev("image").Split(" "c)(i), 16)
     End Function
 
-    ' The filter dialog of F<n>: start, stop (-1: as set) and attenuation
-    Private Sub Filtro(b As Button, start As Integer, fine As Integer, att As Integer)
-        Su("FormAT50SAW_CHsel") = Sub(w)
-                                      Dim c = CType(w, FormAT50SAW_CHsel)
-                                      c.TrackBarStart.Value = start : c.TrackBarStop.Value = fine : c.TrackBarAtten.Value = att
-                                      c.ButtonOK.PerformClick()
-                                  End Sub
+    ' Clicks b; what it opens (a T) gets azione
+    Private Sub Con(Of T As Form)(b As Button, azione As Action(Of T))
+        Su(GetType(T).Name) = Sub(w) azione(CType(w, T))
         b.PerformClick()
+    End Sub
+
+    ' The filter dialog: start, stop, attenuation (20, 20, -1: off)
+    Private Sub Filtro(b As Button, start As Integer, fine As Integer, att As Integer)
+        Con(Of FormAT50SAW_CHsel)(b, Sub(c)
+            c.TrackBarStart.Value = start : c.TrackBarStop.Value = fine : c.TrackBarAtten.Value = att
+            c.ButtonOK.PerformClick()
+        End Sub)
     End Sub
 
     <Fact>
@@ -138,13 +140,10 @@ Public Class AT50SAWTests
     Public Sub FiltersBandAttenuatorsSupplyAndLayoutAreWritten()
         Open()
         Filtro(f.ButtonF4, 30, 32, 7)
-        Assert.Equal("30-32", f.LabelCH4.Text)
-        Assert.Equal("-7dB", f.LabelATT4.Text)
-        Su("FormAT50SAW_ATTSel") = Sub(w)
-                                       CType(w, FormAT50SAW_ATTSel).TrackBarAtten.Value = 9
-                                       CType(w, FormAT50SAW_ATTSel).ButtonOK.PerformClick()
-                                   End Sub
-        f.ButtonB3.PerformClick()
+        Assert.Equal({"30-32", "-7dB"}, {f.LabelCH4.Text, f.LabelATT4.Text})
+        Con(Of FormAT50SAW_ATTSel)(f.ButtonB3, Sub(a)
+            a.TrackBarAtten.Value = 9 : a.ButtonOK.PerformClick()
+        End Sub)
         Assert.Equal("-9dB", f.LabelB3ATT.Text)
         f.ButtonTA2.PerformClick()
         f.ComboBoxCONFIG.SelectedIndex = 3
@@ -201,21 +200,14 @@ Public Class AT50SAWTests
     End Sub
 
     <Fact>
-    Public Sub ResetMask()
-        Open()
-        f.ButtonREAD.PerformClick()
-        f.ButtonResetMask.PerformClick()
-        Assert.Equal({"OFF", "10U1", "0"}, {f.LabelCH1.Text, f.ComboBoxCONFIG.Text, f.Labelx1.Text})
-    End Sub
-
-    <Fact>
-    Public Sub SaveLoadAndHeaderCheck()
+    Public Sub ResetSaveLoadAndHeaderCheck()
         Open()
         f.ButtonREAD.PerformClick()
         FileName = Path.Combine(dir, "a.A50S")
         f.ButtonSAVE.PerformClick()
         Assert.StartsWith("#AT50SAWV1#", File.ReadAllText(FileName))
         f.ButtonResetMask.PerformClick()
+        Assert.Equal({"OFF", "10U1", "0", "-0dB"}, {f.LabelCH1.Text, f.ComboBoxCONFIG.Text, f.Labelx1.Text, f.LabelAUXatt.Text})
         f.ButtonLOAD.PerformClick()
         Assert.Equal({"21-24", "9001", "-10dB"}, {f.LabelCH1.Text, f.ComboBoxCONFIG.Text, f.LabelAUXatt.Text})
         File.WriteAllText(FileName, File.ReadAllText(FileName).Replace("#AT50SAWV1#", "CONFIG AT40v1.0#"))
@@ -230,28 +222,24 @@ Public Class AT50SAWTests
         Open()
         FileName = Path.Combine(dir, "fw.upg")
         File.WriteAllText(FileName, "AT50SAWV01" & vbCrLf & ":x" & String.Concat(Enumerable.Repeat(":10000000" & New String("A"c, 32) & "00", 4033)))
-        ' The person powers the device off, then on again
-        Su("FormUpdate") = Sub(w)
-                               Dim u = CType(w, FormUpdate)
-                               u.Button1Selez.PerformClick()
-                               SimulatedHid.Unplug()
-                               u.Button2Poweroff.PerformClick()
-                               Using t As New Threading.Timer(Sub(x) SimulatedHid.Plug(), Nothing, 500, -1)
-                                   u.Button3Poweron.PerformClick()
-                               End Using
-                           End Sub
-        f.ButtonUpdateFW.PerformClick()
+        Con(Of FormUpdate)(f.ButtonUpdateFW, Sub(u) ' file, power off, power on
+            u.Button1Selez.PerformClick()
+            SimulatedHid.Unplug()
+            u.Button2Poweroff.PerformClick()
+            Using t As New Threading.Timer(Sub(x) SimulatedHid.Plug(), Nothing, 500, -1)
+                u.Button3Poweron.PerformClick()
+            End Using
+        End Sub)
         Assert.Equal("1008", Dev("update"))
     End Sub
 
     <Fact>
     Public Sub Info()
         Open(marca:="LEM")
-        Su("FormINFO") = Sub(w)
-                             Seen.Add("info " & f.Visible)
-                             CType(w, FormINFO).ButtonBACK.PerformClick()
-                         End Sub
-        f.ButtonINFO.PerformClick()
+        Con(Of FormINFO)(f.ButtonINFO, Sub(i)
+            Seen.Add("info " & f.Visible)
+            i.ButtonBACK.PerformClick()
+        End Sub)
         Assert.Contains("info False", Seen)
         Assert.True(f.Visible)
     End Sub
