@@ -48,21 +48,22 @@ Public Class AT50SAWTests
         Dim p = myElencoProdotti.PRODUCTS.First(Function(x) x.core.PRODOTTO = prodotto)
         SimulatedHid.Plug(&H4D8, p.core.usb, mem)
         Invoca(splash, "PictureBox_Click", splash.PictureBoxENG)
+        Pump(ms:=100)
         DEBUG = debugPanel
         If marca IsNot Nothing Then VERSIONE = marca
-        Dim lista = DORLANIX.My.MyProject.Forms.FormProdottiV5
-        lista.TabControlProdotti.SelectedIndex = p.graphic.page
+        Dim l = DORLANIX.My.MyProject.Forms.FormProdottiV5
+        l.TabControlProdotti.SelectedIndex = p.graphic.page
         Application.DoEvents()
-        Dim icona = lista.Controls.Find("PictureBox_" & (p.graphic.row + 1) & (p.graphic.column + 1), True)(0)
-        Invoca(lista, "PictureBox_11_MouseClick", icona, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+        Invoca(l, "PictureBox_11_MouseClick", l.Controls.Find("PictureBox_" & (p.graphic.row + 1) & (p.graphic.column + 1), True)(0), New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
         f = DORLANIX.My.MyProject.Forms.FormAT50SAW_Main
         Pump(Function() DeviceConnesso)
         Pump(ms:=200)
     End Sub
 
+    Private Const NP = BindingFlags.NonPublic Or BindingFlags.Instance
+
     Private Shared Sub Invoca(o As Object, nome As String, sender As Object, Optional e As EventArgs = Nothing)
-        o.GetType().GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, {sender, If(e, EventArgs.Empty)})
-        Pump(ms:=100)
+        o.GetType().GetMethod(nome, NP).Invoke(o, {sender, If(e, EventArgs.Empty)})
     End Sub
 
     Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 3000)
@@ -73,8 +74,8 @@ Public Class AT50SAWTests
         Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
     End Sub
 
-    ' Answers Mono's message boxes (Yes, else OK) and file dialogs and the password prompt as a user
-    ' would; runs the step set in Su for a window that shows (from the message loop, not in this tick).
+    ' Answers Mono's message boxes (Yes, else OK), file dialogs and the password prompt as a person
+    ' would; runs the Su step of a window that shows (from the message loop, not in this tick).
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
@@ -86,7 +87,7 @@ Public Class AT50SAWTests
             ElseIf TypeOf w Is FormDM200_Password AndAlso w.Visible Then
                 Dim p = CType(w, FormDM200_Password)
                 p.MaskedTextBox1.Text = If(p.TextBoxB.Visible, NewPsw, Psw)
-                p.GetType().GetMethod("MaskedTextBox1_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, {p.MaskedTextBox1, New KeyEventArgs(Keys.Enter)})
+                Invoca(p, "MaskedTextBox1_KeyDown", p.MaskedTextBox1, New KeyEventArgs(Keys.Enter))
             ElseIf w.Visible AndAlso Su.ContainsKey(w.GetType().Name) Then
                 Dim a = Su(w.GetType().Name)
                 Su.Remove(w.GetType().Name)
@@ -96,7 +97,7 @@ Public Class AT50SAWTests
     End Sub
 
     Private Shared Function Campo(o As Object, nome As String) As Object
-        Return o.GetType().GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+        Return o.GetType().GetField(nome, NP).GetValue(o)
     End Function
 
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
@@ -215,6 +216,18 @@ Public Class AT50SAWTests
         f.ButtonLOAD.PerformClick()
         Assert.Equal("OFF", f.LabelCH1.Text)
         Assert.Contains(Seen, Function(s) s.Contains(T_FILE))
+    End Sub
+
+    <Fact(Skip:="FormPrint.vb comes into the build with the AT40 window (branch at40)")>
+    Public Sub Print()
+        Open()
+        f.ButtonREAD.PerformClick()
+        Con(Of FormPrint)(f.ButtonPRINT, Sub(w)
+            Seen.Add(f.Visible & " " & w.TextBox1C.Text & " " & w.TextBoxAUX.Text)
+            w.ButtonBACK.PerformClick()
+        End Sub)
+        Assert.Contains("False 21-24 -10dB", Seen)
+        Assert.True(f.Visible)
     End Sub
 
     <Fact>
