@@ -161,6 +161,14 @@ Public Class AT50SAWTests
         Assert.Equal({"21-24", "OFF"}, {f.LabelCH1.Text, f.LabelCH3.Text})
         f.ButtonWRITE.PerformClick()
         Assert.Equal({2, 50, 21}, {Img(63), Img(20), Img(18)})
+        ' A device on 21..69 with all ten filters on: a read shows its band and filters
+        Dim m As New DeviceMemory(mem), i = m.Image
+        For k = 0 To 9 : i(18 + k) = CByte(21 + 2 * k) : i(28 + k) = i(18 + k) : Next
+        i(63) = 0 : m.Image = i : m.Save()
+        SimulatedHid.Plug(&H4D8, &HFB50, mem)
+        Pump(ms:=300)
+        f.ButtonREAD.PerformClick()
+        Assert.Equal({"39-39", "21... 69"}, {f.LabelCH0.Text, f.ComboBox3G4G.Text})
     End Sub
 
     <Fact>
