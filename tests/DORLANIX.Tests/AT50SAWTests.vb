@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Imports DORLANIX
 Imports mcHID
 
-''' <summary>The AT50SAW window (FormAT50SAW_Main) opened from the start, on the simulated AT50SAW.</summary>
+' The AT50SAW window (FormAT50SAW_Main) opened from the start, on the simulated AT50SAW.
 <Collection("USB")>
 Public Class AT50SAWTests
     Implements IDisposable
@@ -20,44 +20,37 @@ Public Class AT50SAWTests
     Private ReadOnly Su As New Dictionary(Of String, Action(Of Form))
 
     Public Sub New()
-        File.Delete(mem)
-        Answerer.Start()
+        File.Delete(mem) : Answerer.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        DisconnectFromHID()
-        If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Dispose()
+        DisconnectFromHID() : Answerer.Dispose() : DEBUG = False
+        If f IsNot Nothing Then f.Dispose()
         DORLANIX.My.MyProject.Forms.FormProdottiV5.Dispose()
-        Answerer.Dispose()
-        DEBUG = False
-        File.Delete(mem)
-        Directory.Delete(dir, True)
+        File.Delete(mem) : Directory.Delete(dir, True)
     End Sub
 
     ' Seeds the device (F1 21-24 -5dB, F3 55, U1 -3dB, B1 -5dB, AUX -10dB, U1 on, layout 2, 24 V, 112
     ' dBuV), then the start: splash, English flag, the product's icon.
-    Private Sub Open(Optional prodotto As String = "AT50SAWV01", Optional password As Integer = 0, Optional debugPanel As Boolean = False, Optional marca As String = Nothing)
+    Private Sub Open(Optional prodotto As String = "AT50SAWV01", Optional password As Integer = 0, Optional dbg As Boolean = False, Optional marca As String = Nothing)
         Dim img(63) As Byte
         For i = 0 To 9 : img(18 + i) = 62 : img(28 + i) = 62 : img(38 + i) = 31 : Next
         img(2) = 1 : img(8) = 2 : img(9) = 1 : img(10) = 3 : img(14) = 5 : img(48) = 112 : img(55) = 10 : img(63) = 1
         img(18) = 21 : img(28) = 24 : img(38) = 5 : img(20) = 55 : img(30) = 55 : img(40) = 0
         Call New DeviceMemory(mem) With {.Image = img, .Password = password, .Serial = 12345, .Firmware = "2.3"}.Save()
         DeviceConnesso = False : loaded = False ' as the program starts (and as BACK leaves it)
-        Dim splash = DORLANIX.My.MyProject.Forms.FormSplash
-        splash.Show()
+        Dim splash = DORLANIX.My.MyProject.Forms.FormSplash : splash.Show()
         Dim p = myElencoProdotti.PRODUCTS.First(Function(x) x.core.PRODOTTO = prodotto)
         SimulatedHid.Plug(&H4D8, p.core.usb, mem)
-        Invoca(splash, "PictureBox_Click", splash.PictureBoxENG)
-        Pump(ms:=100)
-        DEBUG = debugPanel
+        Invoca(splash, "PictureBox_Click", splash.PictureBoxENG) : Pump(ms:=100)
+        DEBUG = dbg
         If marca IsNot Nothing Then VERSIONE = marca
         Dim l = DORLANIX.My.MyProject.Forms.FormProdottiV5
         l.TabControlProdotti.SelectedIndex = p.graphic.page
         Application.DoEvents()
         Invoca(l, "PictureBox_11_MouseClick", l.Controls.Find("PictureBox_" & (p.graphic.row + 1) & (p.graphic.column + 1), True)(0), New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
         f = DORLANIX.My.MyProject.Forms.FormAT50SAW_Main
-        Pump(Function() DeviceConnesso)
-        Pump(ms:=200)
+        Pump(Function() DeviceConnesso) : Pump(ms:=200)
     End Sub
 
     Private Const NP = BindingFlags.NonPublic Or BindingFlags.Instance
@@ -68,9 +61,7 @@ Public Class AT50SAWTests
 
     Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 3000)
         Dim t = Environment.TickCount
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
+        Do : Application.DoEvents() : Threading.Thread.Sleep(5)
         Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
     End Sub
 
@@ -82,15 +73,14 @@ Public Class AT50SAWTests
                 Seen.Add(CStr(Campo(w, "msgbox_text")))
                 w.DialogResult = If(CType(Campo(w, "msgbox_buttons"), MessageBoxButtons).ToString().StartsWith("Yes"), DialogResult.Yes, DialogResult.OK)
             ElseIf w.GetType().Name = "DialogForm" Then ' Mono's file dialog
-                Descendants(w).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
-                Descendants(w).OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                w.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                w.Controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
             ElseIf TypeOf w Is FormDM200_Password AndAlso w.Visible Then
                 Dim p = CType(w, FormDM200_Password)
                 p.MaskedTextBox1.Text = If(p.TextBoxB.Visible, NewPsw, Psw)
                 Invoca(p, "MaskedTextBox1_KeyDown", p.MaskedTextBox1, New KeyEventArgs(Keys.Enter))
             ElseIf w.Visible AndAlso Su.ContainsKey(w.GetType().Name) Then
-                Dim a = Su(w.GetType().Name)
-                Su.Remove(w.GetType().Name)
+                Dim a = Su(w.GetType().Name) : Su.Remove(w.GetType().Name)
                 w.BeginInvoke(Sub() a(w))
             End If
         Next
@@ -98,10 +88,6 @@ Public Class AT50SAWTests
 
     Private Shared Function Campo(o As Object, nome As String) As Object
         Return o.GetType().GetField(nome, NP).GetValue(o)
-    End Function
-
-    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
     Private Function Dev(name As String) As String
@@ -146,9 +132,7 @@ Public Class AT50SAWTests
             a.TrackBarAtten.Value = 9 : a.ButtonOK.PerformClick()
         End Sub)
         Assert.Equal("-9dB", f.LabelB3ATT.Text)
-        f.ButtonTA2.PerformClick()
-        f.ComboBoxCONFIG.SelectedIndex = 3
-        f.ButtonWRITE.PerformClick()
+        f.ButtonTA2.PerformClick() : f.ComboBoxCONFIG.SelectedIndex = 3 : f.ButtonWRITE.PerformClick()
         Assert.Equal({30, 32, 7, 9, 0, 1, 4, 0}, {Img(21), Img(31), Img(41), Img(15), Img(2), Img(3), Img(8), Img(9)})
     End Sub
 
@@ -165,28 +149,22 @@ Public Class AT50SAWTests
         Dim m As New DeviceMemory(mem), i = m.Image
         For k = 0 To 9 : i(18 + k) = CByte(21 + 2 * k) : i(28 + k) = i(18 + k) : Next
         i(63) = 0 : m.Image = i : m.Save()
-        SimulatedHid.Plug(&H4D8, &HFB50, mem)
-        Pump(ms:=300)
-        f.ButtonREAD.PerformClick()
+        SimulatedHid.Plug(&H4D8, &HFB50, mem) : Pump(ms:=300) : f.ButtonREAD.PerformClick()
         Assert.Equal({"39-39", "21... 69"}, {f.LabelCH0.Text, f.ComboBox3G4G.Text})
     End Sub
 
     <Fact>
     Public Sub PasswordGateOnReadAndWrite()
         Open(password:=123)
-        Psw = "99"
-        f.ButtonREAD.PerformClick()
+        Psw = "99" : f.ButtonREAD.PerformClick()
         Assert.Equal("OFF", f.LabelCH1.Text)
         Assert.Contains(Seen, Function(s) s.Contains(T_WRONGPSW))
-        Psw = "123"
-        f.ButtonREAD.PerformClick()
+        Psw = "123" : f.ButtonREAD.PerformClick()
         Assert.Equal("21-24", f.LabelCH1.Text)
         f.ButtonTA3.PerformClick()
-        Psw = "99"
-        f.ButtonWRITE.PerformClick()
+        Psw = "99" : f.ButtonWRITE.PerformClick()
         Assert.Equal(0, Img(4))
-        Psw = "994" ' the global password, from the serial number
-        f.ButtonWRITE.PerformClick()
+        Psw = "994" : f.ButtonWRITE.PerformClick() ' the global password, from the serial number
         Assert.Equal(1, Img(4))
         Assert.Equal("123", Dev("password"))
     End Sub
@@ -210,8 +188,7 @@ Public Class AT50SAWTests
 
     <Fact>
     Public Sub ResetSaveLoadAndHeaderCheck()
-        Open()
-        f.ButtonREAD.PerformClick()
+        Open() : f.ButtonREAD.PerformClick()
         FileName = Path.Combine(dir, "a.A50S")
         f.ButtonSAVE.PerformClick()
         Assert.StartsWith("#AT50SAWV1#", File.ReadAllText(FileName))
@@ -228,8 +205,7 @@ Public Class AT50SAWTests
 
     <Fact(Skip:="FormPrint.vb comes into the build with the AT40 window (branch at40)")>
     Public Sub Print()
-        Open()
-        f.ButtonREAD.PerformClick()
+        Open() : f.ButtonREAD.PerformClick()
         Con(Of FormPrint)(f.ButtonPRINT, Sub(w)
             Seen.Add(f.Visible & " " & w.TextBox1C.Text & " " & w.TextBoxAUX.Text)
             w.ButtonBACK.PerformClick()
@@ -267,8 +243,7 @@ Public Class AT50SAWTests
 
     <Fact>
     Public Sub OverlappingFiltersBlink()
-        Open()
-        f.ButtonREAD.PerformClick()
+        Open() : f.ButtonREAD.PerformClick()
         Filtro(f.ButtonF2, 23, 25, 0)
         Assert.True(f.TimerBlink.Enabled)
         Pump(Function() f.LabelCH1.BackColor = Color.Red)
@@ -293,7 +268,7 @@ Public Class AT50SAWTests
 
     <Fact>
     Public Sub DebugDacDivider()
-        Open(debugPanel:=True)
+        Open(dbg:=True)
         f.NumericUpDown1.Value = 110
         f.TextBoxDIV.Text = "420"
         f.ButtonSetDIV.PerformClick()
