@@ -13,15 +13,17 @@ Public Class AT50SAWFamily
     Implements ISimulatedFamily
 
     Private updating As Boolean
+    Private pid As Integer
 
     Public Function Serves(pid As Integer) As Boolean Implements ISimulatedFamily.Serves
+        Me.pid = pid
         Return {&HFB22, &HFB24, &HFB4A, &HFB4B, &HFB4C, &HFB48, &HFB46, &HFB50}.Contains(pid)
     End Function
 
     Public Function Answer(frame As Byte(), memory As DeviceMemory) As List(Of Byte()) Implements ISimulatedFamily.Answer
         Dim out As New List(Of Byte())
         Dim image = memory.Image
-        If image(8) = 0 Then image = Factory() ' a layout of 0 does not exist: a blank device
+        If image(8) = 0 Then image = Factory(If(pid = &HFB4C, 0, 1)) ' a layout of 0 does not exist: a blank device
         If frame Is Nothing Then
             updating = False
             memory.Image = image
@@ -89,15 +91,16 @@ Public Class AT50SAWFamily
         Return If(lte = 0, 71, If(lte = 2, 50, 62))
     End Function
 
-    ' As the factory leaves it: layout 1, 12 V, no attenuation, filters off, 115 dBuV, band 21..60
-    Private Shared Function Factory() As Byte()
+    ' As the factory leaves it: layout 1, 12 V, no attenuation, filters off, 115 dBuV, the band (AGIL 21..69,
+    ' the others 21..60)
+    Private Shared Function Factory(lte As Byte) As Byte()
         Dim img(63) As Byte
         img(8) = 1
         For i = 0 To 9
-            img(18 + i) = 62 : img(28 + i) = 62 : img(38 + i) = 31
+            img(18 + i) = CByte(Voff(lte)) : img(28 + i) = CByte(Voff(lte)) : img(38 + i) = 31
         Next
         img(48) = 115
-        img(63) = 1
+        img(63) = lte
         Return img
     End Function
 
