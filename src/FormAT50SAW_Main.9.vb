@@ -56,6 +56,7 @@ Partial Public Class FormAT50SAW_Main
         sizeG = New Point(Panel1.Width, Panel1.Height)
         BoxGrafico = New PictureBox With {.Visible = False, .Image = New Bitmap(sizeG.X, sizeG.Y)}
         Controls.Add(BoxGrafico)
+        BoxGrafico.BringToFront()
         OGr = Graphics.FromImage(BoxGrafico.Image)
 
         ' Shown here and hidden again by AzzeraMaschera for every brand but LEM
