@@ -175,7 +175,7 @@ Label21:
                     Else
                         Select Case language
                             Case "ITA" : MsgBox("FILE NON VALIDO")
-                            Case "UK" : MsgBox("NOT A VALID FILE")
+                            Case Else : MsgBox("NOT A VALID FILE")
 
                         End Select
 
@@ -186,7 +186,7 @@ Label21:
             Catch ex As Exception
                 Select Case language
                     Case "ITA" : MsgBox("ERRORE DI COMUNICAZIONE (14)")
-                    Case "UK" : MsgBox("COMMUNICATION ERROR (14)")
+                    Case Else : MsgBox("COMMUNICATION ERROR (14)")
                 End Select
 
                 errore = True
@@ -293,7 +293,5 @@ Label21:
         End If
     End Sub
 #End Region
-
-    Public Delegate Sub MyDelegate()
 
 End Class

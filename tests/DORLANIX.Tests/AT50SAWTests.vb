@@ -203,7 +203,7 @@ Public Class AT50SAWTests
         Assert.Contains(Seen, Function(s) s.Contains(T_FILE))
     End Sub
 
-    <Fact(Skip:="FormPrint.vb comes into the build with the AT40 window (branch at40)")>
+    <Fact>
     Public Sub Print()
         Open() : f.ButtonREAD.PerformClick()
         Con(Of FormPrint)(f.ButtonPRINT, Sub(w)
