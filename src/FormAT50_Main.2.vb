@@ -358,6 +358,8 @@ Partial Public Class FormAT50_Main
         ' The product form is reopened on the tab page of the selected product before this form
         ' closes.
         FormProdottiV5.TabControlProdotti.SelectTab(dCSS.selectedPRODUCT.graphic.page)
+        ' As the other windows' BACK: the next window starts with its change handlers idle.
+        loaded = False
         Close()
     End Sub
     Private Sub PulsanteEXIT_EventoPulsantePremuto(ByVal sender As Object) Handles PulsanteEXIT.EventoPulsantePremuto

@@ -11,7 +11,13 @@ Public Class StartTests
 
     Private Shared Sub risponditore_Tick(sender As Object, e As EventArgs) Handles risponditore.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.OK
+            If f.GetType().Name = "MessageBoxForm" Then
+                f.DialogResult = DialogResult.OK
+            ElseIf f.Modal Then
+                f.DialogResult = DialogResult.Cancel
+            ElseIf TypeOf f Is FormDTS200_COM AndAlso f.Visible Then
+                f.Hide()
+            End If
         Next
     End Sub
 
@@ -62,7 +68,7 @@ Public Class StartTests
         risponditore.Stop()
     End Sub
 
-    <Fact(Skip:="until every window is in the build")>
+    <Fact>
     Public Sub EachProductOpensTheWindowItsForm2openNamesAndItsBackReturnsToTheList()
         risponditore.Start()
         Dim provati As New HashSet(Of String)
@@ -77,7 +83,7 @@ Public Class StartTests
             Assert.Equal(p.core.PRODOTTO, DORLANIX.My.MySettings.Default.PRODOTTO)
             Assert.Equal(p.graphic.form2open, selectedForm.GetType().Name)
             Assert.True(selectedForm.Visible, p.graphic.form2open)
-            Dim indietro = selectedForm.Controls.Find("ButtonBACK", True).FirstOrDefault()
+            Dim indietro = selectedForm.Controls.Find("ButtonBACK", True).Concat(selectedForm.Controls.Find("PulsanteBACK", True)).FirstOrDefault()
             If indietro Is Nothing Then
                 selectedForm.Close()
                 lista = DORLANIX.My.MyProject.Forms.FormProdottiV5
