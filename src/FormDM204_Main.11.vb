@@ -40,8 +40,8 @@ Partial Public Class FormDM204_Main
         Do
             Array.Clear(toWrite, 0, toWrite.Length)
             toWrite(1) = AscW("P")
-            For k = 0 To Math.Min(testo.Length, 63) - 1
-                toWrite(2 + k) = AscW(testo(k))
+            For i As Integer = 0 To Math.Min(testo.Length, 63) - 1 ' not the global k the callers loop on
+                toWrite(2 + i) = AscW(testo(i))
             Next
             AttendiPassthrough = True
             Write2USB(dCSS.selectedPRODUCT.core.usb)
@@ -49,9 +49,9 @@ Partial Public Class FormDM204_Main
                 Application.DoEvents()
             Loop
             If Semaforo_ErroreUSB Or DeviceConnesso = False Then Exit Sub
-            For k = 2 To 64
-                If BufferIn(k) = 0 Then Exit For
-                risposta &= ChrW(BufferIn(k))
+            For i As Integer = 2 To 64
+                If BufferIn(i) = 0 Then Exit For
+                risposta &= ChrW(BufferIn(i))
             Next
             testo = ""
         Loop Until risposta.Contains(">")

@@ -622,7 +622,7 @@ Partial Class FormDM204_Main
         Me.TextBoxIP.Name = "TextBoxIP"
         Me.TextBoxIP.Size = New System.Drawing.Size(139, 20)
         Me.TextBoxIP.TabIndex = 130
-        Me.TextBoxIP.Text = "192.168.1.60"
+        Me.TextBoxIP.Text = My.Settings.ETL_IP
         Me.TextBoxIP.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ButtonCambiaFileColl

@@ -1,137 +1,158 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports DORLANIX
 Imports mcHID
 
-''' <summary>The DM204 window (FormDM204_Main) on the simulated DM204 (PID FB06).</summary>
+''' <summary>The DM204 window (FormDM204_Main) on the simulated DM204 (PID FB06, the shipped products list).</summary>
 <Collection("USB")>
 Public Class DM204Tests
     Implements IDisposable
 
-    ' The window cannot be made before its .resx lands (resources branch): drop the Skip then.
-    Private Const Pending As String = "needs FormDM204_Main.resx (resources branch)"
-
     Private ReadOnly mem As String = Path.GetTempFileName()
     Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dm204" & Guid.NewGuid().ToString("N"))).FullName
     Private f As FormDM204_Main
-    Private WithEvents Answerer As New Timer With {.Interval = 150}
+    Private WithEvents Answerer As New Timer With {.Interval = 100}, Driver As New Timer With {.Interval = 100}
+    ' Answer to message boxes, name for file dialogs, password typed; texts of the boxes seen; what a user does next.
     Private Reply As DialogResult = DialogResult.Yes, FileName As String, Psw As String, Seen As New List(Of String)
+    Private OnTick As Action, busy As Boolean
 
     Public Sub New()
         File.Delete(mem)
         DORLANIX.My.MySettings.Default.PRODOTTO = "DM204V01"
-        dCSS.selectedPRODUCT = New Module_JSON_DSP.jPRODUCT With {.core = New Module_JSON_DSP.Core With {
-            .PRODOTTO = "DM204V01", .usb = &HFB06, .upgrade = "DM204UPG", .upgstep = 3}, .graphic = New Module_JSON_DSP.Graphic}
+        myElencoProdotti = ToClass(Of ElencoPRODOTTIjson)(CStr(DORLANIX.My.Resources.ResourceManager.GetObject("Prodotti_NORNEMEX")))
+        selectedPRODUCT = myElencoProdotti.PRODUCTS.First(Function(p) p.core.PRODOTTO = "DM204V01")
         language = "ENG" : DEBUG = False : VERSIONE = "LEM"
-        Answerer.Start()
+        loaded = False ' as the product list has it (each window's BACK resets it; a test of another window may not)
+        Answerer.Start() : Driver.Start()
     End Sub
 
+    ' The device: DVB-T, E33, 16QAM, 2K, FEC 2/3, 1/8, 8 MHz, encoders LCN 101.. 16:9 192 kbps CVBS
     Private Sub Open(Optional password As Integer = 0, Optional debugPanel As Boolean = False)
-        Dim m As New DeviceMemory(mem)
-        Dim img = m.Image
+        Dim m As New DeviceMemory(mem), img = m.Image
         img(2) = 1 : img(3) = 33 : img(4) = 16 : img(5) = 2 : img(6) = 23 : img(7) = 8 : img(8) = 8
         img(10) = CByte(password And 255) : img(11) = CByte(password >> 8) : img(14) = 8
         For k = 0 To 3 : img(16 + 8 * k) = CByte(101 + k) : img(19 + 8 * k) = 3 : img(20 + 8 * k) = 9 : img(22 + 8 * k) = 1 : Next
         m.Image = img : m.Password = password : m("flex.onid") = "4321" : m.Save()
         DEBUG = debugPanel
         SimulatedHid.Plug(&H4D8, &HFB06, mem)
-        f = DORLANIX.My.MyProject.Forms.FormDM204_Main
+        f = Frm.FormDM204_Main
         f.Show()
         Pump(Function() DeviceConnesso)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         DisconnectFromHID()
-        If f IsNot Nothing Then f.Dispose()
-        Answerer.Dispose()
-        DEBUG = False
+        loaded = False : DeviceConnesso = False ' as BACK leaves them
+        For Each w In Application.OpenForms.Cast(Of Form).ToList() : w.Dispose() : Next
+        Answerer.Dispose() : Driver.Dispose()
+        DEBUG = False : VERSIONE = "LEM"
         File.Delete(mem)
         Directory.Delete(dir, True)
     End Sub
 
-    Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 3000)
+    Private Shared ReadOnly Property Frm As DORLANIX.My.MyProject.MyForms
+        Get
+            Return DORLANIX.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared Sub Pump(until As Func(Of Boolean))
         Dim t = Environment.TickCount
         Do
             Application.DoEvents()
             Threading.Thread.Sleep(5)
-        Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
+        Loop Until until() OrElse Environment.TickCount - t > 3000
     End Sub
 
     ' Answers message boxes, file dialogs and the password prompt as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
-                Seen.Add(String.Join("|", Descendants(w).Select(Function(c) c.Text)))
-                w.DialogResult = If(w.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Reply), Reply, DialogResult.OK)
-            ElseIf w.GetType().Name = "FileDialogForm" Then
-                Descendants(w).OfType(Of ComboBox).First(Function(c) c.Name.Contains("fileName") OrElse c.GetType().Name.Contains("FileName")).Text = FileName
-                Descendants(w).OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Contains("Save") OrElse b.Text.Contains("Open")).PerformClick()
+                Seen.Add(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w))
+                w.DialogResult = Reply
+            ElseIf w.GetType().Name = "DialogForm" Then ' the file dialogs
+                Descendants(w).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                Descendants(w).OfType(Of Button).First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
             ElseIf TypeOf w Is FormDM200_Password AndAlso w.Visible Then
-                Dim p = CType(w, FormDM200_Password)
-                p.MaskedTextBox1.Text = Psw
-                CallByName(p, "MaskedTextBox1_KeyDown", CallType.Method, p.MaskedTextBox1, New KeyEventArgs(Keys.Enter))
+                CType(w, FormDM200_Password).MaskedTextBox1.Text = Psw
+                Raise(CType(w, FormDM200_Password).MaskedTextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             End If
         Next
+    End Sub
+
+    ' What the user does next, on another timer (Mono's timer waits for its own Tick to end).
+    Private Sub Driver_Tick(sender As Object, e As EventArgs) Handles Driver.Tick
+        If OnTick Is Nothing OrElse busy Then Return
+        busy = True
+        OnTick()
+        busy = False
     End Sub
 
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
+    Private Shared Sub Raise(c As Control, method As String, Optional e As EventArgs = Nothing)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(e, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+    End Sub
+
     Private Function Dev(name As String) As String
-        Dim m As New DeviceMemory(mem)
-        Return m(name)
+        Return New DeviceMemory(mem).Item(name)
     End Function
 
-    <Fact(Skip:=Pending)>
+    <Fact>
     Public Sub ConnectAndRead()
         Open()
-        Assert.True(f.ComboBoxCH.SelectedItem = "E21") ' defaults shown on load
+        Assert.True(DeviceConnesso)
+        Assert.Equal("E21", f.ComboBoxCH.SelectedItem) ' defaults until read
         f.ButtonREADin.PerformClick()
         Assert.Equal("E33", f.ComboBoxCH.SelectedItem)
         Assert.Equal("16QAM", f.ComboBoxConst.SelectedItem)
         Assert.Equal("4321", f.TextBoxONID.Text)
         Assert.Equal("CH2", f.TextBoxName2.Text)
         Assert.Equal("1.0", f.TextBoxFPGA.Text)
+        Assert.Empty(Seen)
     End Sub
 
-    <Fact(Skip:=Pending)>
-    Public Sub PasswordGate()
-        Open(123)
-        Psw = "99"
-        f.ButtonREADin.PerformClick()
-        Assert.Equal("E21", f.ComboBoxCH.SelectedItem) ' wrong password: nothing shown
-        Assert.Contains(Seen, Function(s) s.Contains(TestoLingua.T_WRONGPSW))
-        Psw = "555" ' the global password opens too
-        f.ButtonREADin.PerformClick()
-        Assert.Equal("E33", f.ComboBoxCH.SelectedItem)
-    End Sub
-
-    <Fact(Skip:=Pending)>
-    Public Sub WriteAndSingleParameters()
+    <Fact>
+    Public Sub WriteSendsTheWholeConfiguration()
         Open()
         f.ButtonREADin.PerformClick()
         f.ComboBoxCH.SelectedItem = "E40" : f.TextBoxNameN.Text = "NET9" : f.TextBoxLCN3.Text = "7"
         f.ButtonWRITEin.PerformClick()
-        Assert.Equal(40, CInt(Dev("image").Split(" "c)(3)))
-        Assert.Equal("NET9,12289,", Dev("flex.nitparms"))
-        Assert.Equal("13,7,DM204 CH3", Dev("flex.service2"))
+        Assert.Equal(40, New DeviceMemory(mem).Image(3))
+        Assert.Equal("NET9,12289", Dev("flex.nitparms"))
+        Assert.Equal("13,7,CH3", Dev("flex.service2"))
+        Assert.Equal("1", Dev("flex.saved"))
+    End Sub
+
+    <Fact>
+    Public Sub SingleParameter()
+        Open()
+        f.TabControl1.SelectedIndex = 1 ' the network page
         f.TextBoxTSID.Text = "777" : f.ButtonTSID.PerformClick()
         Assert.Equal("777", Dev("flex.tsid"))
+    End Sub
+
+    <Fact>
+    Public Sub SetPassword()
+        Open()
         f.TextBoxPassword.Text = "321" : f.ButtonPSW.PerformClick()
         Assert.Equal("321", Dev("password"))
     End Sub
 
-    <Fact(Skip:=Pending)>
+    <Fact>
     Public Sub ChangeDvbStandard()
         Open()
         f.ComboBoxStandardOUT.SelectedItem = "DVB-C"
         f.ButtonStandardOUT.PerformClick()
-        Assert.Equal(2, CInt(Dev("image").Split(" "c)(2)))
+        Assert.Equal(2, New DeviceMemory(mem).Image(2))
+        Assert.Equal({T_RUSURE}, Seen)
     End Sub
 
-    <Fact(Skip:=Pending)>
-    Public Sub SaveLoadAndHeaderCheck()
+    <Fact>
+    Public Sub SaveAndLoadBack()
         Open()
         f.ButtonREADin.PerformClick()
         FileName = Path.Combine(dir, "a.DM4")
@@ -140,65 +161,148 @@ Public Class DM204Tests
         f.ComboBoxCH.SelectedItem = "E50"
         f.ButtonLOAD.PerformClick()
         Assert.Equal("E33", f.ComboBoxCH.SelectedItem)
-        File.WriteAllText(FileName, File.ReadAllText(FileName).Replace("#DM204V1#", "#AT40#"))
-        f.ComboBoxCH.SelectedItem = "E50"
-        f.ButtonLOAD.PerformClick()
-        Assert.Equal("E50", f.ComboBoxCH.SelectedItem)
-        Assert.Contains(Seen, Function(s) s.Contains(TestoLingua.T_FILE))
     End Sub
 
-    <Fact(Skip:=Pending)>
+    <Fact>
+    Public Sub PrintShowsTheWindowsValues()
+        Open()
+        f.ButtonREADin.PerformClick()
+        Dim shown = ""
+        OnTick = Sub()
+                     shown = Frm.FormDM204_Print.TextBoxCH.Text
+                     Frm.FormDM204_Print.ButtonBACK.PerformClick()
+                 End Sub
+        f.ButtonPRINT.PerformClick()
+        Assert.EndsWith("E33", shown)
+        Assert.True(f.Visible)
+    End Sub
+
+    <Fact>
     Public Sub FirmwareUpdate()
         Open()
         FileName = Path.Combine(dir, "fw.upg")
-        File.WriteAllText(FileName, "DM204UPG" & vbCrLf & ":x" & String.Concat(Enumerable.Repeat(":10000000" & New String("A"c, 32) & "00", 4033)))
-        ' As ButtonUpdateFW opens it; the person's power off/on is the plug file the stand-in watches
-        Dim u = DORLANIX.My.MyProject.Forms.FormUpdate
-        u.Show()
-        u.Button1Selez.PerformClick()
-        File.Create(mem & ".unplugged").Close()
-        u.Button2Poweroff.PerformClick()
-        Using t As New Threading.Timer(Sub(x) File.Delete(mem & ".unplugged"), Nothing, 500, -1)
-            u.Button3Poweron.PerformClick()
-        End Using
-        Assert.Equal("4", Dev("update"))
+        File.WriteAllText(FileName, "DM204V01" & vbCrLf & ":x" & String.Concat(Enumerable.Repeat(":10000000" & New String("A"c, 32) & "00", 4033)))
+        ' The user picks the file, powers the device off and on (the stand-in's plug)
+        OnTick = Sub()
+                     Dim u = Application.OpenForms.OfType(Of FormUpdate).FirstOrDefault()
+                     If u Is Nothing Then Return
+                     If u.Button1Selez.Visible Then
+                         u.Button1Selez.PerformClick()
+                     ElseIf u.Button2Poweroff.Visible Then
+                         SimulatedHid.Unplug() : u.Button2Poweroff.PerformClick()
+                     ElseIf u.Button3Poweron.Visible Then
+                         SimulatedHid.Plug() : u.Button3Poweron.PerformClick()
+                     End If
+                 End Sub
+        f.ButtonUpdateFW.PerformClick()
+        Assert.Equal((selectedPRODUCT.core.upgstep + 1).ToString(), Dev("update")) ' 64-byte packets
+        Assert.Empty(Seen)
     End Sub
 
-    <Fact(Skip:=Pending)>
+    <Fact>
     Public Sub VideoAdjust()
         Open()
         f.ButtonV2.PerformClick()
-        Dim v = DORLANIX.My.MyProject.Forms.FormDM204_VideoReg
+        Dim v = Frm.FormDM204_VideoReg
         Pump(Function() v.Visible)
         Assert.Equal(128, v.TrackBarContrast.Value)
         v.TrackBarContrast.Value = 140
-        CallByName(v, "TrackBarContrast_MouseUp", CallType.Method, v.TrackBarContrast, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Raise(v.TrackBarContrast, "OnMouseUp")
         Assert.Equal("140", Dev("video").Split(" "c)(7))
         v.ButtonOK.PerformClick()
     End Sub
 
-    <Fact(Skip:=Pending)>
+    <Fact>
+    Public Sub Info()
+        VERSIONE = "RENNEREX" ' the only make showing INFO
+        Open()
+        Dim shown = False
+        OnTick = Sub()
+                     shown = Frm.FormINFO.Visible
+                     Frm.FormINFO.ButtonBACK.PerformClick()
+                 End Sub
+        f.ButtonINFO.PerformClick()
+        Assert.True(shown And f.Visible)
+    End Sub
+
+    <Fact>
     Public Sub ChannelPlan()
         Open()
         f.RadioButtonAU.Checked = True
         Assert.Equal(63, f.ComboBoxCH.Items.Count)
         Assert.Equal("10", f.TextBoxONID.Text)
+        Assert.Equal("7MHz", f.ComboBoxBW.SelectedItem)
     End Sub
 
-    <Fact(Skip:=Pending)>
+    <Fact>
+    Public Sub BackAndExit()
+        Frm.FormSplash.Show() ' the start, that BACK returns to
+        Open()
+        f.ButtonBACK.PerformClick()
+        Assert.True(f.IsDisposed And Frm.FormProdottiV5.Visible)
+        Assert.Equal(selectedPRODUCT.graphic.page, Frm.FormProdottiV5.TabControlProdotti.SelectedIndex)
+        Open()
+        f.ButtonEXIT.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.False(DisconnectFromHID())
+    End Sub
+
+    <Fact>
     Public Sub TestPanel()
         Open(debugPanel:=True)
         f.TextBoxNS.Text = "70000" : f.ButtonNS.PerformClick()
         Assert.Equal("70000", Dev("serial"))
         Assert.Equal("70001", f.TextBoxNS.Text)
-        f.TextBoxDACstart.Text = "258" : f.TextBoxCorrez.Text = "3" : f.ButtonDAC.PerformClick()
-        Assert.StartsWith("2 1 ", Dev("dac"))
-        CallByName(f, "ButtonSingle21_MouseClick", CallType.Method, f.ButtonSingle21, Nothing)
+        f.TextBoxDACstart.Text = "258" : f.TextBoxDACmiddle.Text = "360" : f.TextBoxDACend.Text = "760" : f.TextBoxCorrez.Text = "3"
+        f.ButtonDAC.PerformClick()
+        Assert.Equal("2 1 104 1 248 2 3 0", Dev("dac"))
+        Raise(f.ButtonSingle21, "OnMouseClick")
         Assert.Equal("2 1 1", Dev("dacsingle"))
         f.TextBoxSend.Text = "getfwversion" : f.ButtonSend.PerformClick()
         Assert.Contains("FPGA v1.0", f.TextBoxRx.Text)
-        f.TextBoxIP.Text = "127.0.0.1" : CallByName(f, "AzzeraMaschera", CallType.Method)
+        FileName = Path.Combine(dir, "cmd.txt")
+        File.WriteAllText(FileName, "onid 77" & vbCrLf & "#9600#COM1" & vbCrLf & "save" & vbCrLf & "#END" & vbCrLf)
+        f.ButtonFILE.PerformClick()
+        f.ButtonSendFile.PerformClick()
+        Assert.Equal("77", Dev("flex.onid"))
+        Assert.Equal(3, Seen.Count) ' one question a row
+    End Sub
+
+    <Fact>
+    Public Sub AnalyzerCommands()
+        DORLANIX.My.MySettings.Default.ETL_IP = "127.0.0.1" ' the analyzer's address, on this machine
+        Ivi.Visa.Interop.Instrument.Commands.Clear()
+        Open(debugPanel:=True)
         f.ButtonETLOK.PerformClick()
-        Assert.Contains("INST SAN", Ivi.Visa.Interop.Instrument.Commands)
+        f.RadioButtonTV.Checked = True
+        f.RadioButtonMER.Checked = True
+        f.ButtonA.PerformClick()
+        f.ButtonETLKO.PerformClick()
+        Dim c = Ivi.Visa.Interop.Instrument.Commands
+        Assert.Equal("INST SAN", c(0)) ' the wide band first
+        Assert.Equal({"INST CATV", "SENS:DTV:BAND:CHAN B8MHZ", "FREQ:RF 474000000", "CONF:DTV:MEAS MERF", "SENS:DTV:BAND:CHAN B8MHZ", "FREQ:RF 482000000"}, c.Skip(12))
+        Assert.Empty(Seen)
+    End Sub
+
+    <Fact>
+    Public Sub PasswordGate()
+        Open(123)
+        Psw = "99"
+        f.ButtonREADin.PerformClick()
+        Assert.Equal("E21", f.ComboBoxCH.SelectedItem) ' wrong password: nothing shown
+        Assert.Equal({T_WRONGPSW}, Seen)
+        Psw = "555" ' the global password opens too
+        f.ButtonREADin.PerformClick()
+        Assert.Equal("E33", f.ComboBoxCH.SelectedItem)
+    End Sub
+
+    <Fact>
+    Public Sub LoadRefusesAnotherHeader()
+        Open()
+        FileName = Path.Combine(dir, "b.DM4")
+        File.WriteAllText(FileName, "#AT40#" & vbCrLf & "8#0#8#50#64#0#0#78#1#X#1#1#0#0#32#1")
+        f.ButtonLOAD.PerformClick()
+        Assert.Equal("E21", f.ComboBoxCH.SelectedItem)
+        Assert.Equal({T_FILE}, Seen)
     End Sub
 End Class
