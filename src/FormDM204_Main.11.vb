@@ -90,7 +90,6 @@ Partial Public Class FormDM204_Main
             If r.ToString()(1) = MODULATORE.EncResolution.ToString Then ComboBoxResolution.SelectedItem = r
         Next
         ComboBoxVBR.SelectedIndex = MODULATORE.EncBitrate
-        TextBoxTSID.Text = MODULATORE.TSID
         TextBoxPDSD.Text = MODULATORE.PDSD
         TextBoxONID.Text = MODULATORE.ONID
         TextBoxNID.Text = MODULATORE.NID
@@ -119,6 +118,8 @@ Partial Public Class FormDM204_Main
             TextBoxSID(k).text = ENCODER(k).SID
             TextBoxName(k).text = ENCODER(k).Name
         Next
+        ' After the LCNs: TextBoxLCN1 changing copies itself into TextBoxTSID
+        TextBoxTSID.Text = MODULATORE.TSID
     End Sub
 #End Region
 

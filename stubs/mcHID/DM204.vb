@@ -23,6 +23,7 @@ Public Class DM204Family
             ' Power-on: the loader waits for "UPDT" again, the console has nothing to say
             updating = False
             pending.Clear()
+            If memory.Image(2) = 0 Then memory.Image = FactoryImage()
             Return out
         End If
         If updating Then
@@ -78,6 +79,17 @@ Public Class DM204Family
         End Select
         out.Add(r)
         Return out
+    End Function
+
+    ' A new device's record: DVB-T, E21, 64QAM, 8K, FEC 7/8, 1/32, 8 MHz, 0 dB, no password, Italian plan;
+    ' encoder k: LCN 101+k, 50 Hz, 16:9, 192 kbps, stereo, CVBS
+    Private Shared Function FactoryImage() As Byte()
+        Dim img(63) As Byte
+        Array.Copy(New Byte() {1, 21, 64, 8, 78, 32, 8}, 0, img, 2, 7)
+        For k = 0 To 3
+            Array.Copy(New Byte() {0, CByte(101 + k), 0, 0, 3, 9, 0, 1}, 0, img, 15 + 8 * k, 8)
+        Next
+        Return img
     End Function
 
     Private Shared Function Reply(cmd As Byte) As Byte()

@@ -27,13 +27,13 @@ Public Class DM204Tests
         Answerer.Start() : Driver.Start()
     End Sub
 
-    ' The device: DVB-T, E33, 16QAM, 2K, FEC 2/3, 1/8, 8 MHz, encoders LCN 101.. 16:9 192 kbps CVBS
+    ' The device: DVB-T, E33, 16QAM, 2K, FEC 2/3, 1/8, 8 MHz, encoders LCN 201.. 16:9 192 kbps CVBS
     Private Sub Open(Optional password As Integer = 0, Optional debugPanel As Boolean = False)
         Dim m As New DeviceMemory(mem), img = m.Image
         img(2) = 1 : img(3) = 33 : img(4) = 16 : img(5) = 2 : img(6) = 23 : img(7) = 8 : img(8) = 8
         img(10) = CByte(password And 255) : img(11) = CByte(password >> 8) : img(14) = 8
-        For k = 0 To 3 : img(16 + 8 * k) = CByte(101 + k) : img(19 + 8 * k) = 3 : img(20 + 8 * k) = 9 : img(22 + 8 * k) = 1 : Next
-        m.Image = img : m.Password = password : m("flex.onid") = "4321" : m.Save()
+        For k = 0 To 3 : img(16 + 8 * k) = CByte(201 + k) : img(19 + 8 * k) = 3 : img(20 + 8 * k) = 9 : img(22 + 8 * k) = 1 : Next
+        m.Image = img : m.Password = password : m("flex.onid") = "4321" : m("flex.tsid") = "4000" : m.Save()
         DEBUG = debugPanel
         SimulatedHid.Plug(&H4D8, &HFB06, mem)
         f = Frm.FormDM204_Main
@@ -110,6 +110,7 @@ Public Class DM204Tests
         Assert.Equal("E33", f.ComboBoxCH.SelectedItem)
         Assert.Equal("16QAM", f.ComboBoxConst.SelectedItem)
         Assert.Equal("4321", f.TextBoxONID.Text)
+        Assert.Equal("4000", f.TextBoxTSID.Text)
         Assert.Equal("CH2", f.TextBoxName2.Text)
         Assert.Equal("1.0", f.TextBoxFPGA.Text)
         Assert.Empty(Seen)
