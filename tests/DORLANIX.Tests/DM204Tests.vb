@@ -13,8 +13,8 @@ Public Class DM204Tests
     Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dm204" & Guid.NewGuid().ToString("N"))).FullName
     Private f As FormDM204_Main
     Private WithEvents Answerer As New Timer With {.Interval = 100}, Driver As New Timer With {.Interval = 100}
-    ' Answer to message boxes, name for file dialogs, password typed; texts of the boxes seen; what a user does next.
-    Private Reply As DialogResult = DialogResult.Yes, FileName As String, Psw As String, Seen As New List(Of String)
+    ' Name for file dialogs, password typed; texts of the message boxes seen (each answered Yes); what a user does next.
+    Private FileName As String, Psw As String, Seen As New List(Of String)
     Private OnTick As Action, busy As Boolean
 
     Public Sub New()
@@ -38,7 +38,8 @@ Public Class DM204Tests
         SimulatedHid.Plug(&H4D8, &HFB06, mem)
         f = Frm.FormDM204_Main
         f.Show()
-        Pump(Function() DeviceConnesso)
+        For i = 1 To 300 : Application.DoEvents() : Threading.Thread.Sleep(10) : If DeviceConnesso Then Exit For
+        Next
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -51,26 +52,14 @@ Public Class DM204Tests
         Directory.Delete(dir, True)
     End Sub
 
-    Private Shared ReadOnly Property Frm As DORLANIX.My.MyProject.MyForms
-        Get
-            Return DORLANIX.My.MyProject.Forms
-        End Get
-    End Property
-
-    Private Shared Sub Pump(until As Func(Of Boolean))
-        Dim t = Environment.TickCount
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop Until until() OrElse Environment.TickCount - t > 3000
-    End Sub
+    Private Shared ReadOnly Property Frm As DORLANIX.My.MyProject.MyForms = DORLANIX.My.MyProject.Forms
 
     ' Answers message boxes, file dialogs and the password prompt as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
                 Seen.Add(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w))
-                w.DialogResult = Reply
+                w.DialogResult = DialogResult.Yes
             ElseIf w.GetType().Name = "DialogForm" Then ' the file dialogs
                 Descendants(w).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
                 Descendants(w).OfType(Of Button).First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
@@ -205,7 +194,6 @@ Public Class DM204Tests
         Open()
         f.ButtonV2.PerformClick()
         Dim v = Frm.FormDM204_VideoReg
-        Pump(Function() v.Visible)
         Assert.Equal(128, v.TrackBarContrast.Value)
         v.TrackBarContrast.Value = 140
         Raise(v.TrackBarContrast, "OnMouseUp")
@@ -262,7 +250,7 @@ Public Class DM204Tests
         f.TextBoxSend.Text = "getfwversion" : f.ButtonSend.PerformClick()
         Assert.Contains("FPGA v1.0", f.TextBoxRx.Text)
         FileName = Path.Combine(dir, "cmd.txt")
-        File.WriteAllText(FileName, "onid 77" & vbCrLf & "#9600#COM1" & vbCrLf & "save" & vbCrLf & "#END" & vbCrLf)
+        File.WriteAllText(FileName, String.Join(vbCrLf, {"onid 77", "#9600#COM1", "save", "#END"}))
         f.ButtonFILE.PerformClick()
         f.ButtonSendFile.PerformClick()
         Assert.Equal("77", Dev("flex.onid"))
@@ -291,7 +279,9 @@ Public Class DM204Tests
         Psw = "99"
         f.ButtonREADin.PerformClick()
         Assert.Equal("E21", f.ComboBoxCH.SelectedItem) ' wrong password: nothing shown
-        Assert.Equal({T_WRONGPSW}, Seen)
+        f.ButtonWRITEin.PerformClick()
+        Assert.Equal(33, New DeviceMemory(mem).Image(3)) ' nor written
+        Assert.Equal({T_WRONGPSW, T_WRONGPSW}, Seen)
         Psw = "555" ' the global password opens too
         f.ButtonREADin.PerformClick()
         Assert.Equal("E33", f.ComboBoxCH.SelectedItem)
