@@ -149,9 +149,9 @@ Partial Public Class FormDTS300_Main
                         Case 6
                             'Skip
                         Case 7
-                            ' Characters 5 to 9 of field 41 name the output standard. Substring
-                            ' throws if the field is shorter than 10 characters.
-                            CmbFLEX(7).SelectedItem = strArr(41).Substring(5, 5)
+                            ' The last five characters of field 41 (after the low-priority line)
+                            ' name the output standard.
+                            CmbFLEX(7).SelectedItem = strArr(41).Substring(strArr(41).Length - 5, 5)
 
                         Case 8
                             ' Any "8" in field 42 selects the first carrier item; anything else
@@ -182,9 +182,10 @@ Partial Public Class FormDTS300_Main
                         Case 11
                             For ValoreNUM = 0 To CmbFLEX(11).Items.Count - 1
                                 ' Selects the first Tg item whose text contains the first two
-                                ' characters of field 45. Characters 4 to 5 of the same field give
+                                ' characters of field 45 without the zero padding ("04" -> "1/4").
+                                ' Characters 4 to 5 of the same field give
                                 ' the country below.
-                                If CmbFLEX(11).Items(ValoreNUM).ToString.Contains(strArr(45).Substring(0, 2)) Then
+                                If CmbFLEX(11).Items(ValoreNUM).ToString.Contains(strArr(45).Substring(0, 2).TrimStart("0"c)) Then
                                     CmbFLEX(11).SelectedItem = CmbFLEX(11).Items(ValoreNUM)
                                     Exit For
                                 End If
@@ -200,7 +201,7 @@ Partial Public Class FormDTS300_Main
                 ' An unknown country code leaves the language radio buttons as they were.
                 If strArr(45).Substring(4, 2) = "IT" Then
                     RadioButtonIT.Checked = True
-                ElseIf strArr(45).Substring(4, 2) = "UK" Then
+                ElseIf strArr(45).Substring(4, 2) = "EN" Then
                     RadioButtonEN.Checked = True
                 ElseIf strArr(45).Substring(4, 2) = "FR" Then
                     RadioButtonFR.Checked = True
@@ -209,8 +210,9 @@ Partial Public Class FormDTS300_Main
                 End If
 
                 For n = 0 To TxtFLEX.Length - 1
-                    ' Fields 46 to 49 fill TSID, ONID, NID and name, with spaces trimmed.
-                    LOAD_TEXT(TxtFLEX(n), strArr(46 + n).Trim(" "c))
+                    ' Fields 46 to 49 fill TSID, ONID, NID and name, up to the line end, with
+                    ' spaces trimmed.
+                    LOAD_TEXT(TxtFLEX(n), strArr(46 + n).Split(vbCr)(0).Trim(" "c))
                 Next
 
 

@@ -145,7 +145,6 @@ Partial Public Class FormDTS300_Main
             If hidRead(pHandle, BufferIn(0)) And ConnectedDTS300V01 Then   'legge dati ricevuti
 
                 'GESTIONE UPDATE
-                Application.DoEvents()
                 ' Replies starting with "DTS3" or "OK" only raise the update flag and leave before
                 ' the terminator loop, so they are never added to risposta or counted.
                 If (BufferIn(1) = Asc("D") And BufferIn(2) = Asc("T") And BufferIn(3) = Asc("S") And BufferIn(4) = Asc("3")) Or (BufferIn(1) = Asc("O") And BufferIn(2) = Asc("K")) Then

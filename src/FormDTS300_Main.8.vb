@@ -105,11 +105,11 @@ Partial Public Class FormDTS300_Main
                 '-------NIT OTHER PARAMETERS
                 SEND2FLEX("nitparm", Asc("P"))
                 ' Piece 1 after '=' is the network name, with the label, quotes and all spaces
-                ' removed. Piece 2 is the NID.
+                ' removed, and the line end trimmed. Piece 2 is the NID.
                 rispostaSplit = risposta.Split("=")
                 rispostaSplit(1) = rispostaSplit(1).Replace("Network ID    ", "")
                 rispostaSplit(1) = rispostaSplit(1).Replace("""", "")
-                TextBoxName.Text = rispostaSplit(1).Replace(" ", "")
+                TextBoxName.Text = rispostaSplit(1).Replace(" ", "").Trim()
 
                 rispostaSplit(2) = rispostaSplit(2).Replace("Network Freq.", "")
                 ' Int16 accepts surrounding spaces but fails above 32767, even though the

@@ -31,6 +31,9 @@ Public Class DTS300Family
         If frame Is Nothing Then
             ' Power-on: the boot loader greets, then the application prompt follows.
             m("update") = ""
+            SyncLock later
+                later.Clear()
+            End SyncLock
             r.Add(Report(0, "DTS3"))
             r.AddRange(Text(80, "DTS300 FLEXMOD ready" & vbCrLf))
             Return Paced(r)

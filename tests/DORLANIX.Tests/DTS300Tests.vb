@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports DORLANIX
 Imports mcHID
@@ -10,28 +11,43 @@ Public Class DTS300Tests
     Implements IDisposable
 
     Private ReadOnly mem As String = Path.GetTempFileName()
-    Private ReadOnly f As DTS
-    Private WithEvents Answerer As New Timer With {.Interval = 200}
-    ''' <summary>Answer given to the next message boxes / file dialogs (name typed in a file dialog).</summary>
-    Private Reply As DialogResult = DialogResult.Yes, FileName As String, Seen As New List(Of String)
+    Private ReadOnly dt3 As String = Path.ChangeExtension(mem, "DT3")
+    Private f As DTS
+    Private WithEvents Answerer As New Timer With {.Interval = 150}
+    ' How the user answers message boxes, file dialogs (name typed), the LCN prompt and the service choice.
+    Private Reply As DialogResult = DialogResult.Yes, Lcn As String = "12", Pick As String = "News24"
+    Private ReadOnly Seen As New List(Of String), Shown As New List(Of String)
+    Private Shared ReadOnly Forms As DORLANIX.My.MyProject.MyForms = DORLANIX.My.MyProject.Forms
 
     Public Sub New()
         File.Delete(mem)
         DORLANIX.My.MySettings.Default.PRODOTTO = "DTS300V01"
-        language = "ENG" : DEBUG = False : VERSIONE = "LEM"
-        SimulatedHid.Plug(&H4D8, &HFB08, mem)
-        f = DORLANIX.My.MyProject.Forms.FormDTS300_Main
-        f.Show()
+        loaded = False : nServ = 0 : Array.Clear(SERVIZI_FLEX, 0, 64) ' as a fresh start has them
         Answerer.Start()
-        Pump(Function() f.ConnectedDTS300V01 AndAlso f.Label2.Text <> "0")
+    End Sub
+
+    ' The start: English flag, DTS300 icon; the device's memory holds seed ("name=value" lines).
+    Private Sub Open(Optional seed As String = "", Optional debugMode As Boolean = False, Optional build As String = Nothing)
+        File.WriteAllText(mem, seed.Replace(";", vbLf).Replace("|", ";"))
+        SimulatedHid.Plug(&H4D8, &HFB08, mem)
+        Dim s = Forms.FormSplash
+        s.Show()
+        Raise(s.PictureBoxENG, "OnMouseEnter") : Raise(s.PictureBoxENG, "OnClick")
+        DEBUG = debugMode : VERSIONE = If(build, VERSIONE) ' the DEBUG box; another build
+        Dim p = ListaProdotti.First(Function(x) x.Testo = "DTS300"), icon = p.Immagine
+        Forms.FormProdottiV5.TabControlProdotti.SelectedIndex = p.categoria
+        Raise(Descendants(Forms.FormProdottiV5).First(Function(b) b.BackgroundImage Is icon), "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        f = Forms.FormDTS300_Main
+        Pump(Function() f.ConnectedDTS300V01 AndAlso f.Label2.Text <> "0") ' the prompt after power-on
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        f.TimerBuffer.Stop()
+        If f IsNot Nothing Then f.TimerBuffer.Stop() : f.Dispose()
         DisconnectFromHID()
-        f.Dispose()
+        If DEBUG Then Forms.FormDTS300_Collaudo.Dispose()
         Answerer.Dispose()
-        File.Delete(mem)
+        DEBUG = False
+        File.Delete(mem) : File.Delete(dt3)
     End Sub
 
     Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 5000)
@@ -42,17 +58,33 @@ Public Class DTS300Tests
         Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
     End Sub
 
-    ' Closes message boxes and fills file dialogs as a user would.
+    ' Answers the windows a job opens, as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
-        For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If w.GetType().Name = "MessageBoxForm" Then
-                Seen.Add(w.Controls.OfType(Of Control).Select(Function(c) c.Text).FirstOrDefault(Function(s) s <> ""))
-                w.DialogResult = If(w.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Reply), Reply, DialogResult.OK)
-            ElseIf w.GetType().Name = "FileDialogForm" Then
-                Dim box = Descendants(w).OfType(Of ComboBox).First(Function(c) c.Name.Contains("fileName") OrElse c.GetType().Name.Contains("FileName"))
-                box.Text = FileName
-                Descendants(w).OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Contains("Save") OrElse b.Text.Contains("Open")).PerformClick()
-            End If
+        For Each w As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+            Select Case w.GetType().Name
+                Case "MessageBoxForm"
+                    Seen.Add(CStr(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w)))
+                    Dim b = Descendants(w).OfType(Of Button)
+                    Call If(b.FirstOrDefault(Function(x) x.Text = Reply.ToString()), b.First()).PerformClick()
+                Case "DialogForm" ' the file dialog: type the name, press Save/Open
+                    Descendants(w).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown).Text = dt3
+                    Descendants(w).OfType(Of Button).First(Function(x) x.Text = "Save" OrElse x.Text = "Open").PerformClick()
+                Case "FormDTS300_LCN"
+                    Dim l = CType(w, FormDTS300_LCN)
+                    l.TextBoxLCN.Text = Lcn : Raise(l.TextBoxLCN, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                Case "FormDTS300_LowPri"
+                    Dim p = CType(w, FormDTS300_LowPri)
+                    p.ListBoxServ.SelectedItem = p.ListBoxServ.Items.Cast(Of String).First(Function(s) s.Contains(Pick))
+                    p.ButtonOK.PerformClick()
+                Case "FormDTS200_MANCFG"
+                    Dim m = CType(w, FormDTS200_MANCFG)
+                    m.TextBoxSID.Text = "302" : m.TextBoxLCN.Text = "5" : Raise(m.PulsanteADD, "OnClick") : Raise(m.PulsanteSAVE, "OnClick")
+                Case "FormDTS200_Print"
+                    Dim p = CType(w, FormDTS200_Print)
+                    Shown.Add(p.Name & ":" & p.TextBoxIF.Text & ":" & p.DataGridViewPRINT.RowCount) : Raise(p.PulsanteClear, "OnClick")
+                Case "FormINFO"
+                    Shown.Add(w.Name & ":" & f.Visible) : CType(w, FormINFO).ButtonBACK.PerformClick()
+            End Select
         Next
     End Sub
 
@@ -60,18 +92,259 @@ Public Class DTS300Tests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
+    Private Shared Sub Raise(c As Control, what As String, Optional a As EventArgs = Nothing)
+        GetType(Control).GetMethod(what, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(a, EventArgs.Empty)})
+    End Sub
+
     Private Function Dev(name As String) As String
-        Return File.ReadAllLines(mem).Where(Function(l) l.StartsWith(name & "=")).Select(Function(l) l.Substring(name.Length + 1)).FirstOrDefault()
+        Dim m As New DeviceMemory(mem)
+        Return m(name)
     End Function
+
+    ' A click on a service of the tree.
+    Private Sub Choose(root As Integer, Optional i As Integer = 0)
+        Raise(f.TreeViewInput, "OnClick")
+        f.TreeViewInput.SelectedNode = f.TreeViewInput.Nodes(root).Nodes(i)
+    End Sub
 
     <Fact>
     Public Sub ConnectAndPollStatus()
+        Open()
         Assert.Equal("CONNECTED", f.TextBoxCONN.Text)
         Pump(Function() f.TextBoxFPGA.Text <> "", 8000)
         Assert.Equal("3.10", f.TextBoxFPGA.Text)
         Assert.Equal("2.1", f.TextBoxFW.Text)
         Assert.Equal(0.5, CDbl(f.TextBoxOVFL.Text))
         Assert.Equal(2, CInt(efficienza_banda)) ' 0.5 of 24.124 Mbit/s (64QAM 2/3 1/32)
-        If Environment.GetEnvironmentVariable("DTS300_SHOT") <> "" Then Process.Start("import", "-window root " & Environment.GetEnvironmentVariable("DTS300_SHOT")).WaitForExit()
+    End Sub
+
+    <Fact>
+    Public Sub ReadAndWriteInput()
+        Open()
+        f.TextBoxFreq.Text = "1100" : f.ComboBoxPol.SelectedIndex = 1 : f.ComboBoxSR.SelectedItem = "22000"
+        f.ComboBoxStandard.SelectedIndex = 2 : f.ComboBoxFECin.SelectedItem = "3/4"
+        f.ButtonWRITEin.PerformClick()
+        Assert.Equal("1100000 1 22000 14", String.Join(" ", {"freq", "pol", "sr", "fec"}.Select(AddressOf Dev)))
+        f.TextBoxFreq.Text = "" : f.ComboBoxPol.SelectedIndex = 0 : f.ComboBoxStandard.SelectedIndex = 0
+        f.ButtonREADin.PerformClick()
+        Assert.Equal("1100 Horizontal (18V) 22000 DVB-S2 (8PSK) 3/4", String.Join(" ", f.TextBoxFreq.Text, f.ComboBoxPol.Text, f.ComboBoxSR.Text, f.ComboBoxStandard.Text, f.ComboBoxFECin.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ScanListsServices()
+        Open("slots=302:5")
+        f.ButtonSCAN.PerformClick()
+        Assert.Equal({3, 1, 1, 1}, f.TreeViewInput.Nodes.Cast(Of TreeNode).Select(Function(n) n.Nodes.Count))
+        Assert.Equal("[PID=00302] [LCN=005] MoviesOne", f.TreeViewInput.Nodes(0).Nodes(1).Text)
+        Assert.Equal(5, f.TreeViewInput.Nodes(0).Nodes(1).ImageIndex) ' enabled
+        Assert.Equal(4, f.TreeViewInput.Nodes(1).Nodes(0).ImageIndex)
+    End Sub
+
+    <Fact>
+    Public Sub SingleInputParameters()
+        Open()
+        f.ComboBoxSupply.SelectedIndex = 0 : f.ButtonSupply.PerformClick()
+        f.ComboBoxPol.SelectedIndex = 1 : f.ButtonPol.PerformClick()
+        f.ComboBox22KHz.SelectedIndex = 1 : f.Button22KHZ.PerformClick()
+        f.ComboBoxDSQ.SelectedIndex = 1 : f.ButtonDSQ.PerformClick()
+        f.ComboBoxStandard.SelectedIndex = 1 : f.ComboBoxFECin.SelectedItem = "3/4" : f.ButtonFECin.PerformClick()
+        f.ComboBoxSR.SelectedItem = "29000" : f.ButtonSR.PerformClick()
+        f.TextBoxFreq.Text = "1500" : f.ButtonFreq.PerformClick()
+        Assert.Equal("0 1 1 1 7 29000 1500000", String.Join(" ", {"supply", "pol", "22k", "dsq", "fec", "sr", "freq"}.Select(AddressOf Dev)))
+    End Sub
+
+    <Fact>
+    Public Sub ReadAndWriteOutput()
+        Open("tsid=33;nitname=Net 1;guard=8;carr=2")
+        f.ButtonREADout.PerformClick()
+        Assert.Equal("33 8572 40 Net1 12289 2K 2/3 1/8 64QAM", String.Join(" ", f.TextBoxTSID.Text.Trim(), f.TextBoxONID.Text.Trim(), f.TextBoxPDSD.Text.Trim(),
+            f.TextBoxName.Text, f.TextBoxNID.Text, f.ComboBoxCarr.Text, f.ComboBoxFECout.Text, f.ComboBoxTg.Text, f.ComboBoxConst.Text))
+        f.TextBoxTSID.Text = "77" : f.TextBoxName.Text = "My Net" : f.ComboBoxConst.SelectedItem = "16QAM" : f.ComboBoxTg.SelectedItem = "1/4"
+        f.ButtonWRITEout.PerformClick()
+        Assert.Equal("77 MyNet 16 4 2 23", String.Join(" ", {"tsid", "nitname", "const", "guard", "carr", "fec"}.Select(AddressOf Dev)))
+        Assert.StartsWith("|77|", Dev("saved"))
+    End Sub
+
+    <Fact>
+    Public Sub SingleOutputParametersAndDvbChange()
+        Open()
+        f.ComboBoxCarr.SelectedItem = "2K" : f.ButtonCarr.PerformClick()
+        f.ComboBoxConst.SelectedItem = "QPSK" : f.ButtonConst.PerformClick()
+        f.ComboBoxFECout.SelectedItem = "5/6" : f.ButtonFECout.PerformClick()
+        f.ComboBoxTg.SelectedItem = "1/8" : f.ButtonTg.PerformClick()
+        f.TextBoxTSID.Text = "5" : f.ButtonTSID.PerformClick()
+        f.TextBoxONID.Text = "6" : f.ButtonONID.PerformClick()
+        f.TextBoxName.Text = "Net" : f.TextBoxNID.Text = "7" : f.ButtonNID.PerformClick()
+        f.TextBoxName.Text = "Other" : f.ButtonNameN.PerformClick() ' keeps the device's NID
+        f.ButtonWizard.PerformClick() ' the expert view shows PDSD
+        f.TextBoxPDSD.Text = "9" : f.ButtonPDSD.PerformClick()
+        Assert.Equal("2 4 56 8 5 6 Other 7 9", String.Join(" ", {"carr", "const", "fec", "guard", "tsid", "onid", "nitname", "nid", "privspec"}.Select(AddressOf Dev)))
+        f.ComboBoxStandardOUT.SelectedItem = "DVB-C" : f.ButtonStandardOUT.PerformClick()
+        Assert.Equal("2 180 85", String.Join(" ", {"std", "power", "tempalarm"}.Select(AddressOf Dev)))
+        Assert.Contains("Continue?", Seen.Single())
+    End Sub
+
+    <Fact>
+    Public Sub EnableServiceWithLcn()
+        Open()
+        f.ButtonSCAN.PerformClick()
+        f.ButtonLCN.PerformClick() ' LCN on
+        Choose(0)
+        Assert.Equal("[PID=00301] [LCN=012] News24", f.TreeViewInput.Nodes(0).Nodes(0).Text)
+        Assert.StartsWith("301:12;", Dev("slots"))
+        Choose(0) ' again: off
+        Assert.StartsWith("0:1000;", Dev("slots"))
+    End Sub
+
+    <Fact>
+    Public Sub LcnToggle()
+        Open()
+        f.ButtonSCAN.PerformClick()
+        f.ButtonLCN.PerformClick() : f.ButtonLCN.PerformClick() ' on, off: no LCN asked
+        Lcn = "99"
+        Choose(2)
+        Assert.StartsWith("401:1000;", Dev("slots"))
+    End Sub
+
+    <Fact>
+    Public Sub MultiAudio()
+        Open("slots=301:7")
+        Pump(Function() f.TextBoxFPGA.Text <> "", 8000) ' FPGA 3.x needed
+        f.ButtonSCAN.PerformClick()
+        f.ButtonLAN.PerformClick()
+        Dim s = Dev("slots").Split(";"c)
+        Assert.Equal("0:1000 301:7", s(0) & " " & s(127))
+        Assert.Equal(Dev("slots"), Dev("running"))
+    End Sub
+
+    <Fact>
+    Public Sub LowPriorityStream()
+        Open("slots=302:1000|301:1000")
+        f.ButtonSCAN.PerformClick()
+        f.ButtonPRI.PerformClick()
+        Assert.Equal("301,0", Dev("lowpri"))
+        Assert.EndsWith("[LowPriority]", f.TreeViewInput.Nodes(0).Nodes(0).Text)
+    End Sub
+
+    <Fact>
+    Public Sub SidOnOff()
+        Open()
+        f.ButtonSIDon.PerformClick()
+        Assert.Equal("100", Dev("sidremap"))
+        f.ButtonSIDoff.PerformClick()
+        Assert.Equal("0", Dev("sidremap"))
+    End Sub
+
+    <Fact>
+    Public Sub Remux()
+        Open("slots=302:1000")
+        f.ButtonRemux.PerformClick()
+        Assert.Equal("1 302:1000", Dev("remux") & " " & Dev("running"))
+    End Sub
+
+    <Fact>
+    Public Sub ClearServices()
+        Open("slots=302:5")
+        f.ButtonSCAN.PerformClick()
+        f.ButtonClearServ.PerformClick()
+        Assert.Equal("", Dev("slots"))
+        Assert.Equal(4, f.TreeViewInput.Nodes(0).Nodes(1).ImageIndex)
+    End Sub
+
+    <Fact>
+    Public Sub SaveForSdCardAndLoadBack()
+        Open("slots=302:5")
+        f.ButtonSCAN.PerformClick()
+        f.TextBoxFreq.Text = "1234.5" : f.ComboBoxStandard.SelectedIndex = 2 : f.ComboBoxFECin.SelectedItem = "3/4"
+        f.ComboBoxStandardOUT.SelectedItem = "DVB-C" : f.ComboBoxConst.SelectedItem = "256QAM" : f.ComboBoxTg.SelectedItem = "1/4"
+        f.RadioButtonEN.Checked = True : f.TextBoxName.Text = "MyNet"
+        f.ButtonSAVE.PerformClick()
+        Assert.Contains("Save as 'DTS300.DT3'", Seen.Single())
+        Assert.StartsWith("#CONFIG DTS300v2.0#" & vbCrLf & "0#0#0#0#14#27500#1234.5#" & vbCrLf & "00302,005#", File.ReadAllText(dt3))
+        f.TextBoxFreq.Text = "" : f.ComboBoxStandardOUT.SelectedItem = "DVB-T" : f.ComboBoxTg.SelectedItem = "1/32" : f.RadioButtonIT.Checked = True
+        f.ButtonLOAD.PerformClick()
+        Assert.Equal("1234.5 DVB-S2 (8PSK) 3/4 DVB-C 256QAM 1/4 True 1 MyNet", String.Join(" ", f.TextBoxFreq.Text, f.ComboBoxStandard.Text, f.ComboBoxFECin.Text,
+            f.ComboBoxStandardOUT.Text, f.ComboBoxConst.Text, f.ComboBoxTg.Text, f.RadioButtonEN.Checked, f.TextBoxTSID.Text, f.TextBoxName.Text))
+    End Sub
+
+    <Fact>
+    Public Sub LoadRefusesAnotherHeader()
+        Open()
+        File.WriteAllText(dt3, "#CONFIG DTS200v1.0#" & vbCrLf & "1#1#1#1#14#22000#1100#")
+        f.ButtonLOAD.PerformClick()
+        Assert.Contains("File not readable", Seen.Single())
+        Assert.Equal("", f.TextBoxFreq.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ReplyWithoutPromptWaitsForTimeout()
+        Open()
+        f.TimerBuffer.Stop()
+        Pump(Function() Not SemaforoADV)
+        SemaforoADV = True : risposta = ""
+        SimulatedHid.Post(New Byte() {0, 80, AscW("O"), AscW("k")})
+        Pump(, 500)
+        Assert.True(SemaforoADV) ' no '>': the reply goes on
+        Assert.StartsWith("Ok", risposta)
+        f.TimerTimeout.Interval = 200 : f.TimerTimeout.Start()
+        Pump(Function() Not SemaforoADV)
+        Assert.Contains("NO REPLY", Seen.Single())
+    End Sub
+
+    <Fact>
+    Public Sub ManualServiceList()
+        Open()
+        f.TextBoxFreq.Text = "1100"
+        f.ButtonMANCFG.PerformClick()
+        Assert.Contains(vbLf & "00302,005#00000,000#", File.ReadAllText(dt3))
+    End Sub
+
+    <Fact>
+    Public Sub DipTablePrintAndInfo()
+        Open("slots=302:5", build:="LEM") ' INFO is shown in this build only
+        f.ButtonSCAN.PerformClick()
+        f.ButtonTabCH.PerformClick()
+        Assert.True(Forms.FormDTS200_Tabella.Visible)
+        Forms.FormDTS200_Tabella.Close()
+        f.TextBoxFreq.Text = "1100"
+        f.ButtonPRINT.PerformClick()
+        f.ButtonINFO.PerformClick()
+        Assert.Equal({"FormDTS200_Print:1100:1", "FormINFO:False"}, Shown)
+        Assert.True(f.Visible And f.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ViewToggleAndChannelPlan()
+        Open()
+        f.ButtonWizard.PerformClick()
+        Assert.True(f.TextBoxPDSD.Visible And Not f.TextBoxEasy1.Visible)
+        f.ButtonWizard.PerformClick()
+        Assert.True(f.TextBoxEasy1.Visible And Not f.ButtonPDSD.Visible)
+        f.RadioButtonFR.PerformClick()
+        Assert.Equal("10 8442 8442", String.Join(" ", f.TextBoxTSID.Text, f.TextBoxONID.Text, f.TextBoxNID.Text))
+    End Sub
+
+    <Fact>
+    Public Sub Back()
+        Open()
+        f.ButtonBACK.PerformClick()
+        Assert.True(f.IsDisposed And Forms.FormProdottiV5.Visible)
+        Assert.Equal(2, Forms.FormProdottiV5.TabControlProdotti.SelectedIndex) ' transmodulators
+        Forms.FormProdottiV5.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ProductionTestWindow()
+        Open(debugMode:=True)
+        Dim c = Forms.FormDTS300_Collaudo
+        Assert.True(c.Visible)
+        c.TextBoxNSERIE.Text = "70000" : c.ButtonNSERIE.PerformClick()
+        Assert.Equal("70000 70001", Dev("serial") & " " & c.TextBoxNSERIE.Text)
+        c.TextBoxDACstart.Text = "258" : c.TextBoxDACmiddle.Text = "1" : c.TextBoxDACend.Text = "2" : c.TextBoxCorrez.Text = "3" : c.ButtonDAC.PerformClick()
+        Assert.Equal("258,1,2,3,0", Dev("dac"))
+        c.ButtonSingle21.PerformClick()
+        Assert.Equal("258,1", Dev("dacsingle"))
+        c.TextBoxSend.Text = "fwversion" : c.ButtonSend.PerformClick()
+        Assert.Contains("FPGA 3.10", Forms.FormRX.TextBoxRX.Text)
     End Sub
 End Class
