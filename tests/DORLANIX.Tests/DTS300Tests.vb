@@ -334,6 +334,13 @@ Public Class DTS300Tests
     End Sub
 
     <Fact>
+    Public Sub ExitCloses()
+        Open()
+        f.ButtonEXIT.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub ProductionTestWindow()
         Open(debugMode:=True)
         Dim c = Forms.FormDTS300_Collaudo
@@ -346,5 +353,12 @@ Public Class DTS300Tests
         Assert.Equal("258,1", Dev("dacsingle"))
         c.TextBoxSend.Text = "fwversion" : c.ButtonSend.PerformClick()
         Assert.Contains("FPGA 3.10", Forms.FormRX.TextBoxRX.Text)
+        c.ButtonETLOK.PerformClick() ' the analyzer (VISA)
+        c.RadioButtonTV.Checked = True
+        Assert.Contains("INST CATV", Ivi.Visa.Interop.Instrument.Commands)
+        File.WriteAllText(dt3, "USB#TSID#tsid#77#x#GO#10" & vbCr & "ETL#MER#mer#x#x#GO#10") ' a test script
+        c.ButtonCambiaFileColl.PerformClick()
+        c.ButtonStartColl.PerformClick()
+        Assert.Equal("77 CONF:DTV:MEAS MERF", Dev("tsid") & " " & Ivi.Visa.Interop.Instrument.Commands.Last())
     End Sub
 End Class
