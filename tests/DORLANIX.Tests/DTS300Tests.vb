@@ -23,7 +23,7 @@ Public Class DTS300Tests
         File.Delete(mem)
         DORLANIX.My.MySettings.Default.PRODOTTO = "DTS300V01"
         loaded = False : nServ = 0 : Array.Clear(SERVIZI_FLEX, 0, 64) ' as a fresh start has them
-        Answerer.Start()
+        Answerer.Start() : AddHandler Application.Idle, AddressOf Answerer_Tick ' first, before other tests' timers
     End Sub
 
     ' The start: English flag, DTS300 icon; the device's memory holds seed ("name=value" lines).
@@ -45,7 +45,7 @@ Public Class DTS300Tests
         If f IsNot Nothing Then f.TimerBuffer.Stop() : f.Dispose()
         DisconnectFromHID()
         If DEBUG Then Forms.FormDTS300_Collaudo.Dispose()
-        Answerer.Dispose()
+        Answerer.Dispose() : RemoveHandler Application.Idle, AddressOf Answerer_Tick
         DEBUG = False
         File.Delete(mem) : File.Delete(dt3)
     End Sub
