@@ -61,6 +61,7 @@ Partial Class FormDTS200_Tabella
         Me.DataGridViewCH.Location = New System.Drawing.Point(12, 12)
         Me.DataGridViewCH.Name = "DataGridViewCH"
         Me.DataGridViewCH.ReadOnly = True
+        Me.DataGridViewCH.RowTemplate.Height = 30
         Me.DataGridViewCH.Size = New System.Drawing.Size(370, 530)
         Me.DataGridViewCH.TabIndex = 2
         '

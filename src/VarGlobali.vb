@@ -40,9 +40,9 @@ Public Module VarGlobali
     Public rispostaSplit(), rispostaSplit_IDX(), rispostaSplit_LCN(), rispostaSplit_PIDs() As String
     Public DTSconnected, received, timeout, errore, OnlyRead, SemaforoAssurdo, semaforoSALVA As Boolean
     Public SemaforoADV, SemaforoBuffer, SemaforoLanguageOK, nSerieValido As Boolean
-    Public SwBolla, TestoSalvato, LCNimpostato As String
+    Public SwBolla, TestoSalvato, LCNimpostato, SRimpostato As String
     Public LOWPRI_SERV As String = ""
-    Public nServ, SRimpostato, DTS300_Power, DTS300_Quality, EncoderRegolazioni As Integer
+    Public nServ, DTS300_Power, DTS300_Quality, EncoderRegolazioni As Integer
     Public efficienza_banda As Double
     Public SERVIZI_FLEX(63), SERVIZI_TROVATI(63) As SERVIZIO
 

@@ -72,6 +72,9 @@ Public Class DTS300Tests
                 Case "FormDTS300_LCN"
                     Dim l = CType(w, FormDTS300_LCN)
                     l.TextBoxLCN.Text = Lcn : Raise(l.TextBoxLCN, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                Case "FormDTS300_SR"
+                    Dim r = CType(w, FormDTS300_SR)
+                    r.TextBoxSR.Text = "6000" : Raise(r.TextBoxSR, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
                 Case "FormDTS300_LowPri"
                     Dim p = CType(w, FormDTS300_LowPri)
                     p.ListBoxServ.SelectedItem = p.ListBoxServ.Items.Cast(Of String).First(Function(s) s.Contains(Pick))
@@ -305,6 +308,7 @@ Public Class DTS300Tests
         f.ButtonSCAN.PerformClick()
         f.ButtonTabCH.PerformClick()
         Assert.True(Forms.FormDTS200_Tabella.Visible)
+        Assert.Equal("E21 474 MHz 0001000000", String.Join(" ", Enumerable.Range(0, 3).Select(Function(i) Forms.FormDTS200_Tabella.DataGridViewCH(i, 9).Value)))
         Forms.FormDTS200_Tabella.Close()
         f.TextBoxFreq.Text = "1100"
         f.ButtonPRINT.PerformClick()
@@ -322,6 +326,8 @@ Public Class DTS300Tests
         Assert.True(f.TextBoxEasy1.Visible And Not f.ButtonPDSD.Visible)
         f.RadioButtonFR.PerformClick()
         Assert.Equal("10 8442 8442", String.Join(" ", f.TextBoxTSID.Text, f.TextBoxONID.Text, f.TextBoxNID.Text))
+        f.ComboBoxSR.SelectedItem = "MAN" ' a symbol rate typed in
+        Assert.Equal("6000", f.ComboBoxSR.Text)
     End Sub
 
     <Fact>
