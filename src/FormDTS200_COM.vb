@@ -66,7 +66,7 @@ Public Class FormDTS200_COM
                 Select Case VarGlobali.language
                     Case "ITA"
                         MsgBox("PORTA " & FormDTS200_Main.SerialPortDTS.PortName & " SCOLLEGATA", vbExclamation + vbOKOnly, "ERRORE")
-                    Case "UK"
+                    Case Else
                         MsgBox(FormDTS200_Main.SerialPortDTS.PortName & " NOT CONNECTED", vbExclamation + vbOKOnly, "ERROR")
                 End Select
             End Try
