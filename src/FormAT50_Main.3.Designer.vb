@@ -28,6 +28,6 @@ Partial Class FormAT50_Main
     Friend WithEvents TextBoxInfo As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Porta232 As PortaSerialePty
+    Friend WithEvents Porta232 As PortaSeriale
     Friend WithEvents TextBoxRepeat As System.Windows.Forms.TextBox
 End Class

@@ -83,7 +83,7 @@ Partial Class FormAT50_Main
         Me.PulsanteREAD = New LEM_Controls.Pulsante()
         Me.PulsanteWRITE = New LEM_Controls.Pulsante()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Porta232 = New PortaSerialePty(Me.components)
+        Me.Porta232 = New PortaSeriale(Me.components)
         Me.ControlloINB3 = New LEM_Controls.ControlloIN()
         Me.ControlloINB1 = New LEM_Controls.ControlloIN()
         Me.ControlloIN4 = New LEM_Controls.ControlloIN()

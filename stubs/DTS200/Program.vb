@@ -34,7 +34,8 @@ Module DTS200Sim
         {"nid", "12345"}, {"netname", "DTS200 NET"}, {"ch", "45"}, {"fw", "23"}, {"hw", "11"}, {"swver", "1.60"}}
     Dim SlotSID(31), SlotLCN(31) As Integer
 
-    Dim Porta As FileStream
+    ' Read and write go through two streams: one FileStream doing both on a pty sends read bytes back out
+    Dim Ingresso, Uscita As FileStream
     Dim FileStato As String
     Dim Enc As Text.Encoding = Text.Encoding.Default
     Dim BlocchiUpdate As Integer = -1, BloccoAttuale As Integer
@@ -45,12 +46,13 @@ Module DTS200Sim
         FileStato = If(args.Length > 1, args(1), "/tmp/dts200-state.txt")
         For i = 0 To 31 : SlotSID(i) = -1 : Next
         CaricaStato()
-        Porta = New FileStream(pty, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+        Ingresso = New FileStream(pty, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
+        Uscita = New FileStream(pty, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
         Console.WriteLine("DTS200 stand-in on " & pty)
         Dim riga As New Text.StringBuilder
         Dim b(0) As Byte
         Do
-            If Porta.Read(b, 0, 1) = 0 Then Threading.Thread.Sleep(10) : Continue Do
+            If Ingresso.Read(b, 0, 1) = 0 Then Threading.Thread.Sleep(10) : Continue Do
             If b(0) = 13 Then
                 Dim cmd = riga.ToString() : riga.Clear()
                 Console.WriteLine("< " & cmd)
@@ -67,8 +69,8 @@ Module DTS200Sim
 
     Sub Scrivi(testo As String)
         Dim bytes = Enc.GetBytes(testo)
-        Porta.Write(bytes, 0, bytes.Length)
-        Porta.Flush()
+        Uscita.Write(bytes, 0, bytes.Length)
+        Uscita.Flush()
     End Sub
 
     Function Prompt(testo As String) As String

@@ -8,7 +8,8 @@ Imports DORLANIX
 Public Class AT50Tests
     Implements IDisposable
 
-    Const PORTA = "/dev/ttyUSBAT50T", SIM = "/tmp/ttyAT50TSIM"
+    ' Names of this run only: other test runs on the machine may have their own pair.
+    Shared ReadOnly PORTA As String = "/dev/ttyUSBAT50T" & Process.GetCurrentProcess().Id, SIM As String = "/tmp/ttyAT50TSIM-" & Process.GetCurrentProcess().Id
     ReadOnly Stato As String = Path.GetTempFileName()
     ReadOnly Processi As New List(Of Process)
     Dim f As FormAT50_Main, FileName As String
@@ -28,8 +29,12 @@ Public Class AT50Tests
 
     Sub Device(Optional record As Byte() = Nothing)
         If record IsNot Nothing Then File.WriteAllText(Stato, String.Join(" ", record)) Else File.Delete(Stato)
-        Processi.Add(Process.Start("mono", $"""{Path.Combine(AppContext.BaseDirectory, "AT50Sim.exe")}"" {SIM} {Stato}"))
-        Threading.Thread.Sleep(300)
+        ' The stand-in is ready once it has opened its end and said so.
+        Dim pronto = False, p = New Process With {.StartInfo = New ProcessStartInfo("mono", $"""{Path.Combine(AppContext.BaseDirectory, "AT50Sim.exe")}"" {SIM} {Stato}") With {.UseShellExecute = False, .RedirectStandardOutput = True}}
+        AddHandler p.OutputDataReceived, Sub(o, e) pronto = True
+        p.Start() : p.BeginOutputReadLine()
+        Processi.Add(p)
+        Attendi(Function() pronto, 10000)
     End Sub
 
     ' As a user starts: the splash, the English flag, the AT50 icon in the product list
@@ -105,6 +110,7 @@ Public Class AT50Tests
     End Sub
 
     Function Kept() As Byte()
+        Attendi(Function() File.Exists(Stato) AndAlso File.ReadAllText(Stato).Split(" "c).Length = 43) ' kept after the last echo
         Return File.ReadAllText(Stato).Split(" "c).Select(Function(x) CByte(x)).ToArray()
     End Function
 

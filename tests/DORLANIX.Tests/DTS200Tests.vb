@@ -12,53 +12,80 @@ Public Class DTS200Tests
             Return DORLANIX.My.MyProject.Forms
         End Get
     End Property
-    Const PORTA = "/dev/ttyUSBDTS200"
-    Const SIM = "/tmp/ttyDTS200SIM-test"
+    ' Names of this run only: other test runs on the machine may have their own pair.
+    Shared ReadOnly PORTA As String = "/dev/ttyUSBDTS200T" & Process.GetCurrentProcess().Id
+    Shared ReadOnly SIM As String = "/tmp/ttyDTS200SIM-" & Process.GetCurrentProcess().Id
     ReadOnly Stato As String = IO.Path.GetTempFileName()
     ReadOnly Processi As New List(Of Process)
     ReadOnly Messaggi As New List(Of String)
-    ReadOnly Passi As New Queue(Of Tuple(Of Func(Of Boolean), Action))
+    ReadOnly Passi As New Queue(Of Tuple(Of Func(Of Form), Action))
+    ReadOnly Scadenza As Date = Date.Now.AddSeconds(60)
+    Dim Scaduto As Boolean, Finestra As FormDTS200_Main
     WithEvents Pilota As New Timer With {.Interval = 50}
 
     Sub New()
         IO.File.WriteAllText(Stato, "freq=1250" & vbLf)
         VarGlobali.language = "ENG"
+        F.FormDTS200_Main = Nothing ' a window left by another test is not this one's
         Pilota.Start()
     End Sub
 
     Sub Avvia(Optional stand_in As Boolean = True)
+        IO.File.Delete(PORTA) : IO.File.Delete(SIM)
         Processi.Add(Process.Start("socat", $"pty,raw,echo=0,link={PORTA} pty,raw,echo=0,link={SIM}"))
         Attendi(Function() IO.File.Exists(PORTA) AndAlso IO.File.Exists(SIM))
         Threading.Thread.Sleep(300)
-        If stand_in Then Processi.Add(Process.Start("mono", $"""{IO.Path.Combine(AppContext.BaseDirectory, "DTS200Sim.exe")}"" {SIM} {Stato}"))
+        If Not stand_in Then Return
+        ' The stand-in is ready once it has opened its end and said so.
+        Dim pronto = False
+        Dim p = New Process With {.StartInfo = New ProcessStartInfo("mono", $"""{IO.Path.Combine(AppContext.BaseDirectory, "DTS200Sim.exe")}"" {SIM} {Stato}") With {.UseShellExecute = False, .RedirectStandardOutput = True}}
+        AddHandler p.OutputDataReceived, Sub(o, e) pronto = True
+        p.Start() : p.BeginOutputReadLine()
+        Processi.Add(p)
+        Attendi(Function() pronto)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Pilota.Stop()
-        For Each w In Application.OpenForms.Cast(Of Form).ToList() : w.Close() : Next
-        F.FormDTS200_Main.SerialPortDTS.Close()
-        F.FormDTS200_Main.Dispose()
-        For Each p In Processi.Where(Function(x) Not x.HasExited) : p.Kill() : p.WaitForExit(3000) : Next
+        For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) Not x.IsDisposed).ToList() : w.Close() : Next
+        If Finestra IsNot Nothing Then Finestra.SerialPortDTS.Close()
+        F.FormDTS200_Main = Nothing
+        For Each p In Processi.AsEnumerable().Reverse() ' the stand-ins before their links
+            Try
+                p.Kill()
+            Catch ex As InvalidOperationException ' already gone
+            End Try
+            p.WaitForExit(3000)
+        Next
+        IO.File.Delete(PORTA) : IO.File.Delete(SIM) : IO.File.Delete(Stato)
+        Assert.False(Scaduto, "out of time: the waiting windows were let go")
     End Sub
 
-    ' Answers message boxes (Yes) and runs the next step once its window is there.
+    ' Answers message boxes (Yes) and runs the next step once its window is there; past the test's time it
+    ' lets go of every window the program waits on, so no test waits for ever.
     Private Sub Pilota_Tick(sender As Object, e As EventArgs) Handles Pilota.Tick
         For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.GetType.Name = "MessageBoxForm").ToList()
             Messaggi.Add(w.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w))
             w.DialogResult = DialogResult.Yes
         Next
         ' The step runs after this tick, so a message box it opens is still answered.
-        If Passi.Count > 0 AndAlso Passi.Peek().Item1.Invoke() Then Application.OpenForms(0).BeginInvoke(Passi.Dequeue().Item2)
+        Dim pronta = If(Passi.Count > 0, Passi.Peek().Item1.Invoke(), Nothing)
+        If pronta IsNot Nothing Then pronta.BeginInvoke(Passi.Dequeue().Item2)
+        If Date.Now < Scadenza Then Return
+        Scaduto = True
+        For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso Not TypeOf x Is FormDTS200_Main).ToList()
+            If w.Modal Then w.DialogResult = DialogResult.Cancel Else w.Hide()
+        Next
     End Sub
 
     Sub Quando(nome As String, azione As Action, Optional pronto As Func(Of Boolean) = Nothing)
-        Passi.Enqueue(Tuple.Create(Of Func(Of Boolean), Action)(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = nome AndAlso x.Visible) AndAlso (pronto Is Nothing OrElse pronto()), azione))
+        Passi.Enqueue(Tuple.Create(Of Func(Of Form), Action)(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name = nome AndAlso x.Visible AndAlso x.IsHandleCreated AndAlso (pronto Is Nothing OrElse pronto())), azione))
     End Sub
 
     ' Answers a file dialog with the given file.
     Sub File(dlg As FileDialog, nome As String)
         Dim campo = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg)
-        Passi.Enqueue(Tuple.Create(Of Func(Of Boolean), Action)(Function() CType(campo("form"), Form).Visible,
+        Passi.Enqueue(Tuple.Create(Of Func(Of Form), Action)(Function() If(CType(campo("form"), Form).Visible, CType(campo("form"), Form), Nothing),
             Sub()
                 CType(campo("fileNameComboBox"), ComboBox).Text = nome
                 CType(campo("openSaveButton"), Button).PerformClick()
@@ -88,8 +115,13 @@ Public Class DTS200Tests
                                   F.FormDTS200_COM.ComboBoxCOM.SelectedItem = PORTA
                                   F.FormDTS200_COM.ButtonOK.PerformClick()
                               End Sub)
-        F.FormDTS200_Main.Show()
-        Return F.FormDTS200_Main
+        Return Apri()
+    End Function
+
+    Function Apri() As FormDTS200_Main
+        Finestra = F.FormDTS200_Main
+        Finestra.Show()
+        Return Finestra
     End Function
 
     Function Scansiona() As FormDTS200_Main
@@ -278,7 +310,7 @@ Public Class DTS200Tests
                                   dev.Write(r, 0, r.Length) : dev.Flush()
                                   F.FormDTS200_COM.ButtonOK.PerformClick()
                               End Sub)
-        F.FormDTS200_Main.Show()
+        Apri()
         dev.Dispose()
         Assert.True(VarGlobali.timeout)
         Assert.False(VarGlobali.DTSconnected)
