@@ -10,14 +10,15 @@ Imports mcHID
 Public Class AT40Tests
     Implements IDisposable
 
-    ' The test's files (device memory, configurations, firmware) in a folder of its own: the file dialogs
-    ' open there, as a folder of thousands of entries (the temporary one) can make Mono's dialog fail.
-    Private ReadOnly dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "at40" & Guid.NewGuid().ToString("N"))).FullName
+    ' The test's files in a small folder that stays: the dialogs open there (in the temporary folder's thousands of
+    ' entries Mono's dialog can fail; Mono's next dialog opens in the last folder used, which must exist).
+    Private ReadOnly dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "dorlanix-at40")).FullName
     Private ReadOnly mem As String = IO.Path.Combine(dir, "device.mem")
-    Private ReadOnly boxes As New List(Of String) ' message boxes seen (and answered OK / Yes)
-    Private ReadOnly typed As New Queue(Of String) ' what the user types in the next password prompt or file dialog
+    Private ReadOnly boxes As New List(Of String) ' message boxes seen (answered OK or Yes)
+    Private ReadOnly typed As New Queue(Of String) ' what the user types in the next prompt or file dialog
     Private WithEvents user As New Timer With {.Interval = 100}
     Private f As FormAT40_Main
+    Private Const NP = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     Private Shared ReadOnly Property F_ As DORLANIX.My.MyProject.MyForms
         Get
@@ -32,7 +33,8 @@ Public Class AT40Tests
         VarGlobali.language = "ENG"
         VarGlobali.VERSIONE = "RENNEREX"
         VarGlobali.DEBUG = debug
-        If seme <> "" Then IO.File.WriteAllText(mem, seme)
+        VarGlobali.loaded = False ' as the start leaves it (the AT50SAW window's BACK clears it)
+        If seme = "" Then IO.File.Delete(mem) Else IO.File.WriteAllText(mem, seme)
         SimulatedHid.Plug(&H4D8, pid, mem)
         user.Start()
         VarGlobali.SemaforoMaschera = True
@@ -48,7 +50,9 @@ Public Class AT40Tests
         user.Stop()
         If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Close()
         SimulatedHid.Unplug()
-        IO.Directory.Delete(dir, True)
+        For Each file As String In IO.Directory.GetFiles(dir)
+            IO.File.Delete(file)
+        Next
     End Sub
 
     Private Shared Sub Pump()
@@ -58,14 +62,14 @@ Public Class AT40Tests
         Next
     End Sub
 
-    ' The user: answers message boxes, file dialogs, password prompts, the auto-level dialog and chart.
+    ' The user: answers message boxes, file dialogs, password prompts, the auto-level dialog and the chart.
     Private Sub User_Tick(sender As Object, e As EventArgs) Handles user.Tick
         user.Stop()
         Try
             For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
                 Dim b = w.Controls.OfType(Of Button)()
                 If w.GetType().DeclaringType Is GetType(MessageBox) Then
-                    boxes.Add(String.Join(" ", w.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(w))))
+                    boxes.Add(String.Join(" ", w.GetType().GetFields(NP).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(w))))
                     b.First(Function(x) x.Text.Replace("&", "") = "OK" Or x.Text.Replace("&", "") = "Yes").PerformClick()
                 ElseIf w.GetType().DeclaringType Is GetType(CommonDialog) AndAlso typed.Count > 0 Then
                     w.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = typed.Dequeue()
@@ -73,7 +77,7 @@ Public Class AT40Tests
                 ElseIf TypeOf w Is FormDM200_Password AndAlso w.Visible AndAlso typed.Count > 0 Then
                     Dim t = CType(w, FormDM200_Password).MaskedTextBox1
                     t.Text = typed.Dequeue()
-                    GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {New KeyEventArgs(Keys.Enter)})
+                    GetType(Control).GetMethod("OnKeyDown", NP).Invoke(t, {New KeyEventArgs(Keys.Enter)})
                 ElseIf TypeOf w Is DialogAutoLev Then
                     CType(w, DialogAutoLev).OK_Button.PerformClick()
                 ElseIf TypeOf w Is FormGrafico AndAlso CType(w, FormGrafico).ButtonOK.Visible Then
@@ -134,10 +138,10 @@ Public Class AT40Tests
         Dim sel = F_.FormCHSEL
         AddHandler sel.Shown, Sub()
                                   sel.TrackBarStart.Value = 20 ' E40
-                                  GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sel.TrackBarStart, {EventArgs.Empty})
+                                  GetType(TrackBar).GetMethod("OnScroll", NP).Invoke(sel.TrackBarStart, {EventArgs.Empty})
                                   sel.ButtonOK.PerformClick()
                               End Sub
-        GetType(LEM_Controls.ControlloPanelCH).GetMethod("Cella_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ControlloPanelCH2, {Nothing, EventArgs.Empty})
+        GetType(LEM_Controls.ControlloPanelCH).GetMethod("Cella_Click", NP).Invoke(f.ControlloPanelCH2, {Nothing, EventArgs.Empty})
         Pump()
         Assert.Equal("40-40", f.ControlloPanelCH2.TBCH)
         f.ControlloPanelCH2.GBAT = "-7dB"
@@ -253,7 +257,7 @@ Public Class AT40Tests
                                 ' The page as PrintDocument1 draws it (the print dialog and the printer need CUPS: see README).
                                 page = New Drawing.Bitmap(1100, 850)
                                 Using g = Drawing.Graphics.FromImage(page)
-                                    GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.PrintDocument1, {New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 50, 1000, 750), New Drawing.Rectangle(0, 0, 1100, 850), New Drawing.Printing.PageSettings())})
+                                    GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", NP).Invoke(p.PrintDocument1, {New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 50, 1000, 750), New Drawing.Rectangle(0, 0, 1100, 850), New Drawing.Printing.PageSettings())})
                                 End Using
                                 p.ButtonBACK.PerformClick()
                             End Sub
@@ -286,7 +290,7 @@ Public Class AT40Tests
 
     <Fact>
     Public Sub AutoLevelMeasuresEveryChannelOnTheChart()
-        ' ATV40SAW supports the auto-selection (the product list's entry): its two UHF inputs are measured.
+        ' ATV40SAW's product list entry allows the auto-selection: its two UHF inputs are measured.
         dCSS.ListaProdotti.Add(New Prodotto(1, 0, 4, "ATV40SAW", "ATV40SAW", True, Nothing, "AT40", "FormAT40_Main", True, 0, 80, 110, 100, True, 0, False, False))
         Apri("ATV40SAW", &HFB10, debug:=True)
         f.ButtonLVL.PerformClick()

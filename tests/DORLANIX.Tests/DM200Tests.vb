@@ -14,8 +14,9 @@ Public Class DM200Tests
     End Property
 
     Private ReadOnly memFile As String = IO.Path.GetTempFileName()
-    ' The files the dialogs open: a folder of thousands of entries (the temporary one) can make Mono's file dialog fail.
-    Private ReadOnly dir As String = IO.Directory.CreateDirectory(memFile & ".files").FullName
+    ' The files the dialogs open, in a small folder that stays (a folder of thousands of entries, the temporary one, can
+    ' make Mono's file dialog fail; a deleted one is where its next dialog would try to open).
+    Private ReadOnly dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "dorlanix-dm200")).FullName
     Private w As FormDM200_Main
     Private typed As String ' what the user types in the next password / serial prompt
     Private ReadOnly boxes As New List(Of String) ' message boxes seen (and closed)
@@ -39,7 +40,6 @@ Public Class DM200Tests
         w.Dispose()
         DisconnectFromHID()
         SimulatedHid.Unplug()
-        IO.Directory.Delete(dir, True)
     End Sub
 
     Private Shared Sub Pump()
