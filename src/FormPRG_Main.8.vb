@@ -57,21 +57,21 @@ Partial Public Class FormPRG_Main
             TRASMETTI(CMD_WRHEADER)
             Thread.Sleep(PAUSA)
 
+            contatoreByte = nBytes2Read
+            Dim contatoreByteMAX As UInteger = contatoreByte
+            semaforoBYPASSUSB = True
+            semaforoNOdevice = False
+            contRighe = 0
+
             'DATA = 00
             Set_ValueHeader("DD", "00000000")
             TRASMETTI(CMD_WRHEADER)
             '*****************************************************************'
 
-            contatoreByte = nBytes2Read
-            Dim contatoreByteMAX As UInteger = contatoreByte
-            semaforoBYPASSUSB = True
-            semaforoNOdevice = False
-
             Dim old_semaforoDEC As Boolean
             old_semaforoDEC = semaforoRXDEC
             semaforoRXDEC = True
             TimerTimeout.Start()
-            contRighe = 0
             ' contatoreByte counts down elsewhere while DoEvents runs. Progress is bytes received:
             ' with 700 requested and 200 left, it shows 500/700.
             Do Until contatoreByte <= 0
@@ -493,6 +493,7 @@ Partial Public Class FormPRG_Main
                     'invio dato
                     semaforoBYPASSUSB = True
                     SemaforoAttendiPRG = True
+                    semaforoRXWR = True
                     TextBoxM1.Text = Hex(BUFFERTOT(n)).ToString.PadLeft(2, "0")
                     TRASMETTI(CMD_WRHEADER)
 
@@ -504,7 +505,6 @@ Partial Public Class FormPRG_Main
                     End While
 
                     semaforoBYPASSUSB = True
-                    semaforoRXWR = True
 
                     While semaforoRXWR = True
                         Application.DoEvents()

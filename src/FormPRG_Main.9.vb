@@ -285,6 +285,7 @@ ripetiSettore:
                             SemaforoByteDiRitornoErrato = False
                             semaforoBYPASSUSB = True
                             SemaforoAttendiPRG = True
+                            semaforoRXWR = True
                             TextBoxM1.Text = Hex(BINbytes((&H1000 * rigaEEP) + byteinrigaEEP)).ToString.PadLeft(2, "0")
                             byteDaControllare = BINbytes((&H1000 * rigaEEP) + byteinrigaEEP)
                             TRASMETTI(101)
@@ -293,7 +294,6 @@ ripetiSettore:
                             End While
                             semaforoBYPASSUSB = True
                             'attende 
-                            semaforoRXWR = True
                             While semaforoRXWR
                                 Application.DoEvents()
                             End While
@@ -380,6 +380,7 @@ ripetiSettore:
                         TimerError.Start()
                         semaforoBYPASSUSB = True
                         SemaforoAttendiPRG = True
+                        semaforoRXWR = True
                         TextBoxM1.Text = Hex(BINbytes((&H1000 * numeroSettoriSenzaUltimo) + rigaEEP)).ToString.PadLeft(2, "0")
                         TRASMETTI(101)
                         While SemaforoAttendiPRG
@@ -387,7 +388,6 @@ ripetiSettore:
                         End While
                         semaforoBYPASSUSB = True
                         'attende 
-                        semaforoRXWR = True
                         While semaforoRXWR
                             Application.DoEvents()
                         End While

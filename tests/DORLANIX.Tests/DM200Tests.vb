@@ -14,6 +14,9 @@ Public Class DM200Tests
     End Property
 
     Private ReadOnly memFile As String = IO.Path.GetTempFileName()
+    ' The file dialogs open here, not in /tmp: Mono's dialog can fail to paint a folder as full as /tmp
+    ' (GDI+ error; with no ThreadException handler Mono closes the dialog). Kept: Mono opens the next dialog in it.
+    Private Shared ReadOnly folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "dm200tests")).FullName
     Private w As FormDM200_Main
     Private typed As String ' what the user types in the next password / serial prompt
     Private ReadOnly boxes As New List(Of String) ' message boxes seen (and closed)
@@ -142,7 +145,7 @@ Public Class DM200Tests
 
     <Fact>
     Public Sub SaveAndLoadBack()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dm200test.DM2")
+        Dim file = IO.Path.Combine(folder, "dm200test.DM2")
         IO.File.Delete(file)
         w.ComboBoxCHout.SelectedItem = "E33" : w.TextBoxName1.Text = "SAVED"
         SaveOrLoad(w.ButtonSAVE, file)
@@ -155,7 +158,7 @@ Public Class DM200Tests
 
     <Fact>
     Public Sub LoadRefusesAnotherHeader()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dm204test.DM2")
+        Dim file = IO.Path.Combine(folder, "dm204test.DM2")
         IO.File.WriteAllText(file, "CONFIG DM204v1.0#" & vbCrLf & "IT#E33#")
         SaveOrLoad(w.ButtonLOAD, file)
         Assert.Equal("E21", w.ComboBoxCHout.SelectedItem)
@@ -174,6 +177,7 @@ Public Class DM200Tests
                                     CType(all.OfType(Of Button).First(Function(x) x.Text.Contains("Save") Or x.Text.Contains("Open")), Button).PerformClick()
                                 End Sub
         answer.Start()
+        w.SaveFileDialog1.InitialDirectory = folder : w.OpenFileDialog1.InitialDirectory = folder
         Click(b)
         answer.Dispose()
     End Sub
