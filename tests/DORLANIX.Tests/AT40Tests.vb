@@ -234,7 +234,7 @@ Public Class AT40Tests
                             End Sub
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")>
+    <Fact>
     Public Sub FirmwareUpdateSendsEveryBlock()
         Apri("AF40610V01", &HFAB5, Immagine())
         typed.Enqueue(Upg("AT40610"))
@@ -245,7 +245,7 @@ Public Class AT40Tests
         Assert.True(f.Visible)
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")>
+    <Fact>
     Public Sub PrintShowsTheConfigurationAndDrawsThePage()
         Apri("AF40610V01", &HFAB5, Immagine())
         f.ButtonREAD.PerformClick() : Pump()
