@@ -257,11 +257,12 @@ Public Class DM204Tests
         Assert.Equal(3, Seen.Count) ' one question a row
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")>
+    <Fact>
     Public Sub AnalyzerCommands()
         DORLANIX.My.MySettings.Default.ETL_IP = "127.0.0.1" ' the analyzer's address, on this machine
-        Ivi.Visa.Interop.Instrument.Commands.Clear()
+        ModuleCollaudo.connessoETL = False ' as the start leaves it (other windows' tests connect too)
         Open(debugPanel:=True)
+        Ivi.Visa.Interop.Instrument.Commands.Clear()
         f.ButtonETLOK.PerformClick()
         f.RadioButtonTV.Checked = True
         f.RadioButtonMER.Checked = True

@@ -26,6 +26,7 @@ Public Class DTS200Tests
     Sub New()
         IO.File.WriteAllText(Stato, "freq=1250" & vbLf)
         VarGlobali.language = "ENG"
+        DORLANIX.My.MySettings.Default.PRODOTTO = "DTS200V01" ' as the product list sets it
         F.FormDTS200_Main = Nothing ' a window left by another test is not this one's
         Pilota.Start()
     End Sub
@@ -225,7 +226,7 @@ Public Class DTS200Tests
         Assert.Equal(4, m.TreeViewInput.Nodes.Cast(Of TreeNode).Sum(Function(n) n.Nodes.Cast(Of TreeNode).Count(Function(s) s.ImageIndex = 4)) - 2)
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")> Sub SaveDtsFileAndLoadItBackOntoTheDevice()
+    <Fact> Sub SaveDtsFileAndLoadItBackOntoTheDevice()
         Dim m = Scansiona()
         Premi(m.TreeViewInput) : m.TreeViewInput.SelectedNode = m.TreeViewInput.Nodes(2).Nodes(0)
         Dim dts = IO.Path.GetTempFileName() & ".dts"
@@ -238,7 +239,7 @@ Public Class DTS200Tests
         Assert.Equal(5, m.TreeViewInput.Nodes(2).Nodes(0).ImageIndex)
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")> Sub LoadRefusesAFileWithoutTheHeader()
+    <Fact> Sub LoadRefusesAFileWithoutTheHeader()
         Dim m = Connetti()
         Dim dts = IO.Path.GetTempFileName() & ".dts"
         IO.File.WriteAllText(dts, "XXCONFIG#" & vbCrLf & "#1400#HL#F46#22000#S1#")
@@ -248,7 +249,7 @@ Public Class DTS200Tests
         Assert.Equal("", m.TextBox1IF.Text)
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")> Sub ManualServiceListIsSavedToFile()
+    <Fact> Sub ManualServiceListIsSavedToFile()
         Dim m = Scansiona()
         Dim dts = IO.Path.GetTempFileName() & ".dts"
         Quando("FormDTS200_MANCFG", Sub()
@@ -262,7 +263,7 @@ Public Class DTS200Tests
         Assert.Contains("# 4321, 12#", IO.File.ReadAllText(dts))
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")> Sub DipTablePrintAboutShowTheirWindows()
+    <Fact> Sub DipTablePrintAboutShowTheirWindows()
         Dim m = Scansiona()
         Premi(m.PulsanteTabCH)
         Assert.Equal("E21", F.FormDTS200_Tabella.DataGridViewCH(0, 9).Value)
@@ -278,7 +279,7 @@ Public Class DTS200Tests
         Assert.True(m.Visible)
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")> Sub FirmwareUpdateSendsTheImage()
+    <Fact> Sub FirmwareUpdateSendsTheImage()
         Dim m = Connetti()
         Dim upg = IO.Path.GetTempFileName() & ".upg"
         Dim dati = Enumerable.Range(0, 80).Select(Function(i) CByte(i)).ToArray()

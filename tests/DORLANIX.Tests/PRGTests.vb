@@ -80,7 +80,7 @@ Public Class PRGTests
         Chiudi(w)
     End Sub
 
-    <Fact(Skip:="intermittent in the shared test process (state or timing left by other tests); see the closing note")>
+    <Fact>
     Public Sub WriteKeepsTheEditedTable()
         Device(&HFB21)
         Dim w = Apri()
