@@ -7,7 +7,7 @@
 '   'g' autolevel: the device levels its output to the level in byte 48.   'j' ADC: output level in [11..12].
 '   'l' measure channel [2]+21: levels in [10..25], reference in [26..28].  'm' level reference [11], [12..13].
 ' Boot loader: on power-on the device announces "AT40"; the signature "AT40" answered "OK" starts the
-' update, then each 64-byte block is acknowledged ('B', block number) until the flash is full.
+' update, then each 64-byte block is acknowledged ('B', block number) until the flash is full (BootLoader.vb).
 ' Memory: image, serial, password, firmware ("3.7"), hardware, input_level (dBuV at the input),
 ' lvlref_level/lvlref_value (the detector's reference), flash_blocks/flash_sum (last update).
 
@@ -36,37 +36,11 @@ Public Class AT40Family
 
     Public Function Answer(frame As Byte(), memory As DeviceMemory) As List(Of Byte()) Implements ISimulatedFamily.Answer
         Dim replies As New List(Of Byte())
-        If frame Is Nothing Then
-            ' Power on: the boot loader announces itself and waits for the signature.
-            memory("boot") = "announced"
-            replies.Add(Report(AscW("A"c), AscW("T"c), AscW("4"c), AscW("0"c)))
+        Dim loader = BootLoader.Answer(frame, memory, "AT40", If(Saw, 528, 416))
+        If loader IsNot Nothing Then
+            replies.Add(loader)
             Return replies
         End If
-
-        Select Case memory("boot")
-            Case "announced"
-                memory("boot") = ""
-                If frame(1) = AscW("A"c) AndAlso frame(2) = AscW("T"c) AndAlso frame(3) = AscW("4"c) AndAlso frame(4) = AscW("0"c) Then
-                    memory("boot") = "0"
-                    memory("flash_sum") = "0"
-                    replies.Add(Report(AscW("O"c), AscW("K"c)))
-                    Return replies
-                End If
-            Case ""
-            Case Else
-                ' Update running: frame(1..64) is the next block of the flash.
-                Dim block = CInt(memory("boot"))
-                Dim sum = CLng(memory("flash_sum"))
-                For i = 1 To 64
-                    sum = (sum + frame(i)) Mod 65536
-                Next
-                memory("flash_sum") = sum.ToString()
-                block += 1
-                memory("boot") = If(block >= If(Saw, 528, 416), "", block.ToString())
-                memory("flash_blocks") = block.ToString()
-                replies.Add(Report(AscW("B"c), block And 255, block >> 8))
-                Return replies
-        End Select
 
         Dim image = Configuration(memory)
         Dim r = Report(frame(1))

@@ -12,7 +12,7 @@
 '       serviceparms 0,sid,lcn,name - empty fields keep their value -, const, carr, fec, guard,
 '       channelbw, power, enc...) store their numbers; save keeps them.
 ' Boot loader: on power-on the device announces "DM20"; the signature "DM20" answered "OK" starts the
-' update, then each 64-byte block is acknowledged ('B', block number) until the 512 blocks are in.
+' update, then each 64-byte block is acknowledged ('B', block number) until the 512 blocks are in (BootLoader.vb).
 ' Memory: image, serial, password, firmware ("1.0"), hardware, fpga, offset, unlock, temperature and the
 ' console values (tsid, onid, nitname, nid, sid, lcn, sname, ...); flash_blocks/flash_sum (last update).
 
@@ -26,37 +26,11 @@ Public Class DM200Family
 
     Public Function Answer(frame As Byte(), memory As DeviceMemory) As List(Of Byte()) Implements ISimulatedFamily.Answer
         Dim replies As New List(Of Byte())
-        If frame Is Nothing Then
-            memory("boot") = "announced"
-            replies.Add(Report("DM20"))
+        Dim loader = BootLoader.Answer(frame, memory, "DM20", 512)
+        If loader IsNot Nothing Then
+            replies.Add(loader)
             Return replies
         End If
-
-        Select Case memory("boot")
-            Case "announced"
-                memory("boot") = ""
-                If Text(frame, 1, 4) = "DM20" Then
-                    memory("boot") = "0"
-                    memory("flash_sum") = "0"
-                    replies.Add(Report("OK"))
-                    Return replies
-                End If
-            Case ""
-            Case Else
-                Dim block = CInt(memory("boot"))
-                Dim sum = CLng(memory("flash_sum"))
-                For i = 1 To 64
-                    sum = (sum + frame(i)) Mod 65536
-                Next
-                memory("flash_sum") = sum.ToString()
-                block += 1
-                memory("boot") = If(block >= 512, "", block.ToString())
-                memory("flash_blocks") = block.ToString()
-                Dim b = Report("B")
-                b(2) = CByte(block And 255) : b(3) = CByte(block >> 8)
-                replies.Add(b)
-                Return replies
-        End Select
 
         Dim image = Configuration(memory)
         Dim r = Report(ChrW(frame(1)))
@@ -179,13 +153,5 @@ Public Class DM200Family
     ' "1.0" is sent as the two digits 10.
     Private Function Digits(version As String) As Byte
         Return CByte(Val(version.Replace(".", "")) Mod 100)
-    End Function
-
-    Private Function Report(data As String) As Byte()
-        Dim r(64) As Byte
-        For i = 0 To Math.Min(data.Length, 64) - 1
-            r(1 + i) = CByte(AscW(data(i)) And 255)
-        Next
-        Return r
     End Function
 End Class

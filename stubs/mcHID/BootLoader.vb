@@ -1,0 +1,48 @@
+' The boot loader that FormAT40_UpdateUC updates, shared by the devices that carry it (AT40 family, DM200):
+' on power-on it announces its signature; the same signature sent back is answered "OK" and starts the
+' update; then each 64-byte block (frame [1..64]) is summed into flash_sum and acknowledged 'B' with the
+' block number (low, high byte) until the flash holds all its blocks.
+' Memory: boot ("announced", the next block, or "" when no update runs), flash_blocks, flash_sum.
+Friend Module BootLoader
+
+    ''' <summary>The loader's reply to frame (Nothing: power on), or Nothing when the frame is not the loader's.</summary>
+    Function Answer(frame As Byte(), memory As DeviceMemory, signature As String, blocks As Integer) As Byte()
+        If frame Is Nothing Then
+            memory("boot") = "announced"
+            Return Report(signature)
+        End If
+        Select Case memory("boot")
+            Case "announced"
+                memory("boot") = ""
+                If System.Text.Encoding.ASCII.GetString(frame, 1, signature.Length) = signature Then
+                    memory("boot") = "0"
+                    memory("flash_sum") = "0"
+                    Return Report("OK")
+                End If
+            Case ""
+            Case Else
+                Dim block = CInt(memory("boot"))
+                Dim sum = CLng(memory("flash_sum"))
+                For i = 1 To 64
+                    sum = (sum + frame(i)) Mod 65536
+                Next
+                memory("flash_sum") = sum.ToString()
+                block += 1
+                memory("boot") = If(block >= blocks, "", block.ToString())
+                memory("flash_blocks") = block.ToString()
+                Dim b = Report("B")
+                b(2) = CByte(block And 255) : b(3) = CByte(block >> 8)
+                Return b
+        End Select
+        Return Nothing
+    End Function
+
+    ''' <summary>A report whose bytes from [1] are the text's characters.</summary>
+    Function Report(data As String) As Byte()
+        Dim r(64) As Byte
+        For i = 0 To Math.Min(data.Length, 64) - 1
+            r(1 + i) = CByte(AscW(data(i)) And 255)
+        Next
+        Return r
+    End Function
+End Module
