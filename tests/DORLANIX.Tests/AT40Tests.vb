@@ -77,7 +77,7 @@ Public Class AT40Tests
                 ElseIf TypeOf w Is FormDM200_Password AndAlso w.Visible AndAlso typed.Count > 0 Then
                     Dim t = CType(w, FormDM200_Password).MaskedTextBox1
                     t.Text = typed.Dequeue()
-                    GetType(Control).GetMethod("OnKeyDown", NP).Invoke(t, {New KeyEventArgs(Keys.Enter)})
+                    Raise(t, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                 ElseIf TypeOf w Is DialogAutoLev Then
                     CType(w, DialogAutoLev).OK_Button.PerformClick()
                 ElseIf TypeOf w Is FormGrafico AndAlso CType(w, FormGrafico).ButtonOK.Visible Then
@@ -138,10 +138,10 @@ Public Class AT40Tests
         Dim sel = F_.FormCHSEL
         AddHandler sel.Shown, Sub()
                                   sel.TrackBarStart.Value = 20 ' E40
-                                  GetType(TrackBar).GetMethod("OnScroll", NP).Invoke(sel.TrackBarStart, {EventArgs.Empty})
+                                  Raise(sel.TrackBarStart, "OnScroll", EventArgs.Empty)
                                   sel.ButtonOK.PerformClick()
                               End Sub
-        GetType(LEM_Controls.ControlloPanelCH).GetMethod("Cella_Click", NP).Invoke(f.ControlloPanelCH2, {Nothing, EventArgs.Empty})
+        Raise(f.ControlloPanelCH2, "Cella_Click", Nothing, EventArgs.Empty)
         Pump()
         Assert.Equal("40-40", f.ControlloPanelCH2.TBCH)
         f.ControlloPanelCH2.GBAT = "-7dB"
@@ -257,7 +257,7 @@ Public Class AT40Tests
                                 ' The page as PrintDocument1 draws it (the print dialog and the printer need CUPS: see README).
                                 page = New Drawing.Bitmap(1100, 850)
                                 Using g = Drawing.Graphics.FromImage(page)
-                                    GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", NP).Invoke(p.PrintDocument1, {New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 50, 1000, 750), New Drawing.Rectangle(0, 0, 1100, 850), New Drawing.Printing.PageSettings())})
+                                    Raise(p.PrintDocument1, "OnPrintPage", New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 50, 1000, 750), New Drawing.Rectangle(0, 0, 1100, 850), New Drawing.Printing.PageSettings()))
                                 End Using
                                 p.ButtonBACK.PerformClick()
                             End Sub

@@ -42,35 +42,25 @@ Public Class AT50SAWTests
         Dim splash = DORLANIX.My.MyProject.Forms.FormSplash : splash.Show()
         Dim p = myElencoProdotti.PRODUCTS.First(Function(x) x.core.PRODOTTO = prodotto)
         SimulatedHid.Plug(&H4D8, p.core.usb, mem)
-        Invoca(splash, "PictureBox_Click", splash.PictureBoxENG) : Pump(ms:=100)
+        Raise(splash, "PictureBox_Click", splash.PictureBoxENG, EventArgs.Empty) : Pump(ms:=100)
         DEBUG = dbg
         If marca IsNot Nothing Then VERSIONE = marca
         Dim l = DORLANIX.My.MyProject.Forms.FormProdottiV5
         l.TabControlProdotti.SelectedIndex = p.graphic.page
         Application.DoEvents()
-        Invoca(l, "PictureBox_11_MouseClick", l.Controls.Find("PictureBox_" & (p.graphic.row + 1) & (p.graphic.column + 1), True)(0), New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+        Raise(l, "PictureBox_11_MouseClick", l.Controls.Find("PictureBox_" & (p.graphic.row + 1) & (p.graphic.column + 1), True)(0), New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
         f = DORLANIX.My.MyProject.Forms.FormAT50SAW_Main
-        Pump(Function() DeviceConnesso) : Pump(ms:=200)
+        Pump(Function() DeviceConnesso, 3000) : Pump(ms:=200)
     End Sub
 
     Private Const NP = BindingFlags.NonPublic Or BindingFlags.Instance
-
-    Private Shared Sub Invoca(o As Object, nome As String, sender As Object, Optional e As EventArgs = Nothing)
-        o.GetType().GetMethod(nome, NP).Invoke(o, {sender, If(e, EventArgs.Empty)})
-    End Sub
-
-    Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 3000)
-        Dim t = Environment.TickCount
-        Do : Application.DoEvents() : Threading.Thread.Sleep(5)
-        Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
-    End Sub
 
     ' Answers Mono's message boxes (Yes, else OK), file dialogs and the password prompt as a person
     ' would; runs the Su step of a window that shows (from the message loop, not in this tick).
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
-                Seen.Add(CStr(Campo(w, "msgbox_text")))
+                Seen.Add(MessageText(w))
                 w.DialogResult = If(CType(Campo(w, "msgbox_buttons"), MessageBoxButtons).ToString().StartsWith("Yes"), DialogResult.Yes, DialogResult.OK)
             ElseIf w.GetType().Name = "DialogForm" Then ' Mono's file dialog
                 w.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
@@ -78,7 +68,7 @@ Public Class AT50SAWTests
             ElseIf TypeOf w Is FormDM200_Password AndAlso w.Visible Then
                 Dim p = CType(w, FormDM200_Password)
                 p.MaskedTextBox1.Text = If(p.TextBoxB.Visible, NewPsw, Psw)
-                Invoca(p, "MaskedTextBox1_KeyDown", p.MaskedTextBox1, New KeyEventArgs(Keys.Enter))
+                Raise(p, "MaskedTextBox1_KeyDown", p.MaskedTextBox1, New KeyEventArgs(Keys.Enter))
             ElseIf w.Visible AndAlso Su.ContainsKey(w.GetType().Name) Then
                 Dim a = Su(w.GetType().Name) : Su.Remove(w.GetType().Name)
                 w.BeginInvoke(Sub() a(w))
@@ -246,7 +236,7 @@ Public Class AT50SAWTests
         Open() : f.ButtonREAD.PerformClick()
         Filtro(f.ButtonF2, 23, 25, 0)
         Assert.True(f.TimerBlink.Enabled)
-        Pump(Function() f.LabelCH1.BackColor = Color.Red)
+        Pump(Function() f.LabelCH1.BackColor = Color.Red, 3000)
         Assert.Equal({Color.Red, Color.Red}, {f.LabelCH1.BackColor, f.LabelCH2.BackColor})
         Assert.NotEqual(Color.Red, f.LabelCH3.BackColor)
         Filtro(f.ButtonF2, 20, 20, -1) ' F2 off

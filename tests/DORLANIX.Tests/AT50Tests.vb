@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports DORLANIX
 
@@ -71,7 +70,7 @@ Public Class AT50Tests
     End Sub
 
     Shared Sub Evento(c As Control, metodo As String, e As EventArgs)
-        c.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        Raise(c, metodo, e)
     End Sub
 
     Shared Sub Clic(c As Control)
@@ -87,7 +86,7 @@ Public Class AT50Tests
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.InvokeRequired OrElse Not w.Visible Then Continue For
             If w.GetType().Name = "MessageBoxForm" Then
-                Seen.Add(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w))
+                Seen.Add(MessageText(w))
                 w.DialogResult = DialogResult.OK
             ElseIf w.GetType().Name = "DialogForm" Then ' Mono's file dialog: type the name, press Open/Save
                 Descendants(w).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports DORLANIX
 Imports mcHID
@@ -51,20 +50,12 @@ Public Class BCM4554Tests
         Directory.Delete(dir, True)
     End Sub
 
-    Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 3000)
-        Dim t = Environment.TickCount
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
-    End Sub
-
     ' Answers message boxes, file dialogs (FileName) and the print dialog as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             Dim kind = w.GetType().Name
             If kind = "MessageBoxForm" Then
-                Seen.Add(CStr(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w)))
+                Seen.Add(MessageText(w))
                 w.DialogResult = If(w.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, DialogResult.OK)
             ElseIf kind = "DialogForm" AndAlso w.Text = "Print" Then
                 w.DialogResult = DialogResult.OK
@@ -80,7 +71,7 @@ Public Class BCM4554Tests
     End Function
 
     Private Shared Sub Clic(c As Control, Optional evento As String = "OnClick", Optional args As EventArgs = Nothing)
-        GetType(Control).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(args, EventArgs.Empty)})
+        Raise(c, evento, If(args, EventArgs.Empty))
         Pump(ms:=50)
     End Sub
 

@@ -1,13 +1,7 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports LEM_Controls
 
 Public Class ControlsTests
-
-    ' What a mouse click on the control makes Windows Forms call.
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
 
     Private Shared Function Child(Of T As Control)(c As Control) As T
         For Each x As Control In c.Controls
@@ -40,10 +34,10 @@ Public Class ControlsTests
         Dim p As New Pulsante
         Dim raised As Integer
         AddHandler p.EventoPulsantePremuto, Sub(sender) raised += 1
-        Click(p)
+        Raise(p, "OnClick", EventArgs.Empty)
         Assert.Equal(1, raised)
         p.Enabled = False
-        Click(p)
+        Raise(p, "OnClick", EventArgs.Empty)
         Assert.Equal(1, raised)
     End Sub
 
@@ -52,7 +46,7 @@ Public Class ControlsTests
         Dim input As New ControlloIN
         Dim pressed As Object = Nothing
         AddHandler input.EventoLEDpremuto, Sub(sender) pressed = sender
-        Click(Child(Of PictureBox)(input))
+        Raise(Child(Of PictureBox)(input), "OnClick", EventArgs.Empty)
         Assert.Same(input, pressed)
         Assert.False(input.SUPPLYON)
     End Sub

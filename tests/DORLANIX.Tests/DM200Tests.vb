@@ -68,14 +68,13 @@ Public Class DM200Tests
     End Sub
 
     Private Shared Sub PressEnter(c As Control)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+        Raise(c, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
     ' A mouse click: Click then MouseClick, as the control raises them.
     Private Shared Sub Click(c As Control)
-        Dim t = GetType(Control), fl = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        t.GetMethod("OnClick", fl).Invoke(c, {EventArgs.Empty})
-        t.GetMethod("OnMouseClick", fl).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)})
+        Raise(c, "OnClick", EventArgs.Empty)
+        Raise(c, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
         Pump()
     End Sub
 
@@ -270,7 +269,7 @@ Public Class DM200Tests
         Seed(Sub(m) m("temperature") = "31")
         w.ButtonTemp.PerformClick()
         Assert.True(w.TimerTemp.Enabled)
-        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w.TimerTemp, {EventArgs.Empty}) ' one tick of the 5 s poll
+        Raise(w.TimerTemp, "OnTick", EventArgs.Empty) ' one tick of the 5 s poll
         w.ButtonTemp.PerformClick()
         Assert.False(w.TimerTemp.Enabled)
         Assert.Equal("31", w.TextBoxTemp.Text)

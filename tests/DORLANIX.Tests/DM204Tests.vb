@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports DORLANIX
 Imports mcHID
@@ -58,7 +57,7 @@ Public Class DM204Tests
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
-                Seen.Add(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w))
+                Seen.Add(MessageText(w))
                 w.DialogResult = DialogResult.Yes
             ElseIf w.GetType().Name = "DialogForm" Then ' the file dialogs
                 Descendants(w).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
@@ -83,7 +82,7 @@ Public Class DM204Tests
     End Function
 
     Private Shared Sub Raise(c As Control, method As String, Optional e As EventArgs = Nothing)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(e, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+        Ui.Raise(c, method, If(e, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)))
     End Sub
 
     Private Function Dev(name As String) As String

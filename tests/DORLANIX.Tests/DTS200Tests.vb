@@ -66,7 +66,7 @@ Public Class DTS200Tests
     ' lets go of every window the program waits on, so no test waits for ever.
     Private Sub Pilota_Tick(sender As Object, e As EventArgs) Handles Pilota.Tick
         For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.GetType.Name = "MessageBoxForm").ToList()
-            Messaggi.Add(w.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w))
+            Messaggi.Add(MessageText(w))
             w.DialogResult = DialogResult.Yes
         Next
         ' The step runs after this tick, so a message box it opens is still answered.
@@ -100,12 +100,12 @@ Public Class DTS200Tests
     End Sub
 
     Shared Sub Premi(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
     End Sub
 
     Shared Sub Digita(c As Control, testo As String)
         For Each ch In testo
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ch)})
+            Raise(c, "OnKeyPress", New KeyPressEventArgs(ch))
         Next
     End Sub
 

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports DORLANIX
 Imports mcHID
@@ -50,20 +49,12 @@ Public Class DTS300Tests
         File.Delete(mem) : File.Delete(dt3)
     End Sub
 
-    Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 5000)
-        Dim t = Environment.TickCount
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
-    End Sub
-
     ' Answers the windows a job opens, as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each w As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
             Select Case w.GetType().Name
                 Case "MessageBoxForm"
-                    Seen.Add(CStr(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w)))
+                    Seen.Add(MessageText(w))
                     Dim b = Descendants(w).OfType(Of Button)
                     Call If(b.FirstOrDefault(Function(x) x.Text = Reply.ToString()), b.First()).PerformClick()
                 Case "DialogForm" ' the file dialog: type the name, press Save/Open
@@ -96,7 +87,7 @@ Public Class DTS300Tests
     End Function
 
     Private Shared Sub Raise(c As Control, what As String, Optional a As EventArgs = Nothing)
-        GetType(Control).GetMethod(what, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(a, EventArgs.Empty)})
+        Ui.Raise(c, what, If(a, EventArgs.Empty))
     End Sub
 
     Private Function Dev(name As String) As String

@@ -25,11 +25,11 @@ Public Class IFIFTests
         ' The start as a user goes: the English flag, the SATELLITE tab, the SAT32 icon.
         Dim splash = Frm.FormSplash
         splash.Show()
-        Invoke(splash, "PictureBoxENG_MouseEnter", EventArgs.Empty)
-        Invoke(splash, "PictureBox_Click", EventArgs.Empty)
+        Raise(splash, "PictureBoxENG_MouseEnter", Nothing, EventArgs.Empty)
+        Raise(splash, "PictureBox_Click", Nothing, EventArgs.Empty)
         Dim list = Frm.FormProdottiV5, sat32 = ListaProdotti.First(Function(p) p.Testo = "SAT32")
         list.TabControlProdotti.SelectedIndex = sat32.categoria
-        Invoke(list, "PictureBox_11_MouseClick", Left, list.PictureBox_11) ' row 1, column 1
+        Raise(list, "PictureBox_11_MouseClick", list.PictureBox_11, Left) ' row 1, column 1
         f = Frm.FormIFIF_Main
         Pump(Function() DeviceConnesso)
     End Sub
@@ -45,14 +45,6 @@ Public Class IFIFTests
     Private Shared Function Frm() As DORLANIX.My.MyProject.MyForms
         Return DORLANIX.My.MyProject.Forms
     End Function
-
-    Private Shared Sub Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 5000)
-        Dim t = Environment.TickCount
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop Until (until IsNot Nothing AndAlso until()) OrElse Environment.TickCount - t > ms
-    End Sub
 
     ' Answers message boxes, file dialogs and the password prompt as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
@@ -83,19 +75,9 @@ Public Class IFIFTests
         t.Start()
     End Sub
 
-    ' Calls a window's own handler as its event would.
-    Private Shared Sub Invoke(w As Form, handler As String, e As EventArgs, Optional sender As Object = Nothing)
-        w.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w, {sender, e})
-    End Sub
-
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
-
-    ' A control's event as the user raises it (OnMouseDown, OnMouseClick, OnKeyDown).
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     Private Shared ReadOnly Left As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0), Right As New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)
 
@@ -204,7 +186,7 @@ Public Class IFIFTests
             info = True
             Frm.FormINFO.Close()
         End Sub)
-        Invoke(f, "ButtonInfo_Click", EventArgs.Empty) ' the button shows for VERSIONE LEM only
+        Raise(f, "ButtonInfo_Click", Nothing, EventArgs.Empty) ' the button shows for VERSIONE LEM only
         Assert.Equal(32, rows)
         Assert.True(info And f.Visible)
     End Sub
@@ -268,7 +250,7 @@ Public Class IFIFTests
         Assert.True(Frm.FormProdottiV5.Visible)
         Assert.Equal(selectedPRODUCT.graphic.page, Frm.FormProdottiV5.TabControlProdotti.SelectedIndex)
         Assert.False(DisconnectFromHID()) ' already left
-        Invoke(Frm.FormProdottiV5, "PictureBox_11_MouseClick", Left, Frm.FormProdottiV5.PictureBox_11)
+        Raise(Frm.FormProdottiV5, "PictureBox_11_MouseClick", Frm.FormProdottiV5.PictureBox_11, Left)
         Dim again = Frm.FormIFIF_Main
         Pump(Function() DeviceConnesso)
         Assert.Equal(32, again.DataGridViewDCSS.RowCount)
@@ -288,7 +270,7 @@ Public Class IFIFTests
             File.WriteAllText(FileName, String.Join(vbCrLf, {"SAT32 TEST", "1#NSERIE#0#SERIAL#GO", "2#HDPROTAB#WR#TUNE#11747#VL#27500#100#GO",
                 "3#HDPROTAB#RD#MEASURE#100#40<LEV<80#8<MER<40#3<NM<20#STOP", "4#HDPROTAB#WR#NO SIGNAL#12000#VH#27500#100#GO", "5#HDPROTAB#RD#MEASURE#100#40<LEV<80#8<MER<40#3<NM<20#GO"}))
             DORLANIX.My.MySettings.Default.Reset() ' the settings of a fresh install
-            Invoke(f, "ButtonPWM_Click", EventArgs.Empty) ' the button shows in DEBUG only
+            Raise(f, "ButtonPWM_Click", Nothing, EventArgs.Empty) ' the button shows in DEBUG only
             Dim p = Frm.FormIFIF_PWMs
             p.TabControl1.SelectedTab = p.TabPage8 ' the meter's address
             p.TextBoxIP_FIELD.Text = "127.0.0.1:" & port : p.Button11.PerformClick()

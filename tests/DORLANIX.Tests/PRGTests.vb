@@ -16,7 +16,7 @@ Public Class PRGTests
     Private Shared Sub risponditore_Tick(sender As Object, e As EventArgs) Handles risponditore.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
-                messaggi.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                messaggi.Add(MessageText(f))
                 f.DialogResult = DialogResult.Yes
             ElseIf (TypeOf f Is FormINFO OrElse TypeOf f Is FormUpdate) AndAlso f.Visible Then
                 f.Close()
@@ -60,7 +60,7 @@ Public Class PRGTests
     End Sub
 
     Private Shared Sub Clic(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
     End Sub
 
     Private Shared Function UB(cfg As Byte(), i As Integer) As Integer
@@ -197,9 +197,9 @@ Public Class PRGTests
         Dim w = Apri()
         Dim da = w.Location
         Cursor.Position = New Point(100, 100)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w.ButtonMove, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Raise(w.ButtonMove, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Cursor.Position = New Point(130, 120)
-        GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w.ButtonMove, New Object() {New MouseEventArgs(MouseButtons.Left, 0, 35, 25, 0)})
+        Raise(w.ButtonMove, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 35, 25, 0))
         Assert.Equal(New Point(da.X + 30, da.Y + 20), w.Location)
         Clic(w.ButtonInfo)
         Assert.True(w.Visible)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports DORLANIX
 
@@ -22,7 +21,7 @@ Public Class StartTests
     End Sub
 
     Private Shared Sub Invoca(f As Object, nome As String, sender As Object, Optional e As EventArgs = Nothing)
-        f.GetType().GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {sender, If(e, EventArgs.Empty)})
+        Raise(f, nome, sender, If(e, EventArgs.Empty))
         For i = 1 To 20
             Application.DoEvents()
         Next
@@ -89,7 +88,7 @@ Public Class StartTests
                 lista = DORLANIX.My.MyProject.Forms.FormProdottiV5
                 lista.Show()
             Else
-                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(indietro, {EventArgs.Empty})
+                Raise(indietro, "OnClick", EventArgs.Empty)
                 Assert.True(selectedForm.IsDisposed, p.graphic.form2open)
                 lista = DORLANIX.My.MyProject.Forms.FormProdottiV5
                 Assert.True(lista.Visible, p.graphic.form2open)
