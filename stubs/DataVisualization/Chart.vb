@@ -72,9 +72,24 @@ Namespace Charting
         Public Property Name As String = ""
     End Class
 
-    Public Class ChartNamedElementCollection(Of T As {ChartNamedElement, New})
+    ''' <summary>A collection that redraws its chart when an element is added or the collection is cleared.</summary>
+    Public Class ChartElementCollection(Of T)
         Inherits Collection(Of T)
         Friend Owner As Chart
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            Owner?.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Owner?.Invalidate()
+        End Sub
+    End Class
+
+    Public Class ChartNamedElementCollection(Of T As {ChartNamedElement, New})
+        Inherits ChartElementCollection(Of T)
 
         Public Function Add(name As String) As T
             Dim item As New T With {.Name = name}
@@ -87,16 +102,6 @@ Namespace Charting
                 Return Me.First(Function(x) x.Name = name)
             End Get
         End Property
-
-        Protected Overrides Sub InsertItem(index As Integer, item As T)
-            MyBase.InsertItem(index, item)
-            Owner?.Invalidate()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Owner?.Invalidate()
-        End Sub
     End Class
 
     Public Class ChartAreaCollection
@@ -145,23 +150,12 @@ Namespace Charting
     End Class
 
     Public Class DataPointCollection
-        Inherits Collection(Of DataPoint)
-        Friend Owner As Chart
+        Inherits ChartElementCollection(Of DataPoint)
 
         Public Function AddXY(xValue As Object, ParamArray yValue As Object()) As Integer
             Add(New DataPoint With {.XValue = Convert.ToDouble(xValue), .YValues = yValue.Select(Function(v) Convert.ToDouble(v)).ToArray()})
             Return Count - 1
         End Function
-
-        Protected Overrides Sub InsertItem(index As Integer, item As DataPoint)
-            MyBase.InsertItem(index, item)
-            Owner?.Invalidate()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Owner?.Invalidate()
-        End Sub
     End Class
 
     Public Class DataPoint
