@@ -20,11 +20,6 @@ Public Class AT40Tests
     Private f As FormAT40_Main
     Private Const NP = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
-    Private Shared ReadOnly Property F_ As DORLANIX.My.MyProject.MyForms
-        Get
-            Return DORLANIX.My.MyProject.Forms
-        End Get
-    End Property
 
     ' Globals as FormProdottiV5 sets them, the device plugged, the window shown and joined to it.
     Private Sub Apri(prodotto As String, pid As Integer, Optional seme As String = "", Optional debug As Boolean = False)
@@ -38,7 +33,7 @@ Public Class AT40Tests
         SimulatedHid.Plug(&H4D8, pid, mem)
         user.Start()
         VarGlobali.SemaforoMaschera = True
-        f = F_.FormAT40_Main
+        f = Forms.FormAT40_Main
         f.OpenFileDialog1.InitialDirectory = dir
         f.SaveFileDialog1.InitialDirectory = dir
         f.Show()
@@ -135,7 +130,7 @@ Public Class AT40Tests
     Public Sub ChangedCellAndSettingsAreWrittenAndTheChecksumHolds()
         Apri("AF40610V01", &HFAB5, Immagine())
         f.ButtonREAD.PerformClick() : Pump()
-        Dim sel = F_.FormCHSEL
+        Dim sel = Forms.FormCHSEL
         AddHandler sel.Shown, Sub()
                                   sel.TrackBarStart.Value = 20 ' E40
                                   Raise(sel.TrackBarStart, "OnScroll", EventArgs.Empty)
@@ -238,7 +233,7 @@ Public Class AT40Tests
     Public Sub FirmwareUpdateSendsEveryBlock()
         Apri("AF40610V01", &HFAB5, Immagine())
         typed.Enqueue(Upg("AT40610"))
-        Aggiorna(F_.FormAT40_UpdateUC)
+        Aggiorna(Forms.FormAT40_UpdateUC)
         f.ButtonUpdateFW.PerformClick()
         Assert.Equal("416", Device()("flash_blocks"))
         Assert.Empty(boxes)
@@ -250,7 +245,7 @@ Public Class AT40Tests
         Apri("AF40610V01", &HFAB5, Immagine())
         f.ButtonREAD.PerformClick() : Pump()
         Dim seen = "", page As Drawing.Bitmap = Nothing
-        Dim p = F_.FormPrint
+        Dim p = Forms.FormPrint
         AddHandler p.Shown, Sub()
                                 Pump()
                                 seen = p.TextBox1C.Text
@@ -272,9 +267,9 @@ Public Class AT40Tests
     Public Sub InfoBackAndExit()
         Apri("AF40610V01", &HFAB5)
         Dim info = False
-        AddHandler F_.FormINFO.Shown, Sub()
+        AddHandler Forms.FormINFO.Shown, Sub()
                                           info = True
-                                          F_.FormINFO.ButtonBACK.PerformClick()
+                                          Forms.FormINFO.ButtonBACK.PerformClick()
                                       End Sub
         f.ButtonINFO.PerformClick()
         Assert.True(info And f.Visible)
@@ -282,7 +277,7 @@ Public Class AT40Tests
         f.ButtonBACK.PerformClick() : Pump()
         Assert.True(f.IsDisposed)
         Assert.False(DisconnectFromHID()) ' the device was let go
-        F_.FormProdottiV5.Dispose()
+        Forms.FormProdottiV5.Dispose()
         Apri("AF40610V01", &HFAB5)
         f.ButtonEXIT.PerformClick() : Pump()
         Assert.True(f.IsDisposed)

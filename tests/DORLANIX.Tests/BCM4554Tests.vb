@@ -17,9 +17,6 @@ Public Class BCM4554Tests
     Private FileName As String, Seen As New List(Of String)
     Private Const Cfg As String = "0102030405060708090A0B0C0D0E0F10", Key As String = "ENCRYPTION_KEY_PLACEHOLDER"
     Private Const Header As String = "DSP35S4G#0xFB30#64304#BCM4554#DSP35 [D3]#MARIO [M]#BANCO [1]#X#B1T1#" & vbCr & "N#COMANDO#TESTO#"
-    Private Shared Function F() As DORLANIX.My.MyProject.MyForms
-        Return DORLANIX.My.MyProject.Forms
-    End Function
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT") ' as the analyzers' parser
@@ -91,27 +88,27 @@ Public Class BCM4554Tests
 
     Private Function Main(Optional debugPanel As Boolean = False) As FormBCM4554_Main
         DEBUG = debugPanel
-        F.FormBCM4554_Main.Show()
+        Forms.FormBCM4554_Main.Show()
         Pump(Function() DeviceConnesso, 1000)
-        Return F.FormBCM4554_Main
+        Return Forms.FormBCM4554_Main
     End Function
 
     Private Function Collaudo(Optional script As String = Nothing) As FormBCM4554_debug
         If script IsNot Nothing Then S.Default.FILE_COLL_DSP = Nuovo("coll.txt", Header & vbCr & script)
         Main(True)
-        Return F.FormBCM4554_debug
+        Return Forms.FormBCM4554_debug
     End Function
 
     <Fact>
     Public Sub OpenFromTheProductList()
-        F.FormSplash.Show()
+        Forms.FormSplash.Show()
         language = "ENG"
-        Clic(F.FormSplash.PictureBoxENG)
-        F.FormProdottiV5.TabControlProdotti.SelectTab(dCSS.selectedPRODUCT.graphic.page)
-        Clic(F.FormProdottiV5.PictureBox_21, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Clic(Forms.FormSplash.PictureBoxENG)
+        Forms.FormProdottiV5.TabControlProdotti.SelectTab(dCSS.selectedPRODUCT.graphic.page)
+        Clic(Forms.FormProdottiV5.PictureBox_21, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Pump(Function() DeviceConnesso, 1000)
-        Assert.True(F.FormBCM4554_Main.Visible)
-        Assert.Equal(&HFB30UI, F.FormBCM4554_Main.local_PID_USB)
+        Assert.True(Forms.FormBCM4554_Main.Visible)
+        Assert.Equal(&HFB30UI, Forms.FormBCM4554_Main.local_PID_USB)
     End Sub
 
     <Fact>
@@ -150,7 +147,7 @@ Public Class BCM4554Tests
         Dim w = Main()
         Clic(w.ButtonREAD)
         Clic(w.ButtonPRINT)
-        Dim p = F.FormBCM4554_Print
+        Dim p = Forms.FormBCM4554_Print
         Dim bm = CType(p.PictureBoxCFG.Image, Drawing.Bitmap)
         Assert.True(Enumerable.Range(20, 60).Sum(Function(y) Enumerable.Range(14, 400).Count(Function(x) bm.GetPixel(x, y).R < 100)) > 500) ' the bytes drawn
         p.ButtonPRINT2.ButtonX.PerformClick()
@@ -228,7 +225,7 @@ Public Class BCM4554Tests
         Clic(d.ButtonReadCFG)
         Assert.Equal({"00: 1 (0x01)", "63: 255 (0xFF)"}, {d.TextBoxFoot.Lines(0), d.TextBoxFoot.Lines(63)})
         Clic(d.ButtonReadPWM)
-        Assert.Equal(Hex((Cfg & Cfg).PadRight(640, "F"c)), F.FormBCM4554_Main.bBuffer_BCM4554)
+        Assert.Equal(Hex((Cfg & Cfg).PadRight(640, "F"c)), Forms.FormBCM4554_Main.bBuffer_BCM4554)
     End Sub
 
     <Fact>

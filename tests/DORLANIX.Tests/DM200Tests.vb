@@ -7,11 +7,6 @@ Imports mcHID
 Public Class DM200Tests
     Implements IDisposable
 
-    Private Shared ReadOnly Property F As DORLANIX.My.MyProject.MyForms
-        Get
-            Return DORLANIX.My.MyProject.Forms
-        End Get
-    End Property
 
     Private ReadOnly memFile As String = IO.Path.GetTempFileName()
     ' The files the dialogs open, in a small folder that stays (a folder of thousands of entries, the temporary one, can
@@ -29,7 +24,7 @@ Public Class DM200Tests
         DEBUG = True
         SimulatedHid.Plug(&H4D8, &HFB05, memFile)
         user.Start()
-        w = F.FormDM200_Main
+        w = Forms.FormDM200_Main
         w.OpenFileDialog1.InitialDirectory = dir : w.SaveFileDialog1.InitialDirectory = dir
         w.Show()
         Pump()
@@ -58,12 +53,12 @@ Public Class DM200Tests
             End If
         Next
         If typed Is Nothing Then Return
-        If F.FormDM200_Password.Visible Then
-            F.FormDM200_Password.MaskedTextBox1.Text = typed : typed = Nothing
-            PressEnter(F.FormDM200_Password.MaskedTextBox1)
-        ElseIf F.FormDM200_NSERIE.Visible Then
-            F.FormDM200_NSERIE.TextBoxNSERIE.Text = typed : typed = Nothing
-            PressEnter(F.FormDM200_NSERIE.TextBoxNSERIE)
+        If Forms.FormDM200_Password.Visible Then
+            Forms.FormDM200_Password.MaskedTextBox1.Text = typed : typed = Nothing
+            PressEnter(Forms.FormDM200_Password.MaskedTextBox1)
+        ElseIf Forms.FormDM200_NSERIE.Visible Then
+            Forms.FormDM200_NSERIE.TextBoxNSERIE.Text = typed : typed = Nothing
+            PressEnter(Forms.FormDM200_NSERIE.TextBoxNSERIE)
         End If
     End Sub
 
@@ -95,9 +90,9 @@ Public Class DM200Tests
     Public Sub ConnectOnlyForTheDM200Product(product As String, led As String)
         w.Close() : Pump()
         DORLANIX.My.MySettings.Default.PRODOTTO = product
-        F.FormDM200_Main.Show() : Pump()
-        Assert.Equal(led, F.FormDM200_Main.TextBoxLED.Text)
-        F.FormDM200_Main.Dispose()
+        Forms.FormDM200_Main.Show() : Pump()
+        Assert.Equal(led, Forms.FormDM200_Main.TextBoxLED.Text)
+        Forms.FormDM200_Main.Dispose()
     End Sub
 
     <Fact>
@@ -185,8 +180,8 @@ Public Class DM200Tests
     Public Sub FirmwareUpdateSendsEveryBlock()
         Dim upg = IO.Path.Combine(dir, "dm200.upg") ' a file made for the DM200: header, then 4034 records of 16 bytes
         IO.File.WriteAllText(upg, "DM200 TEST" & vbCrLf & String.Concat(Enumerable.Range(0, 4034).Select(Function(r) ":10" & (r * 16 And &HFFFF).ToString("X4") & "00" & String.Concat(Enumerable.Range(0, 16).Select(Function(b) (r + b And 255).ToString("X2"))) & "FF" & vbCrLf)))
-        F.FormAT40_Main.OpenFileDialog1.InitialDirectory = dir ' the update window's file dialog
-        AT40Tests.Aggiorna(F.FormAT40_UpdateUC) ' select it, unplug and plug the device again
+        Forms.FormAT40_Main.OpenFileDialog1.InitialDirectory = dir ' the update window's file dialog
+        AT40Tests.Aggiorna(Forms.FormAT40_UpdateUC) ' select it, unplug and plug the device again
         SaveOrLoad(w.ButtonUpdateFW, upg)
         Assert.Equal("512", Device()("flash_blocks"))
         Assert.True(w.Enabled)
@@ -208,8 +203,8 @@ Public Class DM200Tests
         Dim back As New Timer With {.Interval = 300}
         AddHandler back.Tick, Sub()
                                   back.Stop()
-                                  seen = String.Join("|", F.FormDM200_Print.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).Select(Function(c) c.Text))
-                                  F.FormDM200_Print.ButtonBACK.PerformClick()
+                                  seen = String.Join("|", Forms.FormDM200_Print.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).Select(Function(c) c.Text))
+                                  Forms.FormDM200_Print.ButtonBACK.PerformClick()
                               End Sub
         back.Start()
         Click(w.ButtonPRINT)
@@ -222,14 +217,14 @@ Public Class DM200Tests
         Dim back As New Timer With {.Interval = 300}
         AddHandler back.Tick, Sub()
                                   back.Stop()
-                                  F.FormINFO.ButtonBACK.PerformClick()
+                                  Forms.FormINFO.ButtonBACK.PerformClick()
                               End Sub
         back.Start()
         Click(w.ButtonINFO)
-        Assert.False(F.FormINFO.Visible)
+        Assert.False(Forms.FormINFO.Visible)
         Click(w.ButtonHelp)
-        Assert.True(F.FormDM200_ConnSch.Visible)
-        F.FormDM200_ConnSch.Close()
+        Assert.True(Forms.FormDM200_ConnSch.Visible)
+        Forms.FormDM200_ConnSch.Close()
     End Sub
 
     <Fact>
@@ -275,7 +270,7 @@ Public Class DM200Tests
         Assert.Equal("31", w.TextBoxTemp.Text)
         w.TextBoxSend.Text = "onid 77"
         Click(w.ButtonSend) ' hidden even in DEBUG: the routine beneath
-        Assert.Contains("Ok", F.FormRX.TextBoxRX.Text)
+        Assert.Contains("Ok", Forms.FormRX.TextBoxRX.Text)
         Assert.Equal("77", Device()("onid"))
     End Sub
 
@@ -285,8 +280,8 @@ Public Class DM200Tests
         w.ButtonBACK.PerformClick() : Pump() ' the product list opens (its own load belongs to the start)
         Assert.True(w.IsDisposed)
         Assert.False(DisconnectFromHID())
-        F.FormProdottiV5.Dispose()
-        w = F.FormDM200_Main : w.Show() : Pump()
+        Forms.FormProdottiV5.Dispose()
+        w = Forms.FormDM200_Main : w.Show() : Pump()
         w.ButtonEXIT.PerformClick() : Pump()
         Assert.True(w.IsDisposed)
         Assert.False(DisconnectFromHID()) ' already left

@@ -35,7 +35,7 @@ Public Class DM204Tests
         m.Image = img : m.Password = password : m("flex.onid") = "4321" : m("flex.tsid") = "4000" : m.Save()
         DEBUG = debugPanel
         SimulatedHid.Plug(&H4D8, &HFB06, mem)
-        f = Frm.FormDM204_Main
+        f = Forms.FormDM204_Main
         f.Show()
         For i = 1 To 300 : Application.DoEvents() : Threading.Thread.Sleep(10) : If DeviceConnesso Then Exit For
         Next
@@ -51,7 +51,6 @@ Public Class DM204Tests
         Directory.Delete(dir, True)
     End Sub
 
-    Private Shared ReadOnly Property Frm As DORLANIX.My.MyProject.MyForms = DORLANIX.My.MyProject.Forms
 
     ' Answers message boxes, file dialogs and the password prompt as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
@@ -158,8 +157,8 @@ Public Class DM204Tests
         f.ButtonREADin.PerformClick()
         Dim shown = ""
         OnTick = Sub()
-                     shown = Frm.FormDM204_Print.TextBoxCH.Text
-                     Frm.FormDM204_Print.ButtonBACK.PerformClick()
+                     shown = Forms.FormDM204_Print.TextBoxCH.Text
+                     Forms.FormDM204_Print.ButtonBACK.PerformClick()
                  End Sub
         f.ButtonPRINT.PerformClick()
         Assert.EndsWith("E33", shown)
@@ -192,7 +191,7 @@ Public Class DM204Tests
     Public Sub VideoAdjust()
         Open()
         f.ButtonV2.PerformClick()
-        Dim v = Frm.FormDM204_VideoReg
+        Dim v = Forms.FormDM204_VideoReg
         Assert.Equal(128, v.TrackBarContrast.Value)
         v.TrackBarContrast.Value = 140
         Raise(v.TrackBarContrast, "OnMouseUp")
@@ -206,8 +205,8 @@ Public Class DM204Tests
         Open()
         Dim shown = False
         OnTick = Sub()
-                     shown = Frm.FormINFO.Visible
-                     Frm.FormINFO.ButtonBACK.PerformClick()
+                     shown = Forms.FormINFO.Visible
+                     Forms.FormINFO.ButtonBACK.PerformClick()
                  End Sub
         f.ButtonINFO.PerformClick()
         Assert.True(shown And f.Visible)
@@ -224,11 +223,11 @@ Public Class DM204Tests
 
     <Fact>
     Public Sub BackAndExit()
-        Frm.FormSplash.Show() ' the start, that BACK returns to
+        Forms.FormSplash.Show() ' the start, that BACK returns to
         Open()
         f.ButtonBACK.PerformClick()
-        Assert.True(f.IsDisposed And Frm.FormProdottiV5.Visible)
-        Assert.Equal(selectedPRODUCT.graphic.page, Frm.FormProdottiV5.TabControlProdotti.SelectedIndex)
+        Assert.True(f.IsDisposed And Forms.FormProdottiV5.Visible)
+        Assert.Equal(selectedPRODUCT.graphic.page, Forms.FormProdottiV5.TabControlProdotti.SelectedIndex)
         Open()
         f.ButtonEXIT.PerformClick()
         Assert.True(f.IsDisposed)

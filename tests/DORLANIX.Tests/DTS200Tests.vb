@@ -7,11 +7,6 @@ Imports DORLANIX
 Public Class DTS200Tests
     Implements IDisposable
 
-    Private Shared ReadOnly Property F As DORLANIX.My.MyProject.MyForms
-        Get
-            Return DORLANIX.My.MyProject.Forms
-        End Get
-    End Property
     ' Names of this run only: other test runs on the machine may have their own pair.
     Shared ReadOnly PORTA As String = "/dev/ttyUSBDTS200T" & Process.GetCurrentProcess().Id
     Shared ReadOnly SIM As String = "/tmp/ttyDTS200SIM-" & Process.GetCurrentProcess().Id
@@ -27,7 +22,7 @@ Public Class DTS200Tests
         IO.File.WriteAllText(Stato, "freq=1250" & vbLf)
         VarGlobali.language = "ENG"
         DORLANIX.My.MySettings.Default.PRODOTTO = "DTS200V01" ' as the product list sets it
-        F.FormDTS200_Main = Nothing ' a window left by another test is not this one's
+        Forms.FormDTS200_Main = Nothing ' a window left by another test is not this one's
         Pilota.Start()
     End Sub
 
@@ -50,7 +45,7 @@ Public Class DTS200Tests
         Pilota.Stop()
         For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) Not x.IsDisposed).ToList() : w.Close() : Next
         If Finestra IsNot Nothing Then Finestra.SerialPortDTS.Close()
-        F.FormDTS200_Main = Nothing
+        Forms.FormDTS200_Main = Nothing
         For Each p In Processi.AsEnumerable().Reverse() ' the stand-ins before their links
             Try
                 p.Kill()
@@ -113,21 +108,21 @@ Public Class DTS200Tests
     Function Connetti() As FormDTS200_Main
         Avvia()
         Quando("FormDTS200_COM", Sub()
-                                  F.FormDTS200_COM.ComboBoxCOM.SelectedItem = PORTA
-                                  F.FormDTS200_COM.ButtonOK.PerformClick()
+                                  Forms.FormDTS200_COM.ComboBoxCOM.SelectedItem = PORTA
+                                  Forms.FormDTS200_COM.ButtonOK.PerformClick()
                               End Sub)
         Return Apri()
     End Function
 
     Function Apri() As FormDTS200_Main
-        Finestra = F.FormDTS200_Main
+        Finestra = Forms.FormDTS200_Main
         Finestra.Show()
         Return Finestra
     End Function
 
     Function Scansiona() As FormDTS200_Main
         Dim m = Connetti()
-        Quando("FormDTS200_FreqIN", Sub() Digita(F.FormDTS200_FreqIN.TextBoxFreq, "1250" & vbCr))
+        Quando("FormDTS200_FreqIN", Sub() Digita(Forms.FormDTS200_FreqIN.TextBoxFreq, "1250" & vbCr))
         m.ButtonFreqIN.PerformClick()
         Premi(m.PulsanteScan)
         Return m
@@ -147,9 +142,9 @@ Public Class DTS200Tests
 
     <Fact> Sub InputParametersGoToTheTunerOnScan()
         Dim m = Connetti()
-        Quando("FormDTS200_FreqIN", Sub() Digita(F.FormDTS200_FreqIN.TextBoxFreq, "1400" & vbCr))
+        Quando("FormDTS200_FreqIN", Sub() Digita(Forms.FormDTS200_FreqIN.TextBoxFreq, "1400" & vbCr))
         m.ButtonFreqIN.PerformClick()
-        Quando("FormDTS200_SR", Sub() Digita(F.FormDTS200_SR.TextBoxSR, "22000" & vbCr))
+        Quando("FormDTS200_SR", Sub() Digita(Forms.FormDTS200_SR.TextBoxSR, "22000" & vbCr))
         m.ComboBoxSRIN.SelectedItem = "MAN"
         m.ComboBoxPolIN.SelectedIndex = 1
         Premi(m.PulsanteScan)
@@ -174,7 +169,7 @@ Public Class DTS200Tests
     <Fact> Sub EnableServiceWithLcnThenDisable()
         Dim m = Scansiona()
         Premi(m.PulsanteLCN)
-        Quando("FormDTS200_LCN", Sub() Digita(F.FormDTS200_LCN.TextBoxLCN, "7" & vbCr))
+        Quando("FormDTS200_LCN", Sub() Digita(Forms.FormDTS200_LCN.TextBoxLCN, "7" & vbCr))
         Dim nodo = m.TreeViewInput.Nodes(0).Nodes(0)
         Premi(m.TreeViewInput) : m.TreeViewInput.SelectedNode = nodo
         Assert.Equal("[PID=01001] [LCN=007] ALPHAONE", nodo.Text)
@@ -202,15 +197,15 @@ Public Class DTS200Tests
     <Fact> Sub AdvancedNetworkWritesAndReadsBack()
         Dim m = Connetti()
         Quando("FormDTS200_Advanced", Sub()
-                                          F.FormDTS200_Advanced.TextBoxONID.Text = "777"
-                                          Premi(F.FormDTS200_Advanced.PulsanteOK)
-                                      End Sub, Function() F.FormDTS200_Advanced.TextBoxNID.Text <> "")
+                                          Forms.FormDTS200_Advanced.TextBoxONID.Text = "777"
+                                          Premi(Forms.FormDTS200_Advanced.PulsanteOK)
+                                      End Sub, Function() Forms.FormDTS200_Advanced.TextBoxNID.Text <> "")
         Premi(m.PulsanteAdvanced)
         Dim onid = ""
         Quando("FormDTS200_Advanced", Sub()
-                                          onid = F.FormDTS200_Advanced.TextBoxONID.Text
-                                          Premi(F.FormDTS200_Advanced.PulsanteBack)
-                                      End Sub, Function() F.FormDTS200_Advanced.TextBoxNID.Text <> "")
+                                          onid = Forms.FormDTS200_Advanced.TextBoxONID.Text
+                                          Premi(Forms.FormDTS200_Advanced.PulsanteBack)
+                                      End Sub, Function() Forms.FormDTS200_Advanced.TextBoxNID.Text <> "")
         Premi(m.PulsanteAdvanced)
         Assert.Equal("777", onid)
     End Sub
@@ -253,7 +248,7 @@ Public Class DTS200Tests
         Dim m = Scansiona()
         Dim dts = IO.Path.GetTempFileName() & ".dts"
         Quando("FormDTS200_MANCFG", Sub()
-                                        With F.FormDTS200_MANCFG
+                                        With Forms.FormDTS200_MANCFG
                                             .TextBoxSID.Text = "4321" : .TextBoxLCN.Text = "12"
                                             Premi(.PulsanteADD) : Premi(.PulsanteSAVE)
                                         End With
@@ -266,15 +261,15 @@ Public Class DTS200Tests
     <Fact> Sub DipTablePrintAboutShowTheirWindows()
         Dim m = Scansiona()
         Premi(m.PulsanteTabCH)
-        Assert.Equal("E21", F.FormDTS200_Tabella.DataGridViewCH(0, 9).Value)
+        Assert.Equal("E21", Forms.FormDTS200_Tabella.DataGridViewCH(0, 9).Value)
         Dim ifPrint = ""
         Quando("FormDTS200_Print", Sub()
-                                       ifPrint = F.FormDTS200_Print.TextBoxIF.Text
-                                       Premi(F.FormDTS200_Print.PulsanteClear)
+                                       ifPrint = Forms.FormDTS200_Print.TextBoxIF.Text
+                                       Premi(Forms.FormDTS200_Print.PulsanteClear)
                                    End Sub)
         Premi(m.PulsantePrint)
         Assert.Equal("1250 MHz", ifPrint)
-        Quando("FormINFO", Sub() F.FormINFO.Close())
+        Quando("FormINFO", Sub() Forms.FormINFO.Close())
         Premi(m.PulsanteAbout)
         Assert.True(m.Visible)
     End Sub
@@ -284,9 +279,9 @@ Public Class DTS200Tests
         Dim upg = IO.Path.GetTempFileName() & ".upg"
         Dim dati = Enumerable.Range(0, 80).Select(Function(i) CByte(i)).ToArray()
         IO.File.WriteAllText(upg, "DTS200 v2.4" & String.Concat(Enumerable.Range(0, 5).Select(Function(r) ":10000000" & String.Concat(dati.Skip(16 * r).Take(16).Select(Function(b) b.ToString("X2"))) & "00" & vbCrLf)))
-        Quando("FormDTS200_UpdateUC", Sub() F.FormDTS200_UpdateUC.ButtonSelect.PerformClick())
+        Quando("FormDTS200_UpdateUC", Sub() Forms.FormDTS200_UpdateUC.ButtonSelect.PerformClick())
         File(m.OpenFileDialog1, upg)
-        Quando("FormDTS200_UpdateUC", Sub() F.FormDTS200_UpdateUC.ButtonON.PerformClick(), Function() F.FormDTS200_UpdateUC.ButtonON.Visible)
+        Quando("FormDTS200_UpdateUC", Sub() Forms.FormDTS200_UpdateUC.ButtonON.PerformClick(), Function() Forms.FormDTS200_UpdateUC.ButtonON.Visible)
         Premi(m.PulsanteUpdateFW)
         Assert.Equal(dati.Concat(Enumerable.Repeat(CByte(&HFF), 48)), IO.File.ReadAllBytes(Stato & ".fw"))
     End Sub
@@ -307,9 +302,9 @@ Public Class DTS200Tests
         Dim dev = New IO.FileStream(SIM, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite, 1)
         Dim r = Text.Encoding.ASCII.GetBytes(vbCrLf & "FLEX sw 1.60" & vbLf)
         Quando("FormDTS200_COM", Sub()
-                                  F.FormDTS200_COM.ComboBoxCOM.SelectedItem = PORTA
+                                  Forms.FormDTS200_COM.ComboBoxCOM.SelectedItem = PORTA
                                   dev.Write(r, 0, r.Length) : dev.Flush()
-                                  F.FormDTS200_COM.ButtonOK.PerformClick()
+                                  Forms.FormDTS200_COM.ButtonOK.PerformClick()
                               End Sub)
         Apri()
         dev.Dispose()

@@ -16,7 +16,6 @@ Public Class DTS300Tests
     ' How the user answers message boxes, file dialogs (name typed), the LCN prompt and the service choice.
     Private Reply As DialogResult = DialogResult.Yes, Lcn As String = "12", Pick As String = "News24"
     Private ReadOnly Seen As New List(Of String), Shown As New List(Of String)
-    Private Shared ReadOnly Forms As DORLANIX.My.MyProject.MyForms = DORLANIX.My.MyProject.Forms
 
     Public Sub New()
         File.Delete(mem)

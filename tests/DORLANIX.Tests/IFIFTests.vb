@@ -23,14 +23,14 @@ Public Class IFIFTests
         SimulatedHid.Plug(&H4D8, &HFB20, mem)
         Answerer.Start()
         ' The start as a user goes: the English flag, the SATELLITE tab, the SAT32 icon.
-        Dim splash = Frm.FormSplash
+        Dim splash = Forms.FormSplash
         splash.Show()
         Raise(splash, "PictureBoxENG_MouseEnter", Nothing, EventArgs.Empty)
         Raise(splash, "PictureBox_Click", Nothing, EventArgs.Empty)
-        Dim list = Frm.FormProdottiV5, sat32 = ListaProdotti.First(Function(p) p.Testo = "SAT32")
+        Dim list = Forms.FormProdottiV5, sat32 = ListaProdotti.First(Function(p) p.Testo = "SAT32")
         list.TabControlProdotti.SelectedIndex = sat32.categoria
         Raise(list, "PictureBox_11_MouseClick", list.PictureBox_11, Left) ' row 1, column 1
-        f = Frm.FormIFIF_Main
+        f = Forms.FormIFIF_Main
         Pump(Function() DeviceConnesso)
     End Sub
 
@@ -42,9 +42,6 @@ Public Class IFIFTests
         Directory.Delete(dir, True)
     End Sub
 
-    Private Shared Function Frm() As DORLANIX.My.MyProject.MyForms
-        Return DORLANIX.My.MyProject.Forms
-    End Function
 
     ' Answers message boxes, file dialogs and the password prompt as a user would.
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
@@ -177,14 +174,14 @@ Public Class IFIFTests
     <Fact>
     Public Sub PrintAndInfo()
         Dim rows = 0, info = False
-        Later(Function() Frm.FormIFIF_Print.Visible, Sub()
-            rows = Frm.FormIFIF_Print.DataGridViewCopy.RowCount
-            Frm.FormIFIF_Print.ButtonBack.PerformClick()
+        Later(Function() Forms.FormIFIF_Print.Visible, Sub()
+            rows = Forms.FormIFIF_Print.DataGridViewCopy.RowCount
+            Forms.FormIFIF_Print.ButtonBack.PerformClick()
         End Sub)
         f.ButtonPrint.PerformClick()
-        Later(Function() Frm.FormINFO.Visible, Sub()
+        Later(Function() Forms.FormINFO.Visible, Sub()
             info = True
-            Frm.FormINFO.Close()
+            Forms.FormINFO.Close()
         End Sub)
         Raise(f, "ButtonInfo_Click", Nothing, EventArgs.Empty) ' the button shows for VERSIONE LEM only
         Assert.Equal(32, rows)
@@ -222,8 +219,8 @@ Public Class IFIFTests
     Public Sub FirmwareUpdateOfTheMicrocontroller()
         FileName = Path.Combine(dir, "fw.upg")
         File.WriteAllText(FileName, "SAT32V01" & vbCrLf & ":x" & String.Concat(Enumerable.Repeat(":10000000" & New String("A"c, 32) & "00", 4033)))
-        Dim u = Frm.FormUpdate
-        Later(Function() Frm.FormUpdateSelect.Visible, Sub() Frm.FormUpdateSelect.ButtonUC.PerformClick())
+        Dim u = Forms.FormUpdate
+        Later(Function() Forms.FormUpdateSelect.Visible, Sub() Forms.FormUpdateSelect.ButtonUC.PerformClick())
         Later(Function() u.Visible, Sub()
             u.Button1Selez.PerformClick()
             SimulatedHid.Unplug() : u.Button2Poweroff.PerformClick()
@@ -238,7 +235,7 @@ Public Class IFIFTests
     Public Sub FirmwareUpdateOfTheEN5520FlashFromAB32File() ' about 130 s: the window's own pauses (1024 x 0.1 s, then 26 s)
         FileName = Path.Combine(dir, "fw.b32")
         File.WriteAllBytes(FileName, Enumerable.Repeat(CByte(7), 1000).ToArray())
-        Later(Function() Frm.FormUpdateSelect.Visible, Sub() Frm.FormUpdateSelect.ButtonFLASH.PerformClick())
+        Later(Function() Forms.FormUpdateSelect.Visible, Sub() Forms.FormUpdateSelect.ButtonFLASH.PerformClick())
         f.ButtonUpdate.PerformClick()
         Assert.Equal("65536 " & (7000 + 64536L * 255), Dev("en5520fw")) ' the file's 1000 bytes, the rest of the 64 KiB &HFF
     End Sub
@@ -247,11 +244,11 @@ Public Class IFIFTests
     Public Sub BackShowsTheProductListOnItsTabAndExitLeaves()
         f.ButtonBack.PerformClick()
         Assert.True(f.IsDisposed)
-        Assert.True(Frm.FormProdottiV5.Visible)
-        Assert.Equal(selectedPRODUCT.graphic.page, Frm.FormProdottiV5.TabControlProdotti.SelectedIndex)
+        Assert.True(Forms.FormProdottiV5.Visible)
+        Assert.Equal(selectedPRODUCT.graphic.page, Forms.FormProdottiV5.TabControlProdotti.SelectedIndex)
         Assert.False(DisconnectFromHID()) ' already left
-        Raise(Frm.FormProdottiV5, "PictureBox_11_MouseClick", Frm.FormProdottiV5.PictureBox_11, Left)
-        Dim again = Frm.FormIFIF_Main
+        Raise(Forms.FormProdottiV5, "PictureBox_11_MouseClick", Forms.FormProdottiV5.PictureBox_11, Left)
+        Dim again = Forms.FormIFIF_Main
         Pump(Function() DeviceConnesso)
         Assert.Equal(32, again.DataGridViewDCSS.RowCount)
         again.ButtonExit.PerformClick()
@@ -271,7 +268,7 @@ Public Class IFIFTests
                 "3#HDPROTAB#RD#MEASURE#100#40<LEV<80#8<MER<40#3<NM<20#STOP", "4#HDPROTAB#WR#NO SIGNAL#12000#VH#27500#100#GO", "5#HDPROTAB#RD#MEASURE#100#40<LEV<80#8<MER<40#3<NM<20#GO"}))
             DORLANIX.My.MySettings.Default.Reset() ' the settings of a fresh install
             Raise(f, "ButtonPWM_Click", Nothing, EventArgs.Empty) ' the button shows in DEBUG only
-            Dim p = Frm.FormIFIF_PWMs
+            Dim p = Forms.FormIFIF_PWMs
             p.TabControl1.SelectedTab = p.TabPage8 ' the meter's address
             p.TextBoxIP_FIELD.Text = "127.0.0.1:" & port : p.Button11.PerformClick()
             p.TabControl1.SelectedTab = p.TabPage1 ' the test

@@ -4,6 +4,13 @@ Imports System.Windows.Forms
 ''' <summary>What the test classes do to the windows as a user's actions would.</summary>
 Friend Module Ui
 
+    ''' <summary>The program's default window instances (My.Forms), as its own code reaches them.</summary>
+    ReadOnly Property Forms As DORLANIX.My.MyProject.MyForms
+        Get
+            Return DORLANIX.My.MyProject.Forms
+        End Get
+    End Property
+
     ''' <summary>Calls an object's hidden method as its event does: a control's On... method (a click, a key,
     ''' the mouse, a timer's tick) with its event data, or a window's own handler with sender and event data.</summary>
     Sub Raise(target As Object, method As String, ParamArray args As Object())
