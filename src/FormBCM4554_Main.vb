@@ -153,7 +153,8 @@ Public Class FormBCM4554_Main
 
     ' Shows the configuration in GroupBoxMain, 16 bytes a line
     Private Sub MOSTRA_CONFIG()
-        Dim b() As Byte = BCM_CONFIG.FromStruct2Bytes
+        BCM_CONFIG.Dati = BCM_CONFIG.FromStruct2Bytes ' what is shown is what WRITE and XML take
+        Dim b() As Byte = BCM_CONFIG.Dati
         TestoCFG = ""
         For i = 0 To b.Length - 1 Step 16
             TestoCFG &= i.ToString("X2") & ":  " & BitConverter.ToString(b, i, Math.Min(16, b.Length - i)).Replace("-", " ") & vbCrLf
@@ -223,6 +224,7 @@ Public Class FormBCM4554_Main
         DisconnectFromHID()
         If DEBUG Then FormBCM4554_debug.Close()
         Close()
+        Application.Exit()
     End Sub
 
 End Class

@@ -159,7 +159,7 @@ Partial Public Class FormBCM4554_debug
 
     End Sub
 
-    Private Sub TextBoxpswuser_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxpswuser.TextChanged
+    Private Sub TextBoxpswuser_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         If CDbl(TextBoxpswuser.Text) > 999 Then TextBoxpswuser.Text = 999
     End Sub

@@ -20,10 +20,12 @@ Partial Public Class FormPRG_Main
     ''' <summary>
     ''' READ del programmatore (ModuleUSB la passa a questa finestra). La risposta a un comando
     ''' libera AttendiRiposta_uC (e le attese di FormUpdate); i byte del device finiscono in
-    ''' bufferCFG durante una lettura, o sono il ritorno del byte appena scritto.
+    ''' bufferCFG durante una lettura, o sono il ritorno del byte appena scritto. Ogni report va nel
+    ''' log RichTextBoxRX (il comando a cui risponde e i suoi byte).
     ''' </summary>
     Public Sub OnRead(ByVal pHandle As Integer)
         If hidRead(pHandle, BufferIn(0)) Then
+            RichTextBoxRX.AppendText(Hex(BufferIn(1)).PadLeft(2, "0"c) & ": " & BitConverter.ToString(BufferIn, 2, 6).Replace("-", " ") & vbCrLf)
             Select Case BufferIn(1)
                 Case RX_INVIATO
                     SemaforoAttendiPRG = False

@@ -488,6 +488,7 @@ Module ModuleJSON
             Do
                 Try
                     streamWriter.Close()
+                    Try : httpRequest.GetResponse().Close() : Catch ex2 As Exception : End Try
                     httpRequest = Nothing
                     Exit Do
                 Catch ex As Exception

@@ -112,6 +112,15 @@ Public Class BCM4554Tests
     End Sub
 
     <Fact>
+    Public Sub ExitEndsTheProgram()
+        Dim splash = Forms.FormSplash
+        splash.Show()
+        Dim w = Main()
+        Clic(w.ButtonEXIT)
+        Assert.True(w.IsDisposed And splash.IsDisposed) ' every window closed, as the other windows' EXIT
+    End Sub
+
+    <Fact>
     Public Sub ReadShowsTheDeviceConfiguration()
         Dim w = Main()
         Clic(w.ButtonREAD)
@@ -136,10 +145,11 @@ Public Class BCM4554Tests
     <Fact>
     Public Sub ExportXml()
         Dim w = Main()
-        Clic(w.ButtonREAD)
+        File.WriteAllBytes(Nuovo("short.b45"), Enumerable.Repeat(CByte(&HAB), 40).ToArray())
+        Clic(w.ButtonLOAD)
         Nuovo("cfg.XML")
         Clic(w.ButtonXML)
-        Assert.Contains("<Dati>" & Cfg, File.ReadAllText(FileName))
+        Assert.Contains("<Dati>" & New String("B"c, 80).Replace("BB", "AB") & New String("0"c, 48) & "</Dati>", File.ReadAllText(FileName)) ' as shown: padded to 64
     End Sub
 
     <Fact>
@@ -212,7 +222,10 @@ Public Class BCM4554Tests
     Public Sub SetUserPasswordOfAtMost999()
         Dim d = Collaudo()
         d.TextBoxpswuser.Text = "1234"
-        Assert.Equal("999", d.TextBoxpswuser.Text)
+        Clic(d.ButtonSetUserPsw)
+        Assert.Equal({"ATTENZIONE. PASSWORD UTENTE NON VALIDA"}, Seen)
+        d.TextBoxpswuser.Text = ""
+        d.TextBoxpswuser.Text = "999"
         Clic(d.ButtonSetUserPsw)
         Assert.Equal("999", Dev("password"))
     End Sub

@@ -182,6 +182,17 @@ Public Class PRGTests
     End Sub
 
     <Fact>
+    Public Sub DebugLogGathersTheQueryReply()
+        Device(&HFB21)
+        Dim w = Apri()
+        DEBUG = True
+        Clic(w.Button607_7A)
+        DEBUG = False
+        Assert.StartsWith("65: ", w.RichTextBoxRX.Text) ' the answer to TX_WR (101)
+        Chiudi(w)
+    End Sub
+
+    <Fact>
     Public Sub JigSelectTalksToTheJig()
         Device(&HFB13)
         Dim w = Apri()
