@@ -89,6 +89,7 @@ Public Class FormDM200_Print
                            TextBoxGV, _
                            TextBoxBT, _
                            TextBoxBV, _
+                           TextBoxOAV, _
                            TextBoxNID, _
                            TextBoxONID, _
                            TextBoxTSID, _
@@ -122,6 +123,7 @@ Public Class FormDM200_Print
                             .ComboBoxTg.Text, _
                             .TextBoxBW.Text, _
                             .ComboBoxBW.Text, _
+                            .ComboBoxPower.Text, _
                             .TextBoxNID.Text, _
                             .TextBoxONID.Text, _
                             .TextBoxTSID.Text, _
@@ -135,7 +137,7 @@ Public Class FormDM200_Print
                 TextBoxDATA.Text = Today.Date
 
                 For n = 0 To TBtipos.Length - 1
-                    ' TBtipos and LBtitolo are parallel arrays matched by index, 32 entries each.
+                    ' TBtipos and LBtitolo are parallel arrays matched by index, 33 entries each.
                     ' Adding or moving a field in one without the other shifts every later value,
                     ' and a shorter LBtitolo throws, which the Catch reports as "ERROR".
                     TBtipos(n).text = LBtitolo(n)

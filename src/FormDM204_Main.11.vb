@@ -32,7 +32,8 @@ Partial Public Class FormDM204_Main
 
     ''' <summary>
     ''' Sends a text command to the modulator ("P", text, LF CR) and gathers its reply in risposta, one
-    ''' report after the other (an empty "P" asks for the next) until the prompt ">".
+    ''' report after the other (an empty "P" asks for the next) until the prompt ">". A report that does
+    ''' not come within TimerTimeout's interval ends it with Semaforo_ErroreUSB set.
     ''' </summary>
     Public Sub InviaPassthrough(ByVal Comando As String)
         risposta = ""
@@ -44,10 +45,12 @@ Partial Public Class FormDM204_Main
                 toWrite(2 + i) = AscW(testo(i))
             Next
             AttendiPassthrough = True
+            TimerTimeout.Start()
             Write2USB(dCSS.selectedPRODUCT.core.usb)
             Do While AttendiPassthrough
                 Application.DoEvents()
             Loop
+            TimerTimeout.Stop()
             If Semaforo_ErroreUSB Or DeviceConnesso = False Then Exit Sub
             For i As Integer = 2 To 64
                 If BufferIn(i) = 0 Then Exit For
@@ -187,6 +190,7 @@ Partial Public Class FormDM204_Main
 
     Private Sub ButtonSend_Click(sender As Object, e As EventArgs) Handles ButtonSend.Click
         FormRX.Show()
+        Semaforo_ErroreUSB = False
         InviaPassthrough(TextBoxSend.Text)
         TextBoxRx.Text = risposta
         FormRX.TextBoxRX.AppendText(risposta)

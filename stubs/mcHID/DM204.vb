@@ -1,7 +1,8 @@
 ' Stand-in for mcHID.dll (part of): the DM204/DM202 4-encoder DVB-T/C modulator (product IDs &HFB06 DM204,
 ' &HFB07 DM202) on the simulated USB device. Its microcontroller keeps a configuration record ('R' read,
 ' 'W' write, 'E' output standard), serial number ('N'), DAC calibration ('Y' table, 'C' single value),
-' video registers per encoder ('B' read, 'A' set one) and a firmware loader ("UPDT" then 64-byte packets).
+' video registers per encoder ('B' read, 'A' set one) and a firmware loader ("UPDT", then FormUpdate's
+' 64-byte packets, each answered 'K' and summed, until the last one).
 ' 'P' frames carry a text command to the modulator's console; its reply (lines ended by CR, then the
 ' ">" prompt) comes back 63 characters per report, the first piece at once and each next one when the
 ' program sends an empty 'P' frame.
@@ -10,6 +11,8 @@
 Public Class DM204Family
     Implements ISimulatedFamily
 
+    ' The firmware packets FormUpdate sends for a DM204/DM202 (products list upgstep 1007, packets 0..1007)
+    Private Const Packets As Integer = 1008
     Private ReadOnly pending As New Queue(Of String)
     Private updating As Boolean
 
@@ -28,6 +31,8 @@ Public Class DM204Family
         End If
         If updating Then
             memory("update") = (Val(memory("update")) + 1).ToString()
+            memory("update_sum") = ((CLng(memory("update_sum")) + frame.Skip(1).Take(64).Sum(Function(b) CLng(b))) Mod 65536).ToString()
+            updating = CInt(memory("update")) < Packets
             out.Add(Reply(AscW("K"c)))
             Return out
         End If
@@ -38,6 +43,7 @@ Public Class DM204Family
                 If frame(2) = AscW("P"c) AndAlso frame(3) = AscW("D"c) AndAlso frame(4) = AscW("T"c) Then
                     updating = True
                     memory("update") = "0"
+                    memory("update_sum") = "0"
                 End If
             Case "R"c
                 Array.Copy(image, 2, r, 2, 45)

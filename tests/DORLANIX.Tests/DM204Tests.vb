@@ -256,6 +256,19 @@ Public Class DM204Tests
     End Sub
 
     <Fact>
+    Public Sub SendWithoutTheDeviceReturns()
+        Open(debugPanel:=True)
+        SimulatedHid.Unplug()
+        Dim sw = Stopwatch.StartNew()
+        OnTick = Sub() If sw.ElapsedMilliseconds > 6000 Then AttendiPassthrough = False ' a hang, ended to fail
+        f.TextBoxSend.Text = "getfwversion" : f.ButtonSend.PerformClick()
+        Assert.InRange(sw.ElapsedMilliseconds, 0, 6000)
+        SimulatedHid.Plug()
+        f.ButtonSend.PerformClick()
+        Assert.Contains("FPGA v1.0", f.TextBoxRx.Text)
+    End Sub
+
+    <Fact>
     Public Sub AnalyzerCommands()
         DORLANIX.My.MySettings.Default.ETL_IP = "127.0.0.1" ' the analyzer's address, on this machine
         ModuleCollaudo.connessoETL = False ' as the start leaves it (other windows' tests connect too)
