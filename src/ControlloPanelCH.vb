@@ -132,6 +132,9 @@ Namespace Global.LEM_Controls
         End Sub
 
         Private Sub Cella_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Click, LabelF.Click, LabelCH.Click
+            ' Mono keeps the mouse grabbed by the clicked label until Click returns: let it go, so the
+            ' channel window the handler shows (and waits for) gets the clicks, as on Windows
+            CType(sender, Control).Capture = False
             RaiseEvent EventoPulsantePremuto(Me)
         End Sub
 

@@ -120,7 +120,10 @@ Partial Public Class FormAT50SAW_Main
                 .ATTENCH = riga(6)
                 .AUTOLEVELING = riga(7)(0) : .SATtelealim = riga(7)(1) : .SATcfg = riga(7)(2) : .ATT20DB = riga(7)(3) : .LTE = riga(7)(4)
             End With
+            ' A file holds no versions: the boxes keep what READ (or the reset) showed
+            Dim fw = TextBoxFW.Text, hw = TextBoxHW.Text
             AGGIORNA_GRAFICA()
+            TextBoxFW.Text = fw : TextBoxHW.Text = hw
             LEGGI_GRAFICA()
         Catch ex As Exception
             MsgBox(TestoLingua.T_FILE, MsgBoxStyle.Information, "")

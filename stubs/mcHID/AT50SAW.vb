@@ -6,7 +6,8 @@
 ' the DAC divider of the level meter ('f' calibration mode, 'k' channel and divider). 'g' levels the
 ' filters itself: each active filter's attenuation brings the input level (memory "input", dBuV) down to
 ' the output level of the record; 'j' measures the output level (ADC counts). "UPDT" starts the firmware
-' loader, which takes 64-byte packets until the device is powered again. Every frame is answered.
+' loader, which takes 64-byte packets until the device is powered again, counting them in memory "update"
+' and summing their bytes (modulo 65536) in "update_sum". Every frame is answered.
 
 ''' <summary>The AT50SAW family's answers.</summary>
 Public Class AT50SAWFamily
@@ -33,6 +34,11 @@ Public Class AT50SAWFamily
         r(1) = frame(1)
         If updating Then
             memory("update") = (Val(memory("update")) + 1).ToString()
+            Dim sum = CLng(memory("update_sum"))
+            For i = 1 To 64
+                sum = (sum + frame(i)) Mod 65536
+            Next
+            memory("update_sum") = sum.ToString()
             r(1) = AscW("K"c)
             out.Add(r)
             Return out
@@ -42,6 +48,7 @@ Public Class AT50SAWFamily
                 If frame(2) = AscW("P"c) AndAlso frame(3) = AscW("D"c) AndAlso frame(4) = AscW("T"c) Then
                     updating = True
                     memory("update") = "0"
+                    memory("update_sum") = "0"
                 End If
             Case "R"c
                 Array.Copy(image, 2, r, 2, 62)

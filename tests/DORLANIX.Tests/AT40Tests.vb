@@ -136,7 +136,7 @@ Public Class AT40Tests
                                   Raise(sel.TrackBarStart, "OnScroll", EventArgs.Empty)
                                   sel.ButtonOK.PerformClick()
                               End Sub
-        Raise(f.ControlloPanelCH2, "Cella_Click", Nothing, EventArgs.Empty)
+        Raise(f.ControlloPanelCH2, "Cella_Click", f.ControlloPanelCH2, EventArgs.Empty)
         Pump()
         Assert.Equal("40-40", f.ControlloPanelCH2.TBCH)
         f.ControlloPanelCH2.GBAT = "-7dB"
