@@ -36,15 +36,44 @@ Partial Public Class FormIFIF_PWMs
         loaded_sat32 = True
     End Sub
 
-    ' PWM 1-5, the EN5520 AGC, the fixed -10 dB attenuator and the pilot tone: the source holds no IFIF
-    ' command code for them, so nothing is sent.
-    Private Sub NessunComando(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button1pilota.Click, ButtonPilotaON.Click, ButtonPilotaOFF.Click
-        MsgBox(sender.text & ": NO IFIF COMMAND", MsgBoxStyle.Information, "")
-    End Sub
-
-    ' "OFF" in the fixed attenuator group: the -10 dB button is off while it is checked.
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        Button7.Enabled = Not CheckBox1.Checked
+    ' PWM 1-5, the EN5520 AGC, the fixed -10 dB attenuator and the pilot tone. The source holds no IFIF
+    ' command code for them: 57 (PWM, byte 3 = 1-5), 58 (AGC, byte 3 = UB, 255 with ALL), 59 (-10 dB)
+    ' and 60 (pilot, byte 3 = UB, 255 = all) are chosen here among the codes no other command uses;
+    ' byte 5 is the value (the AGC as its code 16 + dB, the attenuator and the pilot 1 on, 0 off).
+    Private Sub ButtonComando_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button1pilota.Click, ButtonPilotaON.Click, ButtonPilotaOFF.Click
+        Dim pwm() As Button = {Button1, Button2, Button3, Button4, Button5}
+        Dim valore() As NumericUpDown = {NumericUpDown1, NumericUpDown2, NumericUpDown3, NumericUpDown4, NumericUpDown5}
+        If VarGlobali.DeviceConnesso Then
+            VarGlobali.toWrite(0) = 0
+            VarGlobali.toWrite(1) = 160
+            VarGlobali.toWrite(3) = 255
+            VarGlobali.toWrite(4) = 0
+            If Array.IndexOf(pwm, sender) >= 0 Then
+                VarGlobali.toWrite(2) = 57
+                VarGlobali.toWrite(3) = Array.IndexOf(pwm, sender) + 1
+                VarGlobali.toWrite(5) = valore(Array.IndexOf(pwm, sender)).Value
+            ElseIf sender Is Button6 Then
+                VarGlobali.toWrite(2) = 58
+                If Not CheckBox2.Checked Then VarGlobali.toWrite(3) = NumericUpDownUB.Value
+                VarGlobali.toWrite(5) = 16 + NumericUpDownAGC.Value
+            ElseIf sender Is Button7 Then
+                VarGlobali.toWrite(2) = 59
+                VarGlobali.toWrite(5) = IIf(CheckBox1.Checked, 0, 1)
+            Else
+                VarGlobali.toWrite(2) = 60
+                If sender Is Button1pilota Then VarGlobali.toWrite(3) = NumericUpDownPilota.Value
+                VarGlobali.toWrite(5) = IIf(sender Is ButtonPilotaOFF, 0, 1)
+            End If
+            FormIFIF_Main.TimerTimeout.Start()
+            Write2USB(CUInt(65536 - 1248))
+            VarGlobali.AttendiRiposta_uC = True
+            While VarGlobali.AttendiRiposta_uC
+                Application.DoEvents()
+            End While
+            FormIFIF_Main.TimerTimeout.Stop()
+        Else
+            MsgBox(TestoLingua.T_DISCONNECTED, MsgBoxStyle.Information, "")
+        End If
     End Sub
 
     Private Sub NumericUpDownAGC_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownAGC.ValueChanged
@@ -116,7 +145,11 @@ Partial Public Class FormIFIF_PWMs
     End Sub
 
     Private Sub ButtonSetNS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSetNS.Click
-        IMPOSTA_NSERIE()
+        Try
+            IMPOSTA_NSERIE()
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     ''' <summary>

@@ -5,7 +5,9 @@
 ' inN = input byte, outN = "slope-code level", thres = 37 hex bytes, global = global password,
 ' hardware, temperature (degrees C), adcN (counts), legacy, inputN (enable), en5520table (256 hex
 ' bytes), en5520fw (bytes and sum of the last flash image), pending (data packets still awaited),
-' loader (packets and byte sum the microcontroller loader got since "UPDT"), loading (1 while it loads).
+' loader (packets and byte sum the microcontroller loader got since "UPDT"), loading (1 while it loads);
+' the test page's pwm1..pwm5, agcN and pilotN (N = UB 0..31), atten10 (1 = the fixed -10 dB on).
+' The uploaded table becomes the slots on the reboot that follows it.
 
 Public Class IFIFFamily
     Implements ISimulatedFamily
@@ -112,6 +114,15 @@ Public Class IFIFFamily
                 Array.Copy(thres, 0, r, 7, 37)
             Case 51
                 memory("boots") = CStr(Val(memory("boots")) + 1)
+                If memory("pendingkind") = "table" AndAlso memory("pending") = "0" Then
+                    ' The reboot starts on the uploaded table: 8 bytes a slot (ID - 1, slot number, OUT MHz
+                    ' high/low, bw, IF MHz high/low, io byte) into the slots the registers read.
+                    Dim t = HexBytes(memory("en5520table"), 256)
+                    For k = 0 To 255 Step 8
+                        memory("slot" & (t(k) + 1).ToString("00")) = String.Join(" ", New Integer() {t(k + 1) - 1, t(k + 5) * 256 + t(k + 6) - 300, t(k + 2) * 256 + t(k + 3) - 200, t(k + 4), t(k + 7)})
+                    Next
+                    memory("pendingkind") = ""
+                End If
             Case 53
                 memory("legacy") = CStr(frame(3))
             Case 54
@@ -120,6 +131,11 @@ Public Class IFIFFamily
                 r(11) = CByte(v And &HFF) : r(12) = CByte(v >> 8)
             Case 56
                 memory("input" & frame(3)) = CStr(frame(4))
+            Case 57 To 60 ' the test page's PWM n (byte 3), AGC and pilot of a UB (byte 3, 255 = all), -10 dB
+                Dim name = {"pwm", "agc", "atten10", "pilot"}(cmd - 57)
+                For Each u In If(frame(3) = 255, Enumerable.Range(0, 32), {CInt(frame(3))})
+                    memory(name & If(cmd = 59, "", CStr(u))) = CStr(frame(5))
+                Next
         End Select
         Return replies
     End Function

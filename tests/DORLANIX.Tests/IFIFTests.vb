@@ -115,10 +115,28 @@ Public Class IFIFTests
         Assert.Equal("17", Dev("in2")) ' QUATTRO, VH
         f.CheckBoxLong.Checked = False
         f.CheckBoxON1.Checked = True
+        f.DataGridViewDCSS.CurrentCell = f.DataGridViewDCSS(COL_FreqOUT, 0)
+        f.DataGridViewDCSS.CurrentCell.Value = 1000
         f.ButtonWrite.PerformClick()
         Assert.Equal("144", Dev("in0")) ' QUATTRO with supply
         Assert.Equal("1", Dev("boots"))
-        Assert.StartsWith("00 01 03 CE 24 03 B6 00 01 02 03 F2", Dev("en5520table"))
+        Assert.StartsWith("00 01 03 E8 24 03 B6 00 01 02 03 F2", Dev("en5520table"))
+        f.ButtonRead.PerformClick()
+        Assert.Equal("01|01|IN1|10700|950|36|1000|OUT1|False", Row(0)) ' the table the short write sent
+    End Sub
+
+    <Fact>
+    Public Sub TestPageSendsPwmAndPilot()
+        Raise(f, "ButtonPWM_Click", Nothing, EventArgs.Empty) ' the button shows in DEBUG only
+        Dim p = Forms.FormIFIF_PWMs
+        p.TabControl1.SelectedTab = p.TabPage4 ' PWMs
+        p.NumericUpDown3.Value = 120
+        p.Button3.PerformClick()
+        p.TabControl1.SelectedTab = p.TabPage6 ' COMANDI
+        p.NumericUpDownPilota.Value = 7
+        p.Button1pilota.PerformClick()
+        Assert.Equal("120", Dev("pwm3"))
+        Assert.Equal("1", Dev("pilot7"))
     End Sub
 
     <Fact>
