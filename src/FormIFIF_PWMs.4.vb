@@ -64,16 +64,21 @@ Partial Public Class FormIFIF_PWMs
                 If sender Is Button1pilota Then VarGlobali.toWrite(3) = NumericUpDownPilota.Value
                 VarGlobali.toWrite(5) = IIf(sender Is ButtonPilotaOFF, 0, 1)
             End If
-            FormIFIF_Main.TimerTimeout.Start()
-            Write2USB(CUInt(65536 - 1248))
-            VarGlobali.AttendiRiposta_uC = True
-            While VarGlobali.AttendiRiposta_uC
-                Application.DoEvents()
-            End While
-            FormIFIF_Main.TimerTimeout.Stop()
+            InviaComando()
         Else
             MsgBox(TestoLingua.T_DISCONNECTED, MsgBoxStyle.Information, "")
         End If
+    End Sub
+
+    ' Sends toWrite to the SAT32 and waits for its reply, as Button13 does.
+    Private Sub InviaComando()
+        FormIFIF_Main.TimerTimeout.Start()
+        Write2USB(CUInt(65536 - 1248))
+        VarGlobali.AttendiRiposta_uC = True
+        While VarGlobali.AttendiRiposta_uC
+            Application.DoEvents()
+        End While
+        FormIFIF_Main.TimerTimeout.Stop()
     End Sub
 
     Private Sub NumericUpDownAGC_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownAGC.ValueChanged
@@ -104,13 +109,7 @@ Partial Public Class FormIFIF_PWMs
             For n = 0 To radio.Length - 1
                 If radio(n).Checked Then VarGlobali.toWrite(5) = canale(n)
             Next
-            FormIFIF_Main.TimerTimeout.Start()
-            Write2USB(CUInt(65536 - 1248))
-            VarGlobali.AttendiRiposta_uC = True
-            While VarGlobali.AttendiRiposta_uC
-                Application.DoEvents()
-            End While
-            FormIFIF_Main.TimerTimeout.Stop()
+            InviaComando()
             TextBoxData.Text = BufferIn(11) * 256 + BufferIn(12)
             TextBoxVolt.Text = Math.Round(CDbl(TextBoxData.Text) * (3.22265625 / 1000), 2) & "V"
         Else
