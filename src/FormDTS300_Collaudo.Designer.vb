@@ -46,7 +46,7 @@ Partial Class FormDTS300_Collaudo
         Me.TextBoxFile = New System.Windows.Forms.TextBox()
         Me.ButtonFILE = New System.Windows.Forms.Button()
         Me.ButtonSendFile = New System.Windows.Forms.Button()
-        Me.SerialPortDTS300 = New System.IO.Ports.SerialPort(Me.components)
+        Me.SerialPortDTS300 = New PortaSeriale(Me.components)
         Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.TimerRXX = New System.Windows.Forms.Timer(Me.components)
         Me.TextBox6 = New System.Windows.Forms.TextBox()
@@ -913,7 +913,7 @@ Partial Class FormDTS300_Collaudo
     Friend WithEvents TextBoxFile As System.Windows.Forms.TextBox
     Friend WithEvents ButtonFILE As System.Windows.Forms.Button
     Friend WithEvents ButtonSendFile As System.Windows.Forms.Button
-    Friend WithEvents SerialPortDTS300 As System.IO.Ports.SerialPort
+    Friend WithEvents SerialPortDTS300 As PortaSeriale
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents TimerRXX As System.Windows.Forms.Timer
     Friend WithEvents TextBox6 As System.Windows.Forms.TextBox

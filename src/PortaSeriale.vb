@@ -3,13 +3,14 @@ Imports System.IO.Ports
 Imports System.Runtime.InteropServices
 
 ''' <summary>
-''' A SerialPort that also works under Mono, for the serial windows (FormDTS200_Main, FormAT50_Main). Mono's
-''' SerialPort never raises DataReceived, and cannot open a pseudo-terminal (a serial link made with socat: its
-''' DTR/RTS ioctls fail there). Open uses the real port when it opens, else the device file itself through the
-''' C library: plain read and write calls, with no stream buffer (a FileStream doing both on a pty writes the
-''' bytes it has read ahead back out with the next write). A reader thread then raises DataReceived as Windows
-''' does; ReadExisting, BytesToRead and ReadByte (within ReadTimeout) take what it has read. The reader of a
-''' closed port stops within 50 ms and closes its device file, so it never takes the replies of a new one.
+''' A SerialPort that also works under Mono, for the serial windows (FormDTS200_Main, FormAT50_Main and the command
+''' file of FormDTS300_Collaudo). Mono's SerialPort never raises DataReceived, and cannot open a pseudo-terminal (a
+''' serial link made with socat: its DTR/RTS ioctls fail there). Open uses the real port when it opens, else the
+''' device file itself through the C library: plain read and write calls, with no stream buffer (a FileStream doing
+''' both on a pty writes the bytes it has read ahead back out with the next write). A reader thread then raises
+''' DataReceived as Windows does; ReadExisting, BytesToRead and ReadByte (within ReadTimeout) take what it has read,
+''' DiscardInBuffer drops it. The reader of a closed port stops within 50 ms and closes its device file, so it never
+''' takes the replies of a new one.
 ''' </summary>
 Public Class PortaSeriale
     Inherits SerialPort
@@ -128,6 +129,13 @@ Public Class PortaSeriale
             Return b
         End SyncLock
     End Function
+
+    Public Shadows Sub DiscardInBuffer()
+        If MyBase.IsOpen Then MyBase.DiscardInBuffer()
+        SyncLock Ricevuti
+            Ricevuti.Clear()
+        End SyncLock
+    End Sub
 
     Public Shadows Sub Write(testo As String)
         Dim bytes = Encoding.GetBytes(testo)

@@ -6,7 +6,8 @@
 ' 'J' output standard (the modulator restarts), 'N' serial, 'Y' DAC table, 'C' single DAC value.
 ' The dish sees one transponder (1234.5 MHz IF, 27500 kBd, vertical, SAT A) with the services below; the
 ' tuner locks when its settings match it. At power-on the boot loader says "DTS3"; answering the same
-' signature starts a firmware update of 1344 blocks of 64 bytes. Settings live in the device memory.
+' signature starts a firmware update of 1344 blocks of 64 bytes (fwblocks counts them, fwsum sums their bytes
+' mod 65536). Settings live in the device memory; the tuner's FEC code is fecin, the modulator's fec.
 Imports System.Globalization
 Imports System.Text
 
@@ -42,11 +43,12 @@ Public Class DTS300Family
             Dim blocks = CInt(m("update")) + 1
             m("update") = If(blocks >= FirmwareBlocks, "", CStr(blocks))
             m("fwblocks") = CStr(blocks)
+            m("fwsum") = CStr((Num(m, "fwsum", 0) + frame.Skip(1).Take(64).Sum(Function(x) CInt(x))) Mod 65536)
             r.Add(Report(6, ""))
             Return r
         End If
         If frame(1) = AscW("D"c) AndAlso frame(2) = AscW("T"c) AndAlso frame(3) = AscW("S"c) AndAlso frame(4) = AscW("3"c) Then
-            m("update") = "0"
+            m("update") = "0" : m("fwsum") = "0"
             r.Add(Report(0, "DTS3"))
             Return r
         End If
@@ -73,7 +75,7 @@ Public Class DTS300Family
                 If frame(2) = AscW("R"c) Then
                     Dim b(64) As Byte
                     b(1) = tipo
-                    b(2) = CByte(Num(m, "fec", 14))
+                    b(2) = CByte(Num(m, "fecin", 14))
                     Dim f = Num(m, "freq", 1234500)
                     b(3) = CByte(f And 255) : b(4) = CByte((f >> 8) And 255) : b(5) = CByte((f >> 16) And 255)
                     Dim sr = Num(m, "sr", 27500)
@@ -91,7 +93,7 @@ Public Class DTS300Family
                 m(name) = If(frame(3) = AscW("1"c), "1", "0")
                 r.AddRange(Text(tipo, "Ok" & vbCrLf))
             Case 70 ' F: FEC code
-                m("fec") = CStr(frame(3))
+                m("fecin") = CStr(frame(3))
                 r.AddRange(Text(tipo, "Ok" & vbCrLf))
             Case 84 ' T: frequency kHz, 3 bytes high first
                 m("freq") = CStr(frame(3) * 65536 + frame(4) * 256 + frame(5))

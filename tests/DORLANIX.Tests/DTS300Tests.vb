@@ -117,7 +117,7 @@ Public Class DTS300Tests
         f.TextBoxFreq.Text = "1100" : f.ComboBoxPol.SelectedIndex = 1 : f.ComboBoxSR.SelectedItem = "22000"
         f.ComboBoxStandard.SelectedIndex = 2 : f.ComboBoxFECin.SelectedItem = "3/4"
         f.ButtonWRITEin.PerformClick()
-        Assert.Equal("1100000 1 22000 14", String.Join(" ", {"freq", "pol", "sr", "fec"}.Select(AddressOf Dev)))
+        Assert.Equal("1100000 1 22000 14", String.Join(" ", {"freq", "pol", "sr", "fecin"}.Select(AddressOf Dev)))
         f.TextBoxFreq.Text = "" : f.ComboBoxPol.SelectedIndex = 0 : f.ComboBoxStandard.SelectedIndex = 0
         f.ButtonREADin.PerformClick()
         Assert.Equal("1100 Horizontal (18V) 22000 DVB-S2 (8PSK) 3/4", String.Join(" ", f.TextBoxFreq.Text, f.ComboBoxPol.Text, f.ComboBoxSR.Text, f.ComboBoxStandard.Text, f.ComboBoxFECin.Text))
@@ -143,7 +143,7 @@ Public Class DTS300Tests
         f.ComboBoxStandard.SelectedIndex = 1 : f.ComboBoxFECin.SelectedItem = "3/4" : f.ButtonFECin.PerformClick()
         f.ComboBoxSR.SelectedItem = "29000" : f.ButtonSR.PerformClick()
         f.TextBoxFreq.Text = "1500" : f.ButtonFreq.PerformClick()
-        Assert.Equal("0 1 1 1 7 29000 1500000", String.Join(" ", {"supply", "pol", "22k", "dsq", "fec", "sr", "freq"}.Select(AddressOf Dev)))
+        Assert.Equal("0 1 1 1 7 29000 1500000", String.Join(" ", {"supply", "pol", "22k", "dsq", "fecin", "sr", "freq"}.Select(AddressOf Dev)))
     End Sub
 
     <Fact>
@@ -356,5 +356,25 @@ Public Class DTS300Tests
         c.ButtonCambiaFileColl.PerformClick()
         c.ButtonStartColl.PerformClick()
         Assert.Equal("77 CONF:DTV:MEAS MERF", Dev("tsid") & " " & Ivi.Visa.Interop.Instrument.Commands.Last())
+    End Sub
+
+    <Fact>
+    Public Sub ProductionTestCommandFileOverSerial()
+        Dim porta = "/dev/ttyUSBDTS300T" & Process.GetCurrentProcess().Id, sim = "/tmp/ttyDTS300SIM-" & Process.GetCurrentProcess().Id
+        Dim link = Process.Start("socat", $"pty,raw,echo=0,link={porta} pty,raw,echo=0,link={sim}")
+        Pump(Function() File.Exists(porta) AndAlso File.Exists(sim))
+        Dim dts200 = Process.Start(New ProcessStartInfo("mono", $"""{Path.Combine(AppContext.BaseDirectory, "DTS200Sim.exe")}"" {sim} {mem}.sim") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            dts200.StandardOutput.ReadLine() ' it has opened its end
+            Open(debugMode:=True)
+            File.WriteAllText(dt3, String.Join(vbCrLf, "x#9600#" & porta, "tsid 77", "tsid", "#END", ""))
+            Forms.FormDTS300_Collaudo.ButtonFILE.PerformClick()
+            Forms.FormDTS300_Collaudo.ButtonSendFile.PerformClick()
+            Assert.Equal({"x#9600#" & porta & "?", vbLf & "tsid 77?", vbLf & "tsid?"}, Seen)
+            Assert.Contains("TSID:77(0x004D)", Forms.FormDTS300_Collaudo.TextBox4.Text)
+        Finally
+            dts200.Kill() : link.Kill() : link.WaitForExit()
+            File.Delete(porta) : File.Delete(sim)
+        End Try
     End Sub
 End Class
