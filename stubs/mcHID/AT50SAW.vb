@@ -34,11 +34,7 @@ Public Class AT50SAWFamily
         r(1) = frame(1)
         If updating Then
             memory("update") = (Val(memory("update")) + 1).ToString()
-            Dim sum = CLng(memory("update_sum"))
-            For i = 1 To 64
-                sum = (sum + frame(i)) Mod 65536
-            Next
-            memory("update_sum") = sum.ToString()
+            AddToSum(memory, "update_sum", frame)
             r(1) = AscW("K"c)
             out.Add(r)
             Return out

@@ -22,11 +22,7 @@ Friend Module BootLoader
             Case ""
             Case Else
                 Dim block = CInt(memory("boot"))
-                Dim sum = CLng(memory("flash_sum"))
-                For i = 1 To 64
-                    sum = (sum + frame(i)) Mod 65536
-                Next
-                memory("flash_sum") = sum.ToString()
+                AddToSum(memory, "flash_sum", frame)
                 block += 1
                 memory("boot") = If(block >= blocks, "", block.ToString())
                 memory("flash_blocks") = block.ToString()
@@ -36,6 +32,11 @@ Friend Module BootLoader
         End Select
         Return Nothing
     End Function
+
+    ''' <summary>Adds the bytes of a 64-byte block (frame [1..64]) to the sum kept in memory(name), modulo 65536.</summary>
+    Sub AddToSum(memory As DeviceMemory, name As String, frame As Byte())
+        memory(name) = ((CLng(Val(memory(name))) + frame.Skip(1).Take(64).Sum(Function(b) CLng(b))) Mod 65536).ToString()
+    End Sub
 
     ''' <summary>A report whose bytes from [1] are the text's characters.</summary>
     Function Report(data As String) As Byte()

@@ -31,7 +31,7 @@ Public Class DM204Family
         End If
         If updating Then
             memory("update") = (Val(memory("update")) + 1).ToString()
-            memory("update_sum") = ((CLng(memory("update_sum")) + frame.Skip(1).Take(64).Sum(Function(b) CLng(b))) Mod 65536).ToString()
+            AddToSum(memory, "update_sum", frame)
             updating = CInt(memory("update")) < Packets
             out.Add(Reply(AscW("K"c)))
             Return out

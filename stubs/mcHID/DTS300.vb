@@ -43,7 +43,7 @@ Public Class DTS300Family
             Dim blocks = CInt(m("update")) + 1
             m("update") = If(blocks >= FirmwareBlocks, "", CStr(blocks))
             m("fwblocks") = CStr(blocks)
-            m("fwsum") = CStr((Num(m, "fwsum", 0) + frame.Skip(1).Take(64).Sum(Function(x) CInt(x))) Mod 65536)
+            AddToSum(m, "fwsum", frame)
             r.Add(Report(6, ""))
             Return r
         End If
