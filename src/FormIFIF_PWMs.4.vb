@@ -43,15 +43,16 @@ Partial Public Class FormIFIF_PWMs
     Private Sub ButtonComando_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button1pilota.Click, ButtonPilotaON.Click, ButtonPilotaOFF.Click
         Dim pwm() As Button = {Button1, Button2, Button3, Button4, Button5}
         Dim valore() As NumericUpDown = {NumericUpDown1, NumericUpDown2, NumericUpDown3, NumericUpDown4, NumericUpDown5}
+        Dim n = Array.IndexOf(pwm, sender)
         If VarGlobali.DeviceConnesso Then
             VarGlobali.toWrite(0) = 0
             VarGlobali.toWrite(1) = 160
             VarGlobali.toWrite(3) = 255
             VarGlobali.toWrite(4) = 0
-            If Array.IndexOf(pwm, sender) >= 0 Then
+            If n >= 0 Then
                 VarGlobali.toWrite(2) = 57
-                VarGlobali.toWrite(3) = Array.IndexOf(pwm, sender) + 1
-                VarGlobali.toWrite(5) = valore(Array.IndexOf(pwm, sender)).Value
+                VarGlobali.toWrite(3) = n + 1
+                VarGlobali.toWrite(5) = valore(n).Value
             ElseIf sender Is Button6 Then
                 VarGlobali.toWrite(2) = 58
                 If Not CheckBox2.Checked Then VarGlobali.toWrite(3) = NumericUpDownUB.Value
