@@ -242,7 +242,7 @@ Partial Public Class FormIFIF_Main
                 FreqINH = ElencoSlots(ContatoreBytes).FreqIN / 1000
                 ' The "OUT" and "IN" letters are trimmed from both ends, leaving the 1-based
                 ' number. For example, "IN3" becomes 3, and then 2 after the -1.
-                TypeOut = Convert.ToByte((ElencoSlots(ContatoreBytes).OutNr.trim("O").trim("U").trim("T") - 1) >> 3)
+                TypeOut = Convert.ToByte((ElencoSlots(ContatoreBytes).OutNr.trim("O").trim("U").trim("T") - 1) << 3)
                 TypeIn = Convert.ToByte((ElencoSlots(ContatoreBytes).InNr.trim("I").Trim("N") - 1))
                 ' Packs the input index (0-3 for IN1-IN4) and the output value into one byte. Bit
                 ' 7 is then set for an enabled slot.

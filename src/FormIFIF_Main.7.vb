@@ -28,8 +28,11 @@ Partial Public Class FormIFIF_Main
                                 ElencoSlots(DataGridViewDCSS.CurrentRow.Cells.Item(COL_ID).value - 1).InNr = DataGridViewDCSS.CurrentCell.Value
                                 ' The input number is taken from text like "IN2", trimmed to "2",
                                 ' so it maps to INPUTs(1); the input frequency becomes SAT minus
-                                ' that input's OLloc.
+                                ' that input's OLloc. Clearing loaded makes the nested call that
+                                ' this write raises do nothing, as in the SAT branch below.
+                                loaded = False
                                 DataGridViewDCSS.CurrentRow.Cells.Item(COL_FreqIN).value = DataGridViewDCSS.CurrentRow.Cells.Item(COL_SAT).value - INPUTs(DataGridViewDCSS.CurrentCell.Value.ToString.Trim("I").Trim("N") - 1).OLloc
+                                loaded = True
                             Case COL_SAT
                                 DataGridViewDCSS.CurrentCell.Value = ElencoSlots(DataGridViewDCSS.CurrentCell.RowIndex).FreqSAT
                             Case COL_BW

@@ -40,7 +40,7 @@ Partial Public Class FormIFIF_PWMs
     ' command code for them: 57 (PWM, byte 3 = 1-5), 58 (AGC, byte 3 = UB, 255 with ALL), 59 (-10 dB)
     ' and 60 (pilot, byte 3 = UB, 255 = all) are chosen here among the codes no other command uses;
     ' byte 5 is the value (the AGC as its code 16 + dB, the attenuator and the pilot 1 on, 0 off).
-    Private Sub ButtonComando_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button1pilota.Click, ButtonPilotaON.Click, ButtonPilotaOFF.Click
+    Private Sub ButtonComando_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button1pilota.Click, ButtonPilotaON.Click, ButtonPilotaOFF.Click, CheckBox1.CheckedChanged
         Dim pwm() As Button = {Button1, Button2, Button3, Button4, Button5}
         Dim valore() As NumericUpDown = {NumericUpDown1, NumericUpDown2, NumericUpDown3, NumericUpDown4, NumericUpDown5}
         Dim n = Array.IndexOf(pwm, sender)
@@ -57,7 +57,7 @@ Partial Public Class FormIFIF_PWMs
                 VarGlobali.toWrite(2) = 58
                 If Not CheckBox2.Checked Then VarGlobali.toWrite(3) = NumericUpDownUB.Value
                 VarGlobali.toWrite(5) = 16 + NumericUpDownAGC.Value
-            ElseIf sender Is Button7 Then
+            ElseIf sender Is Button7 OrElse sender Is CheckBox1 Then
                 VarGlobali.toWrite(2) = 59
                 VarGlobali.toWrite(5) = IIf(CheckBox1.Checked, 0, 1)
             Else

@@ -6,13 +6,15 @@
 ' the DAC divider of the level meter ('f' calibration mode, 'k' channel and divider). 'g' levels the
 ' filters itself: each active filter's attenuation brings the input level (memory "input", dBuV) down to
 ' the output level of the record; 'j' measures the output level (ADC counts). "UPDT" starts the firmware
-' loader, which takes 64-byte packets until the device is powered again, counting them in memory "update"
-' and summing their bytes (modulo 65536) in "update_sum". Every frame is answered.
+' loader, which takes FormUpdate's 64-byte packets, counting them in memory "update" and summing their bytes
+' (modulo 65536) in "update_sum", and runs the firmware again after the last one. Every frame is answered.
 
 ''' <summary>The AT50SAW family's answers.</summary>
 Public Class AT50SAWFamily
     Implements ISimulatedFamily
 
+    ' The firmware packets FormUpdate sends for the family (products list upgstep 1007, packets 0..1007)
+    Private Const Packets As Integer = 1008
     Private updating As Boolean
     Private pid As Integer
 
@@ -35,6 +37,7 @@ Public Class AT50SAWFamily
         If updating Then
             memory("update") = (Val(memory("update")) + 1).ToString()
             AddToSum(memory, "update_sum", frame)
+            updating = CInt(memory("update")) < Packets
             r(1) = AscW("K"c)
             out.Add(r)
             Return out

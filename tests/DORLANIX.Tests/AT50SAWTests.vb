@@ -218,6 +218,8 @@ Public Class AT50SAWTests
             End Using
         End Sub)
         Assert.Equal("1008", Dev("update"))
+        f.TextBoxFW.Text = "" : f.ButtonREAD.PerformClick() ' the new firmware answers at once
+        Assert.Equal({"1008", "FW v2.3"}, {Dev("update"), f.TextBoxFW.Text})
     End Sub
 
     <Fact>

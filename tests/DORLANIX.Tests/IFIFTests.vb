@@ -113,6 +113,10 @@ Public Class IFIFTests
         f.ButtonWrite.PerformClick()
         Assert.Equal("2 900 846 36 2", Dev("slot03")) ' user band 3, IF 1200 MHz, OUT 1046 MHz, 36 MHz, IN3, OUT1, off
         Assert.Equal("17", Dev("in2")) ' QUATTRO, VH
+        File.AppendAllText(mem, "slot01=0 650 774 36 8" & vbLf) ' the device has slot 1 on OUT2
+        SimulatedHid.Plug(&H4D8, &HFB20, mem)
+        Pump(Function() DeviceConnesso, 300)
+        f.ButtonRead.PerformClick()
         f.CheckBoxLong.Checked = False
         f.CheckBoxON1.Checked = True
         f.DataGridViewDCSS.CurrentCell = f.DataGridViewDCSS(COL_FreqOUT, 0)
@@ -120,9 +124,9 @@ Public Class IFIFTests
         f.ButtonWrite.PerformClick()
         Assert.Equal("144", Dev("in0")) ' QUATTRO with supply
         Assert.Equal("1", Dev("boots"))
-        Assert.StartsWith("00 01 03 E8 24 03 B6 00 01 02 03 F2", Dev("en5520table"))
+        Assert.StartsWith("00 01 03 E8 24 03 B6 08 01 02 03 F2", Dev("en5520table"))
         f.ButtonRead.PerformClick()
-        Assert.Equal("01|01|IN1|10700|950|36|1000|OUT1|False", Row(0)) ' the table the short write sent
+        Assert.Equal("01|01|IN1|10700|950|36|1000|OUT2|False", Row(0)) ' the table the short write sent
     End Sub
 
     <Fact>
@@ -137,6 +141,8 @@ Public Class IFIFTests
         p.Button1pilota.PerformClick()
         Assert.Equal("120", Dev("pwm3"))
         Assert.Equal("1", Dev("pilot7"))
+        p.CheckBox1.Checked = True ' -10 dB "OFF"
+        Assert.Equal("0", Dev("atten10"))
     End Sub
 
     <Fact>
@@ -170,6 +176,11 @@ Public Class IFIFTests
         f.CheckBoxAutoFreq.Checked = True
         Assert.Equal(1036000UI, f.ElencoSlots(1).FreqOUT)
         Assert.True(f.DataGridViewDCSS(COL_FreqOUT, 1).ReadOnly)
+        f.RadioButtonWB2.Checked = True ' a slot moved to IN2 takes its oscillator: 10700 - 10410
+        f.DataGridViewDCSS.CurrentCell = f.DataGridViewDCSS(COL_InNr, 0)
+        f.DataGridViewDCSS.CurrentCell.Value = "IN2"
+        Assert.Equal("IN2", f.ElencoSlots(0).InNr)
+        Assert.Equal("01|01|IN2|10700|290|36|1000|OUT1|True", Row(0))
     End Sub
 
     <Fact>
