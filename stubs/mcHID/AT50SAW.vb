@@ -13,8 +13,6 @@
 Public Class AT50SAWFamily
     Implements ISimulatedFamily
 
-    ' The firmware packets FormUpdate sends for the family (products list upgstep 1007, packets 0..1007)
-    Private Const Packets As Integer = 1008
     Private updating As Boolean
     Private pid As Integer
 
@@ -35,9 +33,7 @@ Public Class AT50SAWFamily
         Dim r(64) As Byte
         r(1) = frame(1)
         If updating Then
-            memory("update") = (Val(memory("update")) + 1).ToString()
-            AddToSum(memory, "update_sum", frame)
-            updating = CInt(memory("update")) < Packets
+            updating = TakeUpdatePacket(memory, frame)
             r(1) = AscW("K"c)
             out.Add(r)
             Return out

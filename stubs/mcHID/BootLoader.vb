@@ -38,6 +38,17 @@ Friend Module BootLoader
         memory(name) = ((CLng(Val(memory(name))) + frame.Skip(1).Take(64).Sum(Function(b) CLng(b))) Mod 65536).ToString()
     End Sub
 
+    ' The firmware packets FormUpdate sends (products list upgstep 1007, packets 0..1007)
+    Const UpdatePackets As Integer = 1008
+
+    ''' <summary>FormUpdate's loader (DM204, AT50SAW) takes a packet: counted in memory "update", summed in
+    ''' "update_sum"; True while more packets are awaited, False after the last one (the firmware runs).</summary>
+    Function TakeUpdatePacket(memory As DeviceMemory, frame As Byte()) As Boolean
+        memory("update") = (Val(memory("update")) + 1).ToString()
+        AddToSum(memory, "update_sum", frame)
+        Return CInt(memory("update")) < UpdatePackets
+    End Function
+
     ''' <summary>A report whose bytes from [1] are the text's characters.</summary>
     Function Report(data As String) As Byte()
         Dim r(64) As Byte

@@ -11,8 +11,6 @@
 Public Class DM204Family
     Implements ISimulatedFamily
 
-    ' The firmware packets FormUpdate sends for a DM204/DM202 (products list upgstep 1007, packets 0..1007)
-    Private Const Packets As Integer = 1008
     Private ReadOnly pending As New Queue(Of String)
     Private updating As Boolean
 
@@ -30,9 +28,7 @@ Public Class DM204Family
             Return out
         End If
         If updating Then
-            memory("update") = (Val(memory("update")) + 1).ToString()
-            AddToSum(memory, "update_sum", frame)
-            updating = CInt(memory("update")) < Packets
+            updating = TakeUpdatePacket(memory, frame)
             out.Add(Reply(AscW("K"c)))
             Return out
         End If
