@@ -19,7 +19,7 @@ Public Class Encryption
         RM.Key = hashBytes
         RM.Mode = CipherMode.ECB
         ct = RM.CreateEncryptor()
-        bData = Encoding.ASCII.GetBytes(text)
+        bData = Encoding.UTF8.GetBytes(text)
         result = Convert.ToBase64String(ct.TransformFinalBlock(bData, 0, bData.Length))
         Return result
 
@@ -43,7 +43,7 @@ Public Class Encryption
         ct = RM.CreateDecryptor()
 
         bData = Convert.FromBase64String(text)
-        result = Encoding.ASCII.GetString(ct.TransformFinalBlock(bData, 0, bData.Length))
+        result = Encoding.UTF8.GetString(ct.TransformFinalBlock(bData, 0, bData.Length))
 
         Return result
 
