@@ -317,7 +317,7 @@ Partial Friend Class FormAT40_Main
 
                 If AutoSelectionSupport And DialogAutoLev.CheckBoxSelect.Checked Then
 
-                    For k As Byte = 0 To 9
+                    For k As Byte = 0 To 10
                         copyCELLE(k) = CELLE(k)
                     Next
                     ' These backups are restored after the graph closes and are then written to
@@ -563,7 +563,7 @@ Partial Friend Class FormAT40_Main
                                                     ' This walks down the right slope while each level
                                                     ' is more than the margin above the next one. If it
                                                     ' stops at M1 = 3 on channel 30, START becomes 34.
-                                                    While MisureGrafico(ch - 21 + OFFSET + M1).Livello >= MisureGrafico(ch - 21 + OFFSET + M1 + 1).Livello + Margine_dxsx(INGR)
+                                                    While ch + M1 + 1 <= VOFF - 2 AndAlso MisureGrafico(ch - 21 + OFFSET + M1).Livello >= MisureGrafico(ch - 21 + OFFSET + M1 + 1).Livello + Margine_dxsx(INGR)
                                                         M1 += 1
                                                     End While
 
@@ -626,7 +626,7 @@ Partial Friend Class FormAT40_Main
                                                 M2 = 1
                                                 ' Same right-slope walk as for a peak start, so the
                                                 ' next cell begins past this slope.
-                                                While MisureGrafico(ch - 21 + OFFSET + M2).Livello >= MisureGrafico(ch - 21 + OFFSET + M2 + 1).Livello + Margine_dxsx(INGR)
+                                                While ch + M2 + 1 <= VOFF - 2 AndAlso MisureGrafico(ch - 21 + OFFSET + M2).Livello >= MisureGrafico(ch - 21 + OFFSET + M2 + 1).Livello + Margine_dxsx(INGR)
                                                     M2 += 1
                                                 End While
 
