@@ -91,10 +91,9 @@ Partial Friend Class FormAT40_Main
         Dim FLAG_ATT_DEFAULT As Boolean = False
         k = 0
 
-        ' The peak is reset only here, not when the range is restarted.
-        dCSS.LivelliMassimi(CHART_INDEX) = 0
-
+        ' The peak is reset here, including when the range is restarted.
 GLoop:
+        dCSS.LivelliMassimi(CHART_INDEX) = 0
 
         For ii = startINDEX To stopINDEX
 
@@ -445,7 +444,7 @@ GLoop:
         Next
 
         'LIVELLO BOX INUTILIZZATI
-        For jj = 21 To 60
+        For jj = 21 To 61
             If distintiBox(jj - 21) = False Then
                 FormGrafico.Chart1.Series(NOME_SERIE).Points.AddXY(jj, 85)
                 FormGrafico.Chart1.Series(NOME_SERIE).Points(kk).Color = Color.Gray
