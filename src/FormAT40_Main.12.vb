@@ -144,17 +144,21 @@ Partial Friend Class FormAT40_Main
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonLVLREF.Click
         If ConnectedDevice Then
             If MsgBox("Serve per aggiornare le AT40SAW, AT406SAW con hw 3.0 e fw 3.6 (cioè con LMV225 ma 'zoppo') a versione fw 3.7 con livello autolev regolabile e autotuning." + vbCrLf + "Proseguire?", MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then
+                Dim lvlRef As Short
+                If Not Short.TryParse(TextBoxLVLREF.Text, lvlRef) OrElse lvlRef < 0 Then
+                    MsgBox("Valore non valido", vbInformation, "INFO")
+                    Exit Sub
+                End If
                 toWrite(0) = 0
                 toWrite(1) = 109
                 For n = 2 To 64
                     toWrite(n) = 0
                 Next
                 toWrite(11) = NumericUpDownLVLREF.Value
-                ' The text must parse as Int16, or ToInt16 throws, and this handler has no Try.
-                ' 322 is sent as 66 in byte 12 and 1 in byte 13. A negative value leaves a
-                ' negative high part, which ToByte rejects.
-                toWrite(12) = Convert.ToByte(Convert.ToInt16(TextBoxLVLREF.Text) And 255)
-                toWrite(13) = Convert.ToByte(Convert.ToInt16(TextBoxLVLREF.Text) >> 8)
+                ' The text must parse as a non-negative Int16, otherwise nothing is sent.
+                ' 322 is sent as 66 in byte 12 and 1 in byte 13.
+                toWrite(12) = Convert.ToByte(lvlRef And 255)
+                toWrite(13) = Convert.ToByte(lvlRef >> 8)
 
                 SemaforoLEGGI = False
                 Write_to_USB()
