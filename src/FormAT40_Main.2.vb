@@ -37,6 +37,10 @@ Partial Friend Class FormAT40_Main
                     Exit Sub
 
                 Else
+                    ' con un dispositivo gia' connesso, un altro dispositivo non cambia lo stato
+                    If ConnectedDevice Then
+                        Exit Sub
+                    End If
                     ' azzero tutte le variabili che verificano la connessione
                     ConnectedDevice = False
                     ConnectedAF40510V01 = False
