@@ -157,6 +157,7 @@ Partial Class FormAT40_Main
 
         ' The language must be selected before the T_ strings are read below.
         TestoLingua.SelezionaLingua(language)
+        Me.GroupBoxRel.Text = TestoLingua.T_GBREL
         AzzeraMaschera()
         AzzeraCONFIGU()
 
