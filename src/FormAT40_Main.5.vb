@@ -578,8 +578,8 @@ Partial Class FormAT40_Main
         End Select
         ' This selects the first preset of the list just added for the model, and that preset
         ' becomes the default configuration. Setting index 0 on an empty ComboBox raises
-        ' ArgumentOutOfRangeException, so every model branch above must add at least one preset.
-        Me.ComboBoxCONFIG.SelectedIndex = 0
+        ' ArgumentOutOfRangeException, so no preset is selected when the model added none.
+        If Me.ComboBoxCONFIG.Items.Count > 0 Then Me.ComboBoxCONFIG.SelectedIndex = 0
 
         Dim item As Object
         ' Each entry of dCSS.ListaProdotti is read late-bound. Only the first entry whose product
