@@ -71,7 +71,7 @@ Partial Class FormAT40_Main
         ' The header ButtonSAVE writes is the same for every model, so this test accepts a
         ' configuration file saved for any product. Only the dialog filter above ties the file to
         ' the selected model.
-        If Not temp(0).Contains("AT40v1.0") Then
+        If Not temp(0).Contains("AT40v1.0") OrElse Not CampiValidi(temp) Then
             ' FILE NON RICONOSCIUTO
             Select Case language
                 Case "ITA"
@@ -95,8 +95,8 @@ Partial Class FormAT40_Main
 
         ' Field n of the split holds toWrite(n - 1) as ButtonSAVE wrote it, because the header
         ' takes temp(0). For example, temp(3) is toWrite(2). Each field read must parse as a whole
-        ' number from 0 to 255, and the file must have at least 54 fields, or Convert.ToByte or
-        ' the index throws.
+        ' number from 0 to 255, and the file must have at least 54 fields; CampiValidi checks this
+        ' above, so a file that fails it is rejected before anything changes.
         CONFIGU.TA1 = Convert.ToByte(temp(3))
         CONFIGU.TA2 = Convert.ToByte(temp(4))
         CONFIGU.TA3 = Convert.ToByte(temp(5))
@@ -147,6 +147,15 @@ Partial Class FormAT40_Main
         modifica_in_corso = False
 
     End Sub
+
+    Private Function CampiValidi(campi() As String) As Boolean
+        Dim valore As Byte
+        If campi.Length < 54 Then Return False
+        For n As Integer = 3 To 53
+            If (n < 50 OrElse n > 51) AndAlso Not Byte.TryParse(campi(n), valore) Then Return False
+        Next
+        Return True
+    End Function
 
     ''' <summary>
     ''' Hover handlers follow one pattern. Popup style marks the hovered button, and the hint goes
@@ -271,7 +280,9 @@ Partial Class FormAT40_Main
             Saver.Close()
             Saver = Nothing
         Catch ex As Exception
-            MsgBox("ERROR")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR")
+            PictureBoxBusy.Image = My.Resources.Resource1._1_ledgrey
+            Exit Sub
         End Try
 
         Select Case language
