@@ -232,8 +232,8 @@ Partial Class FormAT40_Main
                     TextBoxFOOT.Text = "KAUKOKÄYTTÖ " & numeroIN2
                     TextBoxRepeat.Text = "KAUKOKÄYTTÖ " & numeroIN2
                 Case Else      'ENG
-                    TextBoxFOOT.Text = "SET U2 INPUT REMOTE SUPPLY"
-                    TextBoxRepeat.Text = "SET U2 INPUT REMOTE SUPPLY"
+                    TextBoxFOOT.Text = "SET " & numeroIN2 & " INPUT REMOTE SUPPLY"
+                    TextBoxRepeat.Text = "SET " & numeroIN2 & " INPUT REMOTE SUPPLY"
             End Select
 
         ElseIf sender Is ButtonTA3 Then
