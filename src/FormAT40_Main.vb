@@ -125,7 +125,7 @@ Partial Class FormAT40_Main
     ''' The array order is channel order: index 0 is ControlloPanelCH1 and index 9 is
     ''' ControlloPanelCH10. Code that indexes by channel number must subtract 1.
     ''' </summary>
-    Public ElencoCelle() = {ControlloPanelCH1, ControlloPanelCH2, ControlloPanelCH3, ControlloPanelCH4, ControlloPanelCH5, ControlloPanelCH6, ControlloPanelCH7, ControlloPanelCH8, ControlloPanelCH9, ControlloPanelCH10}
+    Public ElencoCelle()
 
     ''' <summary>
     ''' Controls are created inside InitializeComponent, so they are Nothing until that call
@@ -133,6 +133,7 @@ Partial Class FormAT40_Main
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ElencoCelle = {ControlloPanelCH1, ControlloPanelCH2, ControlloPanelCH3, ControlloPanelCH4, ControlloPanelCH5, ControlloPanelCH6, ControlloPanelCH7, ControlloPanelCH8, ControlloPanelCH9, ControlloPanelCH10}
     End Sub
 
     'Form overrides dispose to clean up the component list.
