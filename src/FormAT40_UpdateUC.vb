@@ -51,6 +51,7 @@ Public Class FormAT40_UpdateUC
                     Dim objReader As New System.IO.StreamReader(.FileName)
                     FileHEX = ""
                     FileHEX = objReader.ReadToEnd()
+                    objReader.Close()
                     objReader = Nothing
                 End If
             End With
@@ -232,6 +233,7 @@ Public Class FormAT40_UpdateUC
                 Application.DoEvents()
             End While
             Timer1.Stop()
+            If VarGlobali.Semaforo_UPDATE_Errore = True Then Exit Sub
 
 
             ProgressBarUpdate.Value = 0
@@ -288,11 +290,12 @@ Public Class FormAT40_UpdateUC
                 Timer2.Enabled = True
                 Timer2.Start()
                 ' Waits until the receive side clears Semaforo_Passthrough for this block. Timer2
-                ' does not clear it.
+                ' clears it and raises the error flag when no acknowledgement arrives.
                 While VarGlobali.Semaforo_Passthrough
                     Application.DoEvents()
                 End While
                 Timer2.Stop()
+                If VarGlobali.Semaforo_UPDATE_Errore = True Then Throw New TimeoutException()
             Next
             VarGlobali.Semaforo_Passthrough = False
             Me.Close()
@@ -346,5 +349,7 @@ Public Class FormAT40_UpdateUC
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
         Timer2.Stop()
         Timer2.Enabled = False
+        VarGlobali.Semaforo_UPDATE_Errore = True
+        VarGlobali.Semaforo_Passthrough = False
     End Sub
 End Class
