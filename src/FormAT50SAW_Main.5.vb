@@ -157,6 +157,8 @@ Partial Public Class FormAT50SAW_Main
         Dim CH As Object() = {LabelCH1, LabelCH2, LabelCH3, LabelCH4, LabelCH5, LabelCH6, LabelCH7, LabelCH8, LabelCH9, LabelCH0}
         Dim ATT As Object() = {LabelATT1, LabelATT2, LabelATT3, LabelATT4, LabelATT5, LabelATT6, LabelATT7, LabelATT8, LabelATT9, LabelATT0}
 
+        If FormAT50SAW_CHsel.Visible Then Exit Sub
+
         i = 0
         For Each element In KBB
             If sender Is element Then Exit For
