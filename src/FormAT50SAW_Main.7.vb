@@ -135,7 +135,7 @@ Partial Public Class FormAT50SAW_Main
             Me.Enabled = True
 
             ' The form is re-enabled before this block, so the levelling dialogs run on an active
-            ' main form. Any exception inside is silently dropped.
+            ' main form. Any exception inside restores the panel and is reported to the user.
             If PROCEDI Then
 
                 Try
@@ -236,6 +236,10 @@ L0:
                         End If
                     End If
                 Catch ex As Exception
+                    FormWait.Close()
+                    Panel1.Visible = True
+                    BoxGrafico.Visible = False
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
                 End Try
 
             End If
@@ -297,6 +301,7 @@ L0:
     Public Sub CONTORNO(LIMITE As UInt16)
         ' n walks channels 21 to VOFF-2, with channel = n + 21. With VOFF 71, n runs 0 to 48.
         For n As Byte = 0 To VOFF - 21 - 2
+            If nF > 9 Then Exit For
             If MisureLVL(n) > LIMITE Then
                 ' A filter starts on the first channel above LIMITE. STOPCH is written only once a
                 ' second channel joins, so a one-channel run leaves STOPCH(nF) as it was.
