@@ -178,9 +178,19 @@ Partial Public Class FormAT50_Main
                 Case Else
                     MsgBox("NO REPLY." & vbCrLf & vbCrLf & "1) ASSURE YOURSELF TO HAVE SELECTED THE RIGHT COM PORT." & vbCrLf & "2) IF YES, ASSURE YOURSELF TO BE IN 'PC-P' MODE." & vbCrLf & "3) IF NOT IN 'PC-P', TURN OFF AND ON THE DEVICE." & vbCrLf & "4) REPEAT THE PROCEDURE ENABLING THE 'PC-P' MODE.", MsgBoxStyle.Exclamation, "Connection Failure")
                 End Select
+            Catch ex As Exception
+                FormAT50_WaitCOM.Close()
+                Select Case language
+                Case "ITA"
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Connessione Fallita")
+                Case "FRA"
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Erreur de connexion")
+                Case Else
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Connection Failure")
+                End Select
             Finally
                 ' This runs on every path, including Cancel and timeout, so the port and cursor
-                ' are always restored. Only TimeoutException gets a message here.
+                ' are always restored. Messages are shown by the Catch blocks above.
                 Porta232.Close()
                 TextBoxFOOT.Text = ""
                 Me.Cursor = Cursors.Default
