@@ -22,7 +22,7 @@ Partial Public Class FormBCM4554_debug
                 ' keeps the form handling messages meanwhile.
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                While AttendiRiposta_uC = True
+                While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
 
@@ -54,7 +54,7 @@ Partial Public Class FormBCM4554_debug
                 MsgBox("ATTENZIONE. DEVICE NON CONNESSO", MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
-
+            MsgBox("ATTENZIONE. " & ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
     Public Sub SET_NSERIE(ByVal PIDUSB As UInt32)
@@ -86,7 +86,7 @@ Partial Public Class FormBCM4554_debug
 
         AttendiRiposta_uC = True
         Call Write2USB(PIDUSB)
-        While AttendiRiposta_uC = True
+        While AttendiRiposta_uC = True AndAlso DeviceConnesso
             Application.DoEvents()
         End While
 
@@ -146,7 +146,7 @@ Partial Public Class FormBCM4554_debug
                 toWrite(6) = Convert.ToByte((val2 >> 8) And &HFF)
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                While AttendiRiposta_uC = True
+                While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
                 Call BytesUSB()
@@ -154,7 +154,7 @@ Partial Public Class FormBCM4554_debug
                 MsgBox("ATTENZIONE. DEVICE NON CONNESSO", MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
-
+            MsgBox("ATTENZIONE. " & ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
 
     End Sub
@@ -215,7 +215,7 @@ Partial Public Class FormBCM4554_debug
                 toWrite(8) = Convert.ToByte(TextBoxX4.Text)
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                While AttendiRiposta_uC = True
+                While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
                 Call BytesUSB()
@@ -223,7 +223,7 @@ Partial Public Class FormBCM4554_debug
                 MsgBox("ATTENZIONE. DEVICE NON CONNESSO", MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
-
+            MsgBox("ATTENZIONE. " & ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
 
@@ -242,7 +242,7 @@ Partial Public Class FormBCM4554_debug
 
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                While AttendiRiposta_uC = True
+                While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
 
@@ -273,7 +273,7 @@ Partial Public Class FormBCM4554_debug
                 toWrite(6) = Convert.ToByte(TextBoxMeas.Text)
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                While AttendiRiposta_uC = True
+                While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
 
@@ -298,7 +298,11 @@ Partial Public Class FormBCM4554_debug
 
 
     Private Sub ButtonPWM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPWM.Click
-        SET_PWM(NumericUpDownPWM.Value, CType(TextBoxPWM.Text, UInt16), ComboBoxPWM.SelectedItem.ToString)
+        Try
+            SET_PWM(NumericUpDownPWM.Value, CType(TextBoxPWM.Text, UInt16), ComboBoxPWM.SelectedItem.ToString)
+        Catch ex As Exception
+            MsgBox("ATTENZIONE. " & ex.Message, MsgBoxStyle.Exclamation, "")
+        End Try
     End Sub
 
 
@@ -323,7 +327,7 @@ Partial Public Class FormBCM4554_debug
 
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                While AttendiRiposta_uC = True
+                While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
                 Call BytesUSB()
@@ -397,7 +401,7 @@ Partial Public Class FormBCM4554_debug
 
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                While AttendiRiposta_uC = True
+                While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
             Else
