@@ -17,11 +17,14 @@ Partial Public Class FormBCM4554_debug
     ''' AttendiRiposta_uC is False before the next is built.
     ''' </summary>
     Public Sub Write_FLASH_BCM4554(ByVal startAddress As UInt32, ByRef ibuffer() As Byte, ByVal nbytes As UInt16, ByVal progress As Boolean)
-        Dim npkts As Byte
-        Dim iPKT, i As UInt16
+        Dim npkts As UInt16
+        Dim iPKT As UInt16
+        Dim i As UInt32
         Dim j As Byte
         Try
             If DeviceConnesso Then
+                ' The form stays disabled for the whole transfer.
+                Me.Enabled = False
 
                 '-------grafica------------
                 If progress Then
@@ -54,13 +57,13 @@ Partial Public Class FormBCM4554_debug
                 ' this wait ends. DoEvents keeps the form responsive while the flag is still True.
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                Do While AttendiRiposta_uC = True
+                Do While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 Loop
                 '-----------------------------------
 
                 '------------SCRIVE I PKTS DATI DELLA FLASH-----------------------
-                npkts = CByte(Math.Ceiling(nbytes / 64)) 'ARROTONDO PER ECCESSO IN MODO DA ESSERE SICURO DI INVIARE ANCHE EVENTUALI ULTIMI BYTE NON INTERAMENTE CONTENTI CON 64 BYTE PER VOLTA
+                npkts = CUShort(Math.Ceiling(nbytes / 64)) 'ARROTONDO PER ECCESSO IN MODO DA ESSERE SICURO DI INVIARE ANCHE EVENTUALI ULTIMI BYTE NON INTERAMENTE CONTENTI CON 64 BYTE PER VOLTA
                 i = 0 'puntatore globale sui dati da trasferire nel file
                 For iPKT = 0 To npkts - 1 Step 1
                     toWrite(0) = &H0
@@ -76,7 +79,7 @@ Partial Public Class FormBCM4554_debug
                     Next
                     AttendiRiposta_uC = True
                     Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                    Do While AttendiRiposta_uC = True
+                    Do While AttendiRiposta_uC = True AndAlso DeviceConnesso
                         If progress Then
                             ' The progress is refreshed only while waiting, and shows the offset
                             ' of the packet in flight rather than bytes confirmed.
@@ -98,6 +101,8 @@ Partial Public Class FormBCM4554_debug
             ' iPKT, j and i show where the transfer stopped.
             MsgBox("ERROR in 'Write_FLASH_BCM4554' pacchetto " & CStr(CUInt(iPKT)) & " byte " & CStr(j) & " progressivo " & CStr(CUInt(i)) & " valore " & CStr(toWrite(j)), MsgBoxStyle.Exclamation, "")
             FormProgressBar.Close()
+        Finally
+            Me.Enabled = True
         End Try
     End Sub
 
@@ -117,7 +122,7 @@ Partial Public Class FormBCM4554_debug
                 Dim I12, I24 As UInt16
 
                 ' Convert.ToUInt16 throws on empty, non-numeric, negative or above-65535 text. The
-                ' empty Catch then swallows it and nothing is sent.
+                ' Catch then reports it and nothing is sent.
                 DDCStatusLo = Convert.ToUInt16(TextBoxThresDClo.Text)
                 DDCStatusHi = Convert.ToUInt16(TextBoxThresDChi.Text)
                 I12 = Convert.ToUInt16(TextBoxThresI12.Text)
@@ -141,7 +146,7 @@ Partial Public Class FormBCM4554_debug
 
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                Do While AttendiRiposta_uC = True
+                Do While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 Loop
                 '-------------------------------
@@ -150,6 +155,7 @@ Partial Public Class FormBCM4554_debug
                 MsgBox("ATTENZIONE. DEVICE NON CONNESSO", MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
+            MsgBox("ERRORE FUNZIONE MemorizzaSoglie: " & ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
 
@@ -186,7 +192,7 @@ Partial Public Class FormBCM4554_debug
 
                 AttendiRiposta_uC = True
                 Call Write2USB(FormBCM4554_Main.local_PID_USB)
-                Do While AttendiRiposta_uC = True
+                Do While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 Loop
                 '-------------------------------
@@ -225,7 +231,7 @@ Partial Public Class FormBCM4554_debug
 
         AttendiRiposta_uC = True
         Call Write2USB(FormBCM4554_Main.local_PID_USB)
-        Do While AttendiRiposta_uC = True
+        Do While AttendiRiposta_uC = True AndAlso DeviceConnesso
             Application.DoEvents()
         Loop
 
@@ -440,16 +446,20 @@ Partial Public Class FormBCM4554_debug
             ReDim arrayVAL(280)
             arrayVAL(0) = &H79
             Dim pwmDEFAULT As UInt32 = 1
-            For Each i In arrayPWM
-                ' Each box must hold at least 31 lines that convert to 0 to 65535. Lines after the
-                ' 31st are ignored.
-                Dati = i.Text.Split(vbCrLf)
-                For j As UInt32 = 0 To 30 Step 1
-                    arrayVAL(pwmDEFAULT + j) = Dati(j)
+            Try
+                For Each i In arrayPWM
+                    ' Each box must hold at least 31 lines that convert to 0 to 65535. Lines after the
+                    ' 31st are ignored.
+                    Dati = i.Text.Split(vbCrLf)
+                    For j As UInt32 = 0 To 30 Step 1
+                        arrayVAL(pwmDEFAULT + j) = Dati(j)
+                    Next
+                    pwmDEFAULT += 31
                 Next
-                pwmDEFAULT += 31
-            Next
-            SEND_PWM_VALUES(arrayVAL)
+                SEND_PWM_VALUES(arrayVAL)
+            Catch ex As Exception
+                MsgBox("ERRORE VALORI PWM: " & ex.Message, MsgBoxStyle.Exclamation, "")
+            End Try
         End If
 
     End Sub
