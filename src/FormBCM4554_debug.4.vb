@@ -22,12 +22,17 @@ Partial Public Class FormBCM4554_debug
             If My.Settings.FILE_COLL_DSP <> "NULL" And My.Settings.FILE_COLL_DSP <> "" Then 'se trovo il reference
                 DataInizio = Date.Now
 
-                ' The file is read before the Try, so a missing or unreadable path is not caught
-                ' by this handler.
-                Dim reader As New StreamReader(My.Settings.FILE_COLL_DSP)
-                testo_collaudo = reader.ReadToEnd
-                reader.Close()
-                reader = Nothing
+                ' The file is read in its own Try, so a missing or unreadable path shows the
+                ' file not found message and the test does not start.
+                Try
+                    Dim reader As New StreamReader(My.Settings.FILE_COLL_DSP)
+                    testo_collaudo = reader.ReadToEnd
+                    reader.Close()
+                    reader = Nothing
+                Catch ex As Exception
+                    MsgBox("Uno o più file di collaudo non trovati", MsgBoxStyle.Exclamation, "")
+                    Exit Sub
+                End Try
 
                 TextBoxRiassunto.Text = ""
 
