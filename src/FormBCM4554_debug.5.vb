@@ -124,7 +124,9 @@ Partial Public Class FormBCM4554_debug
                                 Dim stringaIniziale As String = stringaletta.Substring(ind1 + 10, stringaletta.Length - (ind1 + 10))
                                 Dim IndiceBracket As UShort = ComboBoxMODELLO.SelectedItem.ToString.IndexOf("[")
                                 Dim Modello_Trovato As String = ComboBoxMODELLO.SelectedItem.ToString.Substring(IndiceBracket, 4)
-                                Dim indice As UInt16 = stringaIniziale.IndexOf(Modello_Trovato) + 4
+                                ' A model code missing from the section gives -1, which fails the
+                                ' UShort conversion, and the Catch reports it.
+                                Dim indice As UInt16 = CUShort(stringaIniziale.IndexOf(Modello_Trovato)) + 4
                                 Dim LastDSPnumber As String = stringaIniziale.Substring(indice, 5).PadLeft(5, "0")
                                 ' E.g. stored "00041" gives the new serial "00042".
                                 TextBoxNserie.Text = (CDbl(LastDSPnumber) + 1).ToString.PadLeft(5, "0") 'incrementa il nserie e lo mette nella casella
