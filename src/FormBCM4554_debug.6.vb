@@ -113,7 +113,7 @@ Partial Public Class FormBCM4554_debug
     End Function
     ''' <summary>
     ''' Loads a binary config from CFG_COLLAUDO under the startup folder and writes it to the
-    ''' device. Any failure, including a failed write, shows the missing-file message.
+    ''' device. Any failure, including a failed write, shows the error message.
     ''' </summary>
     Sub LOAD_DSP_CONFIG(nomefile As String)
         Try
@@ -139,7 +139,7 @@ Partial Public Class FormBCM4554_debug
                 End If
             End With
         Catch ex As Exception
-            MsgBox("FILE CONFIG NON PRESENTE")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
     Sub FINE_COLLAUDO()
@@ -355,7 +355,7 @@ Partial Public Class FormBCM4554_debug
                 Write2USB(FormBCM4554_Main.local_PID_USB)
                 ' This loops until AttendiRiposta_uC is cleared elsewhere. DoEvents keeps the form
                 ' running, so other handlers can run during the wait.
-                While AttendiRiposta_uC = True
+                While AttendiRiposta_uC = True AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
                 FormBCM4554_Main.bBuffer_BCM4554 = FormBCM4554_Main.bBuffer_BCM4554
@@ -363,6 +363,7 @@ Partial Public Class FormBCM4554_debug
                 MsgBox(TestoLingua.T_DISCONNECTED, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
 
     End Sub
@@ -495,19 +496,20 @@ Partial Public Class FormBCM4554_debug
                 End If
 
                 ' TextBoxPWM must hold a value from 0 to 255. Otherwise Convert throws before
-                ' Write2USB, the Catch drops the error silently, and nothing is sent.
+                ' Write2USB, the Catch shows the error, and nothing is sent.
                 toWrite(5) = Convert.ToByte(TextBoxPWM.Text)
 
                 AttendiRiposta_uC = True
                 Write2USB(FormBCM4554_Main.local_PID_USB)
                 ' This loops until AttendiRiposta_uC is cleared elsewhere. Other handlers can run
                 ' during the wait, because DoEvents is called.
-                While AttendiRiposta_uC
+                While AttendiRiposta_uC AndAlso DeviceConnesso
                     Application.DoEvents()
                 End While
                 BytesUSB()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
 
