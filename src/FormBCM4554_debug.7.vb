@@ -44,10 +44,11 @@ Partial Public Class FormBCM4554_debug
                 AttendiRiposta_uC = True
                 Write2USB(FormBCM4554_Main.local_PID_USB)
 
-                ' This loop only ends once something else sets AttendiRiposta_uC to False.
+                ' This loop only ends once something else sets AttendiRiposta_uC to False or
+                ' DeviceConnesso to False.
                 ' DoEvents keeps the window processing messages while it waits, so BytesUSB runs
                 ' only after that.
-                While AttendiRiposta_uC : Application.DoEvents() : End While
+                While AttendiRiposta_uC AndAlso DeviceConnesso : Application.DoEvents() : End While
                 BytesUSB()
 
             Else
@@ -78,9 +79,9 @@ Partial Public Class FormBCM4554_debug
             '   nome del tmp da generare
             '   *****************************************************
             Dim TMPFileName As String
-            ' Every lowercase "upg" in the full path is replaced, not only the extension. For
-            ' example, "fw.upg" becomes "fw.upgb".
-            TMPFileName = OpenFileDialog1.FileName.ToString.Replace("upg", "upgb")
+            ' The extension is lower-cased and a "b" added, as FormUpdate looks for "upgb". For
+            ' example, "fw.upg" becomes "fw.upgb" and "FW.UPG" becomes "FW.upgb".
+            TMPFileName = System.IO.Path.ChangeExtension(OpenFileDialog1.FileName, System.IO.Path.GetExtension(OpenFileDialog1.FileName).ToLower & "b")
 
             '   *****************************************************
             '   *** codifica l'hexfile 
@@ -135,7 +136,7 @@ Partial Public Class FormBCM4554_debug
             '   nome del tmp da generare
             '   *****************************************************
 
-            TMPFileName = OpenFileDialog1.FileName.ToString.Replace("b45", "b45c")
+            TMPFileName = OpenFileDialog1.FileName.ToString & "c"
 
             '   *****************************************************
             '   *** CREATE FILE TO FLASH ST
