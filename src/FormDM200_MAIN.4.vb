@@ -314,6 +314,7 @@ Partial Public Class FormDM200_Main
         DMloaded = False
         resettaMaschera()
         DMloaded = True
+        ComboBoxAM1_SelectedIndexChanged(ComboBoxAM1, EventArgs.Empty)
     End Sub
     Private Sub TextBoxNID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles _
        TextBoxNID.KeyPress, _
@@ -328,7 +329,7 @@ Partial Public Class FormDM200_Main
     Private Sub TextBoxName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxName.KeyPress, TextBoxName1.KeyPress
         Dim K As Int16 = Asc(e.KeyChar)
         ' The check runs before the key is added, so typing stops at 17 characters, not 16.
-        If sender.TextLength > 16 And K <> 8 And K <> 24 Then e.KeyChar = ChrW(0)
+        If (sender.TextLength > 16 And K <> 8 And K <> 24) Or e.KeyChar = "#"c Then e.KeyChar = ChrW(0)
     End Sub
 
     Private Sub ButtonINFO_MouseClick(sender As Object, e As MouseEventArgs) Handles ButtonINFO.MouseClick
@@ -343,7 +344,7 @@ Partial Public Class FormDM200_Main
     End Sub
 
     Private Sub ButtonSAVE_MouseClick(sender As Object, e As MouseEventArgs) Handles ButtonSAVE.MouseClick
-        Dim Writer As StreamWriter
+        Dim Writer As StreamWriter = Nothing
         Dim arr() As Object = {ComboBoxSource.SelectedItem, ComboBoxVR.SelectedItem, ComboBoxVAR1.SelectedItem, ComboBoxFrame1.SelectedItem, ComboBoxAM1.SelectedItem, ComboBoxABR1.SelectedItem, ComboBoxVBR.SelectedItem, ComboBoxCHout.SelectedItem, ComboBoxConst.SelectedItem, ComboBoxCarr.SelectedItem, ComboBoxFEC.SelectedItem, ComboBoxTg.SelectedItem, ComboBoxBW.SelectedItem, ComboBoxPower.SelectedItem, NumericUpDownLCN.Value, TextBoxName1.Text, TextBoxSID1.Text, TextBoxTSID.Text, TextBoxONID.Text, TextBoxNID.Text, TextBoxName.Text, TextBoxPassword.Text}
         SaveFileDialog1.Filter = "Config *.DM2|*.DM2"
         SaveFileDialog1.FileName = "*.DM2"
@@ -375,6 +376,9 @@ Partial Public Class FormDM200_Main
                 Writer = Nothing
             Catch ex As Exception
                 MsgBox("ERROR")
+                Exit Sub
+            Finally
+                If Writer IsNot Nothing Then Writer.Close()
             End Try
 
             Select Case language
@@ -408,32 +412,40 @@ Partial Public Class FormDM200_Main
             Reader = Nothing
             Dim arr() As String
             ' Field layout after the split: 0 is the header, 1 is the country, 2 to 15 are the
-            ' combos, 16 is the LCN and 17 to 23 are the texts. A '#' typed in a name shifts every
-            ' later field. A file with fewer fields makes the indexing throw, and nothing here
-            ' catches it.
+            ' combos, 16 is the LCN and 17 to 23 are the texts. A '#' pasted into a name shifts every
+            ' later field. A file with fewer fields makes the indexing throw, and the load then
+            ' stops with a message.
             arr = Split(contenuto, "#")
             If arr(0).Contains("DM200v1.0") Then
-                ' The header's vbCrLf ends up at the start of this field, so Contains is used
-                ' rather than an equality test.
-                If arr(1).Contains("IT") Then
-                    RadioButtonIT.Checked = True
-                ElseIf arr(1).Contains("FR") Then
-                    RadioButtonFR.Checked = True
-                ElseIf arr(1).Contains("EN") Then
-                    RadioButtonEN.Checked = True
-                ElseIf arr(1).Contains("AU") Then
-                    RadioButtonAU.Checked = True
-                End If
-                For n = 0 To Combo.Length - 1
-                    LOAD_COMBO(Combo(n), arr(2 + n))
-                Next
-                ' The string is converted to Decimal, and a value outside the control's Minimum
-                ' and Maximum throws.
-                NumericUpDownLCN.Value = arr(2 + Combo.Length)
+                Try
+                    ' The header's vbCrLf ends up at the start of this field, so Contains is used
+                    ' rather than an equality test.
+                    If arr(1).Contains("IT") Then
+                        RadioButtonIT.Checked = True
+                    ElseIf arr(1).Contains("FR") Then
+                        RadioButtonFR.Checked = True
+                    ElseIf arr(1).Contains("EN") Then
+                        RadioButtonEN.Checked = True
+                    ElseIf arr(1).Contains("AU") Then
+                        RadioButtonAU.Checked = True
+                    End If
+                    For n = 0 To Combo.Length - 1
+                        LOAD_COMBO(Combo(n), arr(2 + n))
+                    Next
+                    ' The string is converted to Decimal, and a value outside the control's Minimum
+                    ' and Maximum throws.
+                    NumericUpDownLCN.Value = arr(2 + Combo.Length)
 
-                For n = 0 To Text.Length - 1
-                    LOAD_TEXT(Text(n), arr(2 + Combo.Length + 1 + n))
-                Next
+                    For n = 0 To Text.Length - 1
+                        LOAD_TEXT(Text(n), arr(2 + Combo.Length + 1 + n))
+                    Next
+                Catch ex As Exception
+                    Select Case language
+                        Case "ITA" : MsgBox("File non conforme", vbExclamation, "ERRORE")
+                        Case "FRA" : MsgBox("Données non valides", vbExclamation, "ERREUR")
+                        Case Else : MsgBox("File not readable", vbExclamation, "ERROR")
+                    End Select
+                End Try
 
             Else
                 Select Case language
@@ -525,10 +537,10 @@ Partial Public Class FormDM200_Main
     End Sub
 
     Private Sub TextBoxNID_TextChanged(sender As Object, e As EventArgs) Handles TextBoxNID.TextChanged, TextBoxSID1.TextChanged, TextBoxTSID.TextChanged, TextBoxONID.TextChanged
-        ' Empty text is skipped so the field can be cleared while typing. The comparison converts
-        ' the text to a number, which relies on the digit-only KeyPress filter.
+        ' Empty text is skipped so the field can be cleared while typing. Val reads the leading
+        ' digits, so text that is not a number counts as 0.
         If DMloaded And sender.text <> "" Then
-            If sender.text > 65535 Then
+            If Val(sender.text) > 65535 Then
                 Dim tt As String
                 Select Case language
                     Case "ITA" : tt = "VALORE COMPRESO TRA 0 e 65535!"
@@ -536,7 +548,7 @@ Partial Public Class FormDM200_Main
                     Case Else : tt = "VALUE BETWEEN 0 AND 65535!"
                 End Select
                 MsgBox(tt, MsgBoxStyle.Exclamation, "ERROR")
-                If sender.text <> 0 Then
+                If Val(sender.text) <> 0 Then
                     ' Values above 65535 are clamped to 65535 after the warning.
                     sender.text = "65535"
                 Else
