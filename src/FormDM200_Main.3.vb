@@ -36,17 +36,16 @@ Partial Public Class FormDM200_Main
             VID = hidGetVendorID(pHandle)
             PID = hidGetProductID(pHandle)
 
-            If VID = VendorID_LEM Then ' sono arrivato qui in modo semplicistico perchè So che ho solo LEM
+            If VID = VendorID_LEM And PID = ProductID_DM200V01 Then ' sono arrivato qui in modo semplicistico perchè So che ho solo LEM
 
-                ' Both flags are reset first, so a device of the same vendor with an unknown
-                ' product ID ends up shown as not connected.
+                ' Both flags are reset first; only the DM200 product ID reaches this point.
                 ConnectedDM200V01 = False
 
                 ' CONNETTO BUFFEROUTVID PER DM200 DISCOVERY
                 ConnectedDevice = False
 
                 VendorID_Actual = VendorID_LEM
-                ' Stored even when the product is not recognised; writes, OnChanged and unplug
+                ' Stored for the DM200 product; writes, OnChanged and unplug
                 ' handling all use these stored IDs.
                 ProductID_Actual = PID ' memorizzo il ProductID attuale
                 Select Case ProductID_Actual
@@ -158,11 +157,13 @@ Partial Public Class FormDM200_Main
                 ' and nothing is shown.
                 If BufferIn(1) = 68 And BufferIn(2) = 77 And BufferIn(3) = 50 And BufferIn(4) = 48 Or BufferIn(1) = 79 And BufferIn(2) = 75 Then
                     Semaforo_UPDATE_AT40 = True
+                    PictureBoxBusy.Image = My.Resources.Resource1._1_ledgrey
                 Else
                     ' The passthrough flag swallows exactly one incoming report without showing
                     ' it, then clears itself.
                     If Semaforo_Passthrough = True Then
                         Semaforo_Passthrough = False
+                        PictureBoxBusy.Image = My.Resources.Resource1._1_ledgrey
                     Else
 
 
@@ -228,6 +229,7 @@ Partial Public Class FormDM200_Main
                 ' A write failure is reported as error code 2 instead of the generic message; the
                 ' write goes by VID/PID, not by the handle.
                 ritorno = hidWriteEx(VendorID_Actual, ProductID_Actual, BufferOut(0))
+                If Not ritorno Then Errore(2)
             Catch ex As Exception
                 Errore(2)
 
