@@ -171,7 +171,7 @@ Partial Public Class FormDM200_Main
     Private Sub TextBoxPassword_TextChanged(sender As Object, e As EventArgs) Handles TextBoxPassword.TextChanged
         ' Validation runs only after DMloaded is set, and an empty box is allowed. Resetting to
         ' "000" raises this event again, and that value passes.
-        If (DMloaded = True) And (sender.text <> "") AndAlso (sender.text > 999 Or sender.text < 0) Then
+        If (DMloaded = True) And (sender.text <> "") AndAlso (Not IsNumeric(sender.text) OrElse (sender.text > 999 Or sender.text < 0)) Then
             Dim msg As String
             Select Case language
                 Case "ITA"
