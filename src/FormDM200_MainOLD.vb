@@ -120,9 +120,9 @@ Public Class FormDM200_MainOLD
 #Region "HID USB read, remove and insert"
 
     ''' <summary>
-    ''' vid is a string compared numerically with VendorID_LEM. Both flags are cleared for any
-    ''' device with that vendor ID. They are set again only for ProductID_DM200V01 when the PRODOTTO
-    ''' setting is "DM200V01". Other vendor IDs leave the flags as they were.
+    ''' vid is a string compared numerically with VendorID_LEM. Both flags are cleared for the
+    ''' DM200 product ID only. They are set again when the PRODOTTO setting is "DM200V01". Other
+    ''' devices leave the flags as they were.
     ''' </summary>
     Public Sub OnPlugged(ByVal pHandle As Integer)
 
@@ -132,7 +132,7 @@ Public Class FormDM200_MainOLD
         Try
             vid = (hidGetVendorID(pHandle))
             pid = (hidGetProductID(pHandle))
-            If vid = VendorID_LEM Then
+            If vid = VendorID_LEM And pid = ProductID_DM200V01 Then
                 ConnectedDM200V01 = False
                 ConnectedDevice = False
                 VendorID_Actual = VendorID_LEM
@@ -702,7 +702,7 @@ Public Class FormDM200_MainOLD
         Do While (r < TIMES)
             r += 1
 
-            If Not GetSDA() Then
+            If (GetSDA() = 0) Then
                 SetDataLow = IO_OK
                 Exit Function
             End If
@@ -745,7 +745,7 @@ Public Class FormDM200_MainOLD
         SetOutputBit(SCL, 0)
         Do While (r < TIMES)
             r += 1
-            If Not GetSCL() Then
+            If (GetSCL() = 0) Then
                 SetClockLow = IO_OK
                 Exit Function
             End If
