@@ -14,9 +14,9 @@ Public Class FormDM200_Password
 
     Private Sub MaskedTextBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox1.KeyPress
         Dim A As Short = Asc(e.KeyChar)
-        ' Once three characters are present, every key is replaced by Chr(0), which limits entry
-        ' to three digits.
-        If MaskedTextBox1.Text.Length > 2 Then A = 0
+        ' Once three characters are present, every key except Backspace and Ctrl+X is replaced by
+        ' Chr(0), which limits entry to three digits.
+        If MaskedTextBox1.Text.Length > 2 And A <> 8 And A <> 24 Then A = 0
 
         ' Only digits (48 to 57), Backspace (8) and Ctrl+X (24) pass; any other key becomes
         ' Chr(0).
