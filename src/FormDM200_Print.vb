@@ -270,6 +270,7 @@ Public Class FormDM200_Print
 
         e.Graphics.DrawImage(bm, 0, 0, _
         bm.Width, bm.Height)
+        bm.Dispose()
 
         ' The whole form always fits on one page.
         e.HasMorePages = False
