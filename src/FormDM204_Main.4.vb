@@ -516,6 +516,7 @@ Partial Public Class FormDM204_Main
                 TextBoxFPGA.Text = MODULATORE.RelFPGA
             End If
         Catch ex As Exception
+            Semaforo_ErroreUSB = True
             MsgBox(T_ERRORE, 48, "")
         End Try
     End Sub
