@@ -436,11 +436,15 @@ Partial Public Class FormDM204_Main
                         FormWait.Visible = True
                         InviaNotPassthrough(Chr(NewStd), "E")
                         AttendiRiposta_uC = True
-                        ' There is no time limit here. The loop ends only when AttendiRiposta_uC
-                        ' is cleared elsewhere.
-                        Do While AttendiRiposta_uC = True
+                        Semaforo_ErroreUSB = False
+                        TimerTimeout.Start()
+                        ' The loop ends when AttendiRiposta_uC is cleared elsewhere or when
+                        ' TimerTimeout sets Semaforo_ErroreUSB.
+                        Do While AttendiRiposta_uC = True And Semaforo_ErroreUSB = False
                             Application.DoEvents()
                         Loop
+                        TimerTimeout.Stop()
+                        If Semaforo_ErroreUSB = True Then MsgBox(TestoLingua.T_NORISPOSTA, MsgBoxStyle.Exclamation, "")
                     End If
                     FormWait.Visible = True
 
@@ -460,9 +464,13 @@ Partial Public Class FormDM204_Main
                     FormWait.Visible = True
                     InviaNotPassthrough(Chr(NewStd), "E")
                     AttendiRiposta_uC = True
-                    Do While AttendiRiposta_uC = True
+                    Semaforo_ErroreUSB = False
+                    TimerTimeout.Start()
+                    Do While AttendiRiposta_uC = True And Semaforo_ErroreUSB = False
                         Application.DoEvents()
                     Loop
+                    TimerTimeout.Stop()
+                    If Semaforo_ErroreUSB = True Then MsgBox(TestoLingua.T_NORISPOSTA, MsgBoxStyle.Exclamation, "")
                 End If
                 FormWait.Visible = True
             End If
