@@ -14,6 +14,11 @@ Partial Public Class FormDM204_Main
         End If
     End Sub
 
+    Private Sub TextBoxNameN_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxNameN.KeyPress, TextBoxName1.KeyPress, TextBoxName2.KeyPress, TextBoxName3.KeyPress, TextBoxName4.KeyPress
+        ' '#' separates the fields of the .DM4 file, so it is kept out of the names.
+        If e.KeyChar = "#"c Then e.Handled = True
+    End Sub
+
     Private Sub ButtonINFO_Click(sender As Object, e As EventArgs) Handles ButtonINFO.Click
         ' The main form hides while FormINFO is shown. DoEvents keeps messages flowing, and this
         ' handler does not return until FormINFO is closed.
@@ -35,7 +40,7 @@ Partial Public Class FormDM204_Main
             SaveFileDialog1.Filter = "Config *.DM4|*.DM4"
             SaveFileDialog1.FileName = "*.DM4"
 
-            Dim Stream1 As System.IO.StreamWriter
+            Dim Stream1 As System.IO.StreamWriter = Nothing
             Dim risultato As DialogResult = SaveFileDialog1.ShowDialog()
             If risultato = Windows.Forms.DialogResult.OK Then
                 Try
@@ -57,6 +62,11 @@ Partial Public Class FormDM204_Main
                     Stream1.Close()
                     Stream1 = Nothing
                 Catch ex As Exception
+                    Try
+                        If Stream1 IsNot Nothing Then Stream1.Dispose()
+                    Catch
+                    End Try
+                    Stream1 = Nothing
                     MsgBox("FILE ERROR")
                 End Try
             End If
@@ -74,12 +84,12 @@ Partial Public Class FormDM204_Main
             sr.Close()
             sr = Nothing
 
-            Dim arrs1() As String = Tutto.Split(vbCrLf)
+            Dim arrs1() As String = Tutto.Split(New String() {vbCrLf}, StringSplitOptions.None)
             Dim arrsMODULATORE() As String
 
             ' Only the header is checked, and only for "DM204". After it the file must hold one
             ' modulator line with 16 fields and then four encoder lines with 9 fields each.
-            If arrs1(0).Contains("DM204") Then
+            If arrs1(0).Contains("DM204") AndAlso ConfigCompleta(arrs1) Then
                 arrsMODULATORE = arrs1(1).Split("#")
                 MODULATORE.BW = arrsMODULATORE(0)
                 MODULATORE.Canalizz = arrsMODULATORE(1)
@@ -119,6 +129,14 @@ Partial Public Class FormDM204_Main
         End If
 
     End Sub
+    Private Function ConfigCompleta(righe() As String) As Boolean
+        If righe.Length < 6 Then Return False
+        If righe(1).Split("#"c).Length < 16 Then Return False
+        For k = 2 To 5
+            If righe(k).Split("#"c).Length < 9 Then Return False
+        Next
+        Return True
+    End Function
     Private Sub ButtonPRINT_Click(sender As Object, e As EventArgs) Handles ButtonPRINT.Click
         ' This works the same way as ButtonINFO: the handler blocks until the print form is
         ' closed.
@@ -315,7 +333,11 @@ Partial Public Class FormDM204_Main
     End Sub
     Private Sub ButtonI_Click(sender As Object, e As EventArgs) Handles ButtonI.Click
         Try
-            ComboBoxCHtest.SelectedIndex = ComboBoxCHtest.SelectedIndex - 1
+            If ComboBoxCHtest.SelectedIndex > 0 Then
+                ComboBoxCHtest.SelectedIndex = ComboBoxCHtest.SelectedIndex - 1
+            Else
+                MsgBox("MINIMO E12")
+            End If
         Catch ex As Exception
             MsgBox("MINIMO E12")
         End Try
@@ -342,7 +364,7 @@ Partial Public Class FormDM204_Main
             testo = sr.ReadToEnd()
             sr.Close()
             sr = Nothing
-            testoSplit1 = testo.Split(vbCrLf)
+            testoSplit1 = testo.TrimEnd(Chr(13), Chr(10)).Split(New String() {vbCrLf}, StringSplitOptions.None)
         Catch ex As Exception
             MsgBox("ERRORE NEL FILE")
             Exit Sub
