@@ -118,6 +118,7 @@ Public Class FormDM204_Print
         PrepareGraphics(e, bm)
         ' Draw the screen shot on the printed document
         e.Graphics.DrawImage(bm, 0, 0, bm.Width, bm.Height)
+        bm.Dispose()
         ' The whole sheet is one screenshot, so there is only ever one page.
         e.HasMorePages = False
     End Sub
