@@ -38,7 +38,7 @@ Public Class FormDTS200_Advanced
     Private Sub PulsanteBack_EventoControlloIN(ByVal sender As System.Object) Handles PulsanteBack.EventoControlloIN, PulsanteOK.EventoControlloIN
         Me.Cursor = Cursors.Hand
     End Sub
-    Private Sub PulsanteOK_EventoControlloOUT(ByVal sender As System.Object) Handles PulsanteOK.EventoControlloOUT, PulsanteOK.EventoControlloOUT
+    Private Sub PulsanteOK_EventoControlloOUT(ByVal sender As System.Object) Handles PulsanteBack.EventoControlloOUT, PulsanteOK.EventoControlloOUT
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -48,9 +48,9 @@ Public Class FormDTS200_Advanced
 
     Private Sub PulsanteOK_EventoPulsantePremuto(ByVal sender As System.Object) Handles PulsanteOK.EventoPulsantePremuto
         Dim NETWORK_NAME As String
-        Dim NETWORK_ID As Int16
-        Dim ONID As Int16
-        Dim TSID As Int16
+        Dim NETWORK_ID As UInt16
+        Dim ONID As UInt16
+        Dim TSID As UInt16
 
         '/TESTI
         Dim SEI_SICURO As String
@@ -65,11 +65,11 @@ Public Class FormDTS200_Advanced
 
         Try
             NETWORK_NAME = TextBoxName.Text
-            ' Int16 rejects non-numeric text and values outside -32768..32767; the catch then
+            ' UInt16 rejects non-numeric text and values outside 0..65535; the catch then
             ' shows the invalid-data prompt, sets errore and keeps the form open.
-            NETWORK_ID = Convert.ToInt16(TextBoxNID.Text)
-            ONID = Convert.ToInt16(TextBoxONID.Text)
-            TSID = Convert.ToInt16(TextBoxTSID.Text)
+            NETWORK_ID = Convert.ToUInt16(TextBoxNID.Text)
+            ONID = Convert.ToUInt16(TextBoxONID.Text)
+            TSID = Convert.ToUInt16(TextBoxTSID.Text)
 
             '//SALVA DATI
             If MsgBox(SEI_SICURO, vbYesNo, "ATTENZIONE") = vbYes Then
