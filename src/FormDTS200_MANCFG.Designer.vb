@@ -106,7 +106,7 @@ Partial Class FormDTS200_MANCFG
         Me.ColumnClear.HeaderText = "Clear"
         Me.ColumnClear.Name = "ColumnClear"
         Me.ColumnClear.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.ColumnClear.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.ColumnClear.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.ColumnClear.Text = ""
         Me.ColumnClear.Width = 40
         '
@@ -116,6 +116,7 @@ Partial Class FormDTS200_MANCFG
         Me.ColumnSID.DefaultCellStyle = cellStyle8
         Me.ColumnSID.HeaderText = "SID"
         Me.ColumnSID.Name = "ColumnSID"
+        Me.ColumnSID.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'ColumnLCN
         '
@@ -123,6 +124,7 @@ Partial Class FormDTS200_MANCFG
         Me.ColumnLCN.DefaultCellStyle = cellStyle7
         Me.ColumnLCN.HeaderText = "LCN"
         Me.ColumnLCN.Name = "ColumnLCN"
+        Me.ColumnLCN.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'PulsanteADD
         '
