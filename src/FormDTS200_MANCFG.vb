@@ -26,6 +26,9 @@ Public Class FormDTS200_MANCFG
         DataGridViewSID.ClearSelection()
         ' The grid always has 20 rows, which matches the 0 to 19 limit on indice.
         DataGridViewSID.RowCount = 20
+        ' Services are entered only through ADD, which validates and counts them.
+        DataGridViewSID.Columns(1).ReadOnly = True
+        DataGridViewSID.Columns(2).ReadOnly = True
         For n = 0 To 19
             DataGridViewSID.Item(1, n).Value = 0
             DataGridViewSID.Item(2, n).Value = 0
