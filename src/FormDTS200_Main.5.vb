@@ -166,6 +166,8 @@ Partial Public Class FormDTS200_Main
             Catch ex As Exception
                 ' Failures are only flagged, not shown.
                 VarGlobali.errore = True
+            Finally
+                VarGlobali.OnlyRead = False
             End Try
         End If
     End Sub
@@ -197,7 +199,7 @@ Partial Public Class FormDTS200_Main
                             bitrate = VarGlobali.rispostaSplit(16).Substring(14, 14)
                             ' Usage is rounded to a whole percent, e.g. 12.5 used of 24.88 max
                             ' gives 12.5*100/24.88 = 50.24, shown as 50.
-                            VarGlobali.efficienza_banda = Math.Round((CDbl(bitrate.Trim("Mbit/s")) * 100) / CDbl(bitrate_max.Trim("Mbit/s")), 0)
+                            VarGlobali.efficienza_banda = Math.Round((CDbl(bitrate.Trim(" Mbit/s".ToCharArray())) * 100) / CDbl(bitrate_max.Trim(" Mbit/s".ToCharArray())), 0)
                         Else
                             bitrate = "OVERFLOW"
                             VarGlobali.efficienza_banda = 100
@@ -215,7 +217,7 @@ Partial Public Class FormDTS200_Main
                         bitrate_max = VarGlobali.rispostaSplit(16).Substring(12, 15)
                         If VarGlobali.rispostaSplit(1).Contains("DATA OK") Then
                             bitrate = VarGlobali.rispostaSplit(14).Substring(13, 15)
-                            VarGlobali.efficienza_banda = Math.Round((CDbl(bitrate.Trim("Mbit/s")) * 100) / CDbl(bitrate_max.Trim("Mbit/s")), 0)
+                            VarGlobali.efficienza_banda = Math.Round((CDbl(bitrate.Trim(" Mbit/s".ToCharArray())) * 100) / CDbl(bitrate_max.Trim(" Mbit/s".ToCharArray())), 0)
                         Else
                             bitrate = "OVERFLOW"
                             VarGlobali.efficienza_banda = 100
@@ -269,10 +271,14 @@ Partial Public Class FormDTS200_Main
         Dim RETTANGOLO_LEVA As Rectangle = New Rectangle(0, 0, leva, 21)
         ' The gradient spans RETTANGOLO_TOT rather than the bar, so the colour at the bar's end
         ' reflects the absolute level; a short bar stays near the starting colour.
-        e.Graphics.FillRectangle(New System.Drawing.Drawing2D.LinearGradientBrush(RETTANGOLO_TOT, COLOREDA, COLOREA, Drawing2D.LinearGradientMode.Horizontal), RETTANGOLO_LEVA)
+        Using pennello As New System.Drawing.Drawing2D.LinearGradientBrush(RETTANGOLO_TOT, COLOREDA, COLOREA, Drawing2D.LinearGradientMode.Horizontal)
+            e.Graphics.FillRectangle(pennello, RETTANGOLO_LEVA)
+        End Using
         If sender Is PictureBoxBandOUT Then
             ' The percentage is centred in the bandwidth box.
-            e.Graphics.DrawString(VarGlobali.efficienza_banda & "%", New Font("Verdana", 8), Brushes.Black, New Point((PictureBoxBandOUT.ClientRectangle.Size.Width - e.Graphics.MeasureString(VarGlobali.efficienza_banda & "%", New Font("Verdana", 8)).Width) / 2, (PictureBoxBandOUT.ClientRectangle.Size.Height - e.Graphics.MeasureString(VarGlobali.efficienza_banda & "%", New Font("Verdana", 8)).Height) / 2))
+            Using carattere As New Font("Verdana", 8)
+                e.Graphics.DrawString(VarGlobali.efficienza_banda & "%", carattere, Brushes.Black, New Point((PictureBoxBandOUT.ClientRectangle.Size.Width - e.Graphics.MeasureString(VarGlobali.efficienza_banda & "%", carattere).Width) / 2, (PictureBoxBandOUT.ClientRectangle.Size.Height - e.Graphics.MeasureString(VarGlobali.efficienza_banda & "%", carattere).Height) / 2))
+            End Using
         End If
 
     End Sub
