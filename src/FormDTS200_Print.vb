@@ -174,6 +174,7 @@ Public Class FormDTS200_Print
         With e.Graphics
             .DrawImage(frmFormImage, 0, 0, frmFormImage.Width, frmFormImage.Height)
         End With
+        frmFormImage.Dispose()
 
         ' Form has no more for printing
         e.HasMorePages = False
