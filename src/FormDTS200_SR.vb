@@ -49,7 +49,7 @@ Public Class FormDTS200_SR
 
                 ' The text is compared as a number only after IsNumeric passes, and empty text
                 ' fails and shows the error. Both bounds are inclusive, matching the footer.
-                If IsNumeric(TextBoxSR.Text) AndAlso TextBoxSR.Text >= 4000 And TextBoxSR.Text <= 40000 Then
+                If IsNumeric(TextBoxSR.Text) AndAlso TextBoxSR.Text >= 4000 AndAlso TextBoxSR.Text <= 40000 Then
 
                     If Not FormDTS200_Main.ComboBoxSRIN.Items.Contains(TextBoxSR.Text) Then FormDTS200_Main.ComboBoxSRIN.Items.Add(TextBoxSR.Text)
                     FormDTS200_Main.ComboBoxSRIN.SelectedItem = TextBoxSR.Text
