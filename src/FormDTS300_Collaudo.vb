@@ -31,10 +31,14 @@ Public Class FormDTS300_Collaudo
                     MyNumber = CInt(TextBoxNSERIE.Text)
                     If MyNumber < 0 Or MyNumber > 999999 Then
                         MsgBox("NON VALIDO")
+                        SemaforoBuffer = False
+                        FormDTS300_Main.TimerBuffer.Start()
                         Exit Sub
                     End If
                 Catch ex As Exception
                     MsgBox("NON VALIDO")
+                    SemaforoBuffer = False
+                    FormDTS300_Main.TimerBuffer.Start()
                     Exit Sub
                 End Try
 
@@ -145,6 +149,8 @@ Public Class FormDTS300_Collaudo
                 SemaforoBuffer = False
                 FormDTS300_Main.TimerBuffer.Start()
             Catch ex As Exception
+                SemaforoBuffer = False
+                FormDTS300_Main.TimerBuffer.Start()
                 MsgBox("ERROR (5)")
             End Try
         End If
@@ -186,7 +192,7 @@ Public Class FormDTS300_Collaudo
                 SemaforoBuffer = False
                 FormDTS300_Main.TimerBuffer.Start()
             Catch ex As Exception
-
+                FormDTS300_Main.TimerBuffer.Start()
             End Try
         End If
 
@@ -328,6 +334,7 @@ Public Class FormDTS300_Collaudo
     End Sub
 
     Private Sub TimerRXX_Tick(sender As System.Object, e As System.EventArgs) Handles TimerRXX.Tick
+        TimerRXX.Stop()
         SemaforoRXX = False
         MsgBox("NESSUNA RISPOSTA")
         errors = True
@@ -454,7 +461,11 @@ Public Class FormDTS300_Collaudo
 
     Private Sub ButtonI_Click(sender As System.Object, e As System.EventArgs) Handles ButtonI.Click
         Try
-            ComboBoxCHtest.SelectedIndex -= 1
+            If ComboBoxCHtest.SelectedIndex > 0 Then
+                ComboBoxCHtest.SelectedIndex -= 1
+            Else
+                MsgBox("MINIMO E12")
+            End If
         Catch ex As Exception
             MsgBox("MINIMO E12")
         End Try
@@ -484,7 +495,7 @@ Public Class FormDTS300_Collaudo
 
             ' Only CR is a separator, so every line after the first keeps the LF of its CRLF; that
             ' is why field 0 is tested with Contains and not with equality.
-            testoSplit1 = testo.Split({Chr(13)}) 'scomposizione per righe
+            testoSplit1 = testo.TrimEnd(Chr(13), Chr(10)).Split({Chr(13)}) 'scomposizione per righe
         Catch ex As Exception
             MsgBox("ERRORE NEL FILE")
             Exit Sub
@@ -506,8 +517,7 @@ Public Class FormDTS300_Collaudo
     ''' <summary>
     ''' Runs script lines from passo onward. A line is fields split on '#': 0 target (ETL or USB), 1
     ''' command, 2 text shown, 3 argument, 5 "GO" to go on alone, 6 pause in ms. Each line needs at
-    ''' least six fields, and seven when it carries GO with AUTO checked; a trailing line break
-    ''' yields a one-field line that throws.
+    ''' least six fields, and seven when it carries GO with AUTO checked.
     ''' </summary>
     Public Sub Collaudo(passo As UInt16)
         Do
