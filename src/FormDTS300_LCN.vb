@@ -13,10 +13,10 @@ Public Class FormDTS300_LCN
                     Try
 
                         ' A fractional entry such as 12.5 passes the range check but fails here,
-                        ' so it is stored as 0.
+                        ' so it is rejected like any other invalid number.
                         LCNimpostato = System.Convert.ToInt16(TextBoxLCN.Text)
                     Catch ex As Exception
-                        LCNimpostato = 0
+                        Throw
                     End Try
 
                     Me.Close()
