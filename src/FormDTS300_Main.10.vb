@@ -112,7 +112,7 @@ Partial Public Class FormDTS300_Main
             ' Splitting on "#" leaves any text before the first "#" in field 0, so the model tag
             ' is expected in field 1. Files without "DTS300" there load nothing and show a
             ' localized error.
-            If strArr(1).Contains("DTS300") Then
+            If strArr.Length > 1 AndAlso strArr(1).Contains("DTS300") Then
 
                 For n = 0 To CmbFLEX.Length - 1
                     Select Case n
@@ -382,9 +382,9 @@ Partial Public Class FormDTS300_Main
         End While
         TimerBuffer.Stop()
 
-        ' A first FPGA character of 0, 1 or 2 means a version below 3.00. The pause was already
-        ' taken above, so it is undone before returning.
-        If TextBoxFPGA.Text.Substring(0, 1) = "0" Or TextBoxFPGA.Text.Substring(0, 1) = "1" Or TextBoxFPGA.Text.Substring(0, 1) = "2" Then
+        ' An empty FPGA box (version not read yet) or a first character of 0, 1 or 2 means a version
+        ' below 3.00. The pause was already taken above, so it is undone before returning.
+        If TextBoxFPGA.Text = "" Or TextBoxFPGA.Text.StartsWith("0") Or TextBoxFPGA.Text.StartsWith("1") Or TextBoxFPGA.Text.StartsWith("2") Then
 
             Select Case language
                 Case "ITA"
