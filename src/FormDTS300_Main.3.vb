@@ -37,9 +37,9 @@ Partial Public Class FormDTS300_Main
             pVer = hidGetVendorID(pHandle)
             pPro = hidGetProductID(pHandle)
 
-            ' Only this vendor is handled; a device from any other vendor leaves the connection
+            ' Only this vendor and product are handled; any other device leaves the connection
             ' flags as they were.
-            If pVer = VendorID_RENNEREX Then
+            If pVer = VendorID_RENNEREX AndAlso pPro = ProductID_DTS300V01 Then
                 ' Both flags are cleared first so a product this code does not support never stays
                 ' marked as connected.
                 ConnectedDTS300V01 = False
@@ -218,6 +218,7 @@ Partial Public Class FormDTS300_Main
 
             Try
                 overflow = hidWriteEx(VendorID_Actual, ProductID_Actual, BufferOut(0))
+                If Not overflow Then Errore(2)
             Catch ex As Exception
                 ' A failed write shows code 2 in the chosen language instead of the generic
                 ' message.
