@@ -735,7 +735,7 @@ Partial Public Class FormDTS300_Main
 
             DisconnectFromHID()
         Catch ex As Exception
-            MsgBox("ALREADY CONNECTED")
+            MsgBox(ex.Message)
 
         End Try
         ' The debug form exists only when DEBUG is on. Any error from closing it is ignored.
