@@ -52,7 +52,7 @@ Partial Public Class FormDTS300_Main
     End Sub
 
     Private Sub TextBoxFreq_Leave(sender As Object, e As System.EventArgs) Handles TextBoxFreq.Leave
-        If CDbl(TextBoxFreq.Text) < 950 Or CDbl(TextBoxFreq.Text) > 2150 Then
+        If TextBoxFreq.Text <> "" AndAlso (CDbl(TextBoxFreq.Text) < 950 Or CDbl(TextBoxFreq.Text) > 2150) Then
             MsgBox(TESTO_NOTVALID, MsgBoxStyle.Exclamation)
             TextBoxFreq.Text = ""
         End If
@@ -79,7 +79,7 @@ Partial Public Class FormDTS300_Main
                 If sender.Text >= Min1 And sender.Text <= 65535 Then
                 Else
                     MsgBox(TESTO_NOTVALID, MsgBoxStyle.Exclamation)
-                    sender.Text = "0"
+                    sender.Text = Min1.ToString
                 End If
             End If
 
@@ -89,13 +89,15 @@ Partial Public Class FormDTS300_Main
         Catch ex As Exception
 
             MsgBox(TESTO_NOTVALID, MsgBoxStyle.Exclamation)
-            sender.Text = "0"
+            sender.Text = Min1.ToString
         End Try
     End Sub
     Private Sub TextBoxTSID_Leave_1(sender As Object, e As System.EventArgs) Handles TextBoxTSID.Leave, TextBoxONID.Leave, TextBoxNID.Leave
-        If sender.Text < 0 Or sender.Text > 65535 Then
+        Dim Min1 As Byte = 0
+        If sender Is TextBoxNID Then Min1 = 1
+        If sender.Text <> "" AndAlso (sender.Text < Min1 Or sender.Text > 65535) Then
             MsgBox(TESTO_NOTVALID, MsgBoxStyle.Exclamation)
-            sender.Text = "0"
+            sender.Text = Min1.ToString
         End If
     End Sub
     Private Sub XButtonPRI_Click(sender As Object, e As System.EventArgs) Handles ButtonPRI.Click
@@ -126,6 +128,10 @@ Partial Public Class FormDTS300_Main
                     ' PID 0 is sent to clear the low-priority service.
                     SEND2FLEX("lowpriserv " + 0.ToString + "," + 0.ToString, 80)
                     CREA_TABELLA2()
+                Else
+                    ' Answering No keeps the priority: the LED stays green and the toggle below is cancelled out.
+                    PictureBoxPRI.Image = My.Resources.Resource1._1_Ledgreen
+                    LEDPRI = Not (LEDPRI)
                 End If
             End If
         Else
@@ -193,12 +199,12 @@ Partial Public Class FormDTS300_Main
             If sender Is PictureBoxPowerIN Then
                 ' 2 px per unit above 186, so a power reading of 236 gives 100 px.
                 width1 = ((CDbl(VarGlobali.DTS300_Power) - 186) * 2)
-                testo = "C/N"
+                testo = "POWER"
 
             ElseIf sender Is PictureBoxCNIN Then
                 ' A quality reading of 250 gives 75 px.
                 width1 = Math.Round(CDbl(VarGlobali.DTS300_Quality) * 3 / 10, 0)
-                testo = "POWER"
+                testo = "C/N"
             ElseIf sender Is PictureBoxBandOUT Then
 
 
@@ -216,11 +222,12 @@ Partial Public Class FormDTS300_Main
         ' The gradient spans the whole box while only width1 pixels are filled, so the colour at
         ' the bar's end reflects the level. The bandwidth bar runs lime to orange, the input bars
         ' the other way.
-        Dim angleGradient As New LinearGradientBrush(size, colore1, colore2, LinearGradientMode.Horizontal)
+        Using angleGradient As New LinearGradientBrush(size, colore1, colore2, LinearGradientMode.Horizontal), fontTesto As New Font("Verdana", 8)
         e.Graphics.FillRectangle(angleGradient, New Rectangle(0, 0, width1, sender.height))
         ' The text is centred by subtracting its measured size from the client area and halving
         ' the rest.
-        e.Graphics.DrawString(testo, New Font("Verdana", 8), Brushes.Black, New Point((sender.ClientRectangle.Size.Width - e.Graphics.MeasureString(testo, (New Font("Verdana", 8))).Width) / 2, (sender.ClientRectangle.Size.Height - e.Graphics.MeasureString(testo, (New Font("Verdana", 8))).Height) / 2))
+        e.Graphics.DrawString(testo, fontTesto, Brushes.Black, New Point((sender.ClientRectangle.Size.Width - e.Graphics.MeasureString(testo, fontTesto).Width) / 2, (sender.ClientRectangle.Size.Height - e.Graphics.MeasureString(testo, fontTesto).Height) / 2))
+        End Using
 
 
     End Sub
@@ -329,7 +336,11 @@ Partial Public Class FormDTS300_Main
                 MsgBox(TESTO_unconnected, MsgBoxStyle.Information)
             End If
         Catch ex As Exception
-
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default
+            VarGlobali.SemaforoBuffer = False
+            TimerBuffer.Start()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     Public Sub SEND2FLEX(ByVal Comando As String, ByVal Tipo As Byte)
