@@ -630,33 +630,39 @@ Partial Public Class FormDTS300_Main
 
                     IndVirgola2 = risposta.IndexOf(")")
 
-                    ' Takes the slot number between the first "(" and ")" of risposta. For "ok(7)"
-                    ' this gives "7", which then indexes SERVIZI_FLEX.
-                    Buffer = risposta.Substring(IndVirgola1 + 1, IndVirgola2 - IndVirgola1 - 1)
+                    If CInt(IndVirgola1) >= 0 And CInt(IndVirgola2) > CInt(IndVirgola1) Then
 
-                    SERVIZI_FLEX(Buffer).PID = Servizio_input(1).Substring(3, 5).PadLeft(5, "0")
+                        ' Takes the slot number between the first "(" and ")" of risposta. For "ok(7)"
+                        ' this gives "7", which then indexes SERVIZI_FLEX.
+                        Buffer = risposta.Substring(IndVirgola1 + 1, IndVirgola2 - IndVirgola1 - 1)
 
-                    SERVIZI_FLEX(Buffer).LCN = LCNimpostato.PadLeft(3, "0")
+                        SERVIZI_FLEX(Buffer).PID = Servizio_input(1).Substring(3, 5).PadLeft(5, "0")
 
-                    SERVIZI_FLEX(Buffer).NAME = e.Node.Text.Substring(21, e.Node.Text.Length - 21)
+                        SERVIZI_FLEX(Buffer).LCN = LCNimpostato.PadLeft(3, "0")
 
-                    'trovo servizio in trovati e metto in semaforo trovato
+                        SERVIZI_FLEX(Buffer).NAME = e.Node.Text.Substring(22, e.Node.Text.Length - 22)
 
-                    For k = 0 To nServ - 1
+                        'trovo servizio in trovati e metto in semaforo trovato
 
-                        If SERVIZI_TROVATI(k).PID = SERVIZI_FLEX(Buffer).PID Then
+                        For k = 0 To nServ - 1
 
-                            SERVIZI_TROVATI(k).LCN = LCNimpostato.PadLeft(3, "0")
+                            If SERVIZI_TROVATI(k).PID = SERVIZI_FLEX(Buffer).PID Then
 
-                            SERVIZI_TROVATI(k).trovato = True
+                                SERVIZI_TROVATI(k).LCN = LCNimpostato.PadLeft(3, "0")
 
-                            Exit For
+                                SERVIZI_TROVATI(k).trovato = True
 
-                        End If
+                                SERVIZI_FLEX(Buffer).NAME = SERVIZI_TROVATI(k).NAME
 
-                    Next
+                                Exit For
 
-                    e.Node.ImageIndex = 5
+                            End If
+
+                        Next
+
+                        e.Node.ImageIndex = 5
+
+                    End If
 
                 Else ' rimuovo servizio
 
