@@ -14,13 +14,11 @@ Partial Public Class FormDTS300_Main
         If VarGlobali.DEBUG = True And FormDTS300_Collaudo.CheckBoxTest.Checked = True Then
 
         Else
-            ' This waits while a button handler holds the buffer. The timer is disabled so
-            ' DoEvents cannot raise another tick into this handler, and it is enabled again once
-            ' the buffer is free.
-            Do While VarGlobali.SemaforoBuffer = True
-                TimerBuffer.Enabled = False
-                Application.DoEvents()
-            Loop
+            ' While a button handler holds the buffer this tick is skipped, and polling resumes
+            ' on a later tick once the buffer is free.
+            If VarGlobali.SemaforoBuffer = True Then
+                Exit Sub
+            End If
 
             TimerBuffer.Enabled = True
 
@@ -86,10 +84,9 @@ Partial Public Class FormDTS300_Main
                             Me.PictureBoxPowerIN.Invalidate()
 
                             ' The decimal digits of the byte become "major.minor", so 10 shows as
-                            ' "1.0". A value below 10 has one digit, so Substring(1, 1) throws and
-                            ' the catch resets the readings.
-                            Me.TextBoxHW.Text = Convert.ToString(BufferIn(11)).Substring(0, 1) & "." & Convert.ToString(BufferIn(11)).Substring(1, 1)
-                            Me.TextBoxFW.Text = Convert.ToString(BufferIn(12)).Substring(0, 1) & "." & Convert.ToString(BufferIn(12)).Substring(1, 1)
+                            ' "1.0". A value below 10 is padded, so 5 shows as "0.5".
+                            Me.TextBoxHW.Text = Convert.ToString(BufferIn(11)).PadLeft(2, "0"c).Substring(0, 1) & "." & Convert.ToString(BufferIn(11)).PadLeft(2, "0"c).Substring(1, 1)
+                            Me.TextBoxFW.Text = Convert.ToString(BufferIn(12)).PadLeft(2, "0"c).Substring(0, 1) & "." & Convert.ToString(BufferIn(12)).PadLeft(2, "0"c).Substring(1, 1)
 
 
                             If Me.TextBoxFW.Text.Substring(0, 1) = "1" And Me.TextBoxHW.Text = "1.0" Then
@@ -320,6 +317,10 @@ Partial Public Class FormDTS300_Main
                 MsgBox(TESTO_unconnected, MsgBoxStyle.Information, "")
             End If
         Catch ex As Exception
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default
+            VarGlobali.SemaforoBuffer = False
+            TimerBuffer.Start()
             MsgBox("ERROR (1)", MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
@@ -411,6 +412,10 @@ Partial Public Class FormDTS300_Main
                 MsgBox(TESTO_unconnected, MsgBoxStyle.Information, "")
             End If
         Catch ex As Exception
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default
+            VarGlobali.SemaforoBuffer = False
+            TimerBuffer.Start()
             MsgBox("ERROR (lettura)", MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
@@ -546,10 +551,10 @@ Partial Public Class FormDTS300_Main
                     ElseIf Me.RadioButtonAU.Checked = True Then
                         FILE_ENU.Write("AU#")
                     End If
-                    ' TSID, ONID and NID must be numbers within the Int16 range (up to 32767), or
-                    ' ToInt16 throws and the catch shows ERROR. The name is padded to 16
+                    ' TSID, ONID and NID must be numbers within the UInt16 range (up to 65535), or
+                    ' ToUInt16 throws and the catch shows ERROR. The name is padded to 16
                     ' characters but never shortened.
-                    FILE_ENU.Write(ToInt16(Me.TextBoxTSID.Text).ToString.PadLeft(5, " ") & "#" & ToInt16(Me.TextBoxONID.Text).ToString.PadLeft(5, " ") & "#" & ToInt16(Me.TextBoxNID.Text).ToString.PadLeft(5, " ") & "#" & Me.TextBoxName.Text.Trim(" ").PadRight(16, " "))
+                    FILE_ENU.Write(ToUInt16(Me.TextBoxTSID.Text).ToString.PadLeft(5, " ") & "#" & ToUInt16(Me.TextBoxONID.Text).ToString.PadLeft(5, " ") & "#" & ToUInt16(Me.TextBoxNID.Text).ToString.PadLeft(5, " ") & "#" & Me.TextBoxName.Text.Trim(" ").PadRight(16, " "))
 
                     'SERVIZIO BANDA BASSA
 
@@ -568,6 +573,7 @@ Partial Public Class FormDTS300_Main
                     If FILE_ENU IsNot Nothing Then FILE_ENU.Close()
                     FILE_ENU = Nothing
                     MsgBox("ERROR")
+                    Exit Sub
                 End Try
 
                 Select Case VarGlobali.language
