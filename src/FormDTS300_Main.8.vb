@@ -112,9 +112,9 @@ Partial Public Class FormDTS300_Main
                 TextBoxName.Text = rispostaSplit(1).Replace(" ", "").Trim()
 
                 rispostaSplit(2) = rispostaSplit(2).Replace("Network Freq.", "")
-                ' Int16 accepts surrounding spaces but fails above 32767, even though the
+                ' UInt16 accepts surrounding spaces and the full 16-bit range; the
                 ' write side sends the NID with no range check.
-                TextBoxNID.Text = Convert.ToInt16(rispostaSplit(2))
+                TextBoxNID.Text = Convert.ToUInt16(rispostaSplit(2))
 
                 '---LETTURA PARAMETRI----
                 SEND2FLEX("fwversion", Asc("P"))
@@ -214,6 +214,10 @@ Partial Public Class FormDTS300_Main
         Catch ex As Exception
             ' Any parse, conversion or overflow failure in the read steps above ends here.
             MsgBox("ERROR (lettura)", MsgBoxStyle.Exclamation)
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default
+            SemaforoBuffer = False
+            TimerBuffer.Start() 'Timer lettura metered param + Modbus
         End Try
     End Sub
 
@@ -263,6 +267,11 @@ Partial Public Class FormDTS300_Main
             End If
         Catch ex As Exception
             MsgBox("ERROR (lettura)", MsgBoxStyle.Exclamation)
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default
+            SemaforoBuffer = False
+            TimerBuffer.Start() 'Timer lettura metered param + Modbus
+            Exit Sub
         End Try
 
 
@@ -560,6 +569,10 @@ Partial Public Class FormDTS300_Main
             End If
         Catch ex As Exception
             MsgBox("ERROR (lettura)", MsgBoxStyle.Exclamation)
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default
+            SemaforoBuffer = False
+            TimerBuffer.Start() 'Timer lettura metered param + Modbus
         End Try
 
     End Sub
@@ -629,6 +642,10 @@ Partial Public Class FormDTS300_Main
             End If
         Catch ex As Exception
             MsgBox("ERROR (1)", MsgBoxStyle.Exclamation)
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default
+            SemaforoBuffer = False
+            TimerBuffer.Start() 'Timer lettura metered param + Modbus
         End Try
     End Sub
 
