@@ -89,6 +89,10 @@ Partial Public Class FormDTS300_Main
 
         Catch ex As Exception
             MsgBox("ERROR (1)", MsgBoxStyle.Exclamation, "")
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default   'cambio il puntatore del mouse con quello originale
+            SemaforoBuffer = False
+            TimerBuffer.Start()
         End Try
     End Sub
 #End Region
@@ -124,6 +128,7 @@ Partial Public Class FormDTS300_Main
                 ' The byte is the FEC list position plus a per-standard offset, so the order of
                 ' the ComboBoxFECin items decides the code sent. DVB-S2 (8PSK) with the third FEC
                 ' item gives 12 + 2 = 14. A standard outside the three cases leaves Offset at 0.
+                If ComboBoxFECin.SelectedIndex < 0 Then Throw New InvalidOperationException("FEC")
                 ComByte = ComboBoxFECin.SelectedIndex + Offset
 
                 SEND2FLEX(("W" + Convert.ToChar(ComByte)), 70)
@@ -139,6 +144,10 @@ Partial Public Class FormDTS300_Main
 
         Catch ex As Exception
             MsgBox("ERROR (1)", MsgBoxStyle.Exclamation, "")
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default   'cambio il puntatore del mouse con quello originale
+            SemaforoBuffer = False
+            TimerBuffer.Start()
         End Try
     End Sub
 #End Region
@@ -178,6 +187,10 @@ Partial Public Class FormDTS300_Main
 
         Catch ex As Exception
             MsgBox("ERROR (1)", MsgBoxStyle.Exclamation, "")
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default   'cambio il puntatore del mouse con quello originale
+            SemaforoBuffer = False
+            TimerBuffer.Start()
         End Try
     End Sub
 #End Region
@@ -223,6 +236,10 @@ Partial Public Class FormDTS300_Main
 
         Catch ex As Exception
             MsgBox("ERROR (1)", MsgBoxStyle.Exclamation, "")
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default   'cambio il puntatore del mouse con quello originale
+            SemaforoBuffer = False
+            TimerBuffer.Start()
         End Try
     End Sub
 #End Region
@@ -638,6 +655,10 @@ Partial Public Class FormDTS300_Main
 
         Catch ex As Exception
             MsgBox("ERROR (1)", MsgBoxStyle.Exclamation, "")
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default   'cambio il puntatore del mouse con quello originale
+            SemaforoBuffer = False
+            TimerBuffer.Start()
         End Try
     End Sub
 #End Region
@@ -664,12 +685,12 @@ Partial Public Class FormDTS300_Main
                 'compongo Name, NID e Frequency
                 rispostaSplit = risposta.Split("="c)
 
-                ' The third '='-field, with the "Network Freq." label removed, is parsed as Int16
+                ' The third '='-field, with the "Network Freq." label removed, is parsed as UInt16
                 ' and sent in the slot the NID button fills from TextBoxNID. Anything that does
-                ' not parse as Int16 throws into the outer handler.
+                ' not parse as UInt16 throws into the outer handler.
                 rispostaSplit(2) = rispostaSplit(2).Replace("Network Freq.", "")
 
-                Dim Nid As String = Convert.ToInt16(rispostaSplit(2))
+                Dim Nid As String = Convert.ToUInt16(rispostaSplit(2))
 
                 'rimuove gli spazi
                 Try
@@ -706,6 +727,10 @@ Partial Public Class FormDTS300_Main
 
         Catch ex As Exception
             MsgBox("ERROR (1)", MsgBoxStyle.Exclamation, "")
+            FormDTS300_Wait.Close()
+            Me.Cursor = Cursors.Default   'cambio il puntatore del mouse con quello originale
+            SemaforoBuffer = False
+            TimerBuffer.Start()
         End Try
     End Sub
 
