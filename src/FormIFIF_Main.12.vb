@@ -11,7 +11,10 @@ Partial Public Class FormIFIF_Main
     'LE FREQUENZE DEBBONO ESSERE ORDINATE PRIMA DI ESEGUIRE IL CALCOLO
     Public Sub RICALCOLA_FREQ()
         Try
-            Dim TEMP_ELENCOSLOT As Object() = ElencoSlots
+            Dim TEMP_ELENCOSLOT As Object() = New Object(ElencoSlots.Length - 1) {}
+            For I As Integer = 0 To ElencoSlots.Length - 1
+                TEMP_ELENCOSLOT(I) = ElencoSlots(I)
+            Next
 
             Try
                 Dim A As UInt16
@@ -166,17 +169,24 @@ Partial Public Class FormIFIF_Main
             Dim index As UInt16 = 0
             Dim ITER As UInt16
 
-            For ITER = 0 To L15H_L15L_SW.Length - 1
-                ' Text must parse as Int16; a negative value shifts to a negative high byte and
-                ' ToByte throws, with nothing here to catch it.
-                toWrite(7 + 2 * ITER) = Convert.ToByte(Convert.ToInt16(L15H_L15L_SW(ITER).text) And &HFF)
-                toWrite(7 + 2 * ITER + 1) = Convert.ToByte(Convert.ToInt16(L15H_L15L_SW(ITER).text) >> 8)
-                index += 2
-            Next
-            For ITER = 0 To OBJ_ARRAY.Length - 1
-                ' index is 6 after the loop above; each threshold must be 0..255 or ToByte throws.
-                toWrite(7 + index + ITER) = Convert.ToByte(OBJ_ARRAY(ITER).text)
-            Next
+            Try
+                For ITER = 0 To L15H_L15L_SW.Length - 1
+                    ' Text must parse as Int16; a negative value shifts to a negative high byte and
+                    ' ToByte throws, which ends in the error message below when writing.
+                    toWrite(7 + 2 * ITER) = Convert.ToByte(Convert.ToInt16(L15H_L15L_SW(ITER).text) And &HFF)
+                    toWrite(7 + 2 * ITER + 1) = Convert.ToByte(Convert.ToInt16(L15H_L15L_SW(ITER).text) >> 8)
+                    index += 2
+                Next
+                For ITER = 0 To OBJ_ARRAY.Length - 1
+                    ' index is 6 after the loop above; each threshold must be 0..255 or ToByte throws.
+                    toWrite(7 + index + ITER) = Convert.ToByte(OBJ_ARRAY(ITER).text)
+                Next
+            Catch ex As Exception
+                If Direzione <> 0 Then
+                    MsgBox("ERROR ON THRESHOLD VALUES", MsgBoxStyle.Critical, "")
+                    Exit Sub
+                End If
+            End Try
             TimerTimeout.Start()
             Call Write2USB(&HFB20UI)
             AttendiRiposta_uC = True
