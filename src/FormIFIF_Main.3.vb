@@ -253,7 +253,7 @@ Partial Public Class FormIFIF_Main
                 End If
 
                 ' risoluzione gui di 1024x600 (20 per lo scroll box)
-                If Screen.PrimaryScreen.Bounds.Height <= 800 Then
+                If Screen.PrimaryScreen.Bounds.Height <= 800 AndAlso Not Me.AutoScroll Then
                     ' Screens 800 px high or less always get the scrolled, clamped form, even when
                     ' it already fits.
                     Me.Size() = New System.Drawing.Point(Me.Size.Width + 20, rett_radix.Height)
