@@ -83,7 +83,7 @@ Partial Public Class FormIFIF_Main
 
 
             Catch e
-                MsgBox("ERROR ON STEP " & n)
+                MsgBox("ERROR ON STEP " & i)
             End Try
 
             Slot_List.Sort()
