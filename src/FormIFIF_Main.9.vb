@@ -75,14 +75,14 @@ Partial Public Class FormIFIF_Main
             CORE.PSW_Local = (BufferIn(3) + BufferIn(4) * 256)
             '
             CORE.RelHW = BufferIn(8)
-            ' Shown as two decimal digits, so 23 becomes v2.3; a value below 10 has no second
-            ' digit.
+            ' Shown as two decimal digits, so 23 becomes v2.3; a value below 10 is padded, so 5
+            ' shows as v0.5.
             CORE.RelFW = BufferIn(9)
             '
             '
             TextBoxDebug.Text = msg
             '
-            TextBoxHWSW.Text = "[HW = v" & Convert.ToString(CORE.RelHW).Substring(0, 1) & "." & Convert.ToString(CORE.RelHW).Substring(1, 1) & "] [FW = v" & Convert.ToString(CORE.RelFW).Substring(0, 1) & "." & Convert.ToString(CORE.RelFW).Substring(1, 1) & "]"
+            TextBoxHWSW.Text = "[HW = v" & Convert.ToString(CORE.RelHW).PadLeft(2, "0"c).Substring(0, 1) & "." & Convert.ToString(CORE.RelHW).PadLeft(2, "0"c).Substring(1, 1) & "] [FW = v" & Convert.ToString(CORE.RelFW).PadLeft(2, "0"c).Substring(0, 1) & "." & Convert.ToString(CORE.RelFW).PadLeft(2, "0"c).Substring(1, 1) & "]"
             If DEBUG = True Then TextBoxHWSW.AppendText("[S/N = " & CORE.SerialNr & "]")
             Me.Text = TextBoxHWSW.Text
             '
