@@ -187,11 +187,12 @@ Partial Public Class FormIFIF_PWMs
         ' "NULL" in FILE_COLL_SAT32 means no test file has been chosen.
         If My.Settings.FILE_COLL_SAT32 <> "NULL" Then
             Dim localReader As StreamReader
-            localReader = New StreamReader(My.Settings.FILE_COLL_SAT32)
-            testo_collaudo = localReader.ReadToEnd()
-            localReader.Close()
-            localReader = Nothing
             Try
+                localReader = New StreamReader(My.Settings.FILE_COLL_SAT32)
+                testo_collaudo = localReader.ReadToEnd()
+                localReader.Close()
+                localReader = Nothing
+                testo_collaudo = testo_collaudo.TrimEnd(ControlChars.Cr, ControlChars.Lf)
                 ' Split receives a Char here, so only the CR separates lines. Every later line
                 ' keeps its leading LF, which ends up inside field 0, and the step code never
                 ' compares field 0.
@@ -209,6 +210,8 @@ Partial Public Class FormIFIF_PWMs
                 DataInizio = DateTime.Now
                 COLLAUDA(1)
             Catch ex As Exception
+                Me.Enabled = True
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             End Try
         Else
             MsgBox("Nessun file di collaudo salvato", MsgBoxStyle.Exclamation, "")
@@ -477,9 +480,9 @@ lettura:
             ' The STOP override sits inside the audio branch. With audio off, a step that used up
             ' its retries still follows its own last field.
             If CheckBoxAudio.Checked Then
-                ' ii reaches nTENT only when a reading still failed after its last retry. Forcing
-                ' the last field to "STOP" then halts auto-advance.
-                If ii >= My.Settings.nTENT Then
+                ' ii reaches nTENT once every retry was used. If a reading is still red then, forcing
+                ' the last field to "STOP" halts auto-advance.
+                If ii >= My.Settings.nTENT And (TextBoxLEV.BackColor = Color.Red Or TextBoxMER.BackColor = Color.Red Or TextBoxNM.BackColor = Color.Red) Then
                     My.Computer.Audio.Play(My.Resources.boing, AudioPlayMode.Background)
                     testo_collaudo_split2(testo_collaudo_split2.Length - 1) = "STOP"
                 Else
