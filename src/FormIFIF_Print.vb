@@ -48,7 +48,7 @@ Public Class FormIFIF_Print
 
         'INIZIALIZZAZIONI DGV STAMPA DCSS
         DataGridViewIO.Rows.Clear()
-        ' Any exception is swallowed, leaving both grids filled only up to the failing row.
+        ' Any exception leaves both grids filled only up to the failing row, so printing is disabled.
         Try
             Dim cntR, cntC As Byte
             cntR = 0
@@ -117,7 +117,8 @@ Public Class FormIFIF_Print
             Next
             TMP_DGV = Nothing
         Catch ex As Exception
-
+            ButtonPrint.Enabled = False
+            MsgBox(TestoLingua.T_NOPRINT, MsgBoxStyle.Exclamation)
         End Try
 
 
@@ -181,6 +182,7 @@ Public Class FormIFIF_Print
 
         '' Draw the bitmap.
         e.Graphics.DrawImage(bm, 0, 0, bm.Width, bm.Height)
+        bm.Dispose()
 
         '' This is the last page.
         e.HasMorePages = False
