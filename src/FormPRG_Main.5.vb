@@ -30,8 +30,8 @@ Partial Public Class FormPRG_Main
 
         SemaforoControlloByte = False
 
-        ' Any exception shows one generic message and skips every step after it, including loading
-        ' the stored settings.
+        ' Any exception shows its message and skips every step after it, including loading the
+        ' stored settings.
         Try
 
             ' INSERISCE LE IMMAGINI INIZIALI RELATIVE AI BUTTONLOAD,SAVE ETC..
@@ -176,7 +176,7 @@ Partial Public Class FormPRG_Main
             TextBoxHWSW.Text = "[Work Area " & System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Width & "x" & System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Height & "] - [GUI Area " & Me.Size.Width & "x" & Me.Size.Height & "]"
         Catch ex As Exception
             ' Gestione personale degli errori: mostra messaggio di errore
-            Call MsgBox("ERROR IN 'InizializzaForm' FUNCTION")
+            Call MsgBox("ERROR IN 'InizializzaForm' FUNCTION: " & ex.Message)
         End Try
 
     End Sub
