@@ -130,7 +130,7 @@ Partial Public Class FormPRG_Main
                     ' An unknown protocol string is stored as 7 after the message, so the loop
                     ' continues.
                     Case Else
-                        MsgBox("ERROR IN PROTOCOL UB" & i)
+                        MsgBox("ERROR IN PROTOCOL UB" & i + 1)
                         CFG_GLOBAL.CSS(i).protocol = 7
                 End Select
 
