@@ -520,9 +520,9 @@ Partial Public Class FormPRG_Main
                     TimerError.Stop()
                 Else
                     MsgBox("COMUNICATION ERROR. PLEASE REBOOT DEVICE AND TRY AGAIN", vbExclamation, "")
-                    ' The jump skips the closing command sequence and the restore of
-                    ' semaforoRXDEC, and goes straight to buffer cleanup.
-                    GoTo FORZATO
+                    ' Leaving the loop still runs the restore of semaforoRXDEC and the closing
+                    ' command sequence before buffer cleanup.
+                    Exit For
                 End If
             Next
 
@@ -556,7 +556,7 @@ FORZATO:
             'LIBERO PROGESS BAR
             FormProgressBar.Close()
 
-            ' The buffers are zeroed and released on both the normal and the error-jump paths.
+            ' The buffers are zeroed and released on both the normal and the error paths.
             Array.Clear(BUFFERCORE, 0, BUFFERCORE.Length)
             Array.Clear(BUFFERLEGACY, 0, BUFFERLEGACY.Length)
             Array.Clear(BUFFERCSS, 0, BUFFERCSS.Length)
@@ -568,7 +568,7 @@ FORZATO:
 
 
             Me.Enabled = True
-            TextBoxDebug.Text = CFG_GLOBAL.GetLenght & " bytes written"
+            TextBoxDebug.Text = n & " bytes written"
 
         Catch ex As Exception
 
@@ -648,12 +648,13 @@ FORZATO:
                 LEM_CONFIG_CURRENT_X_IO.Close()
             Else
 
-                Dim TextRD As New StreamReader(fileRD)
+                Using TextRD As New StreamReader(fileRD)
 
                 'deserializzazione su variabile di memoria
                 LEM_CONFIG_TEMP = CType(deserializer.Deserialize(TextRD), LEM_GLOBAL)
 
                 TextRD.Close()
+                End Using
             End If
 
 
