@@ -69,6 +69,8 @@ Partial Public Class FormPRG_Main
                 ' A text box value that does not convert to Byte also lands here, before anything
                 ' is written to USB.
                 TimerTimeout.Stop()
+                semaforoErrore = True
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "")
             End Try
         Else 'device connesso = false
             MsgBox(TestoLingua.T_DISCONNECTED, vbInformation, "")
@@ -118,9 +120,10 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub TimerTimeout_Tick(sender As System.Object, e As System.EventArgs) Handles TimerTimeout.Tick
-        ' The timer is one-shot and stops itself. A missing reply is flagged only when
-        ' contatoreByte equals CFG_GLOBAL.GetLenght() or 1; otherwise the tick has no effect.
+        ' The timer is one-shot, stops itself and ends the wait in TRASMETTI. A missing reply is
+        ' flagged only when contatoreByte equals CFG_GLOBAL.GetLenght() or 1.
         TimerTimeout.Stop()
+        AttendiRiposta_uC = False
 
         If contatoreByte = CFG_GLOBAL.GetLenght() Or contatoreByte = 1 Then
             semaforoNOdevice = True 'fissa il semaforo nel momento in cui il dispositivo non risponde dopo timeout
@@ -317,7 +320,7 @@ ripetiSettore:
                                     ' GoTo ripetiSettore keeps rigaEEP and resends the AA, BB and
                                     ' DD headers and every byte from 0, so the progress counted
                                     ' for this sector is taken back first.
-                                    ProgressBarFW.Value -= byteinrigaEEP + 3
+                                    ProgressBarFW.Value -= byteinrigaEEP + 4
                                     semaforoErrore = False
                                     GoTo ripetiSettore
                                 Else
@@ -421,7 +424,7 @@ interrompiProceduraScrittura:
 
                     semaforoBYPASSUSB = False
                     TextBoxM1.Text = "00" : TRASMETTI(107) : Thread.Sleep(PAUSA) 'STOP MULTISWITCH
-                    TextBoxM1.Text = "01" : TextBoxM2.Text = "00" : TRASMETTI(106) : Thread.Sleep(PAUSA) 'UNSET MULTISWITCH
+                    TextBoxM1.Text = "01" : CheckBoxM2.Checked = True : TextBoxM2.Text = "00" : TRASMETTI(106) : Thread.Sleep(PAUSA) 'UNSET MULTISWITCH
 
                     'ripristina passthrough ON     
                     TRASMETTI(104)
@@ -534,15 +537,17 @@ interrompiProceduraScrittura:
     End Sub
 
     Private Sub Button494_PO_Click(sender As Object, e As System.EventArgs) Handles Button494_PO.Click
+        If ComboBox494_POub.SelectedIndex < 0 Then Exit Sub
         Dim temp1 As Byte = ComboBox494_POub.SelectedIndex
         ' The selected index fills the top three bits of the third byte: index 3 gives 3 << 5 =
-        ' &H60 and "105A6000". With no selection the index is -1, and the Byte assignment throws.
+        ' &H60 and "105A6000". With no selection nothing is sent.
         Dim temp As String = "105A" & Hex(temp1 << 5).ToString.PadLeft(2, "0") & "00"
         Set_ValueHeader("E0", temp)
         TRASMETTI(101)
     End Sub
 
     Private Sub Button494_CC_Click(sender As Object, e As System.EventArgs) Handles Button494_CC.Click
+        If ComboBox494_CCub.SelectedIndex < 0 Or ComboBox494_CCbank.SelectedIndex < 0 Then Exit Sub
 
         Dim valortot As String 'valore dei 18 bit da scrivere
         Dim valorebyt2 As UInt16
@@ -565,10 +570,10 @@ interrompiProceduraScrittura:
             Dim valore_conv_ui = Convert.ToUInt16(TextBox494_CCf.Text)
 
             'controllo dei limiti di frequenza
-            If limiteInf = 9750 And valore_conv_ui > 11700 Then
+            If limiteInf = 9750 And (valore_conv_ui < 10700 Or valore_conv_ui > 11700) Then
                 MsgBox("FREQUENCY NOT VALID, MUST BE BETWEEN 10700 AND 11700.", MsgBoxStyle.Critical, "")
                 Exit Sub
-            ElseIf limiteInf = 10600 And valore_conv_ui <= 11700 Then
+            ElseIf limiteInf = 10600 And (valore_conv_ui <= 11700 Or valore_conv_ui > 12750) Then
                 MsgBox("FREQUENCY NOT VALID, MUST BE BETWEEN 11700 AND 12750.", MsgBoxStyle.Critical, "")
                 Exit Sub
             Else
