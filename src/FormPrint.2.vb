@@ -101,6 +101,7 @@ Partial Public Class FormPrint
         bm = PrintFormCode.GetFormImage(Me, False)
         PrepareGraphics(e, bm)
         e.Graphics.DrawImage(bm, 0, 0, bm.Width, bm.Height)
+        bm.Dispose()
         ' The whole form fits on one page.
         e.HasMorePages = False
 
@@ -190,6 +191,8 @@ Friend Module PrintFormCode
         '   Draw to bm_no_borders.
         g.DrawImage(bm_normal, New RectangleF(0, 0, client_wid, client_hgt), _
             New RectangleF(x, y, client_wid, client_hgt), GraphicsUnit.Pixel)
+        g.Dispose()
+        bm_normal.Dispose()
         Return bm_no_borders
     End Function
 
