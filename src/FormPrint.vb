@@ -370,6 +370,10 @@ Partial Public Class FormPrint
                     TextBoxLED4.Text = "U3"
                 ElseIf (My.Settings.PRODOTTO.Contains("FT210")) Then
 
+                    TextBoxATTU2.Visible = False
+                    TextBoxU2.Visible = False
+                    PictureBoxU2.Visible = False
+                    TextBoxLED2.Visible = False
                     TextBoxATTU3.Visible = False
                     TextBoxU3.Visible = False
                     PictureBoxU3.Visible = False
