@@ -161,7 +161,11 @@ Public Class FormProdottiTabella
                 TextBoxFT207.Text = "[ +5dB - 2 ingressi -  7 celle ]"
                 TextBoxDTS200.Text = "[PSK-CoFDM Transmod.]"
                 TextBoxDM200.Text = "[Modulatore Digitale]"
-                TextBoxAF35510L.Text = "[ +35dB - 5 ingressi - 10 celle ]"
+                If VERSIONE <> "VALDANEX" Then
+                    TextBoxAF35510L.Text = "[ +35dB - 5 ingressi - 10 celle ]"
+                Else
+                    TextBoxAF35510L.Text = "[ +40dB - 5 ingressi - 10 celle ]"
+                End If
 
                 If VERSIONE = "VELMENEX" Then
                     TextBoxAT50.Text = "[ +50dB - 6 ingressi - 10 celle ]"
@@ -193,7 +197,11 @@ Public Class FormProdottiTabella
                     TextBoxAT50.Text = "[ +50dB - 6 entrées - 10 filtres ]"
                     TextBoxFT207.Text = "[ +5dB - 2 entrées -  7 filtres ]"
                     TextBoxDM200.Text = "[Modulateur numérique]"
-                    TextBoxAF35510L.Text = "[ +40dB - 5 entrées - 10 filtres ]"
+                    If VERSIONE <> "VALDANEX" Then
+                        TextBoxAF35510L.Text = "[ +35dB - 5 entrées - 10 filtres ]"
+                    Else
+                        TextBoxAF35510L.Text = "[ +40dB - 5 entrées - 10 filtres ]"
+                    End If
                 End If
 
             Case Else
@@ -410,6 +418,7 @@ Public Class FormProdottiTabella
         SemaforoMaschera = True
         FormAT40_Main.Show()
         SemaforoMaschera = False
+        Me.Close()
     End Sub
 
 
