@@ -16,8 +16,8 @@ Public Class FormProdottiV2
     ''' </summary>
     Private Sub ButtonAT50_MouseLeave(sender As Object, e As EventArgs) Handles ButtonDTS300.MouseLeave, ButtonAT50.MouseLeave, ButtonAF40510.MouseLeave, ButtonAF35510L.MouseLeave, ButtonFT410.MouseLeave, ButtonFT310.MouseLeave, ButtonFT207.MouseLeave, ButtonDTS200.MouseLeave, ButtonDM200.MouseLeave, ButtonBACK.MouseLeave
         Me.Cursor = Cursors.Default
-        ButtonBACK.FlatStyle = FlatStyle.Flat
         sender.flatstyle = FlatStyle.Standard
+        ButtonBACK.FlatStyle = FlatStyle.Flat
         TextBoxMSG.Text = ""
     End Sub
 
