@@ -356,5 +356,6 @@ Public Class FormProdottiV5
         ' disegna stringa del testo con font, brush, area e formattazione stringa
         e.Graphics.DrawString(TabControlProdotti.TabPages(e.Index).Text, currentTabFont, currentTabBrush, currentTabTextArea, sf)
         sf.Dispose()
+        currentTabFont.Dispose()
     End Sub
 End Class
