@@ -233,9 +233,7 @@ Public Class FormProdottiv4
                     If language <> "SUOMI" Then
                         vTraV = vparent
                         vsetDbck = vparentxt
-                        TextBoxNEW1.Location = New Point(TextBoxATS50SAW.Location.X, TextBoxATS50SAW.Location.Y + 15)
                         TextBoxNEW1.Visible = True
-                        TextBoxNEW2.Location = New Point(TextBoxAT406SAW.Location.X, TextBoxAT406SAW.Location.Y + 15)
                         TextBoxNEW2.Visible = True
                         ' Nothing here means no control gets hidden. The For Each below throws on
                         ' Nothing, and the empty Catch around it swallows the exception.
@@ -286,6 +284,10 @@ Public Class FormProdottiv4
                     ogg(n).location = New Point(POS0SAW.X + n * increFT, POS0SAW.Y)
                 Next
             Next
+            If vsetDbck Is vparentxt Then
+                TextBoxNEW1.Location = New Point(TextBoxATS50SAW.Location.X, TextBoxATS50SAW.Location.Y + 15)
+                TextBoxNEW2.Location = New Point(TextBoxAT406SAW.Location.X, TextBoxAT406SAW.Location.Y + 15)
+            End If
 
             For Each ogg In collezione
                 Colora(ogg, True, True)
