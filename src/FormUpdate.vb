@@ -39,7 +39,7 @@ Public Class FormUpdate
             reader = Nothing
 
             ' Only files named with "upgb" are decrypted; .upg files are read as plain text.
-            If OpenFileDialog1.FileName.Contains("upgb") Then
+            If System.IO.Path.GetFileName(OpenFileDialog1.FileName).Contains("upgb") Then
                 Dim CR As String
                 CR = Encryption.Decrypt_FromString2String(FileHEX, "ENCRYPTION_KEY_PLACEHOLDER")
                 FileHEX = CR
@@ -74,6 +74,7 @@ Public Class FormUpdate
                     Next
                 Catch ex As Exception
                     MsgBox("CONVERSION ERROR")
+                    Exit Sub
                 End Try
 
             Else
@@ -105,6 +106,7 @@ Public Class FormUpdate
         Dim Value As UInt16
         Dim NumeroPacchetti As Int16
         XButtonBACK.Enabled = False
+        Button3Poweron.Enabled = False
         ' Nothing is sent until the device is connected again.
         While DeviceConnesso = False
             Application.DoEvents()
