@@ -262,9 +262,9 @@ Public Class LEM_UBgraph
             End If
             ' Output channels of wide blocks are moved up one to undo the -4000 kHz offset from
             ' GET_KHZ. For example, GET_KHZ(25, "", 16, True) gives 502000, and here floor(21 +
-            ' 28000/8000) = 24, plus 1 = 25. The threshold here is above 5 MHz, while GET_KHZ uses
-            ' above 8.
-            If locBW > 5 And iamout = True Then
+            ' 28000/8000) = 24, plus 1 = 25. The threshold here is above 8 MHz, the same one
+            ' GET_KHZ uses.
+            If locBW > 8 And iamout = True Then
                 ch += 1
             End If
             Return ch
