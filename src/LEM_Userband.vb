@@ -36,7 +36,9 @@ Public Class LEM_Userband
             If (abile) Then
                 Me.BackColor = ColoreUB
                 Me.TextBoxClick2set.Visible = False
+                If (WarningEnabled) Then Me.TimerW.Start()
             Else
+                Me.TimerW.Stop()
                 Me.BackColor = Color.LightGray
                 Me.TextBoxClick2set.BackColor = Color.LightGray
                 Me.TextBoxClick2set.Visible = True
