@@ -64,8 +64,8 @@ Public Class LEM_plus
             Return lvhfsupport
         End Get
         Set(ByVal _supp As Boolean)
-            ' lvhfsupport is set only here. The constructor shows or hides the VHF controls
-            ' without touching it.
+            ' lvhfsupport is set here and in the constructor, which also shows or hides the VHF
+            ' controls.
             lvhfsupport = _supp
             If _supp = True Then
                 NumericUpDownAttenVHF.Visible = True
@@ -111,7 +111,7 @@ Public Class LEM_plus
                 support0G = False
             Else
                 ' Index 0 keeps 0G first, as in the designer list.
-                ComboBoxLTE.Items.Insert(0, "0G (21-69)")
+                If Not ComboBoxLTE.Items.Contains("0G (21-69)") Then ComboBoxLTE.Items.Insert(0, "0G (21-69)")
                 ComboBoxLTE.ItemHeight = 1
                 support0G = True
             End If
@@ -137,6 +137,7 @@ Public Class LEM_plus
         NumericUpDownAttenVHF.Minimum = _vhf_inf
         NumericUpDownAttenVHF.Maximum = _vhf_sup
         NumericUpDownAttenVHF.Value = _vhf_default
+        lvhfsupport = _vhfindipsupport
         If _vhfindipsupport = True Then
             NumericUpDownAttenVHF.Visible = True
             LabelAttenvhf.Visible = True
