@@ -9,7 +9,7 @@ Module ModuleBARCODE
     ''' </summary>
     Dim Code128(,) As String = {{"00", " ", "11011001100"},
                                 {"01", "!", "11001101100"},
-                                {"02", Asc(34), "11001100110"},
+                                {"02", Chr(34), "11001100110"},
                                 {"03", "#", "10010011000"},
                                 {"04", "$", "10010001100"},
                                 {"05", "%", "10001001100"},
@@ -178,7 +178,7 @@ Module ModuleBARCODE
                     Check = Check + (104 * Max)
 
                     For i = 0 To BarcodePart1.Length - 1
-                        For j = 0 To (Code128.Length - 1)
+                        For j = 0 To Code128.GetUpperBound(0)
                             If BarcodePart1(i) = Code128(j, 1) Then
                                 STAMPA_LINEE(cLabelDesign, Code128(j, 2), CurrentX, CurrentY, BarcodeNarrow, BarcodeNarrow, BarcodeHeight)
                                 If SecondLabelOffset > 0 Then
@@ -205,8 +205,8 @@ Module ModuleBARCODE
                     Check = Check + (k * Max)
                     Max = Max + 1
 
-                    For i = 0 To ((BarcodePart2.Length / 2) - 1)
-                        For j = 0 To (Code128.Length - 1)
+                    For i = 0 To ((BarcodePart2.Length \ 2) - 1)
+                        For j = 0 To Code128.GetUpperBound(0)
                             ' Pairs are matched against column 0, so only "00" to "99" are meant
                             ' to appear here.
                             If BarcodePart2.Substring(i * 2, 2) = Code128(j, 0) Then
@@ -221,6 +221,19 @@ Module ModuleBARCODE
                         Next
                         CurrentX = CurrentX + (BarcodeNarrow * Code128(j, 2).Length)
                     Next
+
+                    ' Code C holds digit pairs only: value 100 goes back to Code B for an odd last digit.
+                    If BarcodePart2.Length Mod 2 = 1 Then
+                        For Each k In New Byte() {100, AscW(BarcodePart2(BarcodePart2.Length - 1)) - 32}
+                            STAMPA_LINEE(cLabelDesign, Code128(k, 2), CurrentX, CurrentY, BarcodeNarrow, BarcodeNarrow, BarcodeHeight)
+                            If SecondLabelOffset > 0 Then
+                                STAMPA_LINEE(cLabelDesign, Code128(k, 2), SecondLabelOffset + CurrentX, CurrentY, BarcodeNarrow, BarcodeNarrow, BarcodeHeight)
+                            End If
+                            CurrentX = CurrentX + (BarcodeNarrow * Code128(k, 2).Length)
+                            Check = Check + (k * Max)
+                            Max = Max + 1
+                        Next
+                    End If
 
                     ' With "AB1234": 104 + 33*1 + 34*2 + 99*3 + 12*4 + 34*5 = 720, and 720 mod 103
                     ' = 102, so row 102 is drawn. The result is always between 0 and 102.
