@@ -161,7 +161,7 @@ Module Module_JSON_DSP
         ''' absent.
         ''' </summary>
         Public Function GetInputbyName(ByVal xname As String) As Module_JSON_DSP.Input
-            For i As UInt16 = 0 To inputs.Length - 1
+            For i As Integer = 0 To inputs.Length - 1
                 If inputs(i).name = xname Then Return inputs(i)
             Next
             Return Nothing
@@ -171,7 +171,7 @@ Module Module_JSON_DSP
         ''' Returns the first Input with this id, not an index. Returns Nothing when no id matches.
         ''' </summary>
         Public Function GetInputIndexFromId(ByVal xid As UInt16) As Module_JSON_DSP.Input
-            For i As UInt16 = 0 To inputs.Length - 1
+            For i As Integer = 0 To inputs.Length - 1
                 If inputs(i).id = xid Then Return inputs(i)
             Next
             Return Nothing
@@ -182,7 +182,7 @@ Module Module_JSON_DSP
         ''' no match, so callers must test for it before indexing.
         ''' </summary>
         Public Function GetInputIndexFromName(ByVal xname As String) As UInt16
-            For i As UInt16 = 0 To inputs.Length - 1
+            For i As Integer = 0 To inputs.Length - 1
                 If inputs(i).name = xname Then Return i
             Next
             Return &HFF
@@ -193,7 +193,7 @@ Module Module_JSON_DSP
         ''' </summary>
         Public Function GetNbrTB(ByVal dove As String) As UInt16
             GetNbrTB = 0
-            For i As UInt16 = 0 To inputs.Length - 1
+            For i As Integer = 0 To inputs.Length - 1
                 If inputs(i).position = dove Then GetNbrTB = GetNbrTB + 1
             Next
         End Function
@@ -235,7 +235,7 @@ Module Module_JSON_DSP
         ''' and Nothing means not found. A product without a core object throws here.
         ''' </summary>
         Public Function GetPRODUCTbyName(ByVal name As String) As jPRODUCT
-            For i As UInt16 = 0 To PRODUCTS.Length - 1
+            For i As Integer = 0 To PRODUCTS.Length - 1
                 If PRODUCTS(i).core.PRODOTTO = name Then Return PRODUCTS(i)
             Next
             Return Nothing
@@ -245,7 +245,7 @@ Module Module_JSON_DSP
         ''' Returns the first product with this id, or Nothing.
         ''' </summary>
         Public Function GetPRODUCTbyId(ByVal id As UInt16) As jPRODUCT
-            For i As UInt16 = 0 To PRODUCTS.Length - 1
+            For i As Integer = 0 To PRODUCTS.Length - 1
                 If PRODUCTS(i).id = id Then Return PRODUCTS(i)
             Next
             Return Nothing
@@ -255,7 +255,7 @@ Module Module_JSON_DSP
         ''' Matches graphic.header. A product without a graphic object throws here.
         ''' </summary>
         Public Function GetPRODUCTbyLabel(ByVal label As String) As jPRODUCT
-            For i As UInt16 = 0 To PRODUCTS.Length - 1
+            For i As Integer = 0 To PRODUCTS.Length - 1
                 If PRODUCTS(i).graphic.header = label Then Return PRODUCTS(i)
             Next
             Return Nothing
