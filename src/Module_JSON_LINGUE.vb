@@ -15,9 +15,9 @@ Module Module_JSON_LINGUE
         ''' unknown.
         ''' </summary>
         Public Function getLinguaIndex(ByVal value As String) As UInt16
-            For i As UInt16 = 0 To jLanguage.Length - 1
+            For i As Integer = 0 To jLanguage.Length - 1
                 If jLanguage(i).jref = "jlang" Then
-                    For nl As UInt16 = 0 To jLanguage(i).jvalue.Length - 1
+                    For nl As Integer = 0 To jLanguage(i).jvalue.Length - 1
                         If jLanguage(i).jvalue(nl) = value Then
                             Return nl
                         End If
@@ -32,7 +32,7 @@ Module Module_JSON_LINGUE
         ''' throws IndexOutOfRangeException.
         ''' </summary>
         Public Function getWords(ByVal value As String, ByVal index As UInt16) As String
-            For i As UInt16 = 0 To jLanguage.Length - 1
+            For i As Integer = 0 To jLanguage.Length - 1
                 If jLanguage(i).jref = value Then
                     Return jLanguage(i).jvalue(index)
                 End If
