@@ -81,7 +81,7 @@ Module Module_JSON_VERSIONI
         Public Function GetVERSIONEbyName(ByVal name As String) As JVERSIONE
             ' Returns Nothing when no entry has this name, and the first entry wins for duplicate
             ' names. A missing array is not caught here.
-            For I As UInt16 = 0 To Me.jVERSIONE.Length - 1
+            For I As Integer = 0 To Me.jVERSIONE.Length - 1
                 If Me.jVERSIONE(I).jname = name Then
                     Return Me.jVERSIONE(I)
                 End If
@@ -90,7 +90,7 @@ Module Module_JSON_VERSIONI
         Public Function GetVERSIONEbyId(ByVal id As UInt16) As JVERSIONE
             ' The Integer jid is compared with an unsigned id, so an entry with a negative jid is
             ' never found.
-            For I As UInt16 = 0 To Me.jVERSIONE.Length - 1
+            For I As Integer = 0 To Me.jVERSIONE.Length - 1
                 If Me.jVERSIONE(I).jid = id Then
                     Return Me.jVERSIONE(I)
                 End If
