@@ -8,6 +8,8 @@ Public Class RENNEREX_Button
     Public ID As String
     'Definisco un campo dove gestisco il testo del contenitore dell'oggetto
     Public INFOT As String
+    'Ricordo se l'area di testo è stata richiesta nel costruttore
+    Private mTestoVisibile As Boolean
 
     'Metodo costruttore
     Public Sub New(ByVal _id As String, _
@@ -26,6 +28,7 @@ Public Class RENNEREX_Button
         'Aggiorno la posizione sulla mia form
         Me.Location = _position
         'Verifico il booleano per stabilire dimensionamento
+        mTestoVisibile = _textVisible
         If _textVisible Then
             TextBoxX.Visible = True
             'Aggiorno le dimensioni del bottone
@@ -56,25 +59,30 @@ Public Class RENNEREX_Button
     'Metodo che mi espone al variare di dimensione il controllo
     Public Property DIMENSIONE As Point
         Get
-            ' This returns the whole control's size, which includes the caption box height when
+            ' This returns the button's size, which excludes the caption box height when
             ' the box is shown.
-            Return Me.Size
+            Return ButtonX.Size
         End Get
         Set(ByVal value As Point)
-            Me.Size = value
             ButtonX.Size = value
+            If mTestoVisibile Then
+                Me.Size = New Point(value.X, value.Y + (TextBoxX.Height))
+                TextBoxX.Width = Me.Width
+                TextBoxX.Location = New Point(ButtonX.Location.X, ButtonX.Location.Y + (ButtonX.Size.Height))
+            Else
+                Me.Size = value
+            End If
         End Set
     End Property
 
     'Metodo che mi espone al variare dell'immagine del bottone
     Public Property SFONDO As Image
         Get
-            ' This works on Image, not on the zoomed BackgroundImage set by the constructor. The
-            ' two are drawn independently.
-            Return ButtonX.Image
+            ' This works on the zoomed BackgroundImage set by the constructor.
+            Return ButtonX.BackgroundImage
         End Get
         Set(ByVal value As Image)
-            ButtonX.Image = value
+            ButtonX.BackgroundImage = value
         End Set
     End Property
 
