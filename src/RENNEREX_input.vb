@@ -335,6 +335,7 @@ Public Class RENNEREX_input
             Me.SAT_attenValue = _atten
             Me.SAT_cfgValue = _remoteS
         End If
+        Me.ATTEN = _atten
 
         SETNAME(Me.TYPE)
 
