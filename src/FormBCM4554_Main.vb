@@ -60,7 +60,7 @@ Public Class FormBCM4554_Main
     Private Sub Invia()
         AttendiRiposta_uC = True
         Write2USB(local_PID_USB)
-        While AttendiRiposta_uC
+        While AttendiRiposta_uC AndAlso DeviceConnesso
             Application.DoEvents()
         End While
     End Sub
