@@ -174,6 +174,16 @@ LOADOK:
                                "3) IF NOT IN 'PC-P', TURN OFF AND ON THE DEVICE." & vbNewLine &
                                "4) REPEAT THE PROCEDURE ENABLING THE 'PC-P' MODE.", MsgBoxStyle.Exclamation, "Connection Failure")
                 End Select
+            Catch ex As Exception
+                FormAT50_WaitCOM.Close()
+                Select Case language
+                    Case "ITA"
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Connessione Fallita")
+                    Case "FRA"
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Erreur de connexion")
+                    Case Else
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Connection Failure")
+                End Select
 
             Finally
 
