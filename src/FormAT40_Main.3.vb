@@ -166,8 +166,8 @@ Partial Friend Class FormAT40_Main
 
                     AutoSelectionSupport = False
                     Try
-                        TextBoxHW.Text = "v" & BufferIn(ver_hw).ToString.Substring(0, 1) & "." & BufferIn(ver_hw).ToString.Substring(1, 1)
-                        TextBoxFW.Text = "v" & BufferIn(ver_fw).ToString.Substring(0, 1) & "." & BufferIn(ver_fw).ToString.Substring(1, 1)
+                        TextBoxHW.Text = "v" & BufferIn(ver_hw).ToString.PadLeft(2, "0"c).Substring(0, 1) & "." & BufferIn(ver_hw).ToString.PadLeft(2, "0"c).Substring(1, 1)
+                        TextBoxFW.Text = "v" & BufferIn(ver_fw).ToString.PadLeft(2, "0"c).Substring(0, 1) & "." & BufferIn(ver_fw).ToString.PadLeft(2, "0"c).Substring(1, 1)
 
                         Try
 
@@ -273,6 +273,7 @@ Partial Friend Class FormAT40_Main
 
             Try
                 ret = hidWriteEx(VendorID_Actual, ProductID_Actual, BufferOut(0))
+                If Not ret Then Errore(2)
             Catch Exception As Exception
                 Errore(2)
             End Try
