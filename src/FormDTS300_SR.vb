@@ -18,7 +18,7 @@ Public Class FormDTS300_SR
     Private Sub TextBoxSR_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxSR.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             e.Handled = True
-            If IsNumeric(TextBoxSR.Text) AndAlso TextBoxSR.Text >= 4000 And TextBoxSR.Text <= 40000 Then
+            If IsNumeric(TextBoxSR.Text) AndAlso TextBoxSR.Text >= 4000 AndAlso TextBoxSR.Text <= 40000 Then
                 SRimpostato = CInt(TextBoxSR.Text)
                 Me.Close()
             Else
