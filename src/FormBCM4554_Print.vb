@@ -66,6 +66,7 @@ Public Class FormBCM4554_Print
         PrepareGraphics(e, bm)
 
         e.Graphics.DrawImage(bm, 0, 0, bm.Width, bm.Height)
+        bm.Dispose()
 
         e.HasMorePages = False
     End Sub
