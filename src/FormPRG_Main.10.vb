@@ -3,6 +3,7 @@ Partial Public Class FormPRG_Main
     Inherits System.Windows.Forms.Form
 
     Private Sub Button607_CC_Click(sender As Object, e As EventArgs) Handles Button607_CC.Click
+        If ComboBox607_CCub.SelectedIndex < 0 Or ComboBox607_CCbank.SelectedIndex < 0 Then Exit Sub
         Dim ub As Byte = CByte(ComboBox607_CCub.SelectedIndex)
         Dim bank As Byte = CByte(ComboBox607_CCbank.SelectedIndex)
         Dim minimo As UInt16
@@ -44,6 +45,7 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub Button607_PO_Click(sender As Object, e As EventArgs) Handles Button607_PO.Click
+        If ComboBox607_POub.SelectedIndex < 0 Then Exit Sub
         Dim ub As Byte = CByte(ComboBox607_POub.SelectedIndex)
         Dim ff As Byte = 0
         Dim req As UInt16 = 0
@@ -62,6 +64,7 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub Button607_P_Click(sender As Object, e As EventArgs) Handles Button607_P.Click
+        If ComboBox607_Pub.SelectedIndex < 0 Then Exit Sub
         'plus
         Dim ub As Byte = CByte(ComboBox607_Pub.SelectedIndex)
         Dim ff As Byte = 0
@@ -134,6 +137,7 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub ButtonSKYIT_CC_Click(sender As Object, e As EventArgs) Handles ButtonSKYIT_CC.Click
+        If ComboBoxSKYIT_CCub.SelectedIndex < 0 Or ComboBoxSKYIT_CCbank.SelectedIndex < 0 Then Exit Sub
         Dim ub As Byte = CByte(ComboBoxSKYIT_CCub.SelectedIndex)
         Dim bank As Byte = CByte(ComboBoxSKYIT_CCbank.SelectedIndex)
         Dim minimo As UInt16
@@ -189,6 +193,7 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub ButtonBSKYB_CC_Click(sender As Object, e As EventArgs) Handles ButtonBSKYB_CC.Click
+        If ComboBoxBSKYB_CCub.SelectedIndex < 0 Or ComboBoxBSKYB_CCbank.SelectedIndex < 0 Then Exit Sub
         Dim ub As Byte = CByte(ComboBoxBSKYB_CCub.SelectedIndex)
         Dim bank As Byte = CByte(ComboBoxBSKYB_CCbank.SelectedIndex)
         Dim sTemp, s_req As String
@@ -215,6 +220,7 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub ButtonBSKYB_PO_Click(sender As Object, e As EventArgs) Handles ButtonBSKYB_PO.Click
+        If ComboBoxBSKYB_POub.SelectedIndex < 0 Then Exit Sub
         Dim ub As Byte = CByte(ComboBoxBSKYB_POub.SelectedIndex)
         Dim sTemp As String
         Try
@@ -229,6 +235,7 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub ButtonBSKYB_P_Click(sender As Object, e As EventArgs) Handles ButtonBSKYB_P.Click
+        If ComboBoxBSKYB_POub.SelectedIndex < 0 Then Exit Sub
         Dim ub As Byte = CByte(ComboBoxBSKYB_POub.SelectedIndex)
         Dim sTemp As String
         Try
