@@ -194,6 +194,22 @@ Public Class DTS200Tests
         Assert.Equal({"64QAM", "7/8", "1/32"}, {m.ComboBoxConstOUT.Text, m.ComboBoxFECOUT.Text, m.ComboBoxTgOUT.Text})
     End Sub
 
+    <Fact> Sub OutputChangesReachTheDeviceAfterAFailedRead()
+        IO.File.AppendAllText(Stato, "carr=9" & vbLf) ' a carrier reply the window cannot read
+        Dim m = Connetti()
+        Premi(m.PulsanteReadOUT)
+        m.ComboBoxCarrierOUT.SelectedItem = "8K"
+        Premi(m.PulsanteReadOUT)
+        Assert.Equal("2/3", m.ComboBoxFECOUT.Text)
+    End Sub
+
+    <Fact> Sub EnterInAnEmptySymbolRateBoxIsRefused()
+        Dim f = Forms.FormDTS200_SR
+        f.Show()
+        Raise(f.TextBoxSR, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Assert.Contains("NOT A VALID NUMBER.", Messaggi)
+    End Sub
+
     <Fact> Sub AdvancedNetworkWritesAndReadsBack()
         Dim m = Connetti()
         Quando("FormDTS200_Advanced", Sub()
@@ -247,15 +263,24 @@ Public Class DTS200Tests
     <Fact> Sub ManualServiceListIsSavedToFile()
         Dim m = Scansiona()
         Dim dts = IO.Path.GetTempFileName() & ".dts"
+        Dim editabile = True
         Quando("FormDTS200_MANCFG", Sub()
                                         With Forms.FormDTS200_MANCFG
                                             .TextBoxSID.Text = "4321" : .TextBoxLCN.Text = "12"
-                                            Premi(.PulsanteADD) : Premi(.PulsanteSAVE)
+                                            Premi(.PulsanteADD)
+                                            ' A click on the SID header leaves the rows in place; the cells take no typing.
+                                            Dim r = .DataGridViewSID.GetCellDisplayRectangle(1, -1, False)
+                                            Dim clic = New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+                                            Raise(.DataGridViewSID, "OnMouseDown", clic) : Raise(.DataGridViewSID, "OnMouseUp", clic) : Raise(.DataGridViewSID, "OnMouseClick", clic)
+                                            .DataGridViewSID.CurrentCell = .DataGridViewSID(1, 1)
+                                            editabile = .DataGridViewSID.BeginEdit(True)
+                                            Premi(.PulsanteSAVE)
                                         End With
                                     End Sub)
         File(m.SaveFileDialog1, dts)
         Premi(m.PulsanteMANCFG)
         Assert.Contains("# 4321, 12#", IO.File.ReadAllText(dts))
+        Assert.False(editabile)
     End Sub
 
     <Fact> Sub DipTablePrintAboutShowTheirWindows()

@@ -321,6 +321,14 @@ Public Class DTS300Tests
     End Sub
 
     <Fact>
+    Public Sub EnterInAnEmptySymbolRateBoxIsRefused()
+        Dim r = Forms.FormDTS300_SR
+        r.Show()
+        Raise(r.TextBoxSR, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Assert.Contains("NOT A VALID NUMBER.", Seen)
+    End Sub
+
+    <Fact>
     Public Sub Back()
         Open()
         f.ButtonBACK.PerformClick()
