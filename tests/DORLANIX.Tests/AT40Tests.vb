@@ -186,6 +186,12 @@ Public Class AT40Tests
         f.ButtonLOAD.PerformClick()
         Assert.Equal("OFF", f.ControlloPanelCH1.TBCH)
         Assert.Contains("File not readable", boxes.Single())
+        ' the right header, but the file ends after the cells: refused before anything changes
+        IO.File.WriteAllText(file, String.Join("#", IO.File.ReadAllText(file).Replace("AT50", "AT40v1.0").Split("#"c).Take(50)))
+        typed.Enqueue(file)
+        f.ButtonLOAD.PerformClick()
+        Assert.Equal("OFF", f.ControlloPanelCH1.TBCH)
+        Assert.Contains("File not readable", boxes.Last())
     End Sub
 
     <Theory>
@@ -298,6 +304,10 @@ Public Class AT40Tests
     <Fact>
     Public Sub DebugAdcLevelReferenceAndMeasure()
         Apri("AF40610V01", &HFAB5, Immagine() & vbLf & "input_level=110", True)
+        f.TextBoxLVLREF.Text = "" ' no number: nothing is sent
+        f.ButtonLVLREF.PerformClick()
+        Assert.Equal("", Device()("lvlref_value"))
+        Assert.Contains("Valore non valido", boxes.Last())
         f.NumericUpDownLVLREF.Value = 110 : f.TextBoxLVLREF.Text = "300"
         f.ButtonLVLREF.PerformClick()
         Assert.Equal({"110", "300"}, {Device()("lvlref_level"), Device()("lvlref_value")})

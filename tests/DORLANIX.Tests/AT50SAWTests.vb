@@ -223,6 +223,20 @@ Public Class AT50SAWTests
     End Sub
 
     <Fact>
+    Public Sub FirmwareFileWithABadRecordIsRefused()
+        Open()
+        FileName = Path.Combine(dir, "fw.upg")
+        Dim record = ":10000000" & New String("A"c, 32) & "00"
+        File.WriteAllText(FileName, "AT50SAWV01" & vbCrLf & ":x" & record.Replace("0AA", "0ZZ") & String.Concat(Enumerable.Repeat(record, 4032)))
+        Con(Of FormUpdate)(f.ButtonUpdateFW, Sub(u) ' the file, then leave: the power-off step must not be offered
+            u.Button1Selez.PerformClick()
+            Seen.Add("power off " & u.Button2Poweroff.Visible)
+            u.XButtonBACK.PerformClick()
+        End Sub)
+        Assert.Equal({"CONVERSION ERROR", "power off False"}, Seen)
+    End Sub
+
+    <Fact>
     Public Sub Info()
         Open(marca:="LEM")
         Con(Of FormINFO)(f.ButtonINFO, Sub(i)

@@ -260,11 +260,16 @@ Public Class BCM4554Tests
                                              "#BARCODESETTINGS#3#2#60#20#20#0#" & vbCr & "#BARCODETEXTSETTINGS#20#20#100#Arial#0#" & vbCr & "#NOBARCODEOFFSET#0#0#20#")
         Dim d = Collaudo()
         d.ComboBoxMODELLO.SelectedIndex = 0 : d.ComboBoxBANCO.SelectedIndex = 0 : d.ComboBoxCOLLAUDATORE.SelectedIndex = 0
-        d.TextBoxNserie.Text = "42"
+        d.TextBoxNserie.Text = "123456"
         d.CheckBoxBarcode.Checked = True
         Clic(d.ButtonStampaBarcode)
         Assert.Empty(Seen)
-        Assert.Single(Directory.GetFiles(Path.Combine(dir, "labels"), "*.png"))
+        Using label As New Drawing.Bitmap(Directory.GetFiles(Path.Combine(dir, "labels"), "*.png").Single())
+            ' "D3", "1", "123456", a 4-digit date: start, D, 3, to Code C, 5 digit pairs, to Code B, the 11th digit,
+            ' check (11 modules each), stop (13); 2 dots a module
+            Dim bars = Enumerable.Range(0, label.Width).Where(Function(x) label.GetPixel(x, 50).R < 128).ToList()
+            Assert.Equal(145 * 2, bars.Last() - bars.First() + 1)
+        End Using
     End Sub
 
     <Fact>
