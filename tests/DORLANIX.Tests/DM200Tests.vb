@@ -139,6 +139,13 @@ Public Class DM200Tests
     End Sub
 
     <Fact>
+    Public Sub TextInANumberBoxIsRefused()
+        w.TextBoxSID1.Text = "abc" ' pasted
+        w.TextBoxPassword.Text = "abc"
+        Assert.Equal("000", w.TextBoxPassword.Text)
+    End Sub
+
+    <Fact>
     Public Sub SaveAndLoadBack()
         Dim file = IO.Path.Combine(dir, "dm200test.DM2")
         IO.File.Delete(file)
@@ -157,6 +164,26 @@ Public Class DM200Tests
         IO.File.WriteAllText(file, "CONFIG DM204v1.0#" & vbCrLf & "IT#E33#")
         SaveOrLoad(w.ButtonLOAD, file)
         Assert.Equal("E21", w.ComboBoxCHout.SelectedItem)
+        Assert.Contains(boxes, Function(b) b.Contains("File not readable"))
+    End Sub
+
+    <Fact>
+    Public Sub FailedSaveOrShortFileIsReported()
+        Dim file = IO.Path.Combine(dir, "dm200fail.DM2")
+        IO.File.Delete(file)
+        Seed(Sub(m)
+                 m.Image = Enumerable.Range(0, 64).Select(Function(i) CByte(If(i = 2, 30, If(i = 5, 23, If(i = 7, 8, 0))))).ToArray()
+                 m("configured") = "1"
+             End Sub) ' source 0: no source is selected, and the save stops there
+        Click(w.ButtonREAD)
+        Dim footer = ""
+        AddHandler w.TextBoxFOOT.TextChanged, Sub() footer &= w.TextBoxFOOT.Text & "|" ' all it showed (hover hints overwrite it)
+        SaveOrLoad(w.ButtonSAVE, file)
+        Assert.Contains(boxes, Function(b) b.Contains("ERROR"))
+        Assert.DoesNotContain("SAVED", footer)
+        file = IO.Path.Combine(dir, "dm200short.DM2")
+        IO.File.WriteAllText(file, "CONFIG DM200v1.0#" & vbCrLf & "IT#")
+        SaveOrLoad(w.ButtonLOAD, file)
         Assert.Contains(boxes, Function(b) b.Contains("File not readable"))
     End Sub
 

@@ -15,6 +15,7 @@ Public Class DM204Tests
     ' Name for file dialogs, password typed; texts of the message boxes seen (each answered Yes); what a user does next.
     Private FileName As String, Psw As String, Seen As New List(Of String)
     Private OnTick As Action, busy As Boolean
+    Private UnplugAt As String ' the message at which the device goes away before the user answers
 
     Public Sub New()
         File.Delete(mem)
@@ -57,6 +58,7 @@ Public Class DM204Tests
         For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
             If w.GetType().Name = "MessageBoxForm" Then
                 Seen.Add(MessageText(w))
+                If MessageText(w) = UnplugAt Then SimulatedHid.Unplug()
                 w.DialogResult = DialogResult.Yes
             ElseIf w.GetType().Name = "DialogForm" Then ' the file dialogs
                 Descendants(w).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
@@ -140,6 +142,18 @@ Public Class DM204Tests
     End Sub
 
     <Fact>
+    Public Sub ChangeDvbStandardWithoutAnswerReturns()
+        Open()
+        f.ComboBoxStandardOUT.SelectedItem = "DVB-C"
+        UnplugAt = T_RUSURE
+        Dim sw = Stopwatch.StartNew()
+        OnTick = Sub() If sw.ElapsedMilliseconds > 6000 Then AttendiRiposta_uC = False ' a hang, ended to fail
+        f.ButtonStandardOUT.PerformClick()
+        Assert.InRange(sw.ElapsedMilliseconds, 0, 6000)
+        Assert.Contains(T_NORISPOSTA, Seen)
+    End Sub
+
+    <Fact>
     Public Sub SaveAndLoadBack()
         Open()
         f.ButtonREADin.PerformClick()
@@ -149,6 +163,28 @@ Public Class DM204Tests
         f.ComboBoxCH.SelectedItem = "E50"
         f.ButtonLOAD.PerformClick()
         Assert.Equal("E33", f.ComboBoxCH.SelectedItem)
+    End Sub
+
+    <Fact>
+    Public Sub ShortFileOrSeparatorInANameIsRefused()
+        Open()
+        Dim key As New KeyPressEventArgs("#"c) ' the .DM4 field separator, typed in a name
+        Raise(f.TextBoxNameN, "OnKeyPress", key)
+        Assert.True(key.Handled)
+        FileName = Path.Combine(dir, "c.DM4")
+        File.WriteAllText(FileName, "#DM204V1#" & vbCrLf & "8#0#8")
+        f.ButtonLOAD.PerformClick()
+        Assert.Equal({T_FILE}, Seen)
+    End Sub
+
+    <Fact>
+    Public Sub FailedReadShowsNothing()
+        Open()
+        Dim m As New DeviceMemory(mem) : m("flex.onid") = "70000" : m.Save() ' out of range: the read stops halfway
+        SimulatedHid.Plug(&H4D8, &HFB06, mem)
+        f.ButtonREADin.PerformClick()
+        Assert.Equal("E21", f.ComboBoxCH.SelectedItem)
+        Assert.Contains(T_NORISPOSTA, Seen)
     End Sub
 
     <Fact>
