@@ -261,6 +261,14 @@ Public Class AT50SAWTests
     End Sub
 
     <Fact>
+    Public Sub SecondFilterButtonWhileTheDialogIsOpenLeavesItsFilter()
+        Open()
+        Su("FormAT50SAW_CHsel") = Sub(w) Filtro(f.ButtonF2, 30, 32, 0) ' F2 clicked while F1's dialog is open
+        f.ButtonF1.PerformClick()
+        Assert.Equal({"30-32", "OFF"}, {f.LabelCH1.Text, f.LabelCH2.Text})
+    End Sub
+
+    <Fact>
     Public Sub BackAndExit()
         Open()
         f.ButtonBACK.PerformClick()

@@ -185,6 +185,16 @@ Public Class AT50Tests
     End Sub
 
     <Fact>
+    Sub PortThatDoesNotOpenIsReported()
+        Apri()
+        f.ComboBoxCOM.Items.Add("/dev/ttyNONE") : f.ComboBoxCOM.SelectedItem = "/dev/ttyNONE"
+        Clic(f.PulsanteREAD)
+        Clic(f.PulsanteWRITE)
+        Assert.False(DORLANIX.My.MyProject.Forms.FormAT50_WaitCOM.Visible)
+        Assert.Equal(4, Seen.Count) ' each button: the PC-P prompt, then the error
+    End Sub
+
+    <Fact>
     Sub SaveResetLoad()
         Apri()
         f.ComboBoxCONFIG.SelectedIndex = 2

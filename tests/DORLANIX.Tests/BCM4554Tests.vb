@@ -278,6 +278,10 @@ Public Class BCM4554Tests
         Dim upg = Nuovo("fw.upg", ":HEADER:0011")
         Clic(d.Button3)
         Assert.Equal(":HEADER:0011", Encryption.Decrypt_FromString2String(File.ReadAllText(upg & "b"), Key))
+        Dim big = Nuovo("FW2.UPG", ":HEADER:0011")
+        Clic(d.Button3)
+        Assert.Equal(":HEADER:0011", File.ReadAllText(big)) ' the source is kept
+        Assert.Equal(":HEADER:0011", Encryption.Decrypt_FromString2String(File.ReadAllText(Path.Combine(dir, "FW2.upgb")), Key))
         Dim b45 = Nuovo("dsp.b45", "BINARY")
         Clic(d.Button4)
         Assert.Equal(Text.Encoding.ASCII.GetBytes("BINARY"), Encryption.Decrypt_FromBin2Bin(File.ReadAllBytes(b45 & "c"), Key))
@@ -311,6 +315,30 @@ Public Class BCM4554Tests
         Assert.Equal({"QUALCOSA NON HA FUNZIONATO"}, Seen)
         Assert.Equal("START", d.ButtonAvanti.Text)
         Assert.Null(Dev("pilot"))
+    End Sub
+
+    <Fact>
+    Public Sub MissingScriptAndBadPwmBoxesAreReported()
+        S.Default.FILE_COLL_DSP = Path.Combine(dir, "none.txt")
+        Dim d = Collaudo()
+        Clic(d.ButtonAvanti)
+        Assert.Equal({"Uno o più file di collaudo non trovati"}, Seen)
+        Assert.Equal("START", d.ButtonAvanti.Text)
+        d.TextBoxPWM.Text = "" : Clic(d.ButtonPWM)
+        d.TextBoxU1.Text = "x" : Clic(d.ButtonSENDPWM)
+        Assert.Equal(3, Seen.Count)
+    End Sub
+
+    <Fact>
+    Public Sub UnplugDuringACommandEndsTheWait()
+        Dim d = Collaudo("1#PILOT#PILOTA SPENTO#0#0#" & vbCr & "2#FASTAGC#AGC#1#0#")
+        Clic(d.ButtonAvanti)
+        SimulatedHid.Unplug() ' its notice comes while step 2 waits for the reply
+        Dim t0 = Environment.TickCount
+        Using watchdog As New Threading.Timer(Sub(x) AttendiRiposta_uC = False, Nothing, 4000, -1)
+            Raise(d.ButtonAvanti, "OnClick", EventArgs.Empty)
+        End Using
+        Assert.InRange(Environment.TickCount - t0, 0, 3000)
     End Sub
 
     <Fact>
