@@ -58,24 +58,26 @@ Partial Public Class FormDTS200_Main
                     e.Node.Text = e.Node.Text.Substring(0, 17) + LCNimpostato.PadLeft(3, "0") + e.Node.Text.Substring(20, pos_ned - 20)
 
                     ' The addserv reply carries the device slot index between parentheses, for
-                    ' example "(12)" gives "12", which then indexes SERVIZI_FLEX. The reply must
-                    ' contain "(" before ")", otherwise Substring throws.
+                    ' example "(12)" gives "12", which then indexes SERVIZI_FLEX. A reply without
+                    ' "(" before ")", such as "no free slot", enables nothing.
                     pos_ned = risposta.IndexOf("(")
                     pos_ned2 = risposta.IndexOf(")")
-                    CursorAttuale = risposta.Substring(pos_ned + 1, pos_ned2 - pos_ned - 1)
+                    If pos_ned >= 0 And pos_ned2 > pos_ned Then
+                        CursorAttuale = risposta.Substring(pos_ned + 1, pos_ned2 - pos_ned - 1)
 
-                    SERVIZI_FLEX(CursorAttuale).PID = split(1).Substring(3, 5).PadLeft(5, "0") 'TRASPORTO INFORMAZIONI SUL SERVIZIO DAGLI INDICI CORRETTI DEL FLEX AD INDICI CASUALI NELL'ARRAY SERVIZI_TROVATI
-                    SERVIZI_FLEX(CursorAttuale).LCN = LCNimpostato.PadLeft(3, "0")
-                    ' Only the first found service with the same id is updated.
-                    For k = 0 To nServ - 1
-                        If SERVIZI_TROVATI(k).PID = SERVIZI_FLEX(CursorAttuale).PID Then
-                            SERVIZI_TROVATI(k).LCN = LCNimpostato.PadLeft(3, "0")
-                            SERVIZI_TROVATI(k).trovato = True
-                            Exit For
-                        End If
-                    Next
+                        SERVIZI_FLEX(CursorAttuale).PID = split(1).Substring(3, 5).PadLeft(5, "0") 'TRASPORTO INFORMAZIONI SUL SERVIZIO DAGLI INDICI CORRETTI DEL FLEX AD INDICI CASUALI NELL'ARRAY SERVIZI_TROVATI
+                        SERVIZI_FLEX(CursorAttuale).LCN = LCNimpostato.PadLeft(3, "0")
+                        ' Only the first found service with the same id is updated.
+                        For k = 0 To nServ - 1
+                            If SERVIZI_TROVATI(k).PID = SERVIZI_FLEX(CursorAttuale).PID Then
+                                SERVIZI_TROVATI(k).LCN = LCNimpostato.PadLeft(3, "0")
+                                SERVIZI_TROVATI(k).trovato = True
+                                Exit For
+                            End If
+                        Next
 
-                    e.Node.ImageIndex = 5
+                        e.Node.ImageIndex = 5
+                    End If
 
                 Else  '----------------------------------------------------------------DISABILITA SERVIZIO SE PRIMA ERA ABILITATO
 
