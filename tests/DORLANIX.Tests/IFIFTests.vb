@@ -108,6 +108,16 @@ Public Class IFIFTests
     End Sub
 
     <Fact>
+    Public Sub ReadsADeviceOfHardwareBelowOne()
+        File.AppendAllText(mem, "hardware=0.5" & vbLf)
+        SimulatedHid.Plug(&H4D8, &HFB20, mem)
+        Pump(Function() DeviceConnesso, 300)
+        f.ButtonRead.PerformClick()
+        Assert.Equal("[HW = v0.5] [FW = v1.0]", f.TextBoxHWSW.Text)
+        Assert.Equal("03|03|IN1|11060|1310|36|1054|OUT1|True", Row(2))
+    End Sub
+
+    <Fact>
     Public Sub WriteLongAndShortSendTheTable()
         f.CheckBoxLong.Checked = True
         f.ButtonWrite.PerformClick()
@@ -143,6 +153,22 @@ Public Class IFIFTests
         Assert.Equal("1", Dev("pilot7"))
         p.CheckBox1.Checked = True ' -10 dB "OFF"
         Assert.Equal("0", Dev("atten10"))
+    End Sub
+
+    <Fact>
+    Public Sub ThresholdOutOfRangeIsRefusedOnWriteAndIgnoredOnRead()
+        File.AppendAllText(mem, "thres=" & String.Join(" ", Enumerable.Range(1, 37).Select(Function(i) CByte(i).ToString("X2"))) & vbLf)
+        SimulatedHid.Plug(&H4D8, &HFB20, mem)
+        Pump(Function() DeviceConnesso, 300)
+        Raise(f, "ButtonPWM_Click", Nothing, EventArgs.Empty) ' the button shows in DEBUG only
+        Dim p = Forms.FormIFIF_PWMs
+        p.TabControl1.SelectedTab = p.TabPage2 ' SOGLIE
+        p.TextBox5db.Text = "300" ' a dB threshold is one byte
+        p.ButtonScriviSoglie.PerformClick()
+        Assert.Equal({"ERROR ON THRESHOLD VALUES"}, Seen.Select(Function(m) m.Trim()))
+        Assert.StartsWith("01 02 03", Dev("thres")) ' nothing written
+        p.ButtonLeggiSoglie.PerformClick() ' the read shows the device's values
+        Assert.Equal({"513", "7", "12"}, {p.TextBox15low.Text, p.TextBox0db.Text, p.TextBox5db.Text})
     End Sub
 
     <Fact>
@@ -283,6 +309,25 @@ Public Class IFIFTests
         again.ButtonExit.PerformClick()
         Assert.True(again.IsDisposed)
         Assert.False(DisconnectFromHID())
+    End Sub
+
+    <Fact>
+    Public Sub TestPageScriptMissingOrEndingInANewline()
+        DORLANIX.My.MySettings.Default.Reset()
+        Raise(f, "ButtonPWM_Click", Nothing, EventArgs.Empty)
+        Dim p = Forms.FormIFIF_PWMs
+        p.TabControl1.SelectedTab = p.TabPage1
+        p.CheckBoxAudio.Checked = False
+        DORLANIX.My.MySettings.Default.FILE_COLL_SAT32 = Path.Combine(dir, "gone.txt")
+        p.ButtonStart.PerformClick() ' the chosen file is gone: a message
+        Assert.Single(Seen)
+        FileName = Path.Combine(dir, "coll.txt")
+        File.WriteAllText(FileName, "SAT32 TEST" & vbCrLf & "1#NSERIE#0#SERIAL#GO" & vbCrLf)
+        p.TextBoxNS.Text = "1234"
+        p.ButtonFileColl.PerformClick()
+        p.ButtonStart.PerformClick() ' the script runs to its end
+        Assert.StartsWith("TEMPO COLLAUDO", p.TextBoxCommenti.Text)
+        Assert.True(p.ButtonStart.Enabled)
     End Sub
 
     <Fact>

@@ -182,6 +182,20 @@ Public Class PRGTests
     End Sub
 
     <Fact>
+    Public Sub SingleTestCommandsWithoutUserBandOrOutOfRangeSendNothing()
+        Device(&HFB21)
+        Dim w = Apri()
+        w.ComboBox494_POub.SelectedIndex = -1
+        Clic(w.Button494_PO)
+        w.ComboBox494_CCbank.SelectedIndex = 1 ' A-VH
+        w.TextBox494_CCf.Text = "20000"
+        Clic(w.Button494_CC)
+        Assert.Equal({"FREQUENCY NOT VALID, MUST BE BETWEEN 11700 AND 12750."}, messaggi)
+        Assert.Equal("", New DeviceMemory(memFile).Item("diseqc")) ' nothing sent
+        Chiudi(w)
+    End Sub
+
+    <Fact>
     Public Sub DebugLogGathersTheQueryReply()
         Device(&HFB21)
         Dim w = Apri()
