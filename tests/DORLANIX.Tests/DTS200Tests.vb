@@ -183,6 +183,15 @@ Public Class DTS200Tests
         Assert.Equal("-----", VarGlobali.SERVIZI_FLEX(0).PID)
     End Sub
 
+    <Fact> Sub AddingAServiceWithEverySlotInUseEnablesNothing()
+        IO.File.AppendAllLines(Stato, Enumerable.Range(0, 32).Select(Function(i) $"slot={i},{9000 + i},0"))
+        Dim m = Connetti()
+        Premi(m.PulsanteReadIN) ' lists the services and leaves the slots (a scan would clear them)
+        Dim nodo = m.TreeViewInput.Nodes(0).Nodes(0)
+        Premi(m.TreeViewInput) : m.TreeViewInput.SelectedNode = nodo
+        Assert.Equal(4, nodo.ImageIndex)
+    End Sub
+
     <Fact> Sub OutputParametersAndWizardReachTheDevice()
         Dim m = Connetti()
         m.ComboBoxConstOUT.SelectedItem = "16QAM"

@@ -285,6 +285,37 @@ Public Class DTS300Tests
     End Sub
 
     <Fact>
+    Public Sub EmptyBoxesAndAFileWithoutFieldsDoNotCrash()
+        Open()
+        f.TextBoxFreq.Text = "" : Raise(f.TextBoxFreq, "OnLeave")
+        f.TextBoxTSID.Text = "" : Raise(f.TextBoxTSID, "OnLeave")
+        File.WriteAllText(dt3, "hello") ' no '#'
+        f.ButtonLOAD.PerformClick()
+        Assert.Equal({"File not readable"}, Seen)
+    End Sub
+
+    <Fact>
+    Public Sub NetworkIdAbove32767IsReadRenamedAndSaved()
+        Open("nid=40000")
+        f.ButtonREADout.PerformClick()
+        Assert.Equal("40000", f.TextBoxNID.Text)
+        f.TextBoxName.Text = "Other" : f.ButtonNameN.PerformClick()
+        Assert.Equal("Other 40000", Dev("nitname") & " " & Dev("nid"))
+        f.TextBoxFreq.Text = "1100" : f.ComboBoxStandard.SelectedIndex = 2 : f.ComboBoxFECin.SelectedItem = "3/4"
+        f.ButtonSAVE.PerformClick()
+        Assert.Contains("#40000#Other", File.ReadAllText(dt3))
+    End Sub
+
+    <Fact>
+    Public Sub AddingAServiceWithEverySlotInUseEnablesNothing()
+        Open("slots=" & String.Join("|", Enumerable.Range(1000, 127).Select(Function(p) p & ":1000")))
+        f.ButtonSCAN.PerformClick()
+        Choose(0)
+        Assert.Equal(4, f.TreeViewInput.Nodes(0).Nodes(0).ImageIndex)
+        Assert.False(SemaforoBuffer)
+    End Sub
+
+    <Fact>
     Public Sub ManualServiceList()
         Open()
         f.TextBoxFreq.Text = "1100"
@@ -360,7 +391,7 @@ Public Class DTS300Tests
         c.ButtonETLOK.PerformClick() ' the analyzer (VISA)
         c.RadioButtonTV.Checked = True
         Assert.Contains("INST CATV", Ivi.Visa.Interop.Instrument.Commands)
-        File.WriteAllText(dt3, "USB#TSID#tsid#77#x#GO#10" & vbCr & "ETL#MER#mer#x#x#GO#10") ' a test script
+        File.WriteAllText(dt3, "USB#TSID#tsid#77#x#GO#10" & vbCr & "ETL#MER#mer#x#x#GO#10" & vbCrLf) ' a test script, ending in a line break
         c.ButtonCambiaFileColl.PerformClick()
         c.ButtonStartColl.PerformClick()
         Assert.Equal("77 CONF:DTV:MEAS MERF", Dev("tsid") & " " & Ivi.Visa.Interop.Instrument.Commands.Last())
