@@ -202,7 +202,7 @@ Partial Public Class FormDTS300_Main
 
     Sub Write_to_USB()
         Dim Handle As Integer
-        Dim overflow As Boolean
+        Dim ritorno As Boolean
         Dim n As Byte
 
         Try
@@ -217,8 +217,8 @@ Partial Public Class FormDTS300_Main
             Loop
 
             Try
-                overflow = hidWriteEx(VendorID_Actual, ProductID_Actual, BufferOut(0))
-                If Not overflow Then Errore(2)
+                ritorno = hidWriteEx(VendorID_Actual, ProductID_Actual, BufferOut(0))
+                If Not ritorno Then Errore(2)
             Catch ex As Exception
                 ' A failed write shows code 2 in the chosen language instead of the generic
                 ' message.
