@@ -358,14 +358,7 @@ Partial Class FormAT40_Main
         CONFIGU.AUTOLEVELING = Convert.ToByte(NumericUpDownAUTOLEV.Value)
         toWrite(48) = CONFIGU.AUTOLEVELING
 
-        temp = 0
-        For i = 0 To 63
-            temp = temp Xor toWrite(i)
-        Next
-        toWrite(64) = temp
-
-        ' Byte 63 is set after the checksum in byte 64 has been computed, so its value here is not
-        ' part of that XOR.
+        ' Byte 63 is set before the checksum in byte 64 is computed, so it is part of that XOR.
         If My.Settings.PRODOTTO.Contains("AP406SAW") Then
             If VERSIONE_AT406SAW = 1 Then
                 toWrite(63) = 1
@@ -373,6 +366,12 @@ Partial Class FormAT40_Main
                 toWrite(63) = 0
             End If
         End If
+
+        temp = 0
+        For i = 0 To 63
+            temp = temp Xor toWrite(i)
+        Next
+        toWrite(64) = temp
 
     End Sub
 

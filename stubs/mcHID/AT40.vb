@@ -2,7 +2,7 @@
 ' models) on the USB HID link, as FormAT40_Main and FormAT40_UpdateUC talk to them.
 ' Frames: [1] = command, [2..63] = data, [64] = XOR of [0..63].
 '   'R' read: the configuration image (bytes 2..52 as written), versions, serial, password, autolevel reading.
-'   'W' write: stores bytes 2..52 when the checksum holds (the AP406 layout flag in [63] is outside it);
+'   'W' write: stores bytes 2..52 when the checksum holds;
 '       a SAW device takes [49]/[50] as its new password. Answered 'W', [2] = 1 stored / 0 refused.
 '   'g' autolevel: the device levels its output to the level in byte 48.   'j' ADC: output level in [11..12].
 '   'l' measure channel [2]+21: levels in [10..25], reference in [26..28].  'm' level reference [11], [12..13].
@@ -68,7 +68,7 @@ Public Class AT40Family
             Case "W"c
                 Dim x As Byte = 0
                 For i = 0 To 63
-                    If Not (i = 63 And pid = &HFB47) Then x = x Xor frame(i)
+                    x = x Xor frame(i)
                 Next
                 If x = frame(64) Then
                     Array.Copy(frame, 2, image, 2, 51)

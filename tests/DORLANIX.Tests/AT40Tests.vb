@@ -157,6 +157,16 @@ Public Class AT40Tests
     End Sub
 
     <Fact>
+    Public Sub Ap406SawLayoutByteIsInTheChecksum()
+        Apri("AP406SAWV01", &HFB47, Immagine())
+        f.ButtonREAD.PerformClick() : Pump()
+        f.ComboBoxCONFIG.SelectedIndex = 3
+        f.ButtonWRITE.PerformClick()
+        Assert.Equal(1, CInt(VarGlobali.toWrite(63)))
+        Assert.Equal(4, CInt(Device().Image(8))) ' the first write is taken
+    End Sub
+
+    <Fact>
     Public Sub OverlappingCellsBlinkAndResetClearsTheMask()
         Apri("AF40610V01", &HFAB5, Immagine().Replace("1E 47", "1E 20"))
         f.ButtonREAD.PerformClick() : Pump()
