@@ -120,8 +120,9 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub Button607_7D_Click(sender As Object, e As EventArgs) Handles Button607_7D.Click
+        If ComboBox607_7Dub.SelectedIndex < 0 Then Exit Sub
         ' Unlike 7A-7C, CheckBoxM2 is left unchanged here.
-        Set_ValueHeader("7D", (CLng(Hex(ComboBox607_7Dub.SelectedIndex)) << 3).ToString.PadLeft(2, "0") & "000000")
+        Set_ValueHeader("7D", Hex(ComboBox607_7Dub.SelectedIndex << 3).ToString.PadLeft(2, "0") & "000000")
         CheckBoxM3.Checked = False
         CheckBoxM4.Checked = False
         CheckBoxM5.Checked = False
@@ -129,7 +130,8 @@ Partial Public Class FormPRG_Main
     End Sub
 
     Private Sub Button607_7E_Click(sender As Object, e As EventArgs) Handles Button607_7E.Click
-        Set_ValueHeader("7e", (CLng(Hex(ComboBox607_7Eub.SelectedIndex)) << 3).ToString.PadLeft(2, "0") & "000000")
+        If ComboBox607_7Eub.SelectedIndex < 0 Then Exit Sub
+        Set_ValueHeader("7e", Hex(ComboBox607_7Eub.SelectedIndex << 3).ToString.PadLeft(2, "0") & "000000")
         CheckBoxM3.Checked = False
         CheckBoxM4.Checked = False
         CheckBoxM5.Checked = False
@@ -200,7 +202,7 @@ Partial Public Class FormPRG_Main
         Dim Fsys As UInt16
         Dim req As UInt16
         Try
-            Fsys = Convert.ToUInt16(TextBox607_CCf.Text)
+            Fsys = Convert.ToUInt16(TextBoxBSKYB_CCf.Text)
             ' Fsys - 10700 is computed as a signed Integer, so a frequency below 10700 gives a
             ' negative value that the UInt16 conversion rejects into the Catch. Only 10 bits of
             ' req are sent (mask &H300), which is where 12747 comes from: (12747 - 10700) / 2 =

@@ -22,7 +22,7 @@ Partial Public Class FormPRG_Main
                         ButtonDefaultSequence.Enabled = False
                         ' These controls stay disabled during the transfer because DoEvents in the
                         ' wait loops still processes clicks.
-                        ButtonUpgradeCFG.Enabled = False
+                        ButtonUpgradeSEQ.Enabled = False
                         TextBoxSEQ.Enabled = False
 
                         ' Counts come from the sequence length L. For L = 150, Divisore is 3,

@@ -135,7 +135,9 @@ Public Class PRGTests
         Device(&HFB21)
         Dim w = Apri()
         w.byteArraySequence = Enumerable.Range(1, 70).Select(Function(i) CByte(i)).ToArray()
+        w.ButtonUpgradeCFG.Enabled = True ' a configuration is loaded
         Clic(w.ButtonUpgradeSEQ)
+        Assert.True(w.ButtonUpgradeCFG.Enabled) ' the sequence upgrade leaves it usable
         w.byteArrayCopy = {1, 2, 3}
         Clic(w.ButtonUpgradeCFG)
         Dim m As New DeviceMemory(memFile)
@@ -178,6 +180,13 @@ Public Class PRGTests
         Clic(w.Button494_PO)
         Dim m As New DeviceMemory(memFile)
         Assert.Equal("E0105A6000", m("diseqc"))
+        w.ComboBoxBSKYB_CCub.SelectedIndex = 1 : w.ComboBoxBSKYB_CCbank.SelectedIndex = 0
+        w.TextBoxBSKYB_CCf.Text = "11000" ' the BSKYB page's own frequency box
+        Clic(w.ButtonBSKYB_CC)
+        Assert.Equal("C10896", New DeviceMemory(memFile).Item("diseqc"))
+        w.ComboBox607_7Dub.SelectedIndex = 2
+        Clic(w.Button607_7D)
+        Assert.Equal("7D10", New DeviceMemory(memFile).Item("diseqc")) ' UB2 << 3
         Chiudi(w)
     End Sub
 
