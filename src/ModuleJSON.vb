@@ -463,7 +463,7 @@ Module ModuleJSON
 
         settingsTarget.symbol_rate = 0
         settingsTarget.diseqc = 0
-        settingsTarget.qam_mode = 4
+        settingsTarget.qam_mode = bitQAM
         settingsTarget.vsb_mode = 0
         settingsTarget.mask = 1
         settingsTarget.span = 7

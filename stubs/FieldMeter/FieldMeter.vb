@@ -1,6 +1,6 @@
 ' Stand-in for the field meter (spectrum/field analyser) that FormIFIF_PWMs' test script drives over
 ' HTTP through ModuleJSON: POST /json/targetPost.htm tunes it (the target WriteJSON sends, frequency
-' in MHz x 10000), GET /json/measure.json gives the measure of the tuned signal. It listens on 127.0.0.1:<port> (argument 1, default 8087). The signals it "sees" are
+' in MHz x 10000; each is printed on standard output), GET /json/measure.json gives the measure of the tuned signal. It listens on 127.0.0.1:<port> (argument 1, default 8087). The signals it "sees" are
 ' given as arguments "freqMHz:level:mer:margin" (dBuV, dB, dB, each x10 as the meter reports them);
 ' a tuned frequency within 10 MHz of a signal measures that signal, anything else measures the noise.
 Imports System.Net
@@ -28,6 +28,7 @@ Public Module FieldMeter
             If ctx.Request.Url.AbsolutePath = "/json/targetPost.htm" Then
                 Dim target = serializer.Deserialize(Of Dictionary(Of String, Object))(body)
                 tunedMHz = CDbl(target("frequency")) / 10000
+                Console.WriteLine("tuned " & tunedMHz & " qam " & target("qam_mode"))
                 answer = "{""result"":""ok""}"
             ElseIf ctx.Request.Url.AbsolutePath = "/json/measure.json" Then
                 Dim m = signals.FirstOrDefault(Function(s) Math.Abs(s(0) - tunedMHz) <= 10)

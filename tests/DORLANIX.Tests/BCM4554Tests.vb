@@ -186,6 +186,7 @@ Public Class BCM4554Tests
                 Clic(d.ButtonAvanti)
             Next
             fm.Kill()
+            Assert.Equal("tuned 474 qam 6", fm.StandardOutput.ReadLine()) ' the script's QAM reached the meter
         End Using
         Assert.Equal({"-45,2", "65", "30", "12"}, {d.TextBoxVAL.Text, d.TextBoxLEV.Text, d.TextBoxMER.Text, d.TextBoxNM.Text})
         Clic(d.ButtonStop)
