@@ -578,6 +578,8 @@ Fine2:
 
 
     Private Sub TimerTemp_Tick(sender As Object, e As EventArgs) Handles TimerTemp.Tick
+        ' A tick while a command waits for its reply sends nothing: the buffers are in use.
+        If SemaforoADV Then Exit Sub
 
         Dim T_temp As String = "gettemp"
         ' A Byte is enough for the length of the command text.
