@@ -106,7 +106,7 @@ Module ModuleCollaudo
             Try
                 ConnessioneLAN.WriteString("INST SAN", True)
                 ConnessioneLAN.WriteString("CALC1:MARK:AOFF", True)
-                ConnessioneLAN.WriteString("SENS:FREQ:CENT " & frequenza, True)
+                ConnessioneLAN.WriteString("SENS:FREQ:CENT " & Frequency, True)
                 ' The 100E6 span is given in Hz, so the view covers 50 MHz on each side of the
                 ' centre.
                 ConnessioneLAN.WriteString("SENS:FREQ:SPAN 100E6", True)
@@ -188,7 +188,7 @@ Module ModuleCollaudo
                 ' through LargaBanda or ETL_SPECTRUM.
                 If Spectrum Then
                     ConnessioneLAN.WriteString("CALC1:MARK:AOFF", True)
-                    ConnessioneLAN.WriteString("SENS:FREQ:CENT " & frequenza, True)
+                    ConnessioneLAN.WriteString("SENS:FREQ:CENT " & Frequency, True)
                     ConnessioneLAN.WriteString("SENS:FREQ:SPAN 100E6", True)
                     ConnessioneLAN.WriteString("INP:ATT 10", True)
                     ConnessioneLAN.WriteString("DISP:WIND:TRAC:Y:RLEV 80", True)
@@ -200,7 +200,7 @@ Module ModuleCollaudo
                     Else
                         ConnessioneLAN.WriteString("SENS:DTV:BAND:CHAN B8MHZ", True)
                     End If
-                    ConnessioneLAN.WriteString("FREQ:RF " & frequenza, True)
+                    ConnessioneLAN.WriteString("FREQ:RF " & Frequency, True)
                 End If
             Catch ex As Exception
                 MsgBox("ERRORE COMANDI ETL")
@@ -219,7 +219,7 @@ Module ModuleCollaudo
                 Else
                     ConnessioneLAN.WriteString("SENS:DTV:BAND:CHAN B8MHZ", True)
                 End If
-                ConnessioneLAN.WriteString("FREQ:RF " & frequenza, True)
+                ConnessioneLAN.WriteString("FREQ:RF " & Frequency, True)
             Catch ex As Exception
                 MsgBox("ERRORE COMANDI ETL")
             End Try
