@@ -142,7 +142,11 @@ Partial Public Class FormDM200_Main
         ' IMPOSTA_VALORI_ADV steps the wait bar four times; alone it starts from an empty bar.
         FormDM200_Wait.ProgressBarWait.Value = 0
         FormDM200_Wait.ProgressBarWait.Maximum = 4
-        IMPOSTA_VALORI_ADV()
+        Try
+            IMPOSTA_VALORI_ADV()
+        Catch ex As Exception
+            MsgBox("ERRORE TX")
+        End Try
     End Sub
 
     Sub IMPOSTA_VALORI_ADV()
@@ -327,6 +331,9 @@ Partial Public Class FormDM200_Main
 
         Catch ex As Exception
             MsgBox("ERRORE RX")
+            FormDM200_Wait.Close()
+            Me.GroupBoxStatus.Enabled = True
+            Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -463,8 +470,8 @@ Partial Public Class FormDM200_Main
             Me.ComboBoxAM1.SelectedIndex = Me.BufferIn(33)
             Me.ComboBoxABR1.SelectedItem = ABitrate(Me.BufferIn(31))
 
-            Me.TextBoxHW.Text = Me.BufferIn(56).ToString.Chars(0) & "." & Me.BufferIn(56).ToString.Chars(1)
-            Me.TextBoxFW.Text = Me.BufferIn(57).ToString.Chars(0) & "." & Me.BufferIn(57).ToString.Chars(1)
+            Me.TextBoxHW.Text = Me.BufferIn(56).ToString.PadLeft(2, "0"c).Chars(0) & "." & Me.BufferIn(56).ToString.PadLeft(2, "0"c).Chars(1)
+            Me.TextBoxFW.Text = Me.BufferIn(57).ToString.PadLeft(2, "0"c).Chars(0) & "." & Me.BufferIn(57).ToString.PadLeft(2, "0"c).Chars(1)
 
             FormDM200_Wait.ProgressBarWait.Value += 1
         End If

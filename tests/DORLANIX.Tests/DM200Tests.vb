@@ -99,9 +99,11 @@ Public Class DM200Tests
     Public Sub ReadFillsTheMask()
         Seed(Sub(m)
                  m.Image = Enumerable.Range(0, 64).Select(Function(i) CByte(If(i = 2, 30, If(i = 5, 23, If(i = 7, 8, If(i = 10, 1, 0)))))).ToArray()
-                 m("configured") = "1" : m("sname") = "TG1" : m("fpga") = "2.3"
+                 m("configured") = "1" : m("sname") = "TG1" : m("fpga") = "2.3" : m("hardware") = "0.9"
              End Sub)
         Click(w.ButtonREAD)
+        Assert.Equal("0.9", w.TextBoxHW.Text) ' a version byte below 10
+        Assert.True(w.GroupBoxStatus.Enabled)
         Assert.Equal("E30", w.ComboBoxCHout.SelectedItem)
         Assert.Equal("2/3", w.ComboBoxFEC.SelectedItem)
         Assert.Equal("TG1", w.TextBoxName1.Text)
